@@ -232,12 +232,90 @@ Public Class Common
     End Enum
     Public Shared selectCurve As CurveInfo
 
+    ''' <summary>
+    ''' The parts name the three languages in many spellings; each spelling is one more name for
+    ''' the same value. Russian is read by one screen and is never set.
+    ''' </summary>
     Enum _Language
         简体中文 = 0
         英文 = 1
         繁体中文 = 2
+        C = 0
+        CH = 0
+        Chinese = 0
+        CHINESE_SIMPLIFIED = 0
+        CHN = 0
+        CH_S = 0
+        CN = 0
+        CSimple = 0
+        C_SIMPLECHINESE = 0
+        Chi = 0
+        Chinese_S = 0
+        L_Chinese = 0
+        LAN_CN = 0
+        Language_C = 0
+        Language_CH = 0
+        Language_CHINESE = 0
+        Language_CN = 0
+        SimpCh = 0
+        SimpChinese = 0
+        SimpleChinese = 0
+        Simple_Chinese = 0
+        Simpli_Chinese = 0
+        Simplified = 0
+        _SimpChinese = 0
+        zh_CN = 0
+        中文 = 0
+        中文简体 = 0
+        汉语 = 0
+        文字简体 = 0
+        语言简体 = 0
+        固定值_C = 0
+        English = 1
+        _English = 1
+        CHINESE_FANTI = 2
+        CHINESE_TRADITIONAL = 2
+        CHT = 2
+        CH_T = 2
+        CTraditional = 2
+        C_TRADITIONALCHINESE = 2
+        ChineseFantizi = 2
+        ChineseTrad = 2
+        Chinese_T = 2
+        Chinesefan = 2
+        Complex_Chinese = 2
+        FARChinese = 2
+        Hongkong = 2
+        LAN_TW = 2
+        L_TraditionalChinese = 2
+        Language_TAIWAN = 2
+        Language_TW = 2
+        TAIWAN = 2
+        TChinese = 2
+        TRADITIONAL = 2
+        TW = 2
+        Taiwanese = 2
+        Tr = 2
+        TraChinese = 2
+        TradCh = 2
+        TradChinese = 2
+        TraditionalChinese = 2
+        ZH_TW = 2
+        _TraChinese = 2
+        中文繁体 = 2
+        文字繁体 = 2
+        语言繁体 = 2
+        固定值_TW = 2
+        繁体 = 2
+        繁体语言 = 2
+        繁體中文 = 2
+        文体 = 2
+        Russian = 3
     End Enum
     Public Shared Language As _Language = _Language.简体中文
+    ' Set False by New when the cloud link is chosen; FrmWarning reads isLoadPicture.
+    Public Shared ReadConfig_OK_Flag As Boolean
+    Public Shared isLoadPicture As Boolean
     
     Enum _AlarmType
         报警停机
@@ -249,6 +327,23 @@ Public Class Common
         公共安全跳闸报警
         公共闭锁报警
         无报警
+        ' Other spellings the parts use, each the same value as its kind above.
+        ShutdownAlarm = 报警停机
+        ShutDuanAlarm = 报警停机
+        停机报警 = 报警停机
+        停机 = 报警停机
+        故障 = 报警停机
+        TrippingStopAlarm = 跳闸停机
+        TrippingAlarm = 跳闸不停机
+        WarnAlarm = 警告
+        警告报警 = 警告
+        Alarm = 警告
+        NiVaAlarm = 警告
+        McbNoCloseAlarm = 警告
+        OutOfSyncAlarm = 警告
+        HelpAlarm = 指示
+        NoAlarm = 无报警
+        非法值 = 无报警
     End Enum
     Public Shared AlarmType As _AlarmType = _AlarmType.无报警
 

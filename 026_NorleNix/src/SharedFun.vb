@@ -294,7 +294,7 @@ Public Class SharedFun
             ' For example, 3.14159 → CLng(314.159) = 314 → 31 → 3.1. Under Add_Cut.进位 the
             ' remainder 0.04159 > 0 makes it "3.2". For negative input the remainder is never
             ' positive, so it is not moved away from zero.
-            temp = CLng(SourceNum * 100) \ 10 / 10
+            temp = (CLng(SourceNum * 100) \ 10) / 10
             If Flag = Add_Cut.进位 Then
                 If SourceNum - temp > 0 Then
                     Return Format(temp + 0.1, "0.0")
@@ -305,7 +305,7 @@ Public Class SharedFun
                 Return Format(temp, "0.0")
             End If
         ElseIf point = 2 Then
-            temp = CLng(SourceNum * 1000) \ 10 / 100
+            temp = (CLng(SourceNum * 1000) \ 10) / 100
             If Flag = Add_Cut.进位 Then
                 If SourceNum - temp > 0 Then
                     Return Format(temp + 0.01, "0.00")

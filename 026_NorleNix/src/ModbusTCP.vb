@@ -9,7 +9,7 @@ Imports System
 ''' with an InfoNum code. Async callbacks raise it on a thread-pool thread, so Windows Forms
 ''' handlers must marshal to the UI thread.
 ''' </summary>
-Public Class ModbusTCP_EP4301
+Public Class ModbusTCP
 
     Private tcpAsyCl As Socket
     Private tcpSyncBuffer As Byte()
@@ -112,7 +112,7 @@ Public Class ModbusTCP_EP4301
         RaiseEvent OnRetrunInfo(id, funNum, InfoNum)
     End Sub
     '创建一个报头，用于传输modbustcp指令
-    Private Function CreateReadHeader(id As UShort, startAddress As UShort, length As UShort, FunNum As Byte) As Byte()
+    Private Function CreateReadHeader(id As UShort, startAddress As UShort, length As UShort, FunNum As Byte, Optional WriteData As Byte() = Nothing) As Byte()
         ' Builds a 12-byte Modbus TCP request, all big-endian. Bytes 0-1 are the transaction id,
         ' 2-3 protocol id 0, 4-5 the count of following bytes (6), 6 the unit id, 7 the function
         ' code, 8-9 the address and 10-11 the count. For functions 5 and 6, bytes 10-11 carry the
@@ -130,6 +130,14 @@ Public Class ModbusTCP_EP4301
         buffer(9) = CByte(startAddress And 255)
         buffer(10) = CByte(length >> 8)
         buffer(11) = CByte(length And 255)
+        ' Functions 15 and 16 go on with the byte count and the bytes to write; for other
+        ' functions the callers' buffer is their serial frame, which is not sent.
+        If WriteData IsNot Nothing AndAlso (FunNum = 15 OrElse FunNum = 16) Then
+            ReDim Preserve buffer(12 + WriteData.Length)
+            buffer(5) = CByte(7 + WriteData.Length)
+            buffer(12) = CByte(WriteData.Length)
+            Array.Copy(WriteData, 0, buffer, 13, WriteData.Length)
+        End If
         Return buffer
     End Function
     '同步发送数据
@@ -196,12 +204,12 @@ Public Class ModbusTCP_EP4301
         End If
     End Function
     '异步发送数据
-    Public Sub WriteAsyncData(startAddress As UShort, length As UShort, FunNum As Byte)
+    Public Sub WriteAsyncData(startAddress As UShort, length As UShort, FunNum As Byte, Optional WriteData As Byte() = Nothing)
         ' Cleared first so a caller polling ReadSuccess does not take the previous reply's
         ' ReadData for this one.
         ReadSuccess = False
         If Not tcpAsyCl Is Nothing AndAlso tcpAsyCl.Connected Then
-            write_data = CreateReadHeader(FunNum, startAddress, length, FunNum)
+            write_data = CreateReadHeader(FunNum, startAddress, length, FunNum, WriteData)
             Try
                 tcpAsyCl.BeginSend(write_data, 0, write_data.Length, SocketFlags.None, New AsyncCallback(AddressOf OnSend), Nothing)
                 Select Case write_data(7)
@@ -217,6 +225,11 @@ Public Class ModbusTCP_EP4301
                         ReadByteLen = 12
                         StartByte = 10
                         DataByteLen = 2
+                    Case 15, 16
+                        ' The reply echoes the start address and the count.
+                        ReadByteLen = 12
+                        StartByte = 8
+                        DataByteLen = 4
                     Case Else
                         ReadByteLen = write_data(11) * 2 + 9
                         StartByte = 9

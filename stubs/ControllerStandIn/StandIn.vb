@@ -1,0 +1,398 @@
+' ControllerStandIn: a stand-in for a generator controller device. It is not the device and not
+' part of the program. It holds one controller's registers, coils and memory, and answers the
+' frames that the program's ReadWriteData functions send: Modbus RTU over a serial line (a pty
+' made by socat, see ../start.sh) and Modbus TCP (MBAP header) on 127.0.0.1. Nothing is canned:
+' every table starts at zero, or from a file of address=value lines, and what is written is what
+' later reads return.
+'
+' Command line:
+'   ControllerStandIn.exe [--serial PATH] [--tcp PORT] [--file FILE] [--map BYTEADDR:REG:COUNT]...
+'                         [--refuse FC[,FC...]] [--ack9 echo|short] [--ack10 short|echo] [-v]
+'   --map      registers REG .. REG+COUNT-1 read and write the byte memory from BYTEADDR on, two
+'              bytes per register, high byte first (how function 10 writes are read back by 3).
+'   --refuse   these function codes get the exception reply 01 (a controller without them).
+'   --ack9     reply to function 9: the whole 10-byte request echoed (echo, the default), or its
+'              first 6 bytes plus CRC (short, 8 bytes).
+'   --ack10    reply to function 10: the first 6 bytes plus CRC (short, the default), or the whole
+'              request echoed (echo).
+'   -v         print every request and reply.
+' File lines: [kind:]address=value, kind hr (holding register, the default), ir (input register),
+' co (coil), di (discrete input) or mem (byte at a 32-bit address). Numbers are decimal or 0x hex;
+' text after # is a comment.
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Threading
+
+Module StandIn
+    Private ReadOnly Holding(65535) As UShort
+    Private ReadOnly Inputs(65535) As UShort
+    Private ReadOnly Coils(65535) As Boolean
+    Private ReadOnly Discretes(65535) As Boolean
+    ' Bytes at 32-bit addresses, written by function 10 and read by function 11.
+    Private ReadOnly Memory As New Dictionary(Of UInteger, Byte)
+    ' {first byte address, first register, register count}
+    Private ReadOnly Maps As New List(Of UInteger())
+    Private ReadOnly Refused As New List(Of Integer)
+    Private Ack9Short As Boolean
+    Private Ack10Echo As Boolean
+    Private Verbose As Boolean
+    Private ReadOnly Gate As New Object
+
+    Function Main(ByVal args() As String) As Integer
+        Dim serialPath As String = Nothing
+        Dim filePath As String = Nothing
+        Dim tcpPort As Integer = 0
+        Try
+            Dim i As Integer = 0
+            While i < args.Length
+                Dim v As String = If(i + 1 < args.Length, args(i + 1), "")
+                Select Case args(i)
+                    Case "--serial"
+                        serialPath = v
+                    Case "--tcp"
+                        tcpPort = CInt(ParseNum(v))
+                    Case "--file"
+                        filePath = v
+                    Case "--map"
+                        Dim p() As String = v.Split(":"c)
+                        Maps.Add(New UInteger() {ParseNum(p(0)), ParseNum(p(1)), ParseNum(p(2))})
+                    Case "--refuse"
+                        For Each s As String In v.Split(","c)
+                            Refused.Add(CInt(ParseNum(s)))
+                        Next
+                    Case "--ack9"
+                        Ack9Short = (v = "short")
+                    Case "--ack10"
+                        Ack10Echo = (v = "echo")
+                    Case "-v", "--verbose"
+                        Verbose = True
+                        i -= 1
+                    Case Else
+                        Throw New ArgumentException("unknown option " & args(i))
+                End Select
+                i += 2
+            End While
+            If serialPath Is Nothing And tcpPort = 0 Then Throw New ArgumentException("give --serial PATH and/or --tcp PORT")
+            If filePath IsNot Nothing Then LoadFile(filePath)
+        Catch ex As Exception
+            Console.Error.WriteLine(ex.Message)
+            Console.Error.WriteLine("usage: ControllerStandIn.exe [--serial PATH] [--tcp PORT] [--file FILE] [--map BYTEADDR:REG:COUNT] [--refuse FC,..] [--ack9 echo|short] [--ack10 short|echo] [-v]")
+            Return 2
+        End Try
+
+        If tcpPort <> 0 Then
+            Dim listener As New TcpListener(IPAddress.Loopback, tcpPort)
+            listener.Start()
+            Dim t As New Thread(Sub() ServeTcp(listener))
+            t.IsBackground = True
+            t.Start()
+            Console.WriteLine("Modbus TCP on 127.0.0.1:" & tcpPort)
+        End If
+        If serialPath IsNot Nothing Then
+            Dim port As New FileStream(serialPath, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
+            Console.WriteLine("Modbus RTU on " & serialPath)
+            ServeSerial(port)
+        Else
+            Thread.Sleep(Timeout.Infinite)
+        End If
+        Return 0
+    End Function
+
+    Function ParseNum(ByVal s As String) As UInteger
+        s = s.Trim()
+        If s.StartsWith("0x", StringComparison.OrdinalIgnoreCase) Then Return Convert.ToUInt32(s.Substring(2), 16)
+        Return UInteger.Parse(s)
+    End Function
+
+    Sub LoadFile(ByVal path As String)
+        For Each raw As String In File.ReadAllLines(path)
+            Dim line As String = raw.Split("#"c)(0).Trim()
+            If line = "" Then Continue For
+            Dim kind As String = "hr"
+            Dim colon As Integer = line.IndexOf(":"c)
+            If colon > 0 Then
+                kind = line.Substring(0, colon).Trim().ToLowerInvariant()
+                line = line.Substring(colon + 1)
+            End If
+            Dim parts() As String = line.Split("="c)
+            Dim addr As UInteger = ParseNum(parts(0))
+            Dim value As UInteger = ParseNum(parts(1))
+            Select Case kind
+                Case "hr" : SetReg(CInt(addr), CInt(value))
+                Case "ir" : Inputs(addr) = CUShort(value)
+                Case "co" : Coils(addr) = value <> 0
+                Case "di" : Discretes(addr) = value <> 0
+                Case "mem" : Memory(addr) = CByte(value)
+                Case Else : Throw New InvalidDataException("unknown kind in line: " & raw)
+            End Select
+        Next
+    End Sub
+
+    ''' <summary>Standard Modbus CRC-16: preset &amp;HFFFF, reflected polynomial &amp;HA001, sent low byte first.</summary>
+    Function Crc16(ByVal data() As Byte, ByVal count As Integer) As Integer
+        Dim crc As Integer = &HFFFF
+        For i As Integer = 0 To count - 1
+            crc = crc Xor data(i)
+            For b As Integer = 0 To 7
+                If (crc And 1) <> 0 Then
+                    crc = (crc >> 1) Xor &HA001
+                Else
+                    crc >>= 1
+                End If
+            Next
+        Next
+        Return crc
+    End Function
+
+    Private Function Word(ByVal q() As Byte, ByVal i As Integer) As Integer
+        Return CInt(q(i)) * 256 + q(i + 1)
+    End Function
+
+    Private Function Head(ByVal q() As Byte, ByVal n As Integer) As Byte()
+        Dim r(n - 1) As Byte
+        Array.Copy(q, r, n)
+        Return r
+    End Function
+
+    Private Function Fault(ByVal fc As Integer, ByVal code As Byte) As Byte()
+        Return New Byte() {CByte((fc Or &H80) And &HFF), code}
+    End Function
+
+    ' A holding register, or two bytes of Memory when a --map window covers it.
+    Private Function GetReg(ByVal reg As Integer) As Integer
+        For Each m As UInteger() In Maps
+            If reg >= m(1) And reg < m(1) + m(2) Then
+                Dim a As UInteger = CUInt(m(0) + 2 * (reg - m(1)))
+                Return CInt(MemByte(a)) * 256 + MemByte(a + 1UI)
+            End If
+        Next
+        Return Holding(reg)
+    End Function
+
+    Private Sub SetReg(ByVal reg As Integer, ByVal value As Integer)
+        For Each m As UInteger() In Maps
+            If reg >= m(1) And reg < m(1) + m(2) Then
+                Dim a As UInteger = CUInt(m(0) + 2 * (reg - m(1)))
+                Memory(a) = CByte(value >> 8)
+                Memory(a + 1UI) = CByte(value And &HFF)
+                Return
+            End If
+        Next
+        Holding(reg) = CUShort(value)
+    End Sub
+
+    Private Function MemByte(ByVal a As UInteger) As Byte
+        Dim b As Byte = 0
+        Memory.TryGetValue(a, b)
+        Return b
+    End Function
+
+    ''' <summary>
+    ''' Answers one request PDU (function code and data, no address, CRC or MBAP header) with the
+    ''' reply PDU. Functions 9, 10 and 11 carry 32-bit addresses and exist only on the serial line.
+    ''' </summary>
+    Function Answer(ByVal q() As Byte, ByVal rtu As Boolean) As Byte()
+        Dim fc As Integer = q(0)
+        If Refused.Contains(fc) Then Return Fault(fc, 1)
+        SyncLock Gate
+            Select Case fc
+                Case 1, 2, 3, 4, 5, 6, 15, 16
+                    If q.Length < 5 Then Return Fault(fc, 3)
+                    Dim start As Integer = Word(q, 1)
+                    Dim qty As Integer = Word(q, 3)
+                    Select Case fc
+                        Case 1, 2
+                            If qty < 1 Or qty > 2000 Then Return Fault(fc, 3)
+                            If start + qty > 65536 Then Return Fault(fc, 2)
+                            Dim r(1 + (qty + 7) \ 8) As Byte
+                            r(0) = CByte(fc)
+                            r(1) = CByte((qty + 7) \ 8)
+                            For k As Integer = 0 To qty - 1
+                                If If(fc = 1, Coils(start + k), Discretes(start + k)) Then r(2 + k \ 8) = r(2 + k \ 8) Or CByte(1 << (k Mod 8))
+                            Next
+                            Return r
+                        Case 3, 4
+                            If qty < 1 Or qty > 125 Then Return Fault(fc, 3)
+                            If start + qty > 65536 Then Return Fault(fc, 2)
+                            Dim r(1 + 2 * qty) As Byte
+                            r(0) = CByte(fc)
+                            r(1) = CByte(2 * qty)
+                            For k As Integer = 0 To qty - 1
+                                Dim v As Integer = If(fc = 3, GetReg(start + k), CInt(Inputs(start + k)))
+                                r(2 + 2 * k) = CByte(v >> 8)
+                                r(3 + 2 * k) = CByte(v And &HFF)
+                            Next
+                            Return r
+                        Case 5
+                            If qty <> 0 And qty <> &HFF00 Then Return Fault(fc, 3)
+                            Coils(start) = (qty = &HFF00)
+                            Return Head(q, 5)
+                        Case 6
+                            SetReg(start, qty)
+                            Return Head(q, 5)
+                        Case Else ' 15, 16
+                            If q.Length < 6 Then Return Fault(fc, 3)
+                            Dim count As Integer = q(5)
+                            If qty < 1 Or q.Length < 6 + count Then Return Fault(fc, 3)
+                            If fc = 15 And count <> (qty + 7) \ 8 Then Return Fault(fc, 3)
+                            If fc = 16 And count <> 2 * qty Then Return Fault(fc, 3)
+                            If start + qty > 65536 Then Return Fault(fc, 2)
+                            For k As Integer = 0 To qty - 1
+                                If fc = 15 Then
+                                    Coils(start + k) = ((q(6 + k \ 8) >> (k Mod 8)) And 1) = 1
+                                Else
+                                    SetReg(start + k, Word(q, 6 + 2 * k))
+                                End If
+                            Next
+                            Return Head(q, 5)
+                    End Select
+                Case 9, 10, 11
+                    If Not rtu Then Return Fault(fc, 1)
+                    If q.Length < 6 Then Return Fault(fc, 3)
+                    Dim addr As UInteger = (CUInt(q(1)) << 24) Or (CUInt(q(2)) << 16) Or (CUInt(q(3)) << 8) Or q(4)
+                    Dim n As Integer = q(5)
+                    Select Case fc
+                        Case 9 ' a command (clear, begin, done) in the length field: acknowledged
+                            If q.Length < 7 Then Return Fault(fc, 3)
+                            Return Head(q, If(Ack9Short, 5, 7))
+                        Case 10
+                            If q.Length < 6 + n Then Return Fault(fc, 3)
+                            For k As Integer = 0 To n - 1
+                                Memory(CUInt(addr + k)) = q(6 + k)
+                            Next
+                            Return Head(q, If(Ack10Echo, 6 + n, 5))
+                        Case Else ' 11
+                            Dim r(5 + n) As Byte
+                            Array.Copy(q, r, 6)
+                            For k As Integer = 0 To n - 1
+                                r(6 + k) = MemByte(CUInt(addr + k))
+                            Next
+                            Return r
+                    End Select
+            End Select
+        End SyncLock
+        Return Fault(fc, 1)
+    End Function
+
+    ''' <summary>Checks the CRC of one RTU frame and builds the reply frame; Nothing means no reply.</summary>
+    Function AnswerRtu(ByVal frame() As Byte) As Byte()
+        If frame.Length < 4 Then Return Nothing
+        Dim crc As Integer = Crc16(frame, frame.Length - 2)
+        If frame(frame.Length - 2) <> (crc And &HFF) Or frame(frame.Length - 1) <> (crc >> 8) Then Return Nothing
+        Dim q(frame.Length - 4) As Byte
+        Array.Copy(frame, 1, q, 0, q.Length)
+        Dim r() As Byte = Answer(q, True)
+        Dim reply(r.Length + 2) As Byte
+        reply(0) = frame(0)
+        Array.Copy(r, 0, reply, 1, r.Length)
+        crc = Crc16(reply, r.Length + 1)
+        reply(r.Length + 1) = CByte(crc And &HFF)
+        reply(r.Length + 2) = CByte(crc >> 8)
+        Return reply
+    End Function
+
+    ' A frame ends when the line has been quiet for GapMs.
+    Private Const GapMs As Integer = 15
+
+    Sub ServeSerial(ByVal port As FileStream)
+        Dim pending As New List(Of Byte)
+        Dim lastRx As Integer = 0
+        Dim reader As New Thread(
+            Sub()
+                Dim buf(4095) As Byte
+                Try
+                    Do
+                        Dim n As Integer = port.Read(buf, 0, buf.Length)
+                        If n <= 0 Then
+                            Thread.Sleep(GapMs)
+                            Continue Do
+                        End If
+                        SyncLock pending
+                            For k As Integer = 0 To n - 1
+                                pending.Add(buf(k))
+                            Next
+                            lastRx = Environment.TickCount
+                        End SyncLock
+                    Loop
+                Catch ex As IOException
+                    Console.Error.WriteLine("serial line closed: " & ex.Message)
+                    Environment.Exit(1)
+                End Try
+            End Sub)
+        reader.IsBackground = True
+        reader.Start()
+        Do
+            Thread.Sleep(2)
+            Dim frame() As Byte = Nothing
+            SyncLock pending
+                If pending.Count > 0 AndAlso Environment.TickCount - lastRx >= GapMs Then
+                    frame = pending.ToArray()
+                    pending.Clear()
+                End If
+            End SyncLock
+            If frame Is Nothing Then Continue Do
+            Dim reply() As Byte = AnswerRtu(frame)
+            Log("RTU", frame, reply)
+            If reply IsNot Nothing Then
+                port.Write(reply, 0, reply.Length)
+                port.Flush()
+            End If
+        Loop
+    End Sub
+
+    Sub ServeTcp(ByVal listener As TcpListener)
+        Do
+            Dim client As TcpClient = listener.AcceptTcpClient()
+            client.NoDelay = True
+            Dim t As New Thread(Sub() ServeClient(client))
+            t.IsBackground = True
+            t.Start()
+        Loop
+    End Sub
+
+    Sub ServeClient(ByVal client As TcpClient)
+        Using client
+            Dim s As NetworkStream = client.GetStream()
+            Dim mbap(6) As Byte
+            Try
+                Do
+                    If Not ReadFull(s, mbap, 7) Then Exit Do
+                    Dim length As Integer = Word(mbap, 4)
+                    If length < 2 Then Exit Do
+                    Dim q(length - 2) As Byte
+                    If Not ReadFull(s, q, q.Length) Then Exit Do
+                    ' Bytes after the fields a function uses are ignored.
+                    Dim r() As Byte = Answer(q, False)
+                    Dim reply(6 + r.Length) As Byte
+                    Array.Copy(mbap, reply, 7)
+                    reply(4) = CByte((r.Length + 1) >> 8)
+                    reply(5) = CByte((r.Length + 1) And &HFF)
+                    Array.Copy(r, 0, reply, 7, r.Length)
+                    Dim request(6 + q.Length) As Byte
+                    Array.Copy(mbap, request, 7)
+                    Array.Copy(q, 0, request, 7, q.Length)
+                    Log("TCP", request, reply)
+                    s.Write(reply, 0, reply.Length)
+                Loop
+            Catch ex As IOException
+            End Try
+        End Using
+    End Sub
+
+    Private Function ReadFull(ByVal s As Stream, ByVal buf() As Byte, ByVal count As Integer) As Boolean
+        Dim got As Integer = 0
+        While got < count
+            Dim n As Integer = s.Read(buf, got, count - got)
+            If n <= 0 Then Return False
+            got += n
+        End While
+        Return True
+    End Function
+
+    Private Sub Log(ByVal channel As String, ByVal request() As Byte, ByVal reply() As Byte)
+        If Not Verbose Then Return
+        Console.WriteLine(channel & " < " & BitConverter.ToString(request).Replace("-", " ") & "  > " &
+                          If(reply Is Nothing, "(no reply)", BitConverter.ToString(reply).Replace("-", " ")))
+    End Sub
+End Module
