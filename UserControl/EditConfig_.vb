@@ -1,7 +1,7 @@
 ''' <summary>
 ''' One parameter row of a settings screen: caption (CName), slider over the raw limits
 ''' (CTrackMin-CTrackMax), number box over the shown limits (CNumMin-CNumMax, CNumPoint decimals,
-''' step CNumIncrement), unit (CUnit), range text (CRange) and a free view text (CView).
+''' step CNumIncrement), unit (CUnit) or in its place a view text (CView), and range text (CRange).
 ''' CValue is the raw register value; the box shows CValue / CNTScale (raw 2300 with CNTScale 10
 ''' shows 230.0). CValue always stays inside CTrackMin-CTrackMax.
 ''' </summary>
@@ -62,10 +62,9 @@ Public Class EditConfig_
 
     Private ReadOnly LblName As New Label With {.AutoSize = False, .TextAlign = ContentAlignment.MiddleLeft}
     Private ReadOnly Track As New TrackBar With {.AutoSize = False, .TickStyle = TickStyle.None}
-    Private ReadOnly Num As New NumericUpDown With {.TextAlign = HorizontalAlignment.Right}
-    Private ReadOnly LblUnit As New Label With {.AutoSize = False, .TextAlign = ContentAlignment.MiddleLeft}
+    Private ReadOnly Num As New NumericUpDown
+    Private ReadOnly LblUnit As New Label With {.AutoSize = True}
     Private ReadOnly LblRange As New Label With {.AutoSize = True}
-    Private ReadOnly LblView As New Label With {.AutoSize = True}
 
     Private _value As Long
     Private _scale As Long = 1
@@ -77,12 +76,13 @@ Public Class EditConfig_
     Private _numIncrement As Double = 1
     Private _numRightMove As Long
     Private _rangeRightMove As Long
+    Private _unit As String = ""
     Private _view As String = "CView"
     Private _style As CVType
     Private _busy As Boolean
 
     Public Sub New()
-        Me.Controls.AddRange(New Control() {LblName, Track, Num, LblUnit, LblRange, LblView})
+        Me.Controls.AddRange(New Control() {LblName, Track, Num, LblUnit, LblRange})
         Me.Size = New Size(675, 29)
         ShowValue()
         DoLayout()
@@ -197,7 +197,7 @@ Public Class EditConfig_
         End Set
     End Property
 
-    ''' <summary>Pixels the range text and view text move right (left when negative).</summary>
+    ''' <summary>Pixels the range text moves right (left when negative).</summary>
     Public Property CRangeRightMove() As Long
         Get
             Return _rangeRightMove
@@ -210,10 +210,11 @@ Public Class EditConfig_
 
     Public Property CUnit() As String
         Get
-            Return LblUnit.Text
+            Return _unit
         End Get
         Set(ByVal value As String)
-            LblUnit.Text = value
+            _unit = value
+            ShowUnit()
         End Set
     End Property
 
@@ -223,20 +224,26 @@ Public Class EditConfig_
         End Get
         Set(ByVal value As String)
             LblRange.Text = value
-            DoLayout()
         End Set
     End Property
 
-    ''' <summary>Free text beside the range, e.g. "110%(550A)". The designer's placeholder "CView" shows nothing.</summary>
+    ''' <summary>
+    ''' Text shown in place of the unit, e.g. "110%(550A)". The designer's placeholder "CView" shows
+    ''' the unit.
+    ''' </summary>
     Public Property CView() As String
         Get
             Return _view
         End Get
         Set(ByVal value As String)
             _view = value
-            LblView.Text = If(value = "CView", "", value)
+            ShowUnit()
         End Set
     End Property
+
+    Private Sub ShowUnit()
+        LblUnit.Text = If(_view = "CView", _unit, _view)
+    End Sub
 
     Public Property CViewStyle() As CVType
         Get
@@ -270,11 +277,10 @@ Public Class EditConfig_
 
     Private Sub DoLayout()
         Dim h As Integer = Me.ClientSize.Height
-        LblName.SetBounds(0, 0, 140, h)
-        Track.SetBounds(140, Math.Max(0, (h - 24) \ 2), 240, 24)
-        Num.SetBounds(390 + CInt(_numRightMove), Math.Max(0, (h - Num.Height) \ 2), 80, Num.Height)
-        LblUnit.SetBounds(Num.Right + 3, 0, 45, h)
-        LblRange.Location = New Point(520 + CInt(_rangeRightMove), Math.Max(0, (h - LblRange.Height) \ 2))
-        LblView.Location = New Point(LblRange.Right + 5, LblRange.Top)
+        LblName.SetBounds(0, 0, 130, h)
+        Track.SetBounds(130, Math.Max(0, (h - 24) \ 2), 180, 24)
+        Num.SetBounds(320 + CInt(_numRightMove), Math.Max(0, (h - Num.Height) \ 2), 70, Num.Height)
+        LblUnit.Location = New Point(Num.Right + 3, Math.Max(0, (h - LblUnit.Height) \ 2))
+        LblRange.Location = New Point(500 + CInt(_rangeRightMove), Math.Max(0, (h - LblRange.Height) \ 2))
     End Sub
 End Class
