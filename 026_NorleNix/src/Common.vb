@@ -354,6 +354,13 @@ Public Class Common
         TCP_IP = 3
         Cloud = 4
         CAN = 5
+        ' Other spellings the program uses for the same links.
+        No = 0
+        SSerial_Com = 1
+        SUSB_Com = 2
+        Tcp = 3
+        SSIP_Com = 3
+        YunMao = 4
     End Enum
 
     Public Shared TCPClient As ModbusTCP

@@ -1,0 +1,18 @@
+Imports System.IO.Ports
+
+' The tests run one at a time: they share the program's Shared state and the stand-in's line.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>Opens NorleNix.Common.COM on the stand-in's serial line, as FrmMain's connect does.</summary>
+Public Module Line
+    Public Const StandInPort As String = "/dev/ttyUSB9"
+
+    Public Sub UseStandIn()
+        If Common.COM Is Nothing OrElse Not Common.COM.IsOpen Then
+            Common.COM = New SerialPort(StandInPort, 9600, Parity.None, 8, StopBits.One)
+            Common.COM.Open()
+        End If
+        Common.ComStyle = Common._ComType.COM
+        Common.ModAddr = 1
+    End Sub
+End Module
