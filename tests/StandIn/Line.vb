@@ -14,5 +14,6 @@ Public Module Line
         End If
         Common.ComStyle = Common._ComType.COM
         Common.ModAddr = 1
+        Common.Com_Err = False
     End Sub
 End Module
