@@ -5,12 +5,14 @@
 # Stand-in options are passed on, e.g. --file regs.txt --refuse 4 -v (see ControllerStandIn/StandIn.vb).
 # Environment: STANDIN_LINK  serial port name the program picks (default /dev/ttyUSB9)
 #              STANDIN_PORT  Modbus TCP port on 127.0.0.1 (default 502 as root, else 5020)
+#              STANDIN_HTTP  cloud server port on 127.0.0.1 (default 5080)
 #              STANDIN_RUN   directory for the pid file, logs and the stand-in's pty (default /tmp/controller-standin)
 # A client program opens the serial port under LD_PRELOAD=<stubs>/ptyfix.so (see ptyfix.c).
 set -e
 HERE=$(cd "$(dirname "$0")" && pwd)
 RUN=${STANDIN_RUN:-/tmp/controller-standin}
 LINK=${STANDIN_LINK:-/dev/ttyUSB9}
+STANDIN_HTTP=${STANDIN_HTTP:-5080}
 if [ -z "$STANDIN_PORT" ]; then
     if [ "$(id -u)" = 0 ]; then STANDIN_PORT=502; else STANDIN_PORT=5020; fi
 fi
@@ -44,10 +46,10 @@ while [ ! -e "$RUN/pty" ] || [ ! -e "$LINK" ]; do
     i=$((i + 1)); [ $i -lt 50 ] || { echo "socat did not make the pty pair"; cat "$RUN/socat.log"; kill $SOCAT; exit 1; }
     sleep 0.1
 done
-mono "$HERE/ControllerStandIn/bin/Debug/ControllerStandIn.exe" --serial "$RUN/pty" --tcp "$STANDIN_PORT" "$@" >"$RUN/standin.log" 2>&1 &
+mono "$HERE/ControllerStandIn/bin/Debug/ControllerStandIn.exe" --serial "$RUN/pty" --tcp "$STANDIN_PORT" --http "$STANDIN_HTTP" "$@" >"$RUN/standin.log" 2>&1 &
 STANDIN=$!
 echo "$SOCAT $STANDIN" >"$RUN/pids"
 sleep 1
 kill -0 $STANDIN 2>/dev/null || { echo "stand-in did not start"; cat "$RUN/standin.log"; kill $SOCAT; rm -f "$RUN/pids"; exit 1; }
-echo "serial port to pick: $LINK    Modbus TCP: 127.0.0.1:$STANDIN_PORT"
+echo "serial port to pick: $LINK    Modbus TCP: 127.0.0.1:$STANDIN_PORT    cloud: http://127.0.0.1:$STANDIN_HTTP/"
 echo "client env: LD_PRELOAD=$HERE/ptyfix.so MONO_IOMAP=all    log: $RUN/standin.log"

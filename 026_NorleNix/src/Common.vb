@@ -313,8 +313,7 @@ Public Class Common
         Russian = 3
     End Enum
     Public Shared Language As _Language = _Language.简体中文
-    ' Set False by New when the cloud link is chosen; FrmWarning reads isLoadPicture.
-    Public Shared ReadConfig_OK_Flag As Boolean
+    ' FrmWarning reads isLoadPicture.
     Public Shared isLoadPicture As Boolean
     
     Enum _AlarmType
@@ -364,7 +363,7 @@ Public Class Common
     End Enum
 
     Public Shared TCPClient As ModbusTCP
-    Public Shared TCPCloudClient As TCPClient
+    Public Shared TCPCloudClient As BaseClass.TCPClient
 
     Public Shared fr As New Form
     Public Shared Frm_MDI As Form

@@ -4,6 +4,8 @@ Imports System.Net
 ''' <summary>
 ''' 异步客户端
 ''' </summary>
+' In its own namespace, so that the name TCPClient stays Common.TCPClient, the Modbus TCP client.
+Namespace BaseClass
 Public Class TCPClient
     Private tcpAsyCl As Socket
     Dim tcpSyncBuffer As Byte()
@@ -250,3 +252,4 @@ Public Class TCPClient
     End Sub
 
 End Class
+End Namespace

@@ -7,7 +7,7 @@
 '
 ' Command line:
 '   ControllerStandIn.exe [--serial PATH] [--tcp PORT] [--file FILE] [--map BYTEADDR:REG:COUNT]...
-'                         [--refuse FC[,FC...]] [--ack9 echo|short] [--ack10 short|echo] [-v]
+'                         [--refuse FC[,FC...]] [--ack9 echo|short] [--ack10 short|echo] [--http PORT] [-v]
 '   --map      registers REG .. REG+COUNT-1 read and write the byte memory from BYTEADDR on, two
 '              bytes per register, high byte first (how function 10 writes are read back by 3).
 '   --refuse   these function codes get the exception reply 01 (a controller without them).
@@ -15,6 +15,10 @@
 '              first 6 bytes plus CRC (short, 8 bytes).
 '   --ack10    reply to function 10: the first 6 bytes plus CRC (short, the default), or the whole
 '              request echoed (echo).
+'   --http     also stand in for the cloud server on http://127.0.0.1:PORT/ (NorleNix.Mod_HTTP):
+'              a POST ?hostid=ID&guid=GUID carries an RTU frame in hex, answered "OK:" and the
+'              reply frame in hex ("ERR:nocrc" when it gets none). A hostid stays locked to the
+'              first guid ("ERR:hostiderror004" to others) until that guid posts &unlock=1.
 '   -v         print every request and reply.
 ' File lines: [kind:]address=value, kind hr (holding register, the default), ir (input register),
 ' co (coil), di (discrete input) or mem (byte at a 32-bit address). Numbers are decimal or 0x hex;
@@ -43,6 +47,7 @@ Module StandIn
         Dim serialPath As String = Nothing
         Dim filePath As String = Nothing
         Dim tcpPort As Integer = 0
+        Dim httpPort As Integer = 0
         Try
             Dim i As Integer = 0
             While i < args.Length
@@ -65,6 +70,8 @@ Module StandIn
                         Ack9Short = (v = "short")
                     Case "--ack10"
                         Ack10Echo = (v = "echo")
+                    Case "--http"
+                        httpPort = CInt(ParseNum(v))
                     Case "-v", "--verbose"
                         Verbose = True
                         i -= 1
@@ -73,11 +80,11 @@ Module StandIn
                 End Select
                 i += 2
             End While
-            If serialPath Is Nothing And tcpPort = 0 Then Throw New ArgumentException("give --serial PATH and/or --tcp PORT")
+            If serialPath Is Nothing And tcpPort = 0 And httpPort = 0 Then Throw New ArgumentException("give --serial PATH and/or --tcp PORT")
             If filePath IsNot Nothing Then LoadFile(filePath)
         Catch ex As Exception
             Console.Error.WriteLine(ex.Message)
-            Console.Error.WriteLine("usage: ControllerStandIn.exe [--serial PATH] [--tcp PORT] [--file FILE] [--map BYTEADDR:REG:COUNT] [--refuse FC,..] [--ack9 echo|short] [--ack10 short|echo] [-v]")
+            Console.Error.WriteLine("usage: ControllerStandIn.exe [--serial PATH] [--tcp PORT] [--file FILE] [--map BYTEADDR:REG:COUNT] [--refuse FC,..] [--ack9 echo|short] [--ack10 short|echo] [--http PORT] [-v]")
             Return 2
         End Try
 
@@ -88,6 +95,15 @@ Module StandIn
             t.IsBackground = True
             t.Start()
             Console.WriteLine("Modbus TCP on 127.0.0.1:" & tcpPort)
+        End If
+        If httpPort <> 0 Then
+            Dim http As New HttpListener()
+            http.Prefixes.Add("http://127.0.0.1:" & httpPort & "/")
+            http.Start()
+            Dim t As New Thread(Sub() ServeHttp(http))
+            t.IsBackground = True
+            t.Start()
+            Console.WriteLine("cloud server on http://127.0.0.1:" & httpPort & "/")
         End If
         If serialPath IsNot Nothing Then
             Dim port As New FileStream(serialPath, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
@@ -378,6 +394,42 @@ Module StandIn
             Catch ex As IOException
             End Try
         End Using
+    End Sub
+
+    ' hostid -> the guid that holds it.
+    Private ReadOnly Locks As New Dictionary(Of String, String)
+
+    Sub ServeHttp(ByVal http As HttpListener)
+        Do
+            Dim c As HttpListenerContext = http.GetContext()
+            Dim host As String = If(c.Request.QueryString("hostid"), "")
+            Dim guid As String = If(c.Request.QueryString("guid"), "")
+            Dim body As String
+            Using r As New StreamReader(c.Request.InputStream)
+                body = r.ReadToEnd().Trim()
+            End Using
+            Dim answer As String
+            SyncLock Locks
+                If Not Locks.ContainsKey(host) Then Locks(host) = guid
+                If Locks(host) <> guid Then
+                    answer = "ERR:hostiderror004"
+                ElseIf c.Request.QueryString("unlock") = "1" Then
+                    Locks.Remove(host)
+                    answer = "OK:"
+                Else
+                    Dim frame(body.Length \ 2 - 1) As Byte
+                    For i As Integer = 0 To frame.Length - 1
+                        frame(i) = Convert.ToByte(body.Substring(i * 2, 2), 16)
+                    Next
+                    Dim reply() As Byte = AnswerRtu(frame)
+                    Log("HTTP", frame, reply)
+                    answer = If(reply Is Nothing, "ERR:nocrc", "OK:" & BitConverter.ToString(reply).Replace("-", ""))
+                End If
+            End SyncLock
+            Dim bytes() As Byte = System.Text.Encoding.ASCII.GetBytes(answer)
+            c.Response.OutputStream.Write(bytes, 0, bytes.Length)
+            c.Response.Close()
+        Loop
     End Sub
 
     Private Function ReadFull(ByVal s As Stream, ByVal buf() As Byte, ByVal count As Integer) As Boolean
