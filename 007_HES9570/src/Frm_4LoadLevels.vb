@@ -338,4 +338,92 @@ Partial Public Class Frm_4LoadLevels
         End If
     End Sub
 
+    Private Sub Frm_4LoadLevels_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        ' The mode 3 readouts name the two shares with these words.
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
+            Mains_Str = "市电"
+            Gen_Str = "发电"
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
+            Mains_Str = "市電"
+            Gen_Str = "發電"
+        Else
+            Mains_Str = "Mains"
+            Gen_Str = "Gen"
+        End If
+        Call ReadValue()
+    End Sub
+
+    Private Sub Frm_4LoadLevels_EnabledChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Me.EnabledChanged
+        ' When the controller enables the page again, ReadValueFlag decides the direction: config
+        ' into controls, or controls back into config.
+        If Me.Enabled Then
+            If ReadValueFlag Then
+                ReadValue()
+            Else
+                WriteValue()
+            End If
+        End If
+    End Sub
+
+    Private Sub Frm_4LoadLevels_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        Call WriteValue()
+    End Sub
+
+    ''' <summary>
+    ''' Loads the controls from BigConfig_Sync: 52 minimum load, 67 load mode, 68 active target
+    ''' (signed), 69 reactive unit (1 PF), 70 reactive target, 120/121/138/139 the output modes, and
+    ''' 165 to 172 the frequency and voltage settings of EditConfig_1 to EditConfig_8.
+    ''' </summary>
+    Private Sub ReadValue()
+        Try
+            TrackBar1.Value = BigConfig_Sync.ConfigList(52).IndataValue
+            ComboBox1.SelectedIndex = BigConfig_Sync.ConfigList(67).IndataValue
+            Try
+                TrackBar2.Value = Cint16(BigConfig_Sync.ConfigList(68).IndataValue)
+            Catch ex As Exception
+                ' A negative target below the slider's minimum falls back to its magnitude.
+                TrackBar2.Value = Math.Abs(Cint16(BigConfig_Sync.ConfigList(68).IndataValue))
+            End Try
+            TrackBar3.Value = BigConfig_Sync.ConfigList(70).IndataValue
+            If BigConfig_Sync.ConfigList(69).IndataValue = 1 Then
+                RadioButton4.Checked = True
+            Else
+                RadioButton3.Checked = True
+            End If
+            ComboBox2.SelectedIndex = BigConfig_Sync.ConfigList(121).IndataValue
+            ComboBox4.SelectedIndex = BigConfig_Sync.ConfigList(120).IndataValue
+            ComboBox3.SelectedIndex = BigConfig_Sync.ConfigList(139).IndataValue
+            ComboBox5.SelectedIndex = BigConfig_Sync.ConfigList(138).IndataValue
+            Dim Edits() As UserControl.EditConfig_ = {EditConfig_1, EditConfig_2, EditConfig_3, EditConfig_4, EditConfig_5, EditConfig_6, EditConfig_7, EditConfig_8}
+            For i As Integer = 0 To Edits.Length - 1
+                Edits(i).CValue = BigConfig_Sync.ConfigList(165 + i).IndataValue
+            Next
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>Stores the controls into BigConfig_Sync, the registers ReadValue loads.</summary>
+    Private Sub WriteValue()
+        BigConfig_Sync.ConfigList(52).IndataValue = CUShort(TrackBar1.Value)
+        BigConfig_Sync.ConfigList(67).IndataValue = CUShort(Math.Max(ComboBox1.SelectedIndex, 0))
+        BigConfig_Sync.ConfigList(68).IndataValue = Cuint16(CShort(TrackBar2.Value))
+        If RadioButton4.Checked Then
+            ' In PF mode the stored reactive target is H7Value, the kvar share, in tenths of a percent.
+            BigConfig_Sync.ConfigList(69).IndataValue = 1
+            BigConfig_Sync.ConfigList(70).IndataValue = CUShort(CInt(H7Value * 1000.0F))
+        Else
+            BigConfig_Sync.ConfigList(69).IndataValue = 0
+            BigConfig_Sync.ConfigList(70).IndataValue = CUShort(TrackBar3.Value)
+        End If
+        BigConfig_Sync.ConfigList(121).IndataValue = CUShort(Math.Max(ComboBox2.SelectedIndex, 0))
+        BigConfig_Sync.ConfigList(120).IndataValue = CUShort(Math.Max(ComboBox4.SelectedIndex, 0))
+        BigConfig_Sync.ConfigList(139).IndataValue = CUShort(Math.Max(ComboBox3.SelectedIndex, 0))
+        BigConfig_Sync.ConfigList(138).IndataValue = CUShort(Math.Max(ComboBox5.SelectedIndex, 0))
+        Dim Edits() As UserControl.EditConfig_ = {EditConfig_1, EditConfig_2, EditConfig_3, EditConfig_4, EditConfig_5, EditConfig_6, EditConfig_7, EditConfig_8}
+        For i As Integer = 0 To Edits.Length - 1
+            BigConfig_Sync.ConfigList(165 + i).IndataValue = CUShort(Edits(i).CValue)
+        Next
+    End Sub
+
 End Class

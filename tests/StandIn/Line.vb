@@ -16,4 +16,19 @@ Public Module Line
         Common.ModAddr = 1
         Common.Com_Err = False
     End Sub
+
+    ''' <summary>Connects NorleNix.Common.TCPClient to the stand-in on 127.0.0.1:502, as FrmMain's TCP/IP connect does.</summary>
+    Public Sub UseStandInTcp()
+        If Common.TCPClient Is Nothing OrElse Not Common.TCPClient.Connected Then
+            Common.TCPClient = New ModbusTCP("127.0.0.1", 502)
+            Common.TCPClient.Connect()
+            Dim until = Now.AddSeconds(5)
+            Do Until Common.TCPClient.Connected OrElse Now > until
+                Threading.Thread.Sleep(10)
+            Loop
+        End If
+        Common.ComStyle = Common._ComType.TCP_IP
+        Common.ModAddr = 1
+        Common.Com_Err = False
+    End Sub
 End Module
