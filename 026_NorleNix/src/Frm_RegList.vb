@@ -31,6 +31,7 @@ Public Class Frm_RegList
     End Function
 
     Public Sub LoadValues()
+        If IsDisposed Then Return
         Grid.Rows.Clear()
         For Each b In Blocks
             For Each c In b.ConfigList
