@@ -42,7 +42,7 @@ Public Class Part_004_Tests
         Dim written = BigConfig_1000.ConfigList(5).IndataValue
         Assert.True(BigConfig_1000.ReadConfig())
         Assert.Equal(written, BigConfig_1000.ConfigList(5).IndataValue)
-        Assert.Equal(password, BigConfig_1000.ConfigList(73).IndataValue)
+        Assert.Equal(password, BigConfig_1000.ConfigList(73).ModValue)
     End Sub
 
     <Fact>

@@ -1,4 +1,4 @@
-''' <summary>The cloud link (Mod_HTTP) against the stand-in's cloud server on 127.0.0.1:5080.</summary>
+''' <summary>The cloud link (Mod_HTTP) against the stand-in's cloud server .</summary>
 Public Class CloudTests
 
     Private Shared Function Ask(ByVal frame() As Byte) As Mod_HTTP._Cloud_RetrunData
@@ -14,7 +14,7 @@ Public Class CloudTests
 
     <Fact>
     Public Sub RequestIsAnsweredAndAnotherProgramIsLockedOutUntilUnlock()
-        Mod_HTTP.CloudServer_URL = "http://127.0.0.1:5080/"
+        Mod_HTTP.CloudServer_URL = Line.StandInCloud
         Mod_HTTP.YunMaoID = "test-host"
         Mod_HTTP.GuidStr = "first"
         Dim r = Ask({1, 3, 0, 0, 0, 1, &H84, &HA})

@@ -5,7 +5,10 @@ Imports System.IO.Ports
 
 ''' <summary>Opens NorleNix.Common.COM on the stand-in's serial line, as FrmMain's connect does.</summary>
 Public Module Line
-    Public Const StandInPort As String = "/dev/ttyUSB9"
+    ' stubs/start.sh's defaults, or the same variables it reads.
+    Public ReadOnly StandInPort As String = If(Environment.GetEnvironmentVariable("STANDIN_LINK"), "/dev/ttyUSB9")
+    Public ReadOnly StandInTcpPort As Integer = If(Val(Environment.GetEnvironmentVariable("STANDIN_PORT")) > 0, Val(Environment.GetEnvironmentVariable("STANDIN_PORT")), 502)
+    Public ReadOnly StandInCloud As String = "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("STANDIN_HTTP"), "5080") & "/"
 
     Public Sub UseStandIn()
         If Common.COM Is Nothing OrElse Not Common.COM.IsOpen Then
@@ -17,10 +20,10 @@ Public Module Line
         Common.Com_Err = False
     End Sub
 
-    ''' <summary>Connects NorleNix.Common.TCPClient to the stand-in on 127.0.0.1:502, as FrmMain's TCP/IP connect does.</summary>
+    ''' <summary>Connects NorleNix.Common.TCPClient to the stand-in on the stand-in, as FrmMain's TCP/IP connect does.</summary>
     Public Sub UseStandInTcp()
         If Common.TCPClient Is Nothing OrElse Not Common.TCPClient.Connected Then
-            Common.TCPClient = New ModbusTCP("127.0.0.1", 502)
+            Common.TCPClient = New ModbusTCP("127.0.0.1", StandInTcpPort)
             Common.TCPClient.Connect()
             Dim until = Now.AddSeconds(5)
             Do Until Common.TCPClient.Connected OrElse Now > until

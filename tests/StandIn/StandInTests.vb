@@ -5,8 +5,6 @@ Imports System.IO.Ports
 ''' NorleNix's CRC over the serial line that stubs/start.sh makes (.ci/run starts it).
 ''' </summary>
 Public Class StandInTests
-    Private Const Port As String = "/dev/ttyUSB9"
-
     Private Shared Function WithCrc(ByVal ParamArray frame() As Byte) As Byte()
         Common.CRCH = 255
         Common.CRCL = 255
@@ -30,7 +28,7 @@ Public Class StandInTests
 
     <Fact>
     Public Sub WrittenRegisterIsReadBackOverTheSerialLine()
-        Using com As New SerialPort(Port, 9600, Parity.None, 8, StopBits.One)
+        Using com As New SerialPort(Line.StandInPort, 9600, Parity.None, 8, StopBits.One)
             com.Open()
             Dim write = WithCrc(1, 6, 0, &H31, &H12, &H34)
             Assert.Equal(write, Exchange(com, write, 8))
@@ -40,7 +38,7 @@ Public Class StandInTests
 
     <Fact>
     Public Sub WrongCrcGetsNoReplyAndUnknownFunctionAnException()
-        Using com As New SerialPort(Port, 9600, Parity.None, 8, StopBits.One)
+        Using com As New SerialPort(Line.StandInPort, 9600, Parity.None, 8, StopBits.One)
             com.Open()
             Dim bad = WithCrc(1, 3, 0, 0, 0, 1)
             bad(7) = bad(7) Xor &HFF
