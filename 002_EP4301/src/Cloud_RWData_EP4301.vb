@@ -18,7 +18,7 @@ Module Cloud_RWData_EP4301
     Function ReadConfig_Cloud(ByRef _BigConfig As BigConfig, ByVal _barValue As Integer) As Boolean
         ProgressBar.Value = _barValue
         If _BigConfig.ReadConfig() = False Then
-            RConfig = False
+            ComCmd.RConfig = False
             ProgressBar.Visible = False
             RestoreInitPassword()
             Unlock_Cloud()
@@ -33,7 +33,7 @@ Module Cloud_RWData_EP4301
     Function ReadModConfig_Cloud(ByRef _BigConfig As BigConfig, ByVal _barValue As Integer) As Boolean
         ProgressBar.Value = _barValue
         If _BigConfig.ReadModValue() = False Then
-            WConfig = False
+            ComCmd.WConfig = False
             ProgressBar.Visible = False
             Unlock_Cloud()
             MsgBox(Info(info_Text.写入数据失败) + "-" + Cloud_RetrunData.errorMsg, MsgBoxStyle.Information, Info(info_Text.提示))
@@ -46,7 +46,7 @@ Module Cloud_RWData_EP4301
     ''' </summary>
     Function WriteConfig_Cloud(ByRef _BigConfig As BigConfig, ByVal _CurrBarValue As Integer, ByVal _barValue As Integer) As Boolean
         If _BigConfig.WriteConfig(_CurrBarValue, _barValue) = False Then
-            WConfig = False
+            ComCmd.WConfig = False
             ProgressBar.Visible = False
             BtnCancel.Visible = False
             Unlock_Cloud()
@@ -77,7 +77,7 @@ Module Cloud_RWData_EP4301
         ProgressBar.Visible = False
         ProgressBar.Value = 0
 
-        RConfig = False
+        ComCmd.RConfig = False
         ReadValueFlag = True
         ' The Enabled toggle runs while ReadValueFlag is True, and the flag is cleared only after
         ' it.
@@ -94,13 +94,13 @@ Module Cloud_RWData_EP4301
         If ifReadPassword = False Then
             Select Case ReadModulePassword()
                 Case ReadPWResult.通讯失败
-                    WConfig = False
+                    ComCmd.WConfig = False
                     Unlock_Cloud()
                     MsgBox(Info(info_Text.写入数据失败) + "-" + Cloud_RetrunData.errorMsg, MsgBoxStyle.Information, Info(info_Text.提示))
                     Exit Sub
                 ' A wrong password leaves the remote session locked, unlike a comms failure.
                 Case ReadPWResult.密码错误
-                    WConfig = False
+                    ComCmd.WConfig = False
                     ProgressBar.Visible = False
                     Exit Sub
             End Select
@@ -142,7 +142,7 @@ Module Cloud_RWData_EP4301
         End If
 
         CancelFlag = False
-        WConfig = False
+        ComCmd.WConfig = False
         ProgressBar.Visible = False
         BtnCancel.Visible = False
         ' Reached only when all three blocks were written, so module values are never overwritten
@@ -230,7 +230,7 @@ Module Cloud_RWData_EP4301
                 If JZDataBuf(i) <> &HFFFF Then
                     ' Function 6 writes one register at the low 16 bits of WriteJZData plus i,
                     ' e.g. WriteJZData = &H10100, i = 2 gives address &H0102.
-                    If Not ReadWriteData(0, 6, (WriteJZData And &HFFFF) + i, JZDataBuf(i), 0) Then
+                    If Not ReadWriteData(0, 6, (ComCmd.WriteJZData And &HFFFF) + i, JZDataBuf(i), 0) Then
                         If Cloud_RetrunData.errorMsg = GetErrorStr("hostiderror004") Then
                             If MsgBox(Info(info_Text.被其它机器锁定中_是否解锁), MsgBoxStyle.OkCancel + MsgBoxStyle.Information, Info(info_Text.提示)) = MsgBoxResult.Ok Then
                                 Unlock_Cloud()
@@ -240,7 +240,7 @@ Module Cloud_RWData_EP4301
                             MsgBox(Info(info_Text.写入数据失败) + "-" + Cloud_RetrunData.errorMsg, MsgBoxStyle.Information, Info(info_Text.提示))
                         End If
                         ' Cleared here too, although Finally clears it again.
-                        WriteJZData = 0
+                        ComCmd.WriteJZData = 0
                         Exit Sub
                     End If
                 End If
@@ -255,7 +255,7 @@ Module Cloud_RWData_EP4301
         Catch ex As Exception
             MsgBox("Error:Write_JZData", MsgBoxStyle.Information, Info(info_Text.提示))
         Finally
-            WriteJZData = 0
+            ComCmd.WriteJZData = 0
             Cloud_Load_Pic.Visible = False
         End Try
     End Sub

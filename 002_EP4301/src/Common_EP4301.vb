@@ -84,8 +84,8 @@ Module Common_EP4301
                     GoTo Ending
                 End If
                 If ComStyle = 3 Then
-                    If Not TCPClient Is Nothing Then
-                        If TCPClient.Connected = False Then
+                    If Not Common.TCPClient Is Nothing Then
+                        If Common.TCPClient.Connected = False Then
                             GoTo Ending
                         End If
                     End If
@@ -444,7 +444,7 @@ Ending:
             If startProgressBar <> -1 Then
                 ' Example: 261120 bytes in 64-byte chunks is 4080 chunks. With a bar from 10 to
                 ' 90, chunk k sets the value to 10 + floor(k * 80 / 4080).
-                ProgressBar.Value = startProgressBar + Math.Floor((InitCount \ NumDataMax + 1) * (endProgressBar - startProgressBar) / sex)
+                Common.ProgressBar.Value = startProgressBar + Math.Floor((InitCount \ NumDataMax + 1) * (endProgressBar - startProgressBar) / sex)
             End If
             If DataLeng > NumDataMax Then
                 InitCount = InitCount + NumDataMax
@@ -586,10 +586,10 @@ Ending:
         Dim EventlogNum, WhileNum As Int16
         len = 18 '日志长度
         Try
-            ProgressBar.Value = 40
+            Common.ProgressBar.Value = 40
             IsActive = ReadWriteData(ModAddr, 3, 12000, 2, 0)  '读事件数量
             If Not IsActive Then Return False
-            ProgressBar.Value = 60
+            Common.ProgressBar.Value = 60
             ' Registers 12000 and 12001 hold the record count and the wrap value used for the
             ' reordering below.
             EventlogNum = InData(0)
@@ -604,7 +604,7 @@ Ending:
             IsActive = ReadWriteData(ModAddr, 3, 12002, len * EventlogNum, 0)  '读事件记录 (从2开始)
             If Not IsActive Then Return False
 
-            ProgressBar.Value = 85
+            Common.ProgressBar.Value = 85
             FirstAddr = 0
             For k = 0 To EventlogNum * len - 1 Step len
                 EventRecord(FirstAddr).Name = SharedFun.GetLanString(InData(k), ParaSet_EP4301.History_C, ParaSet_EP4301.History_TW, ParaSet_EP4301.History_E)  '事件
@@ -624,7 +624,7 @@ Ending:
                 EventRecord(FirstAddr).FMI = IIf((InData(k + 14)) = 0, "---", (InData(k + 14)))
                 FirstAddr = FirstAddr + 1
             Next
-            ProgressBar.Value = 95
+            Common.ProgressBar.Value = 95
             ' Under 200 records the whole list is reversed. From 200 on, with a nonzero wrap value
             ' W, indices 0 to W-1 and W to the end are reversed separately. Example: with 200
             ' records and W 3, 0..2 and 3..199 are reversed.
@@ -688,7 +688,7 @@ Ending:
 
     Public Function WritePicture() As Boolean
 
-        ProgressBar.Value = 0
+        Common.ProgressBar.Value = 0
         ' The FC 9 steps with counts 0, 1, 1 and, after the data, 2 run in this order. Each step
         ' aborts on failure, so later steps run only after earlier ones were answered.
         If Not ReadWritePic(0, 9, &H80740000UL, 0, Nothing, 0, 5) Then
@@ -719,21 +719,21 @@ Ending:
 
         End Try
 
-        ProgressBar.Value = 90
+        Common.ProgressBar.Value = 90
         If Not ReadWritePic(0, 9, &H80740000UL, 2, Nothing, -1, -1) Then
             Return False
         End If
-        ProgressBar.Value = 100
+        Common.ProgressBar.Value = 100
         Return True
     End Function
     '读取模块配置
     Public Function ReadConfig(ByRef _BigConfig As BigConfig, ByVal _barValue As Integer) As Boolean
-        ProgressBar.Value = _barValue
+        Common.ProgressBar.Value = _barValue
         If Not _BigConfig.ReadConfig() Then
             WorkNum = 0
 
             ComCmd.RConfig = False
-            ProgressBar.Visible = False
+            Common.ProgressBar.Visible = False
             ' Only a failed configuration read also restores the initial password.
             WorkMain_EP4301.RestoreInitPassword()
             MsgBox(Info(ParaSet_EP4301.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_EP4301.info_Text.提示))
@@ -742,11 +742,11 @@ Ending:
         Return True
     End Function
     Public Function ReadModConfig(ByRef _BigConfig As BigConfig, ByVal _barValue As Integer) As Boolean
-        ProgressBar.Value = _barValue
+        Common.ProgressBar.Value = _barValue
         If Not _BigConfig.ReadModValue() Then
             WorkNum = 0
             ComCmd.WConfig = False
-            ProgressBar.Visible = False
+            Common.ProgressBar.Visible = False
             MsgBox(Info(ParaSet_EP4301.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_EP4301.info_Text.提示))
             Return False
         End If
@@ -760,7 +760,7 @@ Ending:
         If Not _BigConfig.WriteConfig(_CurrBarValue, _barValue) Then
             WorkNum = 0
             ComCmd.WConfig = False
-            ProgressBar.Visible = False
+            Common.ProgressBar.Visible = False
             BtnCancel.Visible = False
             MsgBox(Info(ParaSet_EP4301.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_EP4301.info_Text.提示))
             Return False
@@ -805,7 +805,7 @@ Ending:
         If Str.Length > Count Then Str = Left(Str, Count)
         For p = 0 To Str.Length - 1
             tmpByte = Mid(Str, p + 1, 1) '可以显示中文
-            ConfigList(StartIndex + p).IndataValue = tmpByte
+            ConfigList(StartIndex + p).IndataValue = AscW(tmpByte)
         Next
         If Str.Length < Count Then
             For p = Str.Length To Count - 1
@@ -915,8 +915,8 @@ Ending:
                 End If
 
                 If ComStyle = 3 Then
-                    If Not TCPClient Is Nothing Then
-                        If TCPClient.Connected = False Then
+                    If Not Common.TCPClient Is Nothing Then
+                        If Common.TCPClient.Connected = False Then
                             GoTo Ending
                         End If
                     End If
@@ -1064,16 +1064,16 @@ Ending:
                     ' the next exchange.
                     COM.DiscardInBuffer()
                 ElseIf ComStyle = 3 Then
-                    If TCPClient Is Nothing Then GoTo Ending
+                    If Common.TCPClient Is Nothing Then GoTo Ending
                     Thread.Sleep(20)
-                    TCPClient.WriteAsyncData(StartAddr + InitOs_Crc, ReadDataLeng, FunNum, tmp8)
+                    Common.TCPClient.WriteAsyncData(StartAddr + InitOs_Crc, ReadDataLeng, FunNum, tmp8)
                     ' Setting Interval on a running System.Timers.Timer restarts its count, so the
                     ' TCP wait is 5000 ms from this line.
                     Tmr_Rxd.Interval = 5000
                     Do Until Tmr_Rxd_Flag
-                        If Not TCPClient Is Nothing Then
-                            If TCPClient.ReadSuccess Then
-                                Oldcmd = TCPClient.ReadData
+                        If Not Common.TCPClient Is Nothing Then
+                            If Common.TCPClient.ReadSuccess Then
+                                Oldcmd = Common.TCPClient.ReadData
                                 Exit Do
                             End If
                         End If
@@ -1136,7 +1136,7 @@ Ending:
             If startProgressBar <> -1 Then
                 ' Progress is start + floor(k * (end - start) / chunks), where k is the 1-based
                 ' chunk just finished.
-                ProgressBar.Value = startProgressBar + Math.Floor((InitOs_Crc \ NumDataMax + 1) * (endProgressBar - startProgressBar) / ProgressBarTimes)
+                Common.ProgressBar.Value = startProgressBar + Math.Floor((InitOs_Crc \ NumDataMax + 1) * (endProgressBar - startProgressBar) / ProgressBarTimes)
             End If
             If DataLeng > NumDataMax And (FunNum = 3 Or FunNum = 10) Then  '分析数据
                 InitOs_Crc = InitOs_Crc + NumDataMax

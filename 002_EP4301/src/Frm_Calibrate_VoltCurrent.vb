@@ -31,7 +31,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
 
 #End Region
 
-    Private Sub Frm_Calibrate_VoltCurrent_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Frm_Calibrate_VoltCurrent_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Stops the monitor and calibration reads started in Load.
         ComCmd.ReadMonitorData = False
         ComCmd.ReadJZData = False
@@ -228,7 +228,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     ' 参数:     N/A
     ' 返回值:   无
     '==================================================================
-    Private Sub Frm_Calibrate_VoltCurrent_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Frm_Calibrate_VoltCurrent_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadXSValue()
         Linguister()
 

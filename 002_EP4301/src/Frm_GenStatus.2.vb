@@ -15,7 +15,7 @@ Partial Public Class Frm_GenStatus
         ' touched on this tick.
         If (ComStyle = 4) Then
             InitDisplay()
-        ElseIf ComData_Err() Then
+        ElseIf ComData_Err Then
             ' On a data error the screen is reset and the method returns before the alarm lists
             ' are cleared. ShutDownList, AlarmList and List指示 therefore keep their contents from
             ' the last good tick.

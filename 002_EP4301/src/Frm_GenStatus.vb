@@ -82,7 +82,7 @@ Partial Public Class Frm_GenStatus
     ''' Stops the live data polling that Load turned on, so polling does not go on after this screen
     ''' has closed.
     ''' </summary>
-    Private Sub Frm_GenStatus_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Frm_GenStatus_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ComCmd.ReadMonitorData = False
 
     End Sub
@@ -90,7 +90,7 @@ Partial Public Class Frm_GenStatus
     ''' Linguister runs before the captions are captured below, so the saved texts are the
     ''' translated ones that InitDisplay later writes back.
     ''' </summary>
-    Private Sub Frm_GenStatus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Frm_GenStatus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Each label's position in this array is its index, so reordering the list changes which
         ' label an index refers to.

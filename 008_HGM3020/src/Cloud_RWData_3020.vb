@@ -15,11 +15,11 @@ Module Cloud_RWData_3020
     ''' reports the error. A False return makes the caller abandon the remaining blocks.
     ''' </summary>
     Public Function ReadConfig_Cloud(ByRef _BigConfig As BigConfig, ByVal _barValue As Integer) As Boolean
-        ProgressBar.Value = _barValue
+        Common.ProgressBar.Value = _barValue
 
         If _BigConfig.ReadConfig = False Then
             ComCmd.RConfig = False
-            ProgressBar.Visible = False
+            Common.ProgressBar.Visible = False
             WorkMain_3020.RestoreInitPassword()
             Unlock_Cloud()
             MsgBox(Info(ParaSet_3020.info_Text.读取数据失败) & "-" & Cloud_RetrunData.errorMsg, MsgBoxStyle.Information, Info(ParaSet_3020.info_Text.提示))
@@ -31,10 +31,10 @@ Module Cloud_RWData_3020
     ''' Used only by the write flow, so a failure clears WConfig rather than RConfig.
     ''' </summary>
     Public Function ReadModConfig_Cloud(ByRef _BigConfig As BigConfig, ByVal _barValue As Integer) As Boolean
-        ProgressBar.Value = _barValue
+        Common.ProgressBar.Value = _barValue
         If _BigConfig.ReadModValue = False Then
             ComCmd.WConfig = False
-            ProgressBar.Visible = False
+            Common.ProgressBar.Visible = False
             Unlock_Cloud()
             MsgBox(Info(ParaSet_3020.info_Text.写入数据失败) & "-" & Cloud_RetrunData.errorMsg, MsgBoxStyle.Information, Info(ParaSet_3020.info_Text.提示))
             Return False
@@ -48,7 +48,7 @@ Module Cloud_RWData_3020
     Public Function WriteConfig_Cloud(ByRef _BigConfig As BigConfig, ByVal _CurrBarValue As Integer, ByVal _barValue As Integer) As Boolean
         If _BigConfig.WriteConfig(_CurrBarValue, _barValue) = False Then
             ComCmd.WConfig = False
-            ProgressBar.Visible = False
+            Common.ProgressBar.Visible = False
             BtnCancel.Visible = False
             Unlock_Cloud()
             MsgBox(Info(ParaSet_3020.info_Text.写入数据失败) & "-" & Cloud_RetrunData.errorMsg, MsgBoxStyle.Information, Info(ParaSet_3020.info_Text.提示))
@@ -59,7 +59,7 @@ Module Cloud_RWData_3020
     '云控读数据
     Public Sub Cloud_ReadData()
 
-        If ReadWriteData(ComCmd.ModAddr, 3, 53, 1, 0) = False Then
+        If ReadWriteData(ModAddr, 3, 53, 1, 0) = False Then
             Return
         End If
         RealTimeData(53) = InData(0)
@@ -102,9 +102,9 @@ Module Cloud_RWData_3020
         ' Reached only when every block read succeeds. Each earlier exit has already unlocked
         ' through ReadConfig_Cloud.
         Unlock_Cloud()
-        ProgressBar.Value = 100
-        ProgressBar.Visible = False
-        ProgressBar.Value = 0
+        Common.ProgressBar.Value = 100
+        Common.ProgressBar.Visible = False
+        Common.ProgressBar.Value = 0
         ComCmd.RConfig = False
 
         ' ReadValueFlag is True only while fr is switched off and back on. It is False again
@@ -135,16 +135,16 @@ Module Cloud_RWData_3020
                     Return
                 Case Common_3020.ReadPWResult.密码错误
                     ComCmd.WConfig = False
-                    ProgressBar.Visible = False
+                    Common.ProgressBar.Visible = False
                     Return
             End Select
         End If
         ifReadPassword = True
-        ProgressBar.Value = 8
+        Common.ProgressBar.Value = 8
         ReadValueFlag = False
         fr.Enabled = False
         fr.Enabled = True
-        If ReadWriteData(ComCmd.ModAddr, 3, 53, 1, 0) = False Then
+        If ReadWriteData(ModAddr, 3, 53, 1, 0) = False Then
             Return
         End If
         RealTimeData(53) = InData(0)
@@ -229,7 +229,7 @@ Module Cloud_RWData_3020
         CancelFlag = False
 
         ComCmd.WConfig = False
-        ProgressBar.Visible = False
+        Common.ProgressBar.Visible = False
         BtnCancel.Visible = False
         ' Runs only after all eleven writes succeed.
         BigConfig_1000.IndataValue_to_ModValue()
@@ -251,7 +251,7 @@ Module Cloud_RWData_3020
     End Sub
     Public Sub Cloud_ReadMonitorData(Optional ByVal ifMsgOK As Boolean = True)
         Try
-            If ReadWriteData(ComCmd.ModAddr, 3, Mod_Enum_3020.Addr_Monitor, 85, 0) = False Then
+            If ReadWriteData(ModAddr, 3, Mod_Enum_3020.Addr_Monitor, 85, 0) = False Then
                 ' A "locked by another machine" error asks the user whether to unlock. On Cancel
                 ' the lock is left in place and no failure message is shown.
                 If Cloud_RetrunData.errorMsg = GetErrorStr("hostiderror004") Then

@@ -127,7 +127,7 @@ Send_Data:
         Else
             ' In remote-control mode nothing goes to the serial port here. The frame is sent by
             ' Request_CloudData below.
-            If ComStyle <> NorleNix.CommonDefine.CommunicationStyle.RemoteControl Then
+            If ComStyle <> Common._ComType.Cloud Then
                 COM.WriteTimeout = 1000 ' 发送超时 1s
                 COM.ReadTimeout = 2000 ' 接收超时 2s
                 COM.DiscardOutBuffer() ' 清串口输出缓冲区
@@ -145,7 +145,7 @@ Send_Data:
             RecBuf = SendData
             ReDim SendData(ByteNum - 1)
             Tmr_Rxd_Flag = False
-            If ComStyle = NorleNix.CommonDefine.CommunicationStyle.RemoteControl Then
+            If ComStyle = Common._ComType.Cloud Then
                 Tmr_Rxd.Interval = Mod_HTTP.CloudRequstTimeOut
             Else
                 Tmr_Rxd.Interval = 2000
@@ -158,7 +158,7 @@ Send_Data:
                 Loop
                 Tmr_Rxd.Enabled = False
             Else
-                If ComStyle = NorleNix.CommonDefine.CommunicationStyle.RemoteControl Then
+                If ComStyle = Common._ComType.Cloud Then
                     Mod_HTTP.Request_CloudData(RecBuf, TCPYzCode)
                     Mod_HTTP.Cloud_RetrunData.ReadData_SuccessFlag = False
                     Mod_HTTP.Cloud_RetrunData.Retrun_SuccessFlag = False

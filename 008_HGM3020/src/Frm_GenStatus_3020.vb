@@ -51,18 +51,18 @@ Partial Public Class Frm_GenStatus_3020
     Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
 
-    Dim InputStr() As String
-    Dim OutputStr() As String
+    Dim InputStr(4) As String
+    Dim OutputStr(4) As String
     Dim LabelShutdown As String
     Dim LabelAlarm As String
 
-    Private Sub Frm_GenStatus_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Frm_GenStatus_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Clears the monitoring flag that Load sets, so periodic monitor reads stop once this
         ' screen closes.
         NorleNix.Common.ComCmd.ReadMonitorData = False
     End Sub
 
-    Private Sub Frm_GenStatus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Frm_GenStatus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         '多语言要素
         Linguister()
 

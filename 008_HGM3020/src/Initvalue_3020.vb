@@ -270,6 +270,7 @@ Module Initvalue_3020
         BigConfig_1400 = New BigConfig(InitValue_Config_1400, Mod_Enum_3020.Addr_Config_1400, 15, "Config_1400")
         BigConfig_1500 = New BigConfig(InitValue_Config_1500, Mod_Enum_3020.Addr_Config_1500, 6, "Config_1500")
         BigConfig_1600 = New BigConfig(InitValue_Config_1600, Mod_Enum_3020.Addr_Config_1600, 8, "Config_1600")
+        BigConfig_1700 = New BigConfig(InitValue_Config_1700, Mod_Enum_3020.Addr_Config_1700, 86, "Config_1700")
         ' 103 words, indices 0 to 102, the largest block built here.
         BigConfig_2000 = New BigConfig(InitValue_Config_2000, Mod_Enum_3020.Addr_Config_2000, 103, "Config_2000")
         BigConfig_2300 = New BigConfig(InitValue_Config_2300, Mod_Enum_3020.Addr_Config_2300, 12, "Config_2300")

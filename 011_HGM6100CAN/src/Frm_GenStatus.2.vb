@@ -5,11 +5,11 @@ Partial Public Class Frm_GenStatus
     ''' Must hold at least five entries before InitDisplay runs, since indexes 0 to 4 are read; a
     ''' shorter or unset array throws there.
     ''' </summary>
-    Dim InputStr() As String
+    Dim InputStr(4) As String
     ''' <summary>
     ''' Must hold at least four entries before InitDisplay runs, since indexes 0 to 3 are read.
     ''' </summary>
-    Dim OutputStr() As String
+    Dim OutputStr(3) As String
 
     Friend WithEvents Label34 As System.Windows.Forms.Label
     Friend WithEvents Label33 As System.Windows.Forms.Label

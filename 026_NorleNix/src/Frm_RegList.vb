@@ -25,6 +25,18 @@ Public Class Frm_RegList
         LoadValues()
     End Sub
 
+    ''' <summary>
+    ''' Always False: the grid fills the screen, and a maximised MDI child that sizes itself to
+    ''' its content collapses and re-lays itself out without end under Mono.
+    ''' </summary>
+    Public Overrides Property AutoSize As Boolean
+        Get
+            Return False
+        End Get
+        Set(ByVal value As Boolean)
+        End Set
+    End Property
+
     ''' <summary>The part's flag that says the last transfer was a read; a part overrides it.</summary>
     Protected Overridable Function ReadFlag() As Boolean
         Return True
