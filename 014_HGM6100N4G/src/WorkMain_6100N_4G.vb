@@ -140,7 +140,7 @@ Module WorkMain_6100N_4G
                     End If
 
                     ' Because of that increment, 2 leads to Case 3, 3 to the remote command, 4 to
-                    ' the config read, 5 to the config write and 6 to the event-log read. The
+                    ' the config read, 5 to the config write, 6 to the event-log read and 7 to its clearing. The
                     ' first true flag wins, so a pending mode-config read delays other requests by
                     ' one tick.
                     If ComCmd.RModeConfig Then
@@ -153,7 +153,7 @@ Module WorkMain_6100N_4G
                         WorkNum = 5
                     ElseIf ComCmd.ReadEventLog Then
                         WorkNum = 6
-                    ElseIf ComCmd.RConfig Then
+                    ElseIf ComCmd.ClrEventLog Then
                         WorkNum = 7
                     ElseIf ComCmd.WriteJZData = ULong.MaxValue Then
                         WorkNum = 8

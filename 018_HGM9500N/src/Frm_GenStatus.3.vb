@@ -95,7 +95,7 @@ Partial Public Class Frm_GenStatus
 
 #Region "UI界面鼠标双击，单击事件"
 
-    Private Sub PictureBox23_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox23_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox23.MouseDown
         Dim pic As PictureBox = CType(sender, PictureBox)
         ' Alpha 100 of 255 makes the highlight about 39% opaque (100 / 255 ≈ 0.39) over what lies
         ' behind it.
@@ -494,7 +494,7 @@ Partial Public Class Frm_GenStatus
         End If
     End Sub
 
-    Private Sub Multicontrols_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Multicontrols_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button8.Click, Button9.Click, Button10.Click, Button11.Click, Button12.Click, Button13.Click, Button14.Click, Button17.Click, Button18.Click
         Dim mbut As Button = CType(sender, Button)
         mbut.Cursor = Cursors.Hand
         ' Buttons are matched by their Name string, so renaming one in the designer silently drops

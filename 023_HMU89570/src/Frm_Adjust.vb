@@ -116,7 +116,7 @@ Public Class Frm_Adjust
         JZDataBuf(6) = DateTimePicker2.Value.Second     '秒
         ' Module address goes in the upper 16 bits, e.g. ModAddr 1 gives 65536 + Addr_Monitor +
         ' 341.
-        ComCmd.WriteJZData = (ModAddr << 16) + Addr_Monitor + 341 '数值写入地址
+        ComCmd.WriteJZData = (CUInt(ModAddr) << 16) + Addr_Monitor + 341 '数值写入地址
     End Sub
 
     Private Sub PCTime_Command_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PCTime_Command.Click
@@ -130,7 +130,7 @@ Public Class Frm_Adjust
         JZDataBuf(4) = Now.Hour                         '时
         JZDataBuf(5) = Now.Minute                       '分
         JZDataBuf(6) = Now.Second                       '秒
-        ComCmd.WriteJZData = (ModAddr << 16) + Addr_Monitor + 341 '数值写入地址
+        ComCmd.WriteJZData = (CUInt(ModAddr) << 16) + Addr_Monitor + 341 '数值写入地址
     End Sub
 
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click

@@ -710,7 +710,7 @@ Partial Public Class Frm_Monitor
         End If
     End Sub
 
-    Private Sub Frm_Monitor_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Frm_Monitor_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Common.ComCmd.ReadMonitorData = False
     End Sub
 

@@ -343,6 +343,19 @@ Public Class Common
         HelpAlarm = 指示
         NoAlarm = 无报警
         非法值 = 无报警
+        AlShutDown = 报警停机
+        重故障 = 报警停机
+        重停机 = 报警停机
+        AlTripStop = 跳闸停机
+        三段保护 = 跳闸停机
+        延迟停机 = 跳闸停机
+        AlTrip = 跳闸不停机
+        AlWarnning = 警告
+        报警 = 警告
+        告警 = 警告
+        AlModuleNo = 无报警
+        正常 = 无报警
+        其他 = 无报警
     End Enum
     Public Shared AlarmType As _AlarmType = _AlarmType.无报警
 

@@ -9,10 +9,7 @@ Imports NorleNix.Common.Serialize
 Partial Public Class Frm_SBQ
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' There is no Handles clause, so this runs only if it is attached to FormClosed elsewhere.
-    ''' </summary>
-    Private Sub Frm_SBQ_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Frm_SBQ_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         frmSBQShow = False
         initOnce = False
         '取消注册事件

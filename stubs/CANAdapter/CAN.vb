@@ -29,8 +29,8 @@ Public Class CAN
     End Structure
 
     Public Structure VCI_INIT_CONFIG
-        Dim AccCode As UInteger
-        Dim AccMask As UInteger
+        Dim AccCode As Integer
+        Dim AccMask As Integer
         Dim Filter_Renamed As Byte
         Dim Timing0 As Byte
         Dim Timing1 As Byte
