@@ -41,8 +41,8 @@ Module WorkMain_6100N
                 ' 8 is the value used when neither alarm bit is set, which matches the rule in
                 ' Case 2.
                 AlarmType = 8
-                ProgressBar.Visible = False
-                ProgressBar.Value = 0
+                Common.ProgressBar.Visible = False
+                Common.ProgressBar.Value = 0
                 BtnCancel.Visible = False
                 ReDim RealTimeByteData(10)
                 If Com_Err = False Then
@@ -169,8 +169,8 @@ Module WorkMain_6100N
                     Exit Select
                 End If
                 If PDVer_Date(ContrConfigName, RealTimeData(50), RealTimeData(79), RealTimeData(80), RealTimeData(81)) = False Then
-                    ProgressBar.Visible = False
-                    ProgressBar.Value = 0
+                    Common.ProgressBar.Visible = False
+                    Common.ProgressBar.Value = 0
                     ComCmd.RConfig = False
                     Exit Sub
                 End If
@@ -198,9 +198,9 @@ Module WorkMain_6100N
                         Exit Select
                     End If
                 End If
-                ProgressBar.Value = 100
-                ProgressBar.Visible = False
-                ProgressBar.Value = 0
+                Common.ProgressBar.Value = 100
+                Common.ProgressBar.Visible = False
+                Common.ProgressBar.Value = 0
                 ComCmd.RConfig = False
                 ReadValueFlag = True
                 ' Toggling Enabled raises EnabledChanged on fr. ReadValueFlag is True only during
@@ -217,8 +217,8 @@ Module WorkMain_6100N
                 End If
 
                 If PDVer_Date(ContrConfigName, RealTimeData(50), RealTimeData(79), RealTimeData(80), RealTimeData(81)) = False Then
-                    ProgressBar.Visible = False
-                    ProgressBar.Value = 0
+                    Common.ProgressBar.Visible = False
+                    Common.ProgressBar.Value = 0
                     ComCmd.WConfig = False
                     Exit Sub
                 End If
@@ -233,14 +233,14 @@ Module WorkMain_6100N
                 ElseIf r = ReadPWResult.密码错误 Then
 
                     ComCmd.WConfig = False
-                    ProgressBar.Visible = False
+                    Common.ProgressBar.Visible = False
                     Exit Sub
                 End If
 
                 ReadValueFlag = False
                 fr.Enabled = False
                 fr.Enabled = True
-                ProgressBar.Visible = True
+                Common.ProgressBar.Visible = True
                 ' The current module values of every block are read before any block is written.
                 If Not ReadModConfig(BigConfig_1000, 5) Then
                     Exit Select
@@ -289,14 +289,14 @@ Module WorkMain_6100N
                     If WritePicture() = False Then
                         WorkNum = 0
                         ComCmd.WConfig = False
-                        ProgressBar.Visible = False
+                        Common.ProgressBar.Visible = False
                         RestoreInitPassword()
                         MsgBox(Info(info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
                         Exit Sub
                     End If
                 End If
                 ComCmd.WConfig = False
-                ProgressBar.Visible = False
+                Common.ProgressBar.Visible = False
 
                 MsgBox(Info(info_Text.模块配置写入完成), MsgBoxStyle.Information, Info(info_Text.提示))
 
@@ -309,24 +309,24 @@ Module WorkMain_6100N
                 ' extended event-log read.
                 If (CurrentDiffName = "HGM6100CAN" And RealTimeData(50) >= 13) Or (CurrentDiffName = "HGM6100N" And RealTimeData(50) >= 20) Then
                     If ReadMoreEventlog() = True Then
-                        ProgressBar.Visible = False
+                        Common.ProgressBar.Visible = False
                         ComCmd.ReadEventLog = False
                         MsgBox(Info(info_Text.读历史记录成功))
                     Else
                         WorkNum = 0
                         ComCmd.ReadEventLog = False
-                        ProgressBar.Visible = False
+                        Common.ProgressBar.Visible = False
                         MsgBox(Info(info_Text.读历史记录失败))
                     End If
                 Else
                     If ReadEventlog() = True Then
-                        ProgressBar.Visible = False
+                        Common.ProgressBar.Visible = False
                         ComCmd.ReadEventLog = False
                         MsgBox(Info(info_Text.读历史记录成功))
                     Else
                         WorkNum = 0
                         ComCmd.ReadEventLog = False
-                        ProgressBar.Visible = False
+                        Common.ProgressBar.Visible = False
                         MsgBox(Info(info_Text.读历史记录失败))
                     End If
                 End If
@@ -343,7 +343,7 @@ Module WorkMain_6100N
                     Exit Sub
                 ElseIf r = ReadPWResult.密码错误 Then
                     ComCmd.ClrEventLog = False
-                    ProgressBar.Visible = False
+                    Common.ProgressBar.Visible = False
                     Exit Sub
                 End If
 
@@ -363,7 +363,7 @@ Module WorkMain_6100N
                         Exit Sub
                     ElseIf r = ReadPWResult.密码错误 Then
                         ComCmd.WriteJZData = 0
-                        ProgressBar.Visible = False
+                        Common.ProgressBar.Visible = False
                         Exit Sub
                     End If
                     For i As Integer = 0 To JZDataBuf.Length - 1

@@ -4,7 +4,6 @@ Imports System.Math
 Imports System.IO
 Imports System.IO.Ports
 Imports System.Xml
-Imports System.Windows
 Imports System.Collections.Generic
 Imports NorleNix
 

@@ -336,9 +336,9 @@ Module HGM7200NMain_F
         If PD_ZK_NewMethod() Then    '-1字库换下来格式-----------
             For i = 0 To 9
                 If fromModValue Then
-                    cValue = Config.ConfigList(CType(Start + i, Short)).IndataValue
-                Else
                     cValue = Config.ConfigList(CType(Start + i, Short)).ModValue
+                Else
+                    cValue = Config.ConfigList(CType(Start + i, Short)).IndataValue
                 End If
 
                 ' The first stored byte sits in the low half of each register, so the bytes are

@@ -24,7 +24,7 @@ Public Class HGM9700
     End Sub
 
     Public Overrides Sub LoadTree(ByRef TV As System.Windows.Forms.TreeView)
-        NorleNix.Public.PLC_Define.InitPLCAlarmStr()
+        PLC_Define.InitPLCAlarmStr()
         TV.Nodes.Clear()
         TV.BeginUpdate()
         ' TreeViewEvents dispatches on node Name, so all three branches must add the same keys.
@@ -847,9 +847,10 @@ Public Class HGM9700
         NorleNix.Common.TopLable.Text = e.Node.Text & str
         If fr Is Nothing Then Exit Sub
         fr.Text = e.Node.Text & str
+        ' No AutoSize here: under Mono an AutoSize (GrowAndShrink) maximised MDI child keeps
+        ' re-laying itself out and never paints (seen with Frm_AIN8_Monitor), and a maximised page
+        ' fills the window anyway.
         fr.AutoScroll = True
-        fr.AutoSize = True
-        fr.AutoSizeMode = AutoSizeMode.GrowAndShrink
         ' The page is made an MDI child before Show, then maximised without a control box, so it
         ' fills the main window.
         fr.MdiParent = NorleNix.Common.Frm_MDI

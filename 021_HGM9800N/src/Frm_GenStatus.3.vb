@@ -149,7 +149,7 @@ Partial Public Class Frm_GenStatus
     End Sub
 
     '创建交流鼠标事件
-    Private Sub PictureBox23_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox23_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox23.MouseDown, PictureBox24.MouseDown, PictureBox25.MouseDown, PictureBox26.MouseDown, PictureBox27.MouseDown, PictureBox28.MouseDown, PictureBox29.MouseDown, PictureBox33.MouseDown
         Dim tmppcb As PictureBox = CType(sender, PictureBox)
         ' Pressing raises the highlight alpha from the hover value of 50 to 100, using the same
         ' colour.
@@ -157,18 +157,18 @@ Partial Public Class Frm_GenStatus
 
     End Sub
 
-    Private Sub PictureBox23_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox23_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox23.MouseEnter, PictureBox24.MouseEnter, PictureBox25.MouseEnter, PictureBox26.MouseEnter, PictureBox27.MouseEnter, PictureBox28.MouseEnter, PictureBox29.MouseEnter, PictureBox33.MouseEnter
         Dim tmppcb As PictureBox = CType(sender, PictureBox)
         tmppcb.BackColor = Color.FromArgb(50, 172, 0, 247)
         tmppcb.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub PictureBox23_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox23_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox23.MouseLeave, PictureBox24.MouseLeave, PictureBox25.MouseLeave, PictureBox26.MouseLeave, PictureBox27.MouseLeave, PictureBox28.MouseLeave, PictureBox29.MouseLeave, PictureBox33.MouseLeave
         Dim tmppcb As PictureBox = CType(sender, PictureBox)
         tmppcb.BackColor = Color.Transparent
     End Sub
 
-    Private Sub PictureBox23_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox23_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox23.MouseUp, PictureBox24.MouseUp, PictureBox25.MouseUp, PictureBox26.MouseUp, PictureBox27.MouseUp, PictureBox28.MouseUp, PictureBox29.MouseUp, PictureBox33.MouseUp
         Dim tmppcb As PictureBox = CType(sender, PictureBox)
         ' Returns to the hover shade rather than transparent, because the pointer is still over
         ' the picture; MouseLeave is what clears it.
@@ -197,37 +197,37 @@ Partial Public Class Frm_GenStatus
         End If
     End Sub
 
-    Private Sub PictureBox25_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox25_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox25.Click
         ComCmd.RemoteControl = 4
     End Sub
 
-    Private Sub PictureBox23_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox23_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox23.Click
         ' PictureBox23 and PictureBox33 both send code 7, and PictureBox24 and PictureBox29 both
         ' send 6; changing one code leaves its twin unchanged.
         ComCmd.RemoteControl = 7
     End Sub
 
-    Private Sub PictureBox27_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox27_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox27.Click
         ComCmd.RemoteControl = 1
     End Sub
 
-    Private Sub PictureBox26_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox26_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox26.Click
         ComCmd.RemoteControl = 5
     End Sub
 
-    Private Sub PictureBox28_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox28_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox28.Click
         ComCmd.RemoteControl = 2
     End Sub
 
-    Private Sub PictureBox24_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox24_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox24.Click
         ComCmd.RemoteControl = 6
     End Sub
 
-    Private Sub PictureBox33_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox33_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox33.Click
         ComCmd.RemoteControl = 7
     End Sub
 
-    Private Sub PictureBox29_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox29_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox29.Click
         ComCmd.RemoteControl = 6
     End Sub
 
@@ -525,14 +525,14 @@ Partial Public Class Frm_GenStatus
     End Sub
 
 
-    Private Sub PictureBox18_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox18_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox18.MouseEnter
         Dim tmppcb As PictureBox = CType(sender, PictureBox)
     End Sub
 
-    Private Sub PictureBox34_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox34_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox34.MouseEnter
     End Sub
 
-    Private Sub PictureBox40_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox40_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox40.MouseEnter
     End Sub
     Private Sub Frm_GenStatus_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         If (Me.Width > Panel1.Width) Then

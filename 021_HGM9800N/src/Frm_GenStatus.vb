@@ -121,9 +121,9 @@ Partial Public Class Frm_GenStatus
 
     End Sub
 #Region "变量"
-    Dim Sensor As String()
-    Dim InputStr As String()
-    Dim OutputStr As String()
+    Dim Sensor(1) As String
+    Dim InputStr(7) As String
+    Dim OutputStr(9) As String
     Dim LabelShutdown As String
     Dim LabelTrip As String
     Dim LabelClosemains As String

@@ -9,7 +9,7 @@ Module HGM9800NMain_F
     ' 根据需要写入的内容，对文字库进行合理地擦除'
     '#################################################################
     Public Sub ClrFlashZK()
-        If WConfig Then
+        If ComCmd.WConfig Then
             ProgressBar.Value = 10
         Else
             ProgressBar.Value = 35
@@ -109,7 +109,7 @@ Module HGM9800NMain_F
     ''' becomes &amp;H4241. Table characters take two bytes, a lead of &amp;HFA or more and then a
     ''' trail.
     ''' </summary>
-    Public Sub string_Conversion_A(ByVal inString As String, ByRef Config As NorleNix.Common.CommonClass.BigConfig, ByVal Start As UShort, ByVal Length As UShort)
+    Public Sub string_Conversion_A(ByVal inString As String, ByRef Config As BigConfig, ByVal Start As UShort, ByVal Length As UShort)
         Dim i As Int16
         Dim j As Int16
         Dim dependFlag As Int16

@@ -353,7 +353,7 @@ Partial Public Class Frm_GenStatus
     ''' Centres Panel1 horizontally while the form is wider than the panel. Otherwise it pins the
     ''' panel 10 pixels from the left so it is not pushed off screen.
     ''' </summary>
-    Private Sub Frm_GenStatus_Resize(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Frm_GenStatus_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         If (Me.Width > Me.Panel1.Width) Then
             ' The / operator gives a Double that is rounded when stored in Left. For example, a
             ' 1000-wide form and an 800-wide panel give 100. With 1001 and 800, 100.5 rounds to

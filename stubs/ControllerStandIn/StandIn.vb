@@ -1,13 +1,15 @@
 ' ControllerStandIn: a stand-in for a generator controller device. It is not the device and not
 ' part of the program. It holds one controller's registers, coils and memory, and answers the
 ' frames that the program's ReadWriteData functions send: Modbus RTU over a serial line (a pty
-' made by socat, see ../start.sh) and Modbus TCP (MBAP header) on 127.0.0.1. Nothing is canned:
+' made by socat, see ../start.sh), Modbus TCP (MBAP header) on 127.0.0.1, and the CAN requests of
+' NorleNix.CAN_BOOT that the CAN adapter's stand-in (../CANAdapter) carries. Nothing is canned:
 ' every table starts at zero, or from a file of address=value lines, and what is written is what
 ' later reads return.
 '
 ' Command line:
 '   ControllerStandIn.exe [--serial PATH] [--tcp PORT] [--file FILE] [--map BYTEADDR:REG:COUNT]...
-'                         [--refuse FC[,FC...]] [--ack9 echo|short] [--ack10 short|echo] [--http PORT] [-v]
+'                         [--refuse FC[,FC...]] [--ack9 echo|short] [--ack10 short|echo] [--http PORT]
+'                         [--can PORT] [-v]
 '   --map      registers REG .. REG+COUNT-1 read and write the byte memory from BYTEADDR on, two
 '              bytes per register, high byte first (how function 10 writes are read back by 3).
 '   --refuse   these function codes get the exception reply 01 (a controller without them).
@@ -19,6 +21,17 @@
 '              a POST ?hostid=ID&guid=GUID carries an RTU frame in hex, answered "OK:" and the
 '              reply frame in hex ("ERR:nocrc" when it gets none). A hostid stays locked to the
 '              first guid ("ERR:hostiderror004" to others) until that guid posts &unlock=1.
+'   --can      also be the CAN bus of the CAN adapter's stand-in on 127.0.0.1:PORT: 13 bytes a frame
+'              both ways (ID low byte first, DataLen, data0-7), words low byte first. A request
+'              &HPPCC00MM is answered on &HPPCC01MM from the same registers: CC 03 reads register
+'              data0-1 (value in data2-3), 06 writes data2-3 to it, 05 sets coil data0-1 to
+'              data2-3 = FF00, 11 reads event record data0-1 (0: the count in register 30000;
+'              n: registers 30000+3n to 30000+3n+2 in data2-7), FF clears (code 3 empties the
+'              log), no reply. While register 24 is 1 (streaming), each answer to a read or write
+'              of it is followed by one frame &H1815bb00 with registers 4b to 4b+3 (b = 0 to 19 in
+'              turn). Firmware frames (PP 19 to 1C, MM 1): 19 with data0 = 30 starts over and is
+'              answered data0 = 1 on the same ID, 1A (a line's frame count) and 1B (its bytes, kept in
+'              memory) get no reply, 1C is answered data0 = 1. Anything else (curves) gets no reply.
 '   -v         print every request and reply.
 ' File lines: [kind:]address=value, kind hr (holding register, the default), ir (input register),
 ' co (coil), di (discrete input) or mem (byte at a 32-bit address). Numbers are decimal or 0x hex;
@@ -41,6 +54,10 @@ Module StandIn
     Private Ack9Short As Boolean
     Private Ack10Echo As Boolean
     Private Verbose As Boolean
+    ' The firmware bytes the CAN frames &H1B06xxxx carried since the last start (&H1906xxxx, 30).
+    Private ReadOnly Firmware As New List(Of Byte)
+    ' The next block of the CAN live stream.
+    Private StreamBlock As Integer
     Private ReadOnly Gate As New Object
 
     Function Main(ByVal args() As String) As Integer
@@ -48,6 +65,7 @@ Module StandIn
         Dim filePath As String = Nothing
         Dim tcpPort As Integer = 0
         Dim httpPort As Integer = 0
+        Dim canPort As Integer = 0
         Try
             Dim i As Integer = 0
             While i < args.Length
@@ -72,6 +90,8 @@ Module StandIn
                         Ack10Echo = (v = "echo")
                     Case "--http"
                         httpPort = CInt(ParseNum(v))
+                    Case "--can"
+                        canPort = CInt(ParseNum(v))
                     Case "-v", "--verbose"
                         Verbose = True
                         i -= 1
@@ -80,21 +100,29 @@ Module StandIn
                 End Select
                 i += 2
             End While
-            If serialPath Is Nothing And tcpPort = 0 And httpPort = 0 Then Throw New ArgumentException("give --serial PATH and/or --tcp PORT")
+            If serialPath Is Nothing And tcpPort = 0 And httpPort = 0 And canPort = 0 Then Throw New ArgumentException("give --serial PATH and/or --tcp PORT")
             If filePath IsNot Nothing Then LoadFile(filePath)
         Catch ex As Exception
             Console.Error.WriteLine(ex.Message)
-            Console.Error.WriteLine("usage: ControllerStandIn.exe [--serial PATH] [--tcp PORT] [--file FILE] [--map BYTEADDR:REG:COUNT] [--refuse FC,..] [--ack9 echo|short] [--ack10 short|echo] [--http PORT] [-v]")
+            Console.Error.WriteLine("usage: ControllerStandIn.exe [--serial PATH] [--tcp PORT] [--file FILE] [--map BYTEADDR:REG:COUNT] [--refuse FC,..] [--ack9 echo|short] [--ack10 short|echo] [--http PORT] [--can PORT] [-v]")
             Return 2
         End Try
 
         If tcpPort <> 0 Then
             Dim listener As New TcpListener(IPAddress.Loopback, tcpPort)
             listener.Start()
-            Dim t As New Thread(Sub() ServeTcp(listener))
+            Dim t As New Thread(Sub() ServeTcp(listener, False))
             t.IsBackground = True
             t.Start()
             Console.WriteLine("Modbus TCP on 127.0.0.1:" & tcpPort)
+        End If
+        If canPort <> 0 Then
+            Dim listener As New TcpListener(IPAddress.Loopback, canPort)
+            listener.Start()
+            Dim t As New Thread(Sub() ServeTcp(listener, True))
+            t.IsBackground = True
+            t.Start()
+            Console.WriteLine("CAN bus on 127.0.0.1:" & canPort)
         End If
         If httpPort <> 0 Then
             Dim http As New HttpListener()
@@ -357,11 +385,11 @@ Module StandIn
         Loop
     End Sub
 
-    Sub ServeTcp(ByVal listener As TcpListener)
+    Sub ServeTcp(ByVal listener As TcpListener, ByVal can As Boolean)
         Do
             Dim client As TcpClient = listener.AcceptTcpClient()
             client.NoDelay = True
-            Dim t As New Thread(Sub() ServeClient(client))
+            Dim t As New Thread(Sub() If can Then ServeCan(client) Else ServeClient(client))
             t.IsBackground = True
             t.Start()
         Loop
@@ -389,6 +417,85 @@ Module StandIn
                     Array.Copy(mbap, request, 7)
                     Array.Copy(q, 0, request, 7, q.Length)
                     Log("TCP", request, reply)
+                    s.Write(reply, 0, reply.Length)
+                Loop
+            Catch ex As IOException
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>Answers one CAN frame (13 bytes) with the frames to send back, none for some.</summary>
+    Function AnswerCan(ByVal f() As Byte) As List(Of Byte())
+        Dim out As New List(Of Byte())
+        Dim r() As Byte = CType(f.Clone(), Byte())
+        Dim reg As Integer = f(5) + 256 * f(6)
+        Dim value As Integer = f(7) + 256 * f(8)
+        r(1) = 1
+        SyncLock Gate
+            Select Case BitConverter.ToUInt32(f, 0) And &HFFFF0000UI
+                Case &H18030000UI
+                    r(4) = 4
+                    PutWord(r, 2, GetReg(reg))
+                Case &H18060000UI
+                    SetReg(reg, value)
+                Case &H18050000UI
+                    Coils(reg) = (value = &HFF00)
+                Case &H18110000UI
+                    If reg = 0 Then
+                        PutWord(r, 0, GetReg(30000))
+                    ElseIf 30002 + 3 * reg <= 65535 Then
+                        r(4) = 8
+                        For k As Integer = 0 To 2
+                            PutWord(r, 2 + 2 * k, GetReg(30000 + 3 * reg + k))
+                        Next
+                    Else
+                        Return out
+                    End If
+                Case &H18FF0000UI
+                    If reg = 3 Then SetReg(30000, 0)
+                    Return out
+                Case &H19060000UI, &H1C060000UI
+                    If f(3) = &H19 And f(5) <> 30 Then Return out
+                    If f(3) = &H19 Then Firmware.Clear()
+                    r(1) = f(1)
+                    r(5) = 1
+                Case &H1B060000UI
+                    For k As Integer = 1 To Math.Min(CInt(f(4)), 8) - 1
+                        Firmware.Add(f(5 + k))
+                    Next
+                    Return out
+                Case Else
+                    Return out
+            End Select
+            out.Add(r)
+            If reg = 24 AndAlso (f(2) = 3 Or f(2) = 6) AndAlso f(3) = &H18 AndAlso GetReg(24) = 1 Then
+                Dim live() As Byte = {0, CByte(StreamBlock), &H15, &H18, 8, 0, 0, 0, 0, 0, 0, 0, 0}
+                For k As Integer = 0 To 3
+                    PutWord(live, 2 * k, GetReg(4 * StreamBlock + k))
+                Next
+                StreamBlock = (StreamBlock + 1) Mod 20
+                out.Add(live)
+            End If
+        End SyncLock
+        Return out
+    End Function
+
+    ' A word into a CAN frame's data at byte k (data0 = 0), low byte first.
+    Private Sub PutWord(ByVal frame() As Byte, ByVal k As Integer, ByVal value As Integer)
+        frame(5 + k) = CByte(value And &HFF)
+        frame(6 + k) = CByte((value >> 8) And &HFF)
+    End Sub
+
+    Sub ServeCan(ByVal client As TcpClient)
+        Using client
+            Dim s As NetworkStream = client.GetStream()
+            Dim f(12) As Byte
+            Try
+                Do
+                    If Not ReadFull(s, f, 13) Then Exit Do
+                    Dim out As List(Of Byte()) = AnswerCan(f)
+                    Dim reply() As Byte = out.SelectMany(Function(x) x).ToArray()
+                    Log("CAN", f, If(out.Count = 0, Nothing, reply))
                     s.Write(reply, 0, reply.Length)
                 Loop
             Catch ex As IOException

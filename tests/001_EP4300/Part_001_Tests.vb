@@ -25,6 +25,7 @@ Public Class Part_001_Tests
                 Assert.Equal(n.Text, Common.TopLable.Text)
             Next
             Common.fr.Close()
+            Common.fr = New Form
         End Using
     End Sub
 

@@ -24,6 +24,7 @@ Public Class Part_004_Tests
                 Assert.Equal(n.Text, Common.fr.Text)
             Next
             Common.fr.Close()
+            Common.fr = New Form
         End Using
         Assert.Equal("HGM6110Z", Common.ContrConfigName)
     End Sub

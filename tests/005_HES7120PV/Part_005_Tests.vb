@@ -15,6 +15,7 @@ Public Class Part_005_Tests
             Assert.IsType(Of Frm_PV_Options)(Common.fr)
             Assert.Same(mdi, Common.fr.MdiParent)
             Common.fr.Close()
+            Common.fr = New Form
         End Using
     End Sub
 

@@ -2,6 +2,20 @@ Imports System.IO.Ports
 
 ' The tests run one at a time: they share the program's Shared state and the stand-in's line.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+<Assembly: NoScreenLeftOpen>
+
+''' <summary>
+''' Each test starts with a plain form as the open screen, as FrmMain has before a node is picked:
+''' a screen an earlier test closed must not answer the Enabled toggles of this one.
+''' </summary>
+<AttributeUsage(AttributeTargets.Assembly Or AttributeTargets.Class Or AttributeTargets.Method)>
+Public Class NoScreenLeftOpenAttribute
+    Inherits Xunit.Sdk.BeforeAfterTestAttribute
+
+    Public Overrides Sub Before(ByVal methodUnderTest As Reflection.MethodInfo)
+        Common.fr = New Form
+    End Sub
+End Class
 
 ''' <summary>Opens NorleNix.Common.COM on the stand-in's serial line, as FrmMain's connect does.</summary>
 Public Module Line
