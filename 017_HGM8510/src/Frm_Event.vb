@@ -16,8 +16,8 @@ Public Class Frm_Event
         ' This only raises a request flag; rows arrive when ReadOverEvent calls ReadLog, which
         ' re-enables this button.
         ComCmd.ReadEventLog = True
-        ProgressBar.Visible = True
-        ProgressBar.Value = 10
+        Common.ProgressBar.Visible = True
+        Common.ProgressBar.Value = 10
     End Sub
     '窗体加载
     Private Sub Frm_Event_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load

@@ -454,7 +454,7 @@ Partial Public Class Frm_GenStatus
 
     End Sub
 
-    Private Sub PictureBox23_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox23_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox23.MouseDown
 
         ' The color goes on whichever control raised the event. The sender must be a PictureBox,
         ' or DirectCast throws an InvalidCastException.

@@ -11,7 +11,7 @@ Public Class HGM8510
         If ifSetContrName Then
             Common.ContrConfigName = _Name
         End If
-        Common.ContrMonitorName = _Name
+        ContrMonitorName = _Name
         ' The controller defaults, the PLC tables and the sensor curve points are all reset here,
         ' so a new instance starts from initial values, not from a previously loaded file.
         Initvalue_8510.SetInitvalue()
@@ -938,9 +938,10 @@ Public Class HGM8510
         ' Nothing, and no page is shown.
         If Common.fr Is Nothing Then Exit Sub
         Common.fr.Text = e.Node.Text + ExpInfo
+        ' No AutoSize here: under Mono an AutoSize (GrowAndShrink) maximised MDI child keeps
+        ' re-laying itself out (Frm_Timer took minutes to open), and a maximised page fills the
+        ' window anyway.
         Common.fr.AutoScroll = True
-        Common.fr.AutoSize = True
-        Common.fr.AutoSizeMode = AutoSizeMode.GrowAndShrink
         ' The page is shown as a maximized MDI child without a control box, so the only way to
         ' close it is to pick another node.
         Common.fr.MdiParent = Common.Frm_MDI

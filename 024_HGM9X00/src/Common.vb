@@ -2936,9 +2936,9 @@ CommErrorExit:
     Public Sub AddComboItem(ByRef Combo As ComboBox, ByVal Str_C() As String, ByVal Str_TW() As String, ByVal Str_E() As String)
         Combo.Items.Clear()
 
-        If Language = _Language.Chinese Then
+        If NorleNix.Common.Language = _Language.Chinese Then
             Combo.Items.AddRange(Str_C)
-        ElseIf Language = _Language.TW Then
+        ElseIf NorleNix.Common.Language = _Language.TW Then
             Combo.Items.AddRange(Str_TW)
 
         Else

@@ -9,7 +9,7 @@ Partial Public Class FrmMain
     ''' Chinese, and any other value is English. Each line goes into a slot of GetMystring, and the
     ''' slot number, not the read order, decides where the line appears on paper.
     ''' </summary>
-    Private Sub printButton_Click()
+    Friend Sub printButton_Click()
         Dim FileNew, Index As Integer
         Dim TempString As String = ""
         ' Upper bound 500 gives slots 0..500. A slot left as Nothing is skipped when the file is

@@ -355,6 +355,8 @@ Partial Public Class FrmMain
     ''' falls through without changing the tree.
     ''' </summary>
     Public Sub TreeLanguage()
+        ' The tree is rebuilt below: no node of the old tree stays selected meanwhile.
+        TreeView1.SelectedNode = Nothing
         Select Case InitValue(0)
             ' These six models share one basic layout. The other HGM9000 models each need their
             ' own.

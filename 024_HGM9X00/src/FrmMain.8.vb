@@ -74,6 +74,10 @@ Partial Public Class FrmMain
                     Case Else
                         Exit Sub
                 End Select
+            ElseIf ReadMoudleInfo() = False Then
+                ' Over the other links the model is asked of the controller the same way.
+                MsgBox(Info(ParaSet.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet.info_Text.提示))
+                Exit Sub
             End If
             Select Case CurrentMonitorModuleName
                 Case "HGM9120", "HGM9210", "HGM9220", "HGM9310", "HGM9320", "HGM9310MPU(CAN)", "HGM9320MPU(CAN)", "HGM9410", "HGM9420", "HGM9510", "HGM9520", "HGM9560", "HGM9580", "HGM9610", "HGM9620", "HGM9530", "HGM9540"

@@ -7,7 +7,7 @@ Partial Public Class Frm_实时1
     ''' means a failing statement is skipped and the rest of the refresh carries on; one bad reading
     ''' or control cast never stops the tick.
     ''' </summary>
-    Private Sub TmrDisplay_Tick(sender As Object, e As EventArgs)
+    Private Sub TmrDisplay_Tick(sender As Object, e As EventArgs) Handles TmrDisplay.Tick
         On Error Resume Next
         Call AlarmsDisplay()
         Call InputOutput()

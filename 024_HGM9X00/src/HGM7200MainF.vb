@@ -1293,7 +1293,7 @@ Module HGM7200MainF
                     ' Retry decrements I, so Next revisits the same index. Any other answer leaves
                     ' the loop with the bar below 100.
                     If ReadWriteData(0, 6, ADDR, IndataConfig(I), 0) = False Then
-                        If MsgBox(Common.Info(NorleNix.ParaSet.info_Text.写入数据失败), MsgBoxStyle.RetryCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question) <> MsgBoxResult.Retry Then Exit For Else I -= 1
+                        If MsgBox(Common.Info(ParaSet.info_Text.写入数据失败), MsgBoxStyle.RetryCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question) <> MsgBoxResult.Retry Then Exit For Else I -= 1
                     End If
                 End If
 
@@ -1348,7 +1348,7 @@ Module HGM7200MainF
             addr = 2
         End If
         If ReadWriteZiKu(0, 10, &H4E20 + addr, Len(ByteNum), ByteNum) = False Then
-            MsgBox(Common.Info(NorleNix.ParaSet.info_Text.写入数据失败))
+            MsgBox(Common.Info(ParaSet.info_Text.写入数据失败))
             Frm_Translate.Button2.Enabled = True
             WorkNum = 0
             Exit Sub
@@ -1365,7 +1365,7 @@ Module HGM7200MainF
         End If
         If Len(ByteNum) > 0 Then
             If ReadWriteZiKu(0, 10, &H4E20 + addr1, Len(ByteNum), ByteNum) = False Then
-                MsgBox(Common.Info(NorleNix.ParaSet.info_Text.写入数据失败))
+                MsgBox(Common.Info(ParaSet.info_Text.写入数据失败))
                 Frm_Translate.Button2.Enabled = True
                 WorkNum = 0
                 Exit Sub
@@ -1453,7 +1453,7 @@ Module HGM7200MainF
         If Len(ByteNum) Mod 4096 = 0 Then
             For J = 0 To N - 1
                 If ReadWriteZiKu(0, 10, mainotherString_Addr + J * 2048, 4096, ByteNum.Substring(J * 4096, 4096)) = False Then
-                    MsgBox(Common.Info(NorleNix.ParaSet.info_Text.写入数据失败))
+                    MsgBox(Common.Info(ParaSet.info_Text.写入数据失败))
                     Frm_Translate.Button2.Enabled = True
                     WorkNum = 0
                     Exit Sub
@@ -1462,7 +1462,7 @@ Module HGM7200MainF
         Else
             For J = 0 To N - 1
                 If ReadWriteZiKu(0, 10, mainotherString_Addr + J * 2048, 4096, ByteNum.Substring(J * 4096, 4096)) = False Then
-                    MsgBox(Common.Info(NorleNix.ParaSet.info_Text.写入数据失败))
+                    MsgBox(Common.Info(ParaSet.info_Text.写入数据失败))
                     Frm_Translate.Button2.Enabled = True
                     WorkNum = 0
                     Exit Sub
@@ -1470,7 +1470,7 @@ Module HGM7200MainF
             Next J
             ' The last chunk is the rest of the string, Len Mod 4096 characters long.
             If ReadWriteZiKu(0, 10, mainotherString_Addr + (N - 0) * 2048, Len(ByteNum) Mod 4096, ByteNum.Substring((N - 0) * 4096, Len(ByteNum) - (N - 0) * 4096)) = False Then
-                MsgBox(Common.Info(NorleNix.ParaSet.info_Text.写入数据失败))
+                MsgBox(Common.Info(ParaSet.info_Text.写入数据失败))
                 Frm_Translate.Button2.Enabled = True
                 WorkNum = 0
                 Exit Sub
@@ -1483,7 +1483,7 @@ Module HGM7200MainF
             FrmMain.ToolStripProgressBar1.Visible = False
         End If
         If ReturnFlag Then
-            MsgBox(Common.Info(NorleNix.ParaSet.info_Text.模块配置写入完成))
+            MsgBox(Common.Info(ParaSet.info_Text.模块配置写入完成))
 
             If ComCmd.WConfig = False Then FrmMain.ToolStripProgressBar1.Visible = False
             ReturnFlag = False
@@ -1506,14 +1506,14 @@ Module HGM7200MainF
         If Not ReadWriteZiKu(0, 9, &H800C000, 0, "0") Then
             WorkNum = 0
             Frm_Translate.Button2.Enabled = True
-            MsgBox(Common.Info(NorleNix.ParaSet.info_Text.写入数据失败), MsgBoxStyle.Information, Common.Info(NorleNix.ParaSet.info_Text.提示))
+            MsgBox(Common.Info(ParaSet.info_Text.写入数据失败), MsgBoxStyle.Information, Common.Info(ParaSet.info_Text.提示))
             Exit Sub
         End If
         FrmMain.ToolStripProgressBar1.Value = 300 \ (IndataConfig.GetLongLength(0) - 1)
         If ReadWriteZiKu(0, 9, &H800C000, 1, "0") = False Then
             WorkNum = 0
             Frm_Translate.Button2.Enabled = True
-            MsgBox(Common.Info(NorleNix.ParaSet.info_Text.写入数据失败), MsgBoxStyle.Information, Common.Info(NorleNix.ParaSet.info_Text.提示))
+            MsgBox(Common.Info(ParaSet.info_Text.写入数据失败), MsgBoxStyle.Information, Common.Info(ParaSet.info_Text.提示))
             Exit Sub
         End If
         If ComCmd.WConfig Then
@@ -1524,16 +1524,16 @@ Module HGM7200MainF
         NowWriteZK = True
         Dim ByteNumLen As Integer = Len(MenuString) / 2
         If ReadWriteZiKu(0, 10, &H800C000, Len(ByteNum), ByteNum) = False Then
-            MsgBox(Common.Info(NorleNix.ParaSet.info_Text.写入数据失败))
+            MsgBox(Common.Info(ParaSet.info_Text.写入数据失败))
             Frm_Translate.Button2.Enabled = True
             WorkNum = 0
 
-            MsgBox(Common.Info(NorleNix.ParaSet.info_Text.写入数据失败), MsgBoxStyle.Information, Common.Info(NorleNix.ParaSet.info_Text.提示))
+            MsgBox(Common.Info(ParaSet.info_Text.写入数据失败), MsgBoxStyle.Information, Common.Info(ParaSet.info_Text.提示))
             Exit Sub
         End If
         If ReadWriteZiKu(0, 9, &H800C000, 2, "0") = False Then
             WorkNum = 0
-            MsgBox(Common.Info(NorleNix.ParaSet.info_Text.写入数据失败), MsgBoxStyle.Information, Common.Info(NorleNix.ParaSet.info_Text.提示))
+            MsgBox(Common.Info(ParaSet.info_Text.写入数据失败), MsgBoxStyle.Information, Common.Info(ParaSet.info_Text.提示))
             Exit Sub
         End If
         If ComCmd.WConfig Then
@@ -1543,7 +1543,7 @@ Module HGM7200MainF
             FrmMain.ToolStripProgressBar1.Visible = False
         End If
         If ReturnFlag Then
-            MsgBox(Common.Info(NorleNix.ParaSet.info_Text.模块配置写入完成), MsgBoxStyle.Information, Common.Info(NorleNix.ParaSet.info_Text.提示))
+            MsgBox(Common.Info(ParaSet.info_Text.模块配置写入完成), MsgBoxStyle.Information, Common.Info(ParaSet.info_Text.提示))
             If ComCmd.WConfig = False Then FrmMain.ToolStripProgressBar1.Visible = False
             ReturnFlag = False
             Frm_Translate.Button2.Enabled = True
@@ -1912,31 +1912,31 @@ Module HGM7200MainF
                     Select Case EventNo
                         Case 0
                             If InitValue(0) = "HGM9580" Then
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.模块状态事件)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.模块状态事件)
                             Else
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.开停机事件)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.开停机事件)
                             End If
                             s = Common.EventLogName(EventNo, InData(0) Mod 256)
                         Case 1
-                            EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.停机报警事件)
+                            EventLog(N, 0) = Common.Info(ParaSet.info_Text.停机报警事件)
                             s = Common.EventLogName(EventNo, InData(0) Mod 256)
                         Case 2
-                            EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.跳闸停机报警)
+                            EventLog(N, 0) = Common.Info(ParaSet.info_Text.跳闸停机报警)
                             s = Common.EventLogName(EventNo, InData(0) Mod 256)
                         Case 3
                             If InitValue(0) = "HGM9560" Then
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.市电状态)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.市电状态)
                                 s = Common.EventMainName(InData(0) Mod 256)
                             ElseIf InitValue(0) = "HGM9510" Or InitValue(0) = "HGM9520" Or InitValue(0) = "HGM9530" Or InitValue(0) = "HGM9540" Then
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.DCU报警停机)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.DCU报警停机)
                                 s = " "
                             Else
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.跳闸报警2)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.跳闸报警2)
                                 s = Common.EventLogName(EventNo, InData(0) Mod 256)
                             End If
                         Case 4
                             If InitValue(0) = "HGM9510" Or InitValue(0) = "HGM9520" Or InitValue(0) = "HGM9530" Or InitValue(0) = "HGM9540" Then
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.ECU报警停机)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.ECU报警停机)
                                 s = " "
                             Else
                                 EventLog(N, 0) = " "
@@ -1947,19 +1947,19 @@ Module HGM7200MainF
                                 Select Case InData(0) Mod 256
                                     Case 0
                                         EventLog(N, 0) = " "
-                                        s = Common.Info(NorleNix.ParaSet.info_Text.ECU警告)
+                                        s = Common.Info(ParaSet.info_Text.ECU警告)
                                     Case 1
                                         EventLog(N, 0) = " "
-                                        s = Common.Info(NorleNix.ParaSet.info_Text.DCU警告)
+                                        s = Common.Info(ParaSet.info_Text.DCU警告)
                                     Case 2
                                         EventLog(N, 0) = " "
-                                        s = Common.Info(NorleNix.ParaSet.info_Text.再生成功)
+                                        s = Common.Info(ParaSet.info_Text.再生成功)
                                     Case 3
                                         EventLog(N, 0) = " "
-                                        s = Common.Info(NorleNix.ParaSet.info_Text.战斗模式有效)
+                                        s = Common.Info(ParaSet.info_Text.战斗模式有效)
                                     Case 4
                                         EventLog(N, 0) = " "
-                                        s = Common.Info(NorleNix.ParaSet.info_Text.战斗模式无效)
+                                        s = Common.Info(ParaSet.info_Text.战斗模式无效)
                                     Case Else
                                         EventLog(N, 0) = " "
                                         s = " "
@@ -1994,8 +1994,8 @@ Module HGM7200MainF
                         ' Only rows whose column 0 text equals one of these four localised labels
                         ' are replaced.
                         Select Case EventLog(N, 0)
-                            Case Common.Info(NorleNix.ParaSet.info_Text.ECU报警停机), Common.Info(NorleNix.ParaSet.info_Text.ECU警告),
-                                Common.Info(NorleNix.ParaSet.info_Text.DCU报警停机), Common.Info(NorleNix.ParaSet.info_Text.DCU警告)
+                            Case Common.Info(ParaSet.info_Text.ECU报警停机), Common.Info(ParaSet.info_Text.ECU警告),
+                                Common.Info(ParaSet.info_Text.DCU报警停机), Common.Info(ParaSet.info_Text.DCU警告)
                                 EventLog(N, 1) = "SPN=" & SharedFun.CU16toUInt32(InData(1), InData(0)) & "，" & "FMI=" & Format(InData(2) Mod 256, "0") & "，" & selectFMI(InData(2) Mod 256) & "，" & "OC=" & Format(InData(2) >> 8, "0")
                         End Select
                         N += 1
@@ -2013,31 +2013,31 @@ Module HGM7200MainF
                         Select Case EventNo
                             Case 0
                                 If InitValue(0) = "HGM9580" Then
-                                    EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.模块状态事件)
+                                    EventLog(N, 0) = Common.Info(ParaSet.info_Text.模块状态事件)
                                 Else
-                                    EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.开停机事件)
+                                    EventLog(N, 0) = Common.Info(ParaSet.info_Text.开停机事件)
                                 End If
                                 s = Common.EventLogName(EventNo, InData(0) Mod 256)
                             Case 1
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.停机报警事件)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.停机报警事件)
                                 s = Common.EventLogName(EventNo, InData(0) Mod 256)
                             Case 2
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.跳闸停机报警)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.跳闸停机报警)
                                 s = Common.EventLogName(EventNo, InData(0) Mod 256)
                             Case 3
                                 If InitValue(0) = "HGM9560" Then
-                                    EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.市电状态)
+                                    EventLog(N, 0) = Common.Info(ParaSet.info_Text.市电状态)
                                     s = Common.EventMainName(InData(0) Mod 256)
                                 ElseIf InitValue(0) = "HGM9510" Or InitValue(0) = "HGM9520" Or InitValue(0) = "HGM9530" Or InitValue(0) = "HGM9540" Then
-                                    EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.DCU报警停机)
+                                    EventLog(N, 0) = Common.Info(ParaSet.info_Text.DCU报警停机)
                                     s = " "
                                 Else
-                                    EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.跳闸报警2)
+                                    EventLog(N, 0) = Common.Info(ParaSet.info_Text.跳闸报警2)
                                     s = Common.EventLogName(EventNo, InData(0) Mod 256)
                                 End If
                             Case 4
                                 If InitValue(0) = "HGM9510" Or InitValue(0) = "HGM9520" Or InitValue(0) = "HGM9530" Or InitValue(0) = "HGM9540" Then
-                                    EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.ECU报警停机)
+                                    EventLog(N, 0) = Common.Info(ParaSet.info_Text.ECU报警停机)
                                     s = " "
                                 Else
                                     EventLog(N, 0) = " "
@@ -2048,19 +2048,19 @@ Module HGM7200MainF
                                     Select Case InData(0) Mod 256
                                         Case 0
                                             EventLog(N, 0) = " "
-                                            s = Common.Info(NorleNix.ParaSet.info_Text.ECU警告)
+                                            s = Common.Info(ParaSet.info_Text.ECU警告)
                                         Case 1
                                             EventLog(N, 0) = " "
-                                            s = Common.Info(NorleNix.ParaSet.info_Text.DCU警告)
+                                            s = Common.Info(ParaSet.info_Text.DCU警告)
                                         Case 2
                                             EventLog(N, 0) = " "
-                                            s = Common.Info(NorleNix.ParaSet.info_Text.再生成功)
+                                            s = Common.Info(ParaSet.info_Text.再生成功)
                                         Case 3
                                             EventLog(N, 0) = " "
-                                            s = Common.Info(NorleNix.ParaSet.info_Text.战斗模式有效)
+                                            s = Common.Info(ParaSet.info_Text.战斗模式有效)
                                         Case 4
                                             EventLog(N, 0) = " "
-                                            s = Common.Info(NorleNix.ParaSet.info_Text.战斗模式无效)
+                                            s = Common.Info(ParaSet.info_Text.战斗模式无效)
                                         Case Else
                                             EventLog(N, 0) = " "
                                             s = " "
@@ -2087,8 +2087,8 @@ Module HGM7200MainF
                         For K = 1 To I
                             If ReadWriteData(ModAddr, 3, &H2EE5 + 3 * (I - K), 3, 0) = False Then Return False
                             Select Case EventLog(N, 0)
-                                Case Common.Info(NorleNix.ParaSet.info_Text.ECU报警停机), Common.Info(NorleNix.ParaSet.info_Text.ECU警告),
-                                    Common.Info(NorleNix.ParaSet.info_Text.DCU报警停机), Common.Info(NorleNix.ParaSet.info_Text.DCU警告)
+                                Case Common.Info(ParaSet.info_Text.ECU报警停机), Common.Info(ParaSet.info_Text.ECU警告),
+                                    Common.Info(ParaSet.info_Text.DCU报警停机), Common.Info(ParaSet.info_Text.DCU警告)
                                     EventLog(N, 1) = "SPN=" & SharedFun.CU16toUInt32(InData(1), InData(0)) & "，" & "FMI=" & Format(InData(2) Mod 256, "0") & "，" & selectFMI(InData(2) Mod 256) & "，" & "OC=" & Format(InData(2) >> 8, "0")
                             End Select
                             N += 1
@@ -2105,31 +2105,31 @@ Module HGM7200MainF
                         Select Case EventNo
                             Case 0
                                 If InitValue(0) = "HGM9580" Then
-                                    EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.模块状态事件)
+                                    EventLog(N, 0) = Common.Info(ParaSet.info_Text.模块状态事件)
                                 Else
-                                    EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.开停机事件)
+                                    EventLog(N, 0) = Common.Info(ParaSet.info_Text.开停机事件)
                                 End If
                                 s = Common.EventLogName(EventNo, InData(0) Mod 256)
                             Case 1
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.停机报警事件)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.停机报警事件)
                                 s = Common.EventLogName(EventNo, InData(0) Mod 256)
                             Case 2
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.跳闸停机报警)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.跳闸停机报警)
                                 s = Common.EventLogName(EventNo, InData(0) Mod 256)
                             Case 3
                                 If InitValue(0) = "HGM9560" Then
-                                    EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.市电状态)
+                                    EventLog(N, 0) = Common.Info(ParaSet.info_Text.市电状态)
                                     s = Common.EventMainName(InData(0) Mod 256)
                                 ElseIf InitValue(0) = "HGM9510" Or InitValue(0) = "HGM9520" Or InitValue(0) = "HGM9530" Or InitValue(0) = "HGM9540" Then
-                                    EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.DCU报警停机)
+                                    EventLog(N, 0) = Common.Info(ParaSet.info_Text.DCU报警停机)
                                     s = " "
                                 Else
-                                    EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.跳闸报警2)
+                                    EventLog(N, 0) = Common.Info(ParaSet.info_Text.跳闸报警2)
                                     s = Common.EventLogName(EventNo, InData(0) Mod 256)
                                 End If
                             Case 4
                                 If InitValue(0) = "HGM9510" Or InitValue(0) = "HGM9520" Or InitValue(0) = "HGM9530" Or InitValue(0) = "HGM9540" Then
-                                    EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.ECU报警停机)
+                                    EventLog(N, 0) = Common.Info(ParaSet.info_Text.ECU报警停机)
                                     s = " "
                                 Else
                                     EventLog(N, 0) = " "
@@ -2140,19 +2140,19 @@ Module HGM7200MainF
                                     Select Case InData(0) Mod 256
                                         Case 0
                                             EventLog(N, 0) = " "
-                                            s = Common.Info(NorleNix.ParaSet.info_Text.ECU警告)
+                                            s = Common.Info(ParaSet.info_Text.ECU警告)
                                         Case 1
                                             EventLog(N, 0) = " "
-                                            s = Common.Info(NorleNix.ParaSet.info_Text.DCU警告)
+                                            s = Common.Info(ParaSet.info_Text.DCU警告)
                                         Case 2
                                             EventLog(N, 0) = " "
-                                            s = Common.Info(NorleNix.ParaSet.info_Text.再生成功)
+                                            s = Common.Info(ParaSet.info_Text.再生成功)
                                         Case 3
                                             EventLog(N, 0) = " "
-                                            s = Common.Info(NorleNix.ParaSet.info_Text.战斗模式有效)
+                                            s = Common.Info(ParaSet.info_Text.战斗模式有效)
                                         Case 4
                                             EventLog(N, 0) = " "
-                                            s = Common.Info(NorleNix.ParaSet.info_Text.战斗模式无效)
+                                            s = Common.Info(ParaSet.info_Text.战斗模式无效)
                                         Case Else
                                             EventLog(N, 0) = " "
                                             s = " "
@@ -2179,8 +2179,8 @@ Module HGM7200MainF
                         For K = 1 To J
                             If ReadWriteData(ModAddr, 3, &H2EE5 + 3 * (J - K), 3, 0) = False Then Return False
                             Select Case EventLog(N, 0)
-                                Case Common.Info(NorleNix.ParaSet.info_Text.ECU报警停机), Common.Info(NorleNix.ParaSet.info_Text.ECU警告),
-                                    Common.Info(NorleNix.ParaSet.info_Text.DCU报警停机), Common.Info(NorleNix.ParaSet.info_Text.DCU警告)
+                                Case Common.Info(ParaSet.info_Text.ECU报警停机), Common.Info(ParaSet.info_Text.ECU警告),
+                                    Common.Info(ParaSet.info_Text.DCU报警停机), Common.Info(ParaSet.info_Text.DCU警告)
                                     EventLog(N, 1) = "SPN=" & SharedFun.CU16toUInt32(InData(1), InData(0)) & "，" & "FMI=" & Format(InData(2) Mod 256, "0") & "，" & selectFMI(InData(2) Mod 256) & "，" & "OC=" & Format(InData(2) >> 8, "0")
                             End Select
                             N += 1
@@ -2194,31 +2194,31 @@ Module HGM7200MainF
                         Select Case EventNo
                             Case 0
                                 If InitValue(0) = "HGM9580" Then
-                                    EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.模块状态事件)
+                                    EventLog(N, 0) = Common.Info(ParaSet.info_Text.模块状态事件)
                                 Else
-                                    EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.开停机事件)
+                                    EventLog(N, 0) = Common.Info(ParaSet.info_Text.开停机事件)
                                 End If
                                 s = Common.EventLogName(EventNo, InData(0) Mod 256)
                             Case 1
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.停机报警事件)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.停机报警事件)
                                 s = Common.EventLogName(EventNo, InData(0) Mod 256)
                             Case 2
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.跳闸停机报警)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.跳闸停机报警)
                                 s = Common.EventLogName(EventNo, InData(0) Mod 256)
                             Case 3
                                 If InitValue(0) = "HGM9560" Then
-                                    EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.市电状态)
+                                    EventLog(N, 0) = Common.Info(ParaSet.info_Text.市电状态)
                                     s = Common.EventMainName(InData(0) Mod 256)
                                 ElseIf InitValue(0) = "HGM9510" Or InitValue(0) = "HGM9520" Or InitValue(0) = "HGM9530" Or InitValue(0) = "HGM9540" Then
-                                    EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.DCU报警停机)
+                                    EventLog(N, 0) = Common.Info(ParaSet.info_Text.DCU报警停机)
                                     s = " "
                                 Else
-                                    EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.跳闸报警2)
+                                    EventLog(N, 0) = Common.Info(ParaSet.info_Text.跳闸报警2)
                                     s = Common.EventLogName(EventNo, InData(0) Mod 256)
                                 End If
                             Case 4
                                 If InitValue(0) = "HGM9510" Or InitValue(0) = "HGM9520" Or InitValue(0) = "HGM9530" Or InitValue(0) = "HGM9540" Then
-                                    EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.ECU报警停机)
+                                    EventLog(N, 0) = Common.Info(ParaSet.info_Text.ECU报警停机)
                                     s = " "
                                 Else
                                     EventLog(N, 0) = " "
@@ -2229,19 +2229,19 @@ Module HGM7200MainF
                                     Select Case InData(0) Mod 256
                                         Case 0
                                             EventLog(N, 0) = " "
-                                            s = Common.Info(NorleNix.ParaSet.info_Text.ECU警告)
+                                            s = Common.Info(ParaSet.info_Text.ECU警告)
                                         Case 1
                                             EventLog(N, 0) = " "
-                                            s = Common.Info(NorleNix.ParaSet.info_Text.DCU警告)
+                                            s = Common.Info(ParaSet.info_Text.DCU警告)
                                         Case 2
                                             EventLog(N, 0) = " "
-                                            s = Common.Info(NorleNix.ParaSet.info_Text.再生成功)
+                                            s = Common.Info(ParaSet.info_Text.再生成功)
                                         Case 3
                                             EventLog(N, 0) = " "
-                                            s = Common.Info(NorleNix.ParaSet.info_Text.战斗模式有效)
+                                            s = Common.Info(ParaSet.info_Text.战斗模式有效)
                                         Case 4
                                             EventLog(N, 0) = " "
-                                            s = Common.Info(NorleNix.ParaSet.info_Text.战斗模式无效)
+                                            s = Common.Info(ParaSet.info_Text.战斗模式无效)
                                         Case Else
                                             EventLog(N, 0) = " "
                                             s = " "
@@ -2268,8 +2268,8 @@ Module HGM7200MainF
                         For K = J + 1 To I
                             If ReadWriteData(ModAddr, 3, &H2EE5 + 3 * (I - K + J), 3, 0) = False Then Return False
                             Select Case EventLog(N, 0)
-                                Case Common.Info(NorleNix.ParaSet.info_Text.ECU报警停机), Common.Info(NorleNix.ParaSet.info_Text.ECU警告),
-                                    Common.Info(NorleNix.ParaSet.info_Text.DCU报警停机), Common.Info(NorleNix.ParaSet.info_Text.DCU警告)
+                                Case Common.Info(ParaSet.info_Text.ECU报警停机), Common.Info(ParaSet.info_Text.ECU警告),
+                                    Common.Info(ParaSet.info_Text.DCU报警停机), Common.Info(ParaSet.info_Text.DCU警告)
                                     EventLog(N, 1) = "SPN=" & SharedFun.CU16toUInt32(InData(1), InData(0)) & "，" & "FMI=" & Format(InData(2) Mod 256, "0") & "，" & selectFMI(InData(2) Mod 256) & "，" & "OC=" & Format(InData(2) >> 8, "0")
                             End Select
                             N += 1
@@ -2325,23 +2325,23 @@ Module HGM7200MainF
                 s = Common.EventLogName(EventNo, InData(0) Mod 256)
                 Select Case EventNo
                     Case 0
-                        EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.开停机事件)
+                        EventLog(N, 0) = Common.Info(ParaSet.info_Text.开停机事件)
                     Case 1
-                        EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.停机报警事件)
+                        EventLog(N, 0) = Common.Info(ParaSet.info_Text.停机报警事件)
                     Case 2
-                        EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.跳闸停机报警)
+                        EventLog(N, 0) = Common.Info(ParaSet.info_Text.跳闸停机报警)
                     Case 4
-                        EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.其他事件)
+                        EventLog(N, 0) = Common.Info(ParaSet.info_Text.其他事件)
                     Case 5
                         Select Case InData(0) Mod 256
                             Case 0
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.警告报警1)
-                                s = Common.Info(NorleNix.ParaSet.info_Text.ECU警告)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.警告报警1)
+                                s = Common.Info(ParaSet.info_Text.ECU警告)
                             Case 1
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.警告报警1)
-                                s = Common.Info(NorleNix.ParaSet.info_Text.后处理警告)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.警告报警1)
+                                s = Common.Info(ParaSet.info_Text.后处理警告)
                             Case Else
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.警告报警1)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.警告报警1)
                                 s = " "
                         End Select
                     Case Else
@@ -2410,7 +2410,7 @@ Module HGM7200MainF
                 ' Keyed on column 1, so only rows named with one of these two texts get SPN
                 ' columns 26 to 30.
                 Select Case EventLog(N, 1)
-                    Case Common.Info(NorleNix.ParaSet.info_Text.ECU警告), Common.Info(NorleNix.ParaSet.info_Text.后处理警告)
+                    Case Common.Info(ParaSet.info_Text.ECU警告), Common.Info(ParaSet.info_Text.后处理警告)
                         EventLog(N, 26) = isZero(InData(0), InData(1), InData(2))
                         EventLog(N, 27) = isZero(InData(3), InData(4), InData(5))
                         EventLog(N, 28) = isZero(InData(6), InData(7), InData(8))
@@ -2428,23 +2428,23 @@ Module HGM7200MainF
                 s = Common.EventLogName(EventNo, InData(0) Mod 256)
                 Select Case EventNo
                     Case 0
-                        EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.开停机事件)
+                        EventLog(N, 0) = Common.Info(ParaSet.info_Text.开停机事件)
                     Case 1
-                        EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.停机报警事件)
+                        EventLog(N, 0) = Common.Info(ParaSet.info_Text.停机报警事件)
                     Case 2
-                        EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.跳闸停机报警)
+                        EventLog(N, 0) = Common.Info(ParaSet.info_Text.跳闸停机报警)
                     Case 4
-                        EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.其他事件)
+                        EventLog(N, 0) = Common.Info(ParaSet.info_Text.其他事件)
                     Case 5
                         Select Case InData(0) Mod 256
                             Case 0
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.警告报警1)
-                                s = Common.Info(NorleNix.ParaSet.info_Text.ECU警告)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.警告报警1)
+                                s = Common.Info(ParaSet.info_Text.ECU警告)
                             Case 1
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.警告报警1)
-                                s = Common.Info(NorleNix.ParaSet.info_Text.后处理警告)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.警告报警1)
+                                s = Common.Info(ParaSet.info_Text.后处理警告)
                             Case Else
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.警告报警1)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.警告报警1)
                                 s = " "
                         End Select
                     Case Else
@@ -2506,7 +2506,7 @@ Module HGM7200MainF
             For K = 1 To I
                 If ReadWriteData(ModAddr, 3, &H5208 + 15 * (I - K), 15, 0) = False Then Return False
                 Select Case EventLog(N, 1)
-                    Case Common.Info(NorleNix.ParaSet.info_Text.ECU警告), Common.Info(NorleNix.ParaSet.info_Text.后处理警告)
+                    Case Common.Info(ParaSet.info_Text.ECU警告), Common.Info(ParaSet.info_Text.后处理警告)
                         EventLog(N, 26) = isZero(InData(0), InData(1), InData(2))
                         EventLog(N, 27) = isZero(InData(3), InData(4), InData(5))
                         EventLog(N, 28) = isZero(InData(6), InData(7), InData(8))
@@ -2524,23 +2524,23 @@ Module HGM7200MainF
                 s = Common.EventLogName(EventNo, InData(0) Mod 256)
                 Select Case EventNo
                     Case 0
-                        EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.开停机事件)
+                        EventLog(N, 0) = Common.Info(ParaSet.info_Text.开停机事件)
                     Case 1
-                        EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.停机报警事件)
+                        EventLog(N, 0) = Common.Info(ParaSet.info_Text.停机报警事件)
                     Case 2
-                        EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.跳闸停机报警)
+                        EventLog(N, 0) = Common.Info(ParaSet.info_Text.跳闸停机报警)
                     Case 4
-                        EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.其他事件)
+                        EventLog(N, 0) = Common.Info(ParaSet.info_Text.其他事件)
                     Case 5
                         Select Case InData(0) Mod 256
                             Case 0
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.警告报警1)
-                                s = Common.Info(NorleNix.ParaSet.info_Text.ECU警告)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.警告报警1)
+                                s = Common.Info(ParaSet.info_Text.ECU警告)
                             Case 1
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.警告报警1)
-                                s = Common.Info(NorleNix.ParaSet.info_Text.后处理警告)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.警告报警1)
+                                s = Common.Info(ParaSet.info_Text.后处理警告)
                             Case Else
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.警告报警1)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.警告报警1)
                                 s = " "
                         End Select
                     Case Else
@@ -2602,7 +2602,7 @@ Module HGM7200MainF
             For K = 1 To J
                 If ReadWriteData(ModAddr, 3, &H5208 + 15 * (J - K), 15, 0) = False Then Return False
                 Select Case EventLog(N, 1)
-                    Case Common.Info(NorleNix.ParaSet.info_Text.ECU警告), Common.Info(NorleNix.ParaSet.info_Text.后处理警告)
+                    Case Common.Info(ParaSet.info_Text.ECU警告), Common.Info(ParaSet.info_Text.后处理警告)
                         EventLog(N, 26) = isZero(InData(0), InData(1), InData(2))
                         EventLog(N, 27) = isZero(InData(3), InData(4), InData(5))
                         EventLog(N, 28) = isZero(InData(6), InData(7), InData(8))
@@ -2620,23 +2620,23 @@ Module HGM7200MainF
                 s = Common.EventLogName(EventNo, InData(0) Mod 256)
                 Select Case EventNo
                     Case 0
-                        EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.开停机事件)
+                        EventLog(N, 0) = Common.Info(ParaSet.info_Text.开停机事件)
                     Case 1
-                        EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.停机报警事件)
+                        EventLog(N, 0) = Common.Info(ParaSet.info_Text.停机报警事件)
                     Case 2
-                        EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.跳闸停机报警)
+                        EventLog(N, 0) = Common.Info(ParaSet.info_Text.跳闸停机报警)
                     Case 4
-                        EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.其他事件)
+                        EventLog(N, 0) = Common.Info(ParaSet.info_Text.其他事件)
                     Case 5
                         Select Case InData(0) Mod 256
                             Case 0
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.警告报警1)
-                                s = Common.Info(NorleNix.ParaSet.info_Text.ECU警告)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.警告报警1)
+                                s = Common.Info(ParaSet.info_Text.ECU警告)
                             Case 1
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.警告报警1)
-                                s = Common.Info(NorleNix.ParaSet.info_Text.后处理警告)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.警告报警1)
+                                s = Common.Info(ParaSet.info_Text.后处理警告)
                             Case Else
-                                EventLog(N, 0) = Common.Info(NorleNix.ParaSet.info_Text.警告报警1)
+                                EventLog(N, 0) = Common.Info(ParaSet.info_Text.警告报警1)
                                 s = " "
                         End Select
                     Case Else
@@ -2698,7 +2698,7 @@ Module HGM7200MainF
             For K = J + 1 To I
                 If ReadWriteData(ModAddr, 3, &H5208 + 15 * (I - K + J), 15, 0) = False Then Return False
                 Select Case EventLog(N, 1)
-                    Case Common.Info(NorleNix.ParaSet.info_Text.ECU警告), Common.Info(NorleNix.ParaSet.info_Text.后处理警告)
+                    Case Common.Info(ParaSet.info_Text.ECU警告), Common.Info(ParaSet.info_Text.后处理警告)
                         EventLog(N, 26) = isZero(InData(0), InData(1), InData(2))
                         EventLog(N, 27) = isZero(InData(3), InData(4), InData(5))
                         EventLog(N, 28) = isZero(InData(6), InData(7), InData(8))

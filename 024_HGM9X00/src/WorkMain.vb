@@ -1078,6 +1078,7 @@ Module WorkMain
                 For I As Integer = 0 To 265
                     RealTimeData(I) = InData(I)
                 Next I
+                Check_MonitoringControl()
                 If ReadWriteData(ModAddr, 3, &H0, 52, 0) = False Then
                     WorkNum = 0
                 Else

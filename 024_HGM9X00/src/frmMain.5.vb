@@ -28,7 +28,7 @@ Partial Public Class FrmMain
 
         ' Delete and Backspace only act on the logic-editor screen; on every other screen they are
         ' ignored.
-        If fr IsNot m_Frm_PLC Then Exit Sub '若不是PLC画面，按键删除不起效果
+        If fr IsNot My.Forms.m_Frm_PLC Then Exit Sub '若不是PLC画面，按键删除不起效果
         If e.KeyValue = System.Windows.Forms.Keys.Delete Or e.KeyValue = System.Windows.Forms.Keys.Back Then
             If PLC_Condition_Node.CurrentNode IsNot Nothing Then '判断是否选中了当前节点
                 ' Both a selected condition and a selected output are deleted if both are set.

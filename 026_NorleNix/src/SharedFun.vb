@@ -270,6 +270,8 @@ Public Class SharedFun
     Public Enum Add_Cut As Integer
         进位 = 0
         截取 = 1
+        ' The same as 进位, under the name 017's analog-output screen uses.
+        Add = 0
     End Enum
 
     ''' <summary>

@@ -114,6 +114,7 @@ Public Class Part_008_Tests
         Line.UseStandIn()
         NewController()
         Assert.True(Common_3020.ReadWriteData(1, 6, 10000, 2))
+        Assert.True(Common_3020.ReadWriteData(1, 6, 10001, 0))
         Assert.True(Common_3020.ReadWriteData(1, 6, 10002, &H100))
         Assert.True(Common_3020.ReadWriteData(1, 6, 10006, 3))
         Assert.True(Common_3020.ReadWriteData(1, 6, 10007, 0))

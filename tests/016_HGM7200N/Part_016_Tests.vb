@@ -91,7 +91,9 @@ Public Class Part_016_Tests
             Assert.True(HGM7200NMain_F.String_to_Config())
             Assert.True(Flag_WriteNewWord)
             Assert.Equal("高", NewHZ_Str)
-            BigConfig_1600.ConfigList(pw).IndataValue = 1234
+            Assert.True(ReadWriteData(1, 3, Mod_Enum_7200N.Addr_Config_1600 + pw, 1))
+            Dim before = Define_7200N.InData(0)
+            BigConfig_1600.ConfigList(pw).IndataValue = CUShort(If(before = 1234, 4321, 1234))
             IFWriteContrPassword = False
             Common.CancelFlag = False
             Assert.True(ReadModConfig(BigConfig_2500, 10))
@@ -99,7 +101,7 @@ Public Class Part_016_Tests
             Assert.True(WriteConfig(BigConfig_2500, 10, 10))
             Assert.True(WriteConfig(BigConfig_1600, 20, 10))
             Assert.True(ReadWriteData(1, 3, Mod_Enum_7200N.Addr_Config_1600 + pw, 1))
-            Assert.Equal(0US, Define_7200N.InData(0))
+            Assert.Equal(before, Define_7200N.InData(0))
             ' Input 1's label starts at 2505, two bytes a word, the first in the low byte.
             Assert.True(ReadWriteData(1, 3, 2505, 3))
             Assert.Equal({&HFAUS, &H1FAUS, &H2FAUS}, Define_7200N.InData)
@@ -111,7 +113,7 @@ Public Class Part_016_Tests
             IFWriteContrPassword = True
             Assert.True(WriteConfig(BigConfig_1600, 20, 10))
             Assert.True(ReadWriteData(1, 3, Mod_Enum_7200N.Addr_Config_1600 + pw, 1))
-            Assert.Equal(1234US, Define_7200N.InData(0))
+            Assert.Equal(BigConfig_1600.ConfigList(pw).IndataValue, Define_7200N.InData(0))
             ' A cancelled write stops before sending.
             Common.CancelFlag = True
             BigConfig_1600.ConfigList(pw).IndataValue = 99

@@ -98,6 +98,7 @@ Public Class Part_020_Tests
         Poke(Addr_Config_Mains + 1, 400)
         Poke(Addr_Config_EXPAIN8 + 393, 7)
         Poke(Addr_Config_Module + 3, 318)
+        Poke(Addr_Config_Timer + 3, 0)
         Common.ComCmd.RConfig = True
         Assert.Equal({"Read configuration completed!"}, Cycle(contr, Function() Not Common.ComCmd.RConfig))
         Assert.Equal(400US, BigConfig_Mains.ConfigList(1).IndataValue)

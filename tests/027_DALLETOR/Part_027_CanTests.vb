@@ -25,6 +25,8 @@ Public Class Part_027_CanTests
     <Fact>
     Public Sub WriteConfigSendsOnlyChangesAndKeepsThePasswordUnlessAsked()
         UseCan()
+        ' The controller holds the password this program has proved.
+        Assert.True(CAN_BOOT.CAN_Write1Reg(1, 1601, Common_1548.InputPassword))
         Assert.True(WorkMain_1548.readConfig(True))
         Dim written = CUShort(BigConfig_1100.ConfigList(Config_1100.带载转速).ModValue Xor 7)
         BigConfig_1100.ConfigList(Config_1100.带载转速).IndataValue = written

@@ -32,6 +32,7 @@ Public Module Line
         Common.ComStyle = Common._ComType.COM
         Common.ModAddr = 1
         Common.Com_Err = False
+        Common.USB_Com = False
     End Sub
 
     ''' <summary>Connects NorleNix.Common.TCPClient to the stand-in on the stand-in, as FrmMain's TCP/IP connect does.</summary>
@@ -47,5 +48,6 @@ Public Module Line
         Common.ComStyle = Common._ComType.TCP_IP
         Common.ModAddr = 1
         Common.Com_Err = False
+        Common.USB_Com = False
     End Sub
 End Module

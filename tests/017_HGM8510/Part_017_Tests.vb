@@ -1,0 +1,230 @@
+Imports HGM8510
+
+''' <summary>The HGM8510-M controller as FrmMain creates it.</summary>
+Public Class Part_017_Tests
+
+    Private Shared Function NewController() As HGM8510.HGM8510
+        Common.ProgressBar = New ToolStripProgressBar With {.Maximum = 100}
+        Common.ProgressBarFont = New ToolStripProgressBar With {.Maximum = 100}
+        Common.BtnCancel = New ToolStripSplitButton
+        Common.TopLable = New Label
+        Common.Language = Common._Language.英文
+        Common.MainConnContrType = "HGM8510-M"
+        Common.fr = New Form
+        Return New HGM8510.HGM8510("HGM8510-M", True)
+    End Function
+
+    ''' <summary>Runs the communication cycle as FrmMain's timer does until the request is served; closes
+    ''' the message box that ends it and returns that message's text.</summary>
+    Private Shared Function CycleUntil(ByVal contr As Common, ByVal served As Func(Of Boolean)) As String
+        Dim shown As String = Nothing
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name.Contains("MessageBox")).ToList()
+                                       shown = CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f))
+                                       f.Close()
+                                   Next
+                               End Sub
+            t.Start()
+            WorkNum = 1
+            For i As Integer = 1 To 20
+                contr.Main_Cycle()
+                If served() Then Exit For
+            Next
+        End Using
+        Return shown
+    End Function
+
+    Private Shared Function AllNodes(ByVal nodes As TreeNodeCollection) As IEnumerable(Of TreeNode)
+        Return nodes.Cast(Of TreeNode).SelectMany(Function(n) {n}.Concat(AllNodes(n.Nodes)))
+    End Function
+
+    <Fact>
+    Public Sub EveryTreeNodeOpensItsScreen()
+        Dim contr = NewController()
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        Using mdi As New Form With {.IsMdiContainer = True}
+            Common.Frm_MDI = mdi
+            mdi.Show()
+            For Each n In AllNodes(tv.Nodes)
+                contr.TreeViewEvents(New TreeViewEventArgs(n))
+                If Common.fr Is Nothing Then Continue For
+                Assert.Same(mdi, Common.fr.MdiParent)
+                Assert.Equal(Common.TopLable.Text, Common.fr.Text)
+                Select Case n.Name
+                    Case "Sensor3"
+                        Assert.IsType(Of Frm_FlexSensor)(Common.fr)
+                        Assert.Equal(3, SelectSensorID)
+                    Case "Output2"
+                        Assert.Equal("2", Assert.IsType(Of Frm_Out_Delay_User)(Common.fr).Label16.Text)
+                    Case "Monitor"
+                        Assert.IsType(Of Frm_GenStatus)(Common.fr)
+                End Select
+            Next
+            Common.fr.Close()
+        End Using
+        Assert.Equal("HGM8510-M", Common.ContrConfigName)
+    End Sub
+
+    <Fact>
+    Public Sub WriteConfigSendsOnlyChangesAndKeepsThePasswordAndMacUnlessAsked()
+        Line.UseStandIn()
+        NewController()
+        Assert.True(BigConfig_Sync.ReadModValue() AndAlso BigConfig_Module.ReadModValue())
+        BigConfig_Sync.ConfigList(5).IndataValue = CUShort(BigConfig_Sync.ConfigList(5).ModValue Xor 7)
+        Dim password = BigConfig_Module.ConfigList(3).ModValue
+        Dim mac = BigConfig_Module.ConfigList(12).ModValue
+        BigConfig_Module.ConfigList(3).IndataValue = CUShort(password Xor 1)
+        BigConfig_Module.ConfigList(12).IndataValue = CUShort(mac Xor 1)
+        IFWriteContrPassword = False
+        Common.ComCmd.WriteMAC = False
+        Assert.True(BigConfig_Sync.WriteConfig(0, 10) AndAlso BigConfig_Module.WriteConfig(10, 10))
+        Dim written = BigConfig_Sync.ConfigList(5).IndataValue
+        Assert.True(BigConfig_Sync.ReadConfig() AndAlso BigConfig_Module.ReadConfig())
+        Assert.Equal(written, BigConfig_Sync.ConfigList(5).IndataValue)
+        Assert.Equal(password, BigConfig_Module.ConfigList(3).IndataValue)
+        Assert.Equal(mac, BigConfig_Module.ConfigList(12).IndataValue)
+        ' Another controller model on the line gets nothing sent.
+        Common.MainConnContrType = "HGM9510"
+        Assert.False(Common_8510.ReadWriteData(1, 3, 4300, 1))
+    End Sub
+
+    <Fact>
+    Public Sub ReadAndWriteRequestsRunThroughTheCycle()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        Assert.True(Common_8510.ReadWriteData(1, 6, 1129, 45) AndAlso Common_8510.ReadWriteData(1, 6, 9000 + 68, 3))
+        Common.ComCmd.RConfig = True
+        Assert.Equal("Read configuration completed!", CycleUntil(contr, Function() Not Common.ComCmd.RConfig))
+        Assert.Equal(45, BigConfig_Timer.ConfigList(29).IndataValue)
+        BigConfig_Timer.ConfigList(29).IndataValue = 46
+        ' The module password matches, so no password dialog is asked for.
+        InputPassword = BigConfig_Module.ConfigList(3).ModValue
+        Common.ComCmd.WConfig = True
+        Assert.Equal("Write configuration completed!", CycleUntil(contr, Function() Not Common.ComCmd.WConfig))
+        Assert.True(BigConfig_Timer.ReadModValue())
+        Assert.Equal(46, BigConfig_Timer.ConfigList(29).ModValue)
+        ' The calibration page's request: the 69 calibration words on the next pass.
+        Common.ComCmd.ReadJZData = True
+        CycleUntil(contr, Function() True)
+        Common.ComCmd.ReadJZData = False
+        Assert.Equal(3, JZSJData(68))
+    End Sub
+
+    <Fact>
+    Public Sub DisplayModuleSettingsGoOverTheSecondLineAndKeepItsMacUnlessAsked()
+        Line.UseStandIn()
+        NewController()
+        Common.COM.Close()
+        Common.COMShow = New IO.Ports.SerialPort(Line.StandInPort, 9600)
+        Common.COMShow.Open()
+        Common.ComStyleShow = Common._ComType.SSerial_Com
+        Common.ModAddrShow = 1
+        Try
+            Assert.True(BigConfig_DisplaySet.ReadModValueShow())
+            Dim mac = BigConfig_DisplaySet.ConfigList(17).ModValue
+            BigConfig_DisplaySet.ConfigList(2).IndataValue = CUShort(BigConfig_DisplaySet.ConfigList(2).ModValue Xor 5)
+            BigConfig_DisplaySet.ConfigList(17).IndataValue = CUShort(mac Xor 5)
+            Common.ComCmd.WriteMAC = False
+            Assert.True(BigConfig_DisplaySet.WriteConfigShow(0, 10))
+            Dim written = BigConfig_DisplaySet.ConfigList(2).IndataValue
+            Assert.True(BigConfig_DisplaySet.ReadConfigShow())
+            Assert.Equal(written, BigConfig_DisplaySet.ConfigList(2).IndataValue)
+            Assert.Equal(mac, BigConfig_DisplaySet.ConfigList(17).IndataValue)
+            Assert.False(Common.ComDataShow_Err)
+        Finally
+            Common.COMShow.Close()
+            Line.UseStandIn()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MonitorCycleReadsTheAlarmsAndTheStatusScreenListsThem()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        ' Word 0 bit 1 and the first word of the warning group: alarm 0, Emergency Stop.
+        Assert.True(Common_8510.ReadWriteData(1, 6, 0, 2) AndAlso Common_8510.ReadWriteData(1, 6, 1, 1))
+        ' Outputs with no function set, whatever an earlier read brought in.
+        For Each c In Define_8510.BigConfig_Output.ConfigList
+            c.ModValue = 0
+        Next
+        Try
+            Using mdi As New Form With {.IsMdiContainer = True}
+                Common.Frm_MDI = mdi
+                mdi.Show()
+                Dim tv As New TreeView
+                contr.LoadTree(tv)
+                contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes.Find("GenStatus", True)(0)))
+                Dim screen = Assert.IsType(Of Frm_GenStatus)(Common.fr)
+                WorkNum = 1
+                contr.Main_Cycle()
+                contr.Main_Cycle()
+                Assert.False(Common.ComData_Err)
+                Assert.Equal(Common._AlarmType.警告, Common.AlarmType)
+                Dim until = Now.AddSeconds(2)
+                Do Until screen.ListBox4.Items.Count > 0 OrElse Now > until
+                    Application.DoEvents()
+                Loop
+                Assert.Contains("Emergency Stop", screen.ListBox4.Items.Cast(Of String))
+                screen.Close()
+                Assert.False(Common.ComCmd.ReadMonitorData)
+            End Using
+        Finally
+            Common_8510.ReadWriteData(1, 6, 0, 0)
+            Common_8510.ReadWriteData(1, 6, 1, 0)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EventLogIsReadByClassAndCleared()
+        Line.UseStandIn()
+        NewController()
+        ' Two records, newest last: a block alarm (class 3, item 9) on 24-05-06 07:08:09, then a
+        ' trip alarm of the second page (class 10, item 1 = alarm 257).
+        Dim regs() As Integer = {2, 0, &H309, &H1805, &H607, &H809, 0, 0, &HA01, &H1805, &H607, &H80A, 0, 0}
+        For i = 0 To regs.Length - 1
+            Assert.True(Common_8510.ReadWriteData(1, 6, &H2710 + i, regs(i)))
+        Next
+        Assert.True(ReadEventlog())
+        Assert.Equal(2, EventRecord.Length)
+        Assert.Equal("Trip", EventRecord(0).EventType)
+        Assert.Equal(AlarmStr_E(257), EventRecord(0).EventItem)
+        Assert.Equal("Block", EventRecord(1).EventType)
+        Assert.Equal(AlarmStr_E(9), EventRecord(1).EventItem)
+        Assert.Equal("2024-05-06", EventRecord(1).EventDate)
+        Assert.Equal("07:08:09", EventRecord(1).EventTime)
+        Assert.True(ClearEvent())
+        Assert.True(ReadEventlog())
+        Assert.Empty(EventRecord)
+    End Sub
+
+    <Fact>
+    Public Sub SaveFileThenLoadFileRestoresTheSettingsAndThePlc()
+        Dim contr = NewController()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "p017.hgm")
+        BigConfig_Mains.ConfigList(1).IndataValue = 2301
+        BigConfig_DisplaySet.ConfigList(24).IndataValue = 7
+        PLC_Count = 1
+        PLC_Logic_Data(0, 15) = 42
+        PLC_Function_Data(599) = 3
+        IFWriteContrPassword = True
+        Assert.True(contr.SaveFile(file))
+        Assert.False(contr.SaveFile(IO.Path.ChangeExtension(file, ".xml")))
+        contr = NewController()
+        IFWriteContrPassword = False
+        PLC_Logic_Data(0, 15) = 0
+        Assert.Equal(0, BigConfig_Mains.ConfigList(1).IndataValue)
+        Assert.True(contr.LoadFile(file))
+        Assert.Equal(2301, BigConfig_Mains.ConfigList(1).IndataValue)
+        Assert.Equal(7, BigConfig_DisplaySet.ConfigList(24).IndataValue)
+        Assert.Equal(1, PLC_Count)
+        Assert.Equal(42, PLC_Logic_Data(0, 15))
+        Assert.Equal(3, PLC_Function_Data(599))
+        Assert.True(IFWriteContrPassword)
+        ' A file without its Info section is refused.
+        IO.File.WriteAllText(file, "<Controller><Config/></Controller>")
+        Assert.False(contr.LoadFile(file))
+        IO.File.Delete(file)
+    End Sub
+End Class

@@ -1,0 +1,169 @@
+Imports HGM9X00
+
+''' <summary>The main window, FrmMain, and the HGM9000 family it runs itself.</summary>
+Public Class Part_024_Tests
+
+    ''' <summary>The main window as the program starts it; its screens' parent and title label set as its Load does.</summary>
+    Private Shared Function NewMain() As FrmMain
+        Define.InitValue(1) = "0"
+        Define.InitValue(2) = "USB"
+        Dim f As New FrmMain
+        NorleNix.Common.Frm_MDI = f
+        NorleNix.Common.TopLable = f.Label1
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub ModelItemsPickTheControllerTheTreeAndANodeItsScreen()
+        Using f = NewMain()
+            f.HGM9520MenuItem.PerformClick()
+            Assert.Equal("HGM9520", Define.InitValue(0))
+            Assert.IsType(Of HGM95XX)(Define.ConfigControl)
+            Assert.Equal("HGM9520", Define.ConfigControl.ConName)
+            Assert.Equal("模块配置", f.TreeView1.Nodes(0).Text)
+            Assert.NotNull(f.TreeView1.Nodes(0).Nodes("Sync"))
+
+            f.TreeView1.SelectedNode = f.TreeView1.Nodes(0).Nodes("Switch")
+            Assert.IsType(Of Frm_ATS1)(Define.fr)
+            Assert.Same(f, Define.fr.MdiParent)
+            Assert.Equal("开关设置", f.Label1.Text)
+
+            f.HGM9530ToolStripMenuItem.PerformClick()
+            Assert.IsType(Of HGM9530_40)(Define.ConfigControl)
+            Assert.Equal(11, f.TreeView1.Nodes(0).Nodes("AIN24_1").Nodes.Count)
+            f.TreeView1.SelectedNode = f.TreeView1.Nodes(0).Nodes("AIN8").Nodes(3)
+            Assert.IsType(Of Frm_EXPSensorAIN8_Normal)(Define.fr)
+
+            f.HGM1791ToolStripMenuItem.PerformClick()
+            Assert.IsType(Of HGM1791.HGM1791)(Define.CurrentContr)
+            Assert.True(f.TreeView1.Nodes.Count > 0)
+
+            ' A model whose family has no part here: its series' controller under its own class.
+            f.HGM410ToolStripMenuItem.PerformClick()
+            Assert.IsType(Of HGM400N.HGM400N)(Define.CurrentContr)
+            Assert.True(f.TreeView1.Nodes.Count > 0)
+            Define.fr.Close()
+            NorleNix.Common.fr.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LanguageItemsSwitchTheWindowAndTheTree()
+        Using f = NewMain()
+            f.HGM9210MenuItem.PerformClick()
+            f.英文ToolStripMenuItem.PerformClick()
+            Assert.Equal("1", Define.InitValue(1))
+            Assert.Equal("Module", f.TreeView1.Nodes(0).Text)
+            Assert.Equal("File(&F)", f.FileMenu.Text)
+            Assert.Equal("Alarm 016", Define.GetActionName(16))
+            f.繁体中文ToolStripMenuItem.PerformClick()
+            Assert.Equal("2", Define.InitValue(1))
+            Assert.Equal("模塊配置", f.TreeView1.Nodes(0).Text)
+            f.中文ToolStripMenuItem.PerformClick()
+            Assert.Equal("模块配置", f.TreeView1.Nodes(0).Text)
+            Define.fr.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The line items set the serial line; the port list opens it; the communication cycle then
+    ''' reads the controller's model and the configuration it holds (steps 1 to 3).
+    ''' </summary>
+    <Fact>
+    Public Sub PortItemsSetTheLineAndTheCycleReadsTheController()
+        Line.UseStandIn()
+        Define.COM = NorleNix.Common.COM
+        Using f = NewMain()
+            f.HGM9210MenuItem.PerformClick()
+            f.BpsToolStripMenuItem2.PerformClick()
+            f.偶校验ToolStripMenuItem.PerformClick()
+            f.ToolStripMenuItem5.PerformClick()
+            Assert.Equal(9600, Define.COM.BaudRate)
+            Assert.Equal(IO.Ports.Parity.Even, Define.COM.Parity)
+            Assert.Equal(IO.Ports.StopBits.One, Define.COM.StopBits)
+            f.无校验ToolStripMenuItem.PerformClick()
+
+            f.PortCboMain.SelectedItem = Line.StandInPort
+            Assert.Equal(Line.StandInPort, Define.InitValue(2))
+            Assert.True(Define.COM.IsOpen)
+            Assert.Equal(CByte(NorleNix.Common._ComType.COM), NorleNix.Common.ComStyle)
+
+            Define.ModAddr = 1
+            Assert.True(HGM9X00.Common.ReadWriteData(1, 6, Mod_Addr_HGM9000.JianKongAddr + 170, 9520))
+            Assert.True(HGM9X00.Common.ReadWriteData(1, 6, 1500, 37))
+            ' The display's character table: one character, as a controller holds at least.
+            Assert.True(HGM9X00.Common.ReadWriteData(1, 6, &H4E20, 1))
+            Assert.True(HGM9X00.Common.ReadWriteData(1, 6, &H4E24, &H4E2D))
+            Initial_Value.IndataConfig_Init()
+            Define.WorkNum = 0
+            WorkMain.HGM7200_Main()
+            For i As Integer = 1 To 20
+                WorkMain.HGM7200_Main()
+                If Not Define.ComCmd.RModeConfig Then Exit For
+            Next
+            Assert.False(Define.ComCmd.RModeConfig)
+            Assert.Equal(9520US, Define.RealTimeData(170))
+            Assert.IsType(Of HGM95XX)(Define.MonitoringControl)
+            Assert.Equal(37US, Define.ModConfig(141))
+            Define.fr.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Save writes the HGM9000 configuration to the file named in the window (one "name=value"
+    ''' line a word, the model first), and hands another family's save to its controller.
+    ''' </summary>
+    <Fact>
+    Public Sub SaveWritesTheFileThroughTheFamilysOwnSave()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "p024.hgm")
+        Using f = NewMain()
+            f.HGM9210MenuItem.PerformClick()
+            Initial_Value.IndataConfig_Init()
+            Define.IndataConfig(141) = 77
+            f.ToolStripTextBox4.Text = file
+            f.SaveToolStripMenuItem.PerformClick()
+            Dim Lines = IO.File.ReadAllLines(file)
+            Assert.Equal("控制器型号=HGM9210", Lines(1))
+            Assert.Contains("Addr1500=77", Lines)
+
+            IO.File.Delete(file)
+            f.HGM1791ToolStripMenuItem.PerformClick()
+            f.ToolStripTextBox4.Text = file
+            f.SaveToolStripMenuItem.PerformClick()
+            Assert.True(IO.File.Exists(file))
+            Assert.True(Define.CurrentContr.LoadFile(file))
+            Define.fr.Close()
+            NorleNix.Common.fr.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The connected model picks the monitoring class from its code: 9311 is the HGM9310MPU(CAN),
+    ''' an unknown code falls back to the HGM94XX; an input function out of the list shows entry 0.
+    ''' An operator level comes only from a password that is set.
+    ''' </summary>
+    <Fact>
+    Public Sub MonitoringClassFollowsTheModelCodeAndPasswordsGiveTheirLevelOnly()
+        ReDim Define.RealTimeData(265)
+        Define.MonitoringControl = Nothing
+        Define.RealTimeData(170) = 9311
+        HGM9X00.Common.Check_MonitoringControl()
+        Assert.IsType(Of HGM93XXMPU)(Define.MonitoringControl)
+        Assert.Equal("HGM9310MPU(CAN)", Define.MonitoringControl.ConName)
+        Define.RealTimeData(170) = 9999
+        HGM9X00.Common.Check_MonitoringControl()
+        Assert.IsType(Of HGM94XX)(Define.MonitoringControl)
+        Assert.Equal("HGM9999", Define.MonitoringControl.ConName)
+        Define.InitValue(1) = "1"
+        Assert.Equal(HGM9X00.Common.DInItemStr(0), HGM9X00.Common.DInItemStr(60000))
+
+        Define.OperatePW(1, 0) = "11"
+        Define.OperatePW(0, 0) = "22"
+        Define.OperatePW(0, 1) = "33"
+        Assert.Equal(1, CInt(InPW.Power("11")))
+        Assert.Equal(2, CInt(InPW.Power("22")))
+        Assert.Equal(3, CInt(InPW.Power("33")))
+        Assert.Equal(0, CInt(InPW.Power("")))
+        Assert.Equal(0, CInt(InPW.Power("44")))
+    End Sub
+End Class
