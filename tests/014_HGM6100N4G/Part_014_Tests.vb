@@ -15,24 +15,13 @@ Public Class Part_014_Tests
     ''' closing each message box the cycle shows and returning their texts.
     ''' </summary>
     Private Shared Function Cycle(ByVal contr As Common, ByVal Done As Func(Of Boolean)) As List(Of String)
-        Dim Shown As New List(Of String)
-        Using Closer As New Timer With {.Interval = 50}
-            AddHandler Closer.Tick, Sub()
-                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                            If f.GetType().Name = "MessageBoxForm" Then
-                                                Shown.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
-                                                f.Close()
-                                            End If
-                                        Next
-                                    End Sub
-            Closer.Start()
-            WorkNum = 1
-            For i As Integer = 1 To 20
-                contr.Main_Cycle()
-                If Done() Then Exit For
-            Next
-        End Using
-        Return Shown
+        Return Line.Closing(Sub()
+                                WorkNum = 1
+                                For i As Integer = 1 To 20
+                                    contr.Main_Cycle()
+                                    If Done() Then Exit For
+                                Next
+                            End Sub)
     End Function
 
     Private Shared Sub Poke(ByVal Addr As Integer, ParamArray Values() As UShort)

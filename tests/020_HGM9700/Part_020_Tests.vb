@@ -15,23 +15,7 @@ Public Class Part_020_Tests
 
     ''' <summary>Runs Work, closing each message box and dialog it shows; returns their texts or names.</summary>
     Private Shared Function Closing(ByVal Work As Action) As List(Of String)
-        Dim Shown As New List(Of String)
-        Using Closer As New Timer With {.Interval = 50}
-            AddHandler Closer.Tick, Sub()
-                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                            If f.GetType().Name = "MessageBoxForm" Then
-                                                Shown.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
-                                                f.Close()
-                                            ElseIf TypeOf f Is InPW OrElse TypeOf f Is Frm_Data Then
-                                                Shown.Add(f.GetType().Name)
-                                                f.Close()
-                                            End If
-                                        Next
-                                    End Sub
-            Closer.Start()
-            Work()
-        End Using
-        Return Shown
+        Return Line.Closing(Work, GetType(InPW), GetType(Frm_Data))
     End Function
 
     ''' <summary>The communication cycle as FrmMain's timer runs it, until Done holds (at most 20 steps).</summary>

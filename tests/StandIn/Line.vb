@@ -35,6 +35,30 @@ Public Module Line
         Common.USB_Com = False
     End Sub
 
+    ''' <summary>
+    ''' Runs Work while closing each message box it shows, and each form of the Dialogs types;
+    ''' returns the boxes' texts and the dialogs' type names, in the order they came.
+    ''' </summary>
+    Public Function Closing(ByVal Work As Action, ByVal ParamArray Dialogs() As Type) As List(Of String)
+        Dim Shown As New List(Of String)
+        Using Closer As New Timer With {.Interval = 50}
+            AddHandler Closer.Tick, Sub()
+                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                            If f.GetType().Name = "MessageBoxForm" Then
+                                                Shown.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                                                f.Close()
+                                            ElseIf Dialogs.Contains(f.GetType()) Then
+                                                Shown.Add(f.GetType().Name)
+                                                f.Close()
+                                            End If
+                                        Next
+                                    End Sub
+            Closer.Start()
+            Work()
+        End Using
+        Return Shown
+    End Function
+
     ''' <summary>Connects NorleNix.Common.TCPClient to the stand-in on the stand-in, as FrmMain's TCP/IP connect does.</summary>
     Public Sub UseStandInTcp()
         If Common.TCPClient Is Nothing OrElse Not Common.TCPClient.Connected Then
