@@ -157,8 +157,9 @@ Public Class Part_017_Tests
                 contr.LoadTree(tv)
                 contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes.Find("GenStatus", True)(0)))
                 Dim screen = Assert.IsType(Of Frm_GenStatus)(Common.fr)
-                ' A step that fails restarts the cycle, as the timer would run it again.
-                WorkNum = 1
+                ' From the first step, which drops requests an earlier test left; a step that fails
+                ' restarts the cycle, as the timer would run it again.
+                WorkNum = 0
                 For i As Integer = 1 To 6
                     contr.Main_Cycle()
                     If Not Common.ComData_Err AndAlso Common.AlarmType = Common._AlarmType.警告 Then Exit For
