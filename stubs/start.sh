@@ -7,6 +7,7 @@
 #              STANDIN_PORT  Modbus TCP port on 127.0.0.1 (default 502 as root, else 5020)
 #              STANDIN_HTTP  cloud server port on 127.0.0.1 (default 5080)
 #              CAN_STANDIN_PORT  CAN bus port on 127.0.0.1 for CANAdapter/CAN.vb, which reads the same variable (default 5021)
+#              HID_STANDIN_PORT  USB HID device port on 127.0.0.1 for UsbHid/HidDevice.vb, which reads the same variable (default 5090)
 #              STANDIN_RUN   directory for the pid file, logs and the stand-in's pty (default /tmp/controller-standin)
 # A client program opens the serial port under LD_PRELOAD=<stubs>/ptyfix.so (see ptyfix.c).
 set -e
@@ -47,10 +48,10 @@ while [ ! -e "$RUN/pty" ] || [ ! -e "$LINK" ]; do
     i=$((i + 1)); [ $i -lt 50 ] || { echo "socat did not make the pty pair"; cat "$RUN/socat.log"; kill $SOCAT; exit 1; }
     sleep 0.1
 done
-mono "$HERE/ControllerStandIn/bin/Debug/ControllerStandIn.exe" --serial "$RUN/pty" --tcp "$STANDIN_PORT" --http "$STANDIN_HTTP" --can "${CAN_STANDIN_PORT:-5021}" "$@" >"$RUN/standin.log" 2>&1 &
+mono "$HERE/ControllerStandIn/bin/Debug/ControllerStandIn.exe" --serial "$RUN/pty" --tcp "$STANDIN_PORT" --http "$STANDIN_HTTP" --can "${CAN_STANDIN_PORT:-5021}" --hid "${HID_STANDIN_PORT:-5090}" "$@" >"$RUN/standin.log" 2>&1 &
 STANDIN=$!
 echo "$SOCAT $STANDIN" >"$RUN/pids"
 sleep 1
 kill -0 $STANDIN 2>/dev/null || { echo "stand-in did not start"; cat "$RUN/standin.log"; kill $SOCAT; rm -f "$RUN/pids"; exit 1; }
-echo "serial port to pick: $LINK    Modbus TCP: 127.0.0.1:$STANDIN_PORT    cloud: http://127.0.0.1:$STANDIN_HTTP/    CAN: 127.0.0.1:${CAN_STANDIN_PORT:-5021}"
+echo "serial port to pick: $LINK    Modbus TCP: 127.0.0.1:$STANDIN_PORT    cloud: http://127.0.0.1:$STANDIN_HTTP/    CAN: 127.0.0.1:${CAN_STANDIN_PORT:-5021}    USB HID: 127.0.0.1:${HID_STANDIN_PORT:-5090}"
 echo "client env: LD_PRELOAD=$HERE/ptyfix.so MONO_IOMAP=all    log: $RUN/standin.log"

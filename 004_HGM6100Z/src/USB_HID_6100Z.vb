@@ -1,20 +1,16 @@
 ''' <summary>
-''' The USB HID link of the 6100Z (ComStyle 2). The HID device is reached through the Windows HID
-''' API, which this build does not have, so no device is ever found here: WriteReport returns 0
-''' (not sent) and ReadReport False (nothing received), as with the cable unplugged.
+''' The USB HID link of the 6100Z (ComStyle 2), through the HID driver: a request goes out as one output
+''' report, and the reply is the input report whose first byte echoes the rolling code
+''' (Common.YzCode) that stands in the request's address byte.
 ''' </summary>
 Module USB_HID_6100Z
-    ''' <summary>
-    ''' Returns 255 when the report was sent and 0 otherwise.
-    ''' </summary>
+    ''' <summary>Returns 255 when the report was sent and 0 otherwise.</summary>
     Public Function WriteReport(ByVal OutData() As Byte) As Byte
-        Return 0
+        Return If(HidDevice.WriteReport(OutData), CByte(255), CByte(0))
     End Function
 
-    ''' <summary>
-    ''' Returns True when a report answering Common.YzCode arrived and was copied into DataBuf.
-    ''' </summary>
+    ''' <summary>Returns True when a report answering Common.YzCode arrived and was copied into DataBuf.</summary>
     Public Function ReadReport(ByRef DataBuf() As Byte) As Boolean
-        Return False
+        Return HidDevice.ReadReply(DataBuf, NorleNix.Common.YzCode)
     End Function
 End Module

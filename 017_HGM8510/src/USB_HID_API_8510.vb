@@ -1,8 +1,12 @@
+Imports System.Runtime.CompilerServices
+
 ''' <summary>
 ''' The Windows HID and SetupDi calls USB_HID_8510 makes, in the shapes it calls them. No Windows
-''' DLLs are to be had here, so this is the USB HID link's stand-in: the device list is always
-''' empty (SetupDiGetClassDevs gives an invalid set and SetupDiEnumDeviceInterfaces finds no
-''' interface), so FindTheHid finds no controller and the callers take their no-device paths.
+''' DLLs are to be had here, so this is the USB HID link's stand-in over the HID driver's stand-in
+''' (stubs/UsbHid): while that device is present the list holds one interface, the controller with
+''' the IDs FindTheHid looks for and 256-byte reports; WriteFile sends a report, ReadFile takes the
+''' answer and signals the wait. With no device the list is empty and the callers take their
+''' no-device paths.
 ''' </summary>
 Module USB_HID_API_8510
     Public Const DIGCF_PRESENT As Integer = &H2
@@ -15,6 +19,9 @@ Module USB_HID_API_8510
     Public Const WAIT_OBJECT_0 As Integer = 0
     Public Const WAIT_TIMEOUT As Integer = &H102
     Private Const INVALID_HANDLE_VALUE As Integer = -1
+    Private Const ReportLength As Short = 256
+    ' Set when ReadFile took an input report, cleared by ResetEvent.
+    Private Signalled As Boolean
 
     Public Enum HIDP_REPORT_TYPE
         HidP_Input = 0
@@ -116,21 +123,21 @@ Module USB_HID_API_8510
     End Function
 
     Public Function SetupDiGetClassDevs(ByRef ClassGuid As GUID, ByVal Enumerator As String, ByVal hwndParent As Integer, ByVal Flags As Integer) As Integer
-        Return INVALID_HANDLE_VALUE
+        Return If(HidDevice.Present(), 1, INVALID_HANDLE_VALUE)
     End Function
 
     ''' <summary>0: no interface at MemberIndex, which ends FindTheHid's search.</summary>
     Public Function SetupDiEnumDeviceInterfaces(ByVal DeviceInfoSet As Integer, ByVal DeviceInfoData As Integer, ByRef InterfaceClassGuid As GUID, ByVal MemberIndex As Integer, ByRef DeviceInterfaceData As SP_DEVICE_INTERFACE_DATA) As Integer
-        Return 0
+        Return If(DeviceInfoSet <> INVALID_HANDLE_VALUE And MemberIndex = 0, 1, 0)
     End Function
 
     Public Function SetupDiGetDeviceInterfaceDetail(ByVal DeviceInfoSet As Integer, ByRef DeviceInterfaceData As SP_DEVICE_INTERFACE_DATA, ByVal DeviceInterfaceDetailData As Integer, ByVal DeviceInterfaceDetailDataSize As Integer, ByRef RequiredSize As Integer, ByVal DeviceInfoData As Integer) As Integer
-        RequiredSize = 0
+        RequiredSize = 8
         Return 0
     End Function
 
     Public Function SetupDiGetDeviceInterfaceDetail_1(ByVal DeviceInfoSet As Integer, ByRef DeviceInterfaceData As SP_DEVICE_INTERFACE_DATA, ByVal DeviceInterfaceDetailData() As Byte, ByVal DeviceInterfaceDetailDataSize As Integer, ByRef RequiredSize As Integer, ByVal DeviceInfoData As Integer) As Integer
-        Return 0
+        Return 1
     End Function
 
     Public Function SetupDiDestroyDeviceInfoList(ByVal DeviceInfoSet As Integer) As Integer
@@ -138,7 +145,7 @@ Module USB_HID_API_8510
     End Function
 
     Public Function CreateFile(ByVal lpFileName As String, ByVal dwDesiredAccess As Integer, ByVal dwShareMode As Integer, ByRef lpSecurityAttributes As SECURITY_ATTRIBUTES, ByVal dwCreationDisposition As Integer, ByVal dwFlagsAndAttributes As Integer, ByVal hTemplateFile As Integer) As Integer
-        Return INVALID_HANDLE_VALUE
+        Return If(HidDevice.Present(), 1, INVALID_HANDLE_VALUE)
     End Function
 
     Public Function CloseHandle(ByVal hObject As Integer) As Integer
@@ -146,7 +153,10 @@ Module USB_HID_API_8510
     End Function
 
     Public Function HidD_GetAttributes(ByVal HidDeviceObject As Integer, ByRef Attributes As HIDD_ATTRIBUTES) As Integer
-        Return 0
+        If HidDeviceObject = INVALID_HANDLE_VALUE Then Return 0
+        Attributes.VendorID = 792
+        Attributes.ProductID = 1590
+        Return 1
     End Function
 
     Public Function HidD_GetPreparsedData(ByVal HidDeviceObject As Integer, ByRef PreparsedData As Integer) As Integer
@@ -159,7 +169,9 @@ Module USB_HID_API_8510
     End Function
 
     Public Function HidP_GetCaps(ByVal PreparsedData As Integer, ByRef Capabilities As HIDP_CAPS) As Integer
-        Return 0
+        Capabilities.InputReportByteLength = ReportLength
+        Capabilities.OutputReportByteLength = ReportLength
+        Return 1
     End Function
 
     Public Function HidP_GetValueCaps(ByVal ReportType As HIDP_REPORT_TYPE, ByRef ValueCaps As Byte, ByRef ValueCapsLength As Short, ByVal PreparsedData As Integer) As Integer
@@ -180,25 +192,39 @@ Module USB_HID_API_8510
     End Function
 
     Public Function ResetEvent(ByVal hEvent As Integer) As Integer
-        Return 0
+        Signalled = False
+        Return 1
     End Function
 
+    ''' <summary>Takes the next input report into lpBuffer and the array after it (report ID 0 first).</summary>
     Public Function ReadFile(ByVal hFile As Integer, ByRef lpBuffer As Byte, ByVal nNumberOfBytesToRead As Integer, ByRef lpNumberOfBytesRead As Integer, ByRef lpOverlapped As OVERLAPPED) As Integer
         lpNumberOfBytesRead = 0
-        Return 0
+        Dim report() As Byte = HidDevice.ReadReport(300)
+        If report Is Nothing Then Return 0
+        Dim buf(nNumberOfBytesToRead - 1) As Byte
+        Array.Copy(report, 0, buf, 1, Math.Min(report.Length, buf.Length - 1))
+        Unsafe.CopyBlock(lpBuffer, buf(0), CUInt(buf.Length))
+        lpNumberOfBytesRead = buf.Length
+        Signalled = True
+        Return 1
     End Function
 
-    ''' <summary>Nothing is ever signalled: the wait times out.</summary>
+    ''' <summary>Signalled once ReadFile took a report; otherwise the wait times out.</summary>
     Public Function WaitForSingleObject(ByVal hHandle As Integer, ByVal dwMilliseconds As Integer) As Integer
-        Return WAIT_TIMEOUT
+        Return If(Signalled, WAIT_OBJECT_0, WAIT_TIMEOUT)
     End Function
 
     Public Function CancelIo(ByVal hFile As Integer) As Integer
         Return 0
     End Function
 
+    ''' <summary>Sends lpBuffer and the array after it, less the report ID, as one output report.</summary>
     Public Function WriteFile(ByVal hFile As Integer, ByRef lpBuffer As Byte, ByVal nNumberOfBytesToWrite As Integer, ByRef lpNumberOfBytesWritten As Integer, ByVal lpOverlapped As Integer) As Integer
+        Dim buf(nNumberOfBytesToWrite - 1) As Byte
+        Unsafe.CopyBlock(buf(0), lpBuffer, CUInt(buf.Length))
         lpNumberOfBytesWritten = 0
-        Return 0
+        If Not HidDevice.WriteReport(buf.Skip(1).ToArray()) Then Return 0
+        lpNumberOfBytesWritten = buf.Length
+        Return 1
     End Function
 End Module

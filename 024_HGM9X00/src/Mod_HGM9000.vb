@@ -141,16 +141,18 @@ Module Mod_Addr_HGM9000
 End Module
 
 ''' <summary>
-''' The USB HID link to the controller. No USB HID device driver is to be had here, so no device
-''' is ever found: a report is never sent (WriteReport gives 0) and none arrives, and the callers
-''' take their no-device paths.
+''' The USB HID link to the controller (ComStyle 2), through the HID driver: a request goes out as one output
+''' report, and the reply is the input report whose first byte echoes the rolling code
+''' (Common.YzCode) that stands in the request's address byte.
 ''' </summary>
 Public Class USB_HID
+    ''' <summary>Returns 255 when the report was sent and 0 otherwise.</summary>
     Public Shared Function WriteReport(ByVal Data() As Byte) As Integer
-        Return 0
+        Return If(HidDevice.WriteReport(Data), 255, 0)
     End Function
 
+    ''' <summary>Returns True when a report answering Common.YzCode arrived and was copied into Data.</summary>
     Public Shared Function ReadReport(ByRef Data() As Byte) As Boolean
-        Return False
+        Return HidDevice.ReadReply(Data, NorleNix.Common.YzCode)
     End Function
 End Class

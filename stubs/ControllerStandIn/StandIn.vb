@@ -9,7 +9,7 @@
 ' Command line:
 '   ControllerStandIn.exe [--serial PATH] [--tcp PORT] [--file FILE] [--map BYTEADDR:REG:COUNT]...
 '                         [--refuse FC[,FC...]] [--ack9 echo|short] [--ack10 short|echo] [--http PORT]
-'                         [--can PORT] [-v]
+'                         [--can PORT] [--hid PORT] [-v]
 '   --map      registers REG .. REG+COUNT-1 read and write the byte memory from BYTEADDR on, two
 '              bytes per register, high byte first (how function 10 writes are read back by 3).
 '   --refuse   these function codes get the exception reply 01 (a controller without them).
@@ -32,6 +32,11 @@
 '              turn). Firmware frames (PP 19 to 1C, MM 1): 19 with data0 = 30 starts over and is
 '              answered data0 = 1 on the same ID, 1A (a line's frame count) and 1B (its bytes, kept in
 '              memory) get no reply, 1C is answered data0 = 1. Anything else (curves) gets no reply.
+'   --hid      also be the controller's USB HID device for the HID driver's stand-in (../UsbHid) on
+'              127.0.0.1:PORT: each output report comes as two length bytes (high first) and the
+'              report, which carries an RTU frame whose address byte is the program's rolling code;
+'              the answer goes back the same way (length 0: no answer). Bytes after the frame's CRC
+'              (report padding) are ignored.
 '   -v         print every request and reply.
 ' File lines: [kind:]address=value, kind hr (holding register, the default), ir (input register),
 ' co (coil), di (discrete input) or mem (byte at a 32-bit address). Numbers are decimal or 0x hex;
@@ -66,6 +71,7 @@ Module StandIn
         Dim tcpPort As Integer = 0
         Dim httpPort As Integer = 0
         Dim canPort As Integer = 0
+        Dim hidPort As Integer = 0
         Try
             Dim i As Integer = 0
             While i < args.Length
@@ -92,6 +98,8 @@ Module StandIn
                         httpPort = CInt(ParseNum(v))
                     Case "--can"
                         canPort = CInt(ParseNum(v))
+                    Case "--hid"
+                        hidPort = CInt(ParseNum(v))
                     Case "-v", "--verbose"
                         Verbose = True
                         i -= 1
@@ -100,18 +108,18 @@ Module StandIn
                 End Select
                 i += 2
             End While
-            If serialPath Is Nothing And tcpPort = 0 And httpPort = 0 And canPort = 0 Then Throw New ArgumentException("give --serial PATH and/or --tcp PORT")
+            If serialPath Is Nothing And tcpPort = 0 And httpPort = 0 And canPort = 0 And hidPort = 0 Then Throw New ArgumentException("give --serial PATH and/or --tcp PORT")
             If filePath IsNot Nothing Then LoadFile(filePath)
         Catch ex As Exception
             Console.Error.WriteLine(ex.Message)
-            Console.Error.WriteLine("usage: ControllerStandIn.exe [--serial PATH] [--tcp PORT] [--file FILE] [--map BYTEADDR:REG:COUNT] [--refuse FC,..] [--ack9 echo|short] [--ack10 short|echo] [--http PORT] [--can PORT] [-v]")
+            Console.Error.WriteLine("usage: ControllerStandIn.exe [--serial PATH] [--tcp PORT] [--file FILE] [--map BYTEADDR:REG:COUNT] [--refuse FC,..] [--ack9 echo|short] [--ack10 short|echo] [--http PORT] [--can PORT] [--hid PORT] [-v]")
             Return 2
         End Try
 
         If tcpPort <> 0 Then
             Dim listener As New TcpListener(IPAddress.Loopback, tcpPort)
             listener.Start()
-            Dim t As New Thread(Sub() ServeTcp(listener, False))
+            Dim t As New Thread(Sub() ServeTcp(listener, AddressOf ServeClient))
             t.IsBackground = True
             t.Start()
             Console.WriteLine("Modbus TCP on 127.0.0.1:" & tcpPort)
@@ -119,10 +127,18 @@ Module StandIn
         If canPort <> 0 Then
             Dim listener As New TcpListener(IPAddress.Loopback, canPort)
             listener.Start()
-            Dim t As New Thread(Sub() ServeTcp(listener, True))
+            Dim t As New Thread(Sub() ServeTcp(listener, AddressOf ServeCan))
             t.IsBackground = True
             t.Start()
             Console.WriteLine("CAN bus on 127.0.0.1:" & canPort)
+        End If
+        If hidPort <> 0 Then
+            Dim listener As New TcpListener(IPAddress.Loopback, hidPort)
+            listener.Start()
+            Dim t As New Thread(Sub() ServeTcp(listener, AddressOf ServeHid))
+            t.IsBackground = True
+            t.Start()
+            Console.WriteLine("USB HID device on 127.0.0.1:" & hidPort)
         End If
         If httpPort <> 0 Then
             Dim http As New HttpListener()
@@ -385,11 +401,11 @@ Module StandIn
         Loop
     End Sub
 
-    Sub ServeTcp(ByVal listener As TcpListener, ByVal can As Boolean)
+    Sub ServeTcp(ByVal listener As TcpListener, ByVal serve As Action(Of TcpClient))
         Do
             Dim client As TcpClient = listener.AcceptTcpClient()
             client.NoDelay = True
-            Dim t As New Thread(Sub() If can Then ServeCan(client) Else ServeClient(client))
+            Dim t As New Thread(Sub() serve(client))
             t.IsBackground = True
             t.Start()
         Loop
@@ -418,6 +434,38 @@ Module StandIn
                     Array.Copy(q, 0, request, 7, q.Length)
                     Log("TCP", request, reply)
                     s.Write(reply, 0, reply.Length)
+                Loop
+            Catch ex As IOException
+            End Try
+        End Using
+    End Sub
+
+    Sub ServeHid(ByVal client As TcpClient)
+        Using client
+            Dim s As NetworkStream = client.GetStream()
+            Dim head(1) As Byte
+            Try
+                Do
+                    If Not ReadFull(s, head, 2) Then Exit Do
+                    Dim report(Word(head, 0) - 1) As Byte
+                    If Not ReadFull(s, report, report.Length) Then Exit Do
+                    ' The frame is the shortest start of the report that ends in its CRC.
+                    Dim reply() As Byte = Nothing
+                    For n As Integer = 4 To report.Length
+                        Dim crc As Integer = Crc16(report, n - 2)
+                        If report(n - 2) = (crc And &HFF) And report(n - 1) = (crc >> 8) Then
+                            ReDim Preserve report(n - 1)
+                            reply = AnswerRtu(report)
+                            Exit For
+                        End If
+                    Next
+                    Log("HID", report, reply)
+                    If reply Is Nothing Then reply = New Byte() {}
+                    Dim answer(reply.Length + 1) As Byte
+                    answer(0) = CByte(reply.Length >> 8)
+                    answer(1) = CByte(reply.Length And &HFF)
+                    Array.Copy(reply, 0, answer, 2, reply.Length)
+                    s.Write(answer, 0, answer.Length)
                 Loop
             Catch ex As IOException
             End Try

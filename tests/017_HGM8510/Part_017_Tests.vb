@@ -91,6 +91,21 @@ Public Class Part_017_Tests
     End Sub
 
     <Fact>
+    Public Sub UsbLinkFindsTheControllerAndCarriesItsFrames()
+        Line.UseStandIn()
+        NewController()
+        Common.ComStyle = Common._ComType.USB
+        Common.USB_Com = True
+        Try
+            Assert.True(Common_8510.ReadWriteData(1, 6, 1131, 58))
+            Assert.True(Common_8510.ReadWriteData(1, 3, 1131, 1))
+            Assert.Equal(58US, InData(0))
+        Finally
+            Line.UseStandIn()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ReadAndWriteRequestsRunThroughTheCycle()
         Line.UseStandIn()
         Dim contr = NewController()
@@ -149,6 +164,7 @@ Public Class Part_017_Tests
         For Each c In Define_8510.BigConfig_Output.ConfigList
             c.ModValue = 0
         Next
+        Console.WriteLine("DBG lang=" & Common.Language & " e0=" & ParaSet_8510.Output_10_E(0) & " c0=" & ParaSet_8510.Output_10_C(0) & " n=" & Define_8510.BigConfig_Output.ConfigList.Count)
         Try
             Using mdi As New Form With {.IsMdiContainer = True}
                 Common.Frm_MDI = mdi

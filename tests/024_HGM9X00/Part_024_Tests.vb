@@ -109,6 +109,26 @@ Public Class Part_024_Tests
         End Using
     End Sub
 
+    ''' <summary>The port box's USB item reaches the controller over its USB HID link.</summary>
+    <Fact>
+    Public Sub UsbItemReachesTheControllerOverTheHidLink()
+        Line.UseStandIn()
+        Define.COM = NorleNix.Common.COM
+        Using f = NewMain()
+            Try
+                f.HGM9210MenuItem.PerformClick()
+                f.PortCboMain.SelectedItem = Line.StandInPort
+                f.PortCboMain.SelectedItem = "USB"
+                Assert.Equal(CByte(NorleNix.Common._ComType.USB), NorleNix.Common.ComStyle)
+                Assert.True(HGM9X00.Common.ReadWriteData(1, 6, 1500, 41))
+                Assert.True(HGM9X00.Common.ReadWriteData(1, 3, 1500, 1))
+                Assert.Equal(41US, Define.InData(0))
+            Finally
+                f.PortCboMain.SelectedItem = Line.StandInPort
+            End Try
+        End Using
+    End Sub
+
     ''' <summary>
     ''' Save writes the HGM9000 configuration to the file named in the window (one "name=value"
     ''' line a word, the model first), and hands another family's save to its controller.
