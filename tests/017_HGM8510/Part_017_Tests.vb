@@ -160,11 +160,14 @@ Public Class Part_017_Tests
         Dim contr = NewController()
         ' Word 0 bit 1 and the first word of the warning group: alarm 0, Emergency Stop.
         Assert.True(Common_8510.ReadWriteData(1, 6, 0, 2) AndAlso Common_8510.ReadWriteData(1, 6, 1, 1))
-        ' Outputs with no function set, whatever an earlier read brought in.
+        ' Outputs with no function and no name set, whatever an earlier read brought in, and in the
+        ' controller too, as every eighth pass of the cycle reloads them.
         For Each c In Define_8510.BigConfig_Output.ConfigList
             c.ModValue = 0
         Next
-        Console.WriteLine("DBG lang=" & Common.Language & " e0=" & ParaSet_8510.Output_10_E(0) & " c0=" & ParaSet_8510.Output_10_C(0) & " n=" & Define_8510.BigConfig_Output.ConfigList.Count)
+        For i As Integer = 0 To 19
+            Assert.True(Common_8510.ReadWriteData(1, 6, Addr_Config_Output + 2 * i, 0) AndAlso Common_8510.ReadWriteData(1, 6, Addr_Config_Output + 106 + 10 * i, 0))
+        Next
         Try
             Using mdi As New Form With {.IsMdiContainer = True}
                 Common.Frm_MDI = mdi
@@ -173,9 +176,8 @@ Public Class Part_017_Tests
                 contr.LoadTree(tv)
                 contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes.Find("GenStatus", True)(0)))
                 Dim screen = Assert.IsType(Of Frm_GenStatus)(Common.fr)
-                ' From the first step, which drops requests an earlier test left; a step that fails
-                ' restarts the cycle, as the timer would run it again.
-                WorkNum = 0
+                ' A step that fails restarts the cycle, as the timer would run it again.
+                WorkNum = 1
                 For i As Integer = 1 To 6
                     contr.Main_Cycle()
                     If Not Common.ComData_Err AndAlso Common.AlarmType = Common._AlarmType.警告 Then Exit For
