@@ -1,14 +1,32 @@
 ''' <summary>
 ''' The event log page: one row per entry of EventLog as the log read leaves it (type, event,
-''' date and time, and for the longer log the further values).
+''' date and time, and for the longer log the further values). Its buttons ask the cycle to read
+''' or clear the controller's log (steps 8 and 9).
 ''' </summary>
 Public Class Frm_Event
     Inherits Form
 
     Friend DataGridView1 As New DataGridView With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False, .ReadOnly = True, .RowHeadersVisible = False}
+    Friend WithEvents BtnRead As New Button With {.Dock = DockStyle.Top}
+    Friend WithEvents BtnClear As New Button With {.Dock = DockStyle.Top}
 
     Public Sub New()
         Controls.Add(DataGridView1)
+        Controls.Add(BtnClear)
+        Controls.Add(BtnRead)
+    End Sub
+
+    Private Sub Frm_Event_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        BtnRead.Text = IIf(InitValue(1) = 1, "Read", "读取")
+        BtnClear.Text = IIf(InitValue(1) = 1, "Clear", "清除")
+    End Sub
+
+    Private Sub BtnRead_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnRead.Click
+        ComCmd.ReadEventLog = True
+    End Sub
+
+    Private Sub BtnClear_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnClear.Click
+        ComCmd.ClrEventLog = True
     End Sub
 
     ''' <summary>Shows EventLog, replacing the rows shown before.</summary>
