@@ -1,4 +1,4 @@
-Partial Module ParaSet_8510
+Partial Public Module ParaSet_8510
 
 
     ''' <summary>

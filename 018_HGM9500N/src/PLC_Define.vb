@@ -1,4 +1,4 @@
-Module PLC_Define
+Public Module PLC_Define
     Public MarkLine As PictureBox
     ''' <summary>
     ''' Byte, so it holds 0 to 255 only.

@@ -13,10 +13,8 @@ Public Module HidDevice
     Public Function Present() As Boolean
         If Link IsNot Nothing AndAlso Link.Connected Then Return True
         Try
-            Dim port As Integer = 5090
-            Integer.TryParse(Environment.GetEnvironmentVariable("HID_STANDIN_PORT"), port)
-            Link = New TcpClient With {.NoDelay = True}
-            Link.Connect("127.0.0.1", If(port = 0, 5090, port))
+            Dim port As Integer = Val(Environment.GetEnvironmentVariable("HID_STANDIN_PORT"))
+            Link = New TcpClient("127.0.0.1", If(port > 0, port, 5090)) With {.NoDelay = True}
             Return True
         Catch ex As SocketException
             Link = Nothing
