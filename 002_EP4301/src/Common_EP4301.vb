@@ -41,6 +41,8 @@ Module Common_EP4301
         Dim Times As Int16 = 5
         Dim StartOs As Byte = 3
 
+        ' Modbus TCP is carried by ReadWriteData1, which holds this family's TCP exchange.
+        If ComStyle = 3 Then Return ReadWriteData1(Addr, FunNum, StartAddr, DataLeng)
         TempOs = 0
         On Error GoTo Ending
         Com_Hold = True
@@ -1117,6 +1119,10 @@ Ending:
                         IsActive = True
                     End If
 
+                ElseIf FunNum = 1 Then
+                    ' Coil bytes go to RealTimeByteData, as those of a serial reply do.
+                    Array.Copy(Oldcmd, RealTimeByteData, TempOs)
+                    IsActive = True
                 Else
                     ' TCP replies carry no CRC here. The data starts at offset 0 and is still read
                     ' high byte first.

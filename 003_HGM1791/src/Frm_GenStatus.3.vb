@@ -104,6 +104,7 @@ Partial Public Class Frm_GenStatus
             Lbl_D_09.Text = "- - -"
             Lbl_D_10.Text = "- - -"
         Else
+            Btn_print.Enabled = True
             Label9.Text = GetMonitorValue(RealTimeData(56), -1, False) & " " & "r/min"
             ' Label31 and Label32 are greyed out when either configuration entry is 0, and no
             ' reading is shown in that case.
