@@ -20,11 +20,11 @@ Public Class HGM6100N_4G
         Dim Texts() As String
         Select Case Language
             Case _Language.简体中文
-                Texts = {"模块配置", "基本设置", "传感器曲线", "发动机、定时及维护设置", "扩展设置", "主题设置", "云监控设置", "GSM设置", "模块监控", "历史记录"}
+                Texts = {"模块配置", "基本设置", "传感器曲线", "发动机、定时及维护设置", "扩展设置", "主题设置", "云监控设置", "GSM设置", "模块监控", "发电机组状态", "历史记录"}
             Case _Language.繁体中文
-                Texts = {"模塊配置", "基本設置", "傳感器曲線", "發動機、定時及維護設置", "擴展設置", "主題設置", "雲監控設置", "GSM設置", "模塊監控", "歷史記錄"}
+                Texts = {"模塊配置", "基本設置", "傳感器曲線", "發動機、定時及維護設置", "擴展設置", "主題設置", "雲監控設置", "GSM設置", "模塊監控", "發電機組狀態", "歷史記錄"}
             Case Else
-                Texts = {"Module", "Basic Settings", "Sensor Curves", "Engine, Schedule and Maintenance", "Extended Settings", "Themes", "Cloud Monitoring", "GSM Settings", "Module Monitoring", "Event Log"}
+                Texts = {"Module", "Basic Settings", "Sensor Curves", "Engine, Schedule and Maintenance", "Extended Settings", "Themes", "Cloud Monitoring", "GSM Settings", "Module Monitoring", "Generator Status", "Event Log"}
         End Select
         TV.Nodes.Add("Config", Texts(0))
         With TV.Nodes.Item("Config").Nodes
@@ -37,7 +37,10 @@ Public Class HGM6100N_4G
             .Add("Config_GSM", Texts(7))
         End With
         TV.Nodes.Add("Monitor", Texts(8))
-        TV.Nodes.Item("Monitor").Nodes.Add("EventLog", Texts(9))
+        With TV.Nodes.Item("Monitor").Nodes
+            .Add("GenStatus", Texts(9))
+            .Add("EventLog", Texts(10))
+        End With
         TV.ExpandAll()
         TV.SelectedNode = TV.Nodes.Item(0)
     End Sub
@@ -54,7 +57,8 @@ Public Class HGM6100N_4G
             Case "Config_3000" : fr = New Frm_Config_6100N_4G(BigConfig_3000)
             Case "Config_2500" : fr = New Frm_Config_6100N_4G(BigConfig_2500)
             Case "Config_GSM" : fr = New Frm_GSM_6100N_4G
-            Case "Monitor", "EventLog" : fr = New Frm_EventLog_6100N_4G
+            Case "Monitor", "GenStatus" : fr = New Frm_GenStatus_6100N_4G
+            Case "EventLog" : fr = New Frm_EventLog_6100N_4G
             Case Else : Exit Sub
         End Select
         fr.Text = e.Node.Text
@@ -171,14 +175,47 @@ Public Class Frm_GSM_6100N_4G
 
     Private Sub Btn_Detail_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Detail.Click
         StoreValues()
+        ' The grid takes the choices as the dialog closes, before the re-enabled screen stores it.
         Using Detail As New Frm_GSMDetail
+            AddHandler Detail.FormClosed, Sub() LoadValues()
             Detail.ShowDialog()
         End Using
-        LoadValues()
     End Sub
 
     Private Sub Frm_GSM_6100N_4G_Stored(ByVal sender As Object, ByVal e As EventArgs) Handles Me.EnabledChanged, Me.FormClosed
         If Not ReadValueFlag Then Config_string.GSM站点信息 = GSM.ReadValueDes()
+    End Sub
+End Class
+
+''' <summary>
+''' The live values (RealTimeData, which Main_BigCycle reads from Addr_Monitor), refreshed each
+''' second; while it is open the cycle also reads the module's values.
+''' </summary>
+Public Class Frm_GenStatus_6100N_4G
+    Inherits NorleNix.Frm_RegList
+    Private Shared ReadOnly Monitor As New BigConfig(RealTimeData, Addr_Monitor, RealTimeData.Length, "Monitor")
+    Private WithEvents Timer1 As New Timer With {.Interval = 1000, .Enabled = True}
+    Public Sub New()
+        MyBase.New(Monitor)
+        Grid.ReadOnly = True
+        ComCmd.ReadMonitorData = True
+        ShowLiveData()
+    End Sub
+    Protected Overrides Function ReadFlag() As Boolean
+        Return True
+    End Function
+    Public Sub ShowLiveData()
+        For i As Integer = 0 To Monitor.ConfigList.Count - 1
+            Monitor.ConfigList(i).IndataValue = RealTimeData(i)
+        Next
+        LoadValues()
+    End Sub
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
+        ShowLiveData()
+    End Sub
+    Private Sub Frm_GenStatus_6100N_4G_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        Timer1.Enabled = False
+        ComCmd.ReadMonitorData = False
     End Sub
 End Class
 

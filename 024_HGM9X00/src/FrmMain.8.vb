@@ -8,7 +8,7 @@ Partial Public Class FrmMain
     ''' Handles both the menu item and the toolbar button. It never reads anything itself: it picks
     ''' the model module, sets ComCmd.RConfig to request the read, and shows the progress bar at 5.
     ''' </summary>
-    Private Sub TLSBtn_ReadConfig_Click(sender As System.Object, e As System.EventArgs) Handles 读取配置RToolStripMenuItem.Click, TLSBtn_ReadConfig.Click
+    Private Sub TLSBtn_ReadConfig_Click(sender As System.Object, e As System.EventArgs)
         Dim str As String = ""
         ' With CAN started and the DALLETOR-SWT model loaded, the read is requested at once. No
         ' connection check, cloud lookup or module reload happens, and print, system tools and

@@ -55,6 +55,7 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub TmrMain_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrMain.Tick
         TmrMain.Enabled = False
+        InCycleStep = True
         Try
             If HGM9000Family() Then
                 WorkMain.HGM7200_Main()
@@ -62,7 +63,28 @@ Partial Public Class FrmMain
                 CurrentContr.Main_Cycle()
             End If
         Finally
+            InCycleStep = False
             TmrMain.Enabled = True
+        End Try
+    End Sub
+
+    Private InCycleStep As Boolean
+    Private WithEvents ReadConfigLater As New Timer With {.Interval = 100}
+
+    ''' <summary>
+    ''' The read asks the controller its model at once. Clicked while a cycle step waits for its
+    ''' reply, the question would go out on top of that step's request: it is asked once the step
+    ''' ends. No cycle step starts while it waits for its own answer.
+    ''' </summary>
+    Private Sub ReadConfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 读取配置RToolStripMenuItem.Click, TLSBtn_ReadConfig.Click, ReadConfigLater.Tick
+        ReadConfigLater.Stop()
+        If InCycleStep Then ReadConfigLater.Start() : Return
+        Dim CycleOn As Boolean = TmrMain.Enabled
+        TmrMain.Enabled = False
+        Try
+            TLSBtn_ReadConfig_Click(sender, e)
+        Finally
+            TmrMain.Enabled = CycleOn
         End Try
     End Sub
 

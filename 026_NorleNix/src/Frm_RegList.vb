@@ -55,6 +55,8 @@ Public Class Frm_RegList
     ''' <summary>A value that is not a number from 0 to 65535 leaves its register as it was.</summary>
     Public Sub StoreValues()
         If IsDisposed Then Return
+        ' A cell still being edited when the write or save starts counts too.
+        Grid.EndEdit()
         Dim i As Integer = 0
         Dim v As Integer
         For Each b In Blocks

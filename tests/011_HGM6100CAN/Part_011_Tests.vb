@@ -58,7 +58,7 @@ Public Class Part_011_Tests
                 Assert.Equal(1500US, RealTimeData(Monitor.转速))
                 Assert.Equal(Common._AlarmType.报警停机, Common.AlarmType)
                 Dim until = Now.AddSeconds(2)
-                Do Until screen.Label9.Text = "1500 r/min" OrElse Now > until
+                Do Until (screen.Label9.Text = "1500 r/min" AndAlso screen.ListBox1.Items.Contains("Emergency Stop")) OrElse Now > until
                     Application.DoEvents()
                 Loop
                 Assert.Equal("1500 r/min", screen.Label9.Text)
@@ -182,5 +182,61 @@ Public Class Part_011_Tests
         Assert.Equal(95US, BigConfig_2100.ConfigList(7).IndataValue)
         Assert.False(contr.SaveFile(IO.Path.ChangeExtension(file, ".txt")))
         Assert.False(contr.LoadFile(file & ".missing.hgm"))
+    End Sub
+
+    <Fact>
+    Public Sub ReadConfigFillsTheOpenScreenAndItsEditIsWritten()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        Assert.True(ReadWriteData(1, 6, 1001, 7))
+        Assert.True(ReadWriteData(1, 6, Addr_Config_1000 + Config_1000.口令, ContrPassword))
+        Using mdi As New Form With {.IsMdiContainer = True}
+            Common.Frm_MDI = mdi
+            mdi.Show()
+            Dim tv As New TreeView
+            contr.LoadTree(tv)
+            contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes(0).Nodes(0)))
+            Dim grid = Assert.IsType(Of DataGridView)(Common.fr.Controls(0))
+            Common.ComCmd.ReadMonitorData = False
+            Common.ComCmd.RConfig = True
+            Assert.Equal({"Read configuration completed!"}, Line.Closing(Sub() Cycle(contr, 4)))
+            Assert.Equal(7, CInt(grid.Rows(1).Cells(1).Value))
+            grid.Rows(1).Cells(1).Value = 8
+            Common.ComCmd.WConfig = True
+            Assert.Equal({"Module configuration written!"}, Line.Closing(Sub() Cycle(contr, 5)))
+            Common.fr.Close()
+        End Using
+        Assert.True(ReadWriteData(1, 3, 1001, 1) AndAlso InData(0) = 8)
+    End Sub
+
+    <Fact>
+    Public Sub StatusScreenShowsTheEngineEcuValues()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        ' An engine with ECU (type not 0) and its turbine-inlet temperature.
+        Assert.True(ReadWriteData(1, 6, Addr_Config_2000 + Config_2000.发动机类型, 1))
+        Assert.True(ReadWriteData(1, 6, CUShort(AddrEcuData + EcuData.涡前温度), 512))
+        Try
+            Using mdi As New Form With {.IsMdiContainer = True}
+                Common.Frm_MDI = mdi
+                mdi.Show()
+                Dim tv As New TreeView
+                contr.LoadTree(tv)
+                contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes(1).Nodes(0)))
+                Dim screen = Assert.IsType(Of Frm_GenStatus)(Common.fr)
+                Cycle(contr, 1)
+                Assert.Equal(512US, RealEcuData(EcuData.涡前温度))
+                Dim until = Now.AddSeconds(2)
+                Do Until screen.Label132v.Text = "512 °C" OrElse Now > until
+                    Application.DoEvents()
+                Loop
+                Assert.Equal("512 °C", screen.Label132v.Text)
+                Assert.True(screen.GroupBox11.Enabled)
+                screen.Close()
+            End Using
+        Finally
+            ReadWriteData(1, 6, Addr_Config_2000 + Config_2000.发动机类型, 0)
+            ReadWriteData(1, 6, CUShort(AddrEcuData + EcuData.涡前温度), 0)
+        End Try
     End Sub
 End Class

@@ -140,4 +140,30 @@ Public Class Part_012_Tests
         Assert.False(contr.SaveFile(IO.Path.ChangeExtension(file, ".txt")))
         Assert.False(contr.LoadFile(file & ".missing.hgm"))
     End Sub
+
+    <Fact>
+    Public Sub ReadingFillsTheOpenScreenAndAnEditThereIsWritten()
+        Line.UseStandIn()
+        Dim contr = NewController("HGM6120LT")
+        ' The module password equal to the program's: the write asks for none.
+        Assert.True(ReadWriteData(1, 6, Addr_Config_1000 + Config_1000.口令, ContrPassword))
+        Assert.True(ReadWriteData(1, 6, Addr_Config_2000, 12))
+        Using mdi As New Form With {.IsMdiContainer = True}
+            Common.Frm_MDI = mdi
+            mdi.Show()
+            Dim tv As New TreeView
+            contr.LoadTree(tv)
+            contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes(0).Nodes("Config_2000")))
+            Dim grid = Common.fr.Controls.OfType(Of DataGridView).Single()
+            Common.ComCmd.RConfig = True
+            Assert.Equal({"Read configuration completed!"}, Line.Closing(Sub() Cycle(contr, 1, 2)))
+            Assert.Equal("12", CStr(grid.Rows(0).Cells(1).Value))
+            grid.Rows(0).Cells(1).Value = "13"
+            Common.ComCmd.WConfig = True
+            Assert.Equal({"Module configuration written!"}, Line.Closing(Sub() Cycle(contr, 1, 2)))
+            Assert.True(ReadWriteData(1, 3, Addr_Config_2000, 1))
+            Assert.Equal(13US, Define_6100LT.InData(0))
+            Common.fr.Close()
+        End Using
+    End Sub
 End Class

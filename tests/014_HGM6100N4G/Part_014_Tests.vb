@@ -193,4 +193,31 @@ Public Class Part_014_Tests
         Assert.False(contr.SaveFile(IO.Path.ChangeExtension(file, ".txt")))
         Assert.False(contr.LoadFile(file & ".missing.hgm"))
     End Sub
+
+    <Fact>
+    Public Sub MonitorScreenShowsTheLiveValuesAndFollowsThem()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        Poke(50, 58)
+        Poke(3, 2301)
+        RealTimeData(50) = 0    ' the version word is read again on the next pass
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        Using mdi As New Form With {.IsMdiContainer = True}
+            Common.Frm_MDI = mdi
+            mdi.Show()
+            contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes("Monitor").Nodes("GenStatus")))
+            Dim Screen = Assert.IsType(Of Frm_GenStatus_6100N_4G)(Common.fr)
+            Dim Grid = Screen.Controls.OfType(Of DataGridView).Single()
+            Assert.Empty(Cycle(contr, Function() RealTimeData(3) = 2301))
+            Screen.ShowLiveData()
+            Assert.Equal(2301, CInt(Grid.Rows(3).Cells(1).Value))
+            Poke(3, 2400)
+            Cycle(contr, Function() RealTimeData(3) = 2400)
+            Screen.ShowLiveData()
+            Assert.Equal(2400, CInt(Grid.Rows(3).Cells(1).Value))
+            Screen.Close()
+        End Using
+        Assert.False(Common.ComCmd.ReadMonitorData)
+    End Sub
 End Class
