@@ -16,6 +16,17 @@ Public Class Part_008_Tests
         Return Nodes.Cast(Of TreeNode).SelectMany(Function(n) {n}.Concat(AllNodes(n.Nodes)))
     End Function
 
+    ''' <summary>Runs the cycle as FrmMain's timer does until Done holds (at most 20 steps), closing its message boxes.</summary>
+    Private Shared Function Cycle(ByVal contr As Common, ByVal Done As Func(Of Boolean)) As List(Of String)
+        Return Line.Closing(Sub()
+                                WorkNum = 1
+                                For i As Integer = 1 To 20
+                                    contr.Main_Cycle()
+                                    If Done() Then Exit For
+                                Next
+                            End Sub)
+    End Function
+
     <Fact>
     Public Sub TreeInEachLanguageAndEveryNodeOpensItsScreen()
         Dim tv As New TreeView
@@ -153,5 +164,50 @@ Public Class Part_008_Tests
         Assert.Equal(42US, BigConfig_1000.ConfigList(0).IndataValue)
         Assert.Equal(123US, BigConfig_1100.ConfigList(0).IndataValue)
         Assert.True(IO.File.Exists(cmd.Substring(0, cmd.Length - 4) & "_1.hgm"))
+    End Sub
+
+    <Fact>
+    Public Sub ReadingFillsTheOpenScreenAndItsEditIsWritten()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        Assert.True(Common_3020.ReadWriteData(1, 6, 1603, 318))
+        Assert.True(Common_3020.ReadWriteData(1, 6, Addr_Monitor + Monitor.软件版本, 20))
+        Assert.True(Common_3020.ReadWriteData(1, 6, 1103, 9))
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        Using mdi As New Form With {.IsMdiContainer = True}
+            Common.Frm_MDI = mdi
+            contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes("Config").Nodes("Timer")))
+            Dim grid = Common.fr.Controls.OfType(Of DataGridView).Single()
+            Common.ComCmd.ReadMonitorData = False
+            Common.ComCmd.RConfig = True
+            Assert.Equal({Common_3020.Info(ParaSet_3020.info_Text.读取配置完成)}, Cycle(contr, Function() Not Common.ComCmd.RConfig))
+            Assert.Equal("9", CStr(grid.Rows(3).Cells(1).Value))
+            grid.Rows(7).Cells(1).Value = "12"
+            IFWriteContrPassword = False
+            Common.ComCmd.WConfig = True
+            Assert.Equal({Common_3020.Info(ParaSet_3020.info_Text.模块配置写入完成)}, Cycle(contr, Function() Not Common.ComCmd.WConfig))
+            Common.fr.Close()
+        End Using
+        Assert.True(Common_3020.ReadWriteData(1, 3, 1107, 1))
+        Assert.Equal(12US, InData(0))
+    End Sub
+
+    <Fact>
+    Public Sub StatusScreenShowsTheLiveValuesAndFollowsTheirChanges()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        Using f As New Frm_GenStatus_3020
+            f.Show()
+            For Each speed As UShort In {1500US, 1480US}
+                Assert.True(Common_3020.ReadWriteData(1, 6, Addr_Monitor + Monitor.转速, speed))
+                Cycle(contr, Function() True)
+                Dim until = Now.AddSeconds(3)
+                Do Until f.Label9.Text = speed & " r/min" OrElse Now > until
+                    Application.DoEvents()
+                Loop
+                Assert.Equal(speed & " r/min", f.Label9.Text)
+            Next
+        End Using
     End Sub
 End Class
