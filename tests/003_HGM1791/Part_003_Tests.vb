@@ -208,12 +208,12 @@ Public Class Part_003_Tests
     Public Sub CurveEditorRefusesAFallingPointThenStoresAndWritesTheCurve()
         Line.UseStandIn()
         Dim contr = NewController()
+        ' The screen and its curve read entries 0 to 32: read them all from the stand-in's fresh 0s, whatever earlier tests wrote.
+        Poke(2000, New UShort(32) {})
         Assert.True(WorkMain_7200N.ReadAllConfig())
         ' Programmable sensor 1: a temperature sensor on the user resistance curve.
         BigConfig_2000.ConfigList(0).IndataValue = 1
         BigConfig_2000.ConfigList(1).IndataValue = 1
-        Poke(2023, 0, 0)
-        Poke(2032, 0)
         Using mdi As New Form With {.IsMdiContainer = True}
             mdi.Show()
             Dim f = Open(contr, mdi, "Programmable1")

@@ -142,4 +142,39 @@ Public Class Part_010_Tests
         Assert.True(contr.ConvertConfigFile(file, text))
         Assert.True(IO.File.Exists(Path.Combine(dir, "old_2.hgm")))
     End Sub
+
+    <Fact>
+    Public Sub ReadFillsTheOpenScreenAndItsEditIsWrittenToTheController()
+        Line.UseStandIn()
+        Common.ProgressBar = New ToolStripProgressBar With {.Maximum = 100}
+        Common.BtnCancel = New ToolStripSplitButton
+        Common.Language = Common._Language.英文
+        Common.TopLable = New Label
+        Dim contr As New HGM4100LT.HGM4100LT("HGM4100LT", True)
+        Assert.True(ReadWriteData(1, 6, 2003, 51))
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        Using mdi As New Form With {.IsMdiContainer = True}
+            Common.Frm_MDI = mdi
+            contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes("Config").Nodes("Scheduled Run")))
+            Dim grid = Common.fr.Controls.OfType(Of DataGridView)().Single()
+            ' The cycle as FrmMain's timer runs it, from the live-data step to the requested read or write.
+            Dim Cycle = Function(Done As Func(Of Boolean)) Line.Closing(Sub()
+                                                                             WorkNum = 1
+                                                                             For i As Integer = 1 To 5
+                                                                                 contr.Main_Cycle()
+                                                                                 If Done() Then Exit For
+                                                                             Next
+                                                                         End Sub)
+            Common.ComCmd.RConfig = True
+            Assert.Equal({"Read configuration completed!"}, Cycle(Function() Not Common.ComCmd.RConfig))
+            Assert.Equal("51", CStr(grid.Rows(3).Cells(1).Value))
+            grid.Rows(3).Cells(1).Value = "77"
+            Common.ComCmd.WConfig = True
+            Assert.Equal({"Module configuration written!"}, Cycle(Function() Not Common.ComCmd.WConfig))
+            Assert.True(ReadWriteData(1, 3, 2003, 1))
+            Assert.Equal(77US, Define_4100LT.InData(0))
+            Common.fr.Close()
+        End Using
+    End Sub
 End Class
