@@ -61,4 +61,143 @@ Public Class Part_001_Tests
         Assert.False(contr.SaveFile(IO.Path.ChangeExtension(file, ".txt")))
         Assert.False(contr.LoadFile(file & ".missing.hgm"))
     End Sub
+
+    Private Shared Function NewController() As EP4300.EP4300
+        Common.ProgressBar = New ToolStripProgressBar With {.Maximum = 100}
+        Common.BtnCancel = New ToolStripSplitButton
+        Common.TopLable = New Label
+        Return New EP4300.EP4300("EP4300", True)
+    End Function
+
+    ''' <summary>One reset step and one poll of the communication cycle, as FrmMain's timer runs it.</summary>
+    Private Shared Sub Poll(ByVal contr As Common)
+        WorkNum = 0
+        contr.Main_Cycle()
+        contr.Main_Cycle()
+    End Sub
+
+    Private Shared Sub Poke(ByVal Addr As Integer, ParamArray Values() As UShort)
+        For i As Integer = 0 To Values.Length - 1
+            Assert.True(Common_EP4300.ReadWriteData(1, 6, CUShort(Addr + i), Values(i)))
+        Next
+    End Sub
+
+    Private Shared Sub Wait(ByVal ms As Integer)
+        Dim until = Now.AddMilliseconds(ms)
+        Do While Now < until
+            Application.DoEvents()
+        Loop
+    End Sub
+
+    Private Shared Sub Open(ByVal contr As Common, ByVal Name As String)
+        Common.Frm_MDI.Show()
+        contr.TreeViewEvents(New TreeViewEventArgs(New TreeNode With {.Name = Name, .Text = Name}))
+    End Sub
+
+    <Fact>
+    Public Sub TreeKeepsItsNodesInEachLanguage()
+        Dim contr = NewController()
+        Dim names As List(Of String) = Nothing
+        Dim texts As New List(Of String)
+        For Each lang In {Common._Language.简体中文, Common._Language.繁体中文, Common._Language.英文}
+            Common.Language = lang
+            Dim tv As New TreeView
+            contr.LoadTree(tv)
+            Dim nodes = AllNodes(tv.Nodes).Select(Function(n) n.Name).ToList()
+            If names Is Nothing Then names = nodes
+            Assert.Equal(names, nodes)
+            texts.Add(tv.Nodes("Adjust").Nodes(0).Text)
+        Next
+        Assert.Equal({"日期/时间及累计数据", "日期/時間及累計數據", "Date/Time and Accumulation"}, texts)
+    End Sub
+
+    <Fact>
+    Public Sub MonitorScreenFollowsThePollWhoseLengthTheVersionDecides()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        Poke(83, 30)
+        Poke(300, 9)
+        Assert.True(Common_EP4300.ReadWriteData(1, 5, 2, &HFF00))
+        Using mdi As New Form With {.IsMdiContainer = True}
+            Common.Frm_MDI = mdi
+            Try
+                Open(contr, "GenStatus")
+                Assert.True(Common.ComCmd.ReadMonitorData)
+                RealTimeData(83) = 30
+                Poll(contr)
+                Assert.Equal(Common._AlarmType.停机报警, Common.AlarmType)
+                Wait(1500)
+                Dim grid = Common.fr.Controls.OfType(Of DataGridView)().Single()
+                Assert.Equal(9US, grid(1, 300).Value)
+                ' Below version 25 only the first 161 words are polled.
+                RealTimeData(83) = 3
+                RealTimeData(300) = 0
+                Poll(contr)
+                Assert.Equal(0US, RealTimeData(300))
+                Assert.Equal(30US, RealTimeData(83))
+                Common.fr.Close()
+                Assert.False(Common.ComCmd.ReadMonitorData)
+            Finally
+                Common_EP4300.ReadWriteData(1, 5, 2, 0)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CanScreenShowsEachChannelWithItsTextScaleAndUnit()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        Poke(83, 30)
+        Poke(0, 1234, 0)
+        Poke(65, 777, 0)
+        BigConfig_4000.ConfigList(0).IndataValue = &H694F
+        BigConfig_4000.ConfigList(1).IndataValue = &H6C
+        BigConfig_4000.ConfigList(2).IndataValue = 0
+        BigConfig_5000.ConfigList(7).IndataValue = 1
+        BigConfig_5000.ConfigList(8).IndataValue = 8
+        BigConfig_5000.ConfigList(7 + 17 * 25).IndataValue = 2
+        BigConfig_5000.ConfigList(8 + 17 * 25).IndataValue = 1
+        Poll(contr)
+        ' Shown on its own: a maximised MDI child that sizes itself to its content re-lays itself
+        ' out without end under Mono (the tree opens it in the first test).
+        Using f As New Frm_Can
+            f.Show()
+            Dim grid = f.DataGridView1
+            Assert.Equal("Oil", grid(1, 0).Value)
+            Assert.Equal("123.4kPa", grid(2, 0).Value)
+            Assert.Equal("7.77V", grid(6, 0).Value)
+            ' With the line failed only the channel names are shown.
+            Common.ComData_Err = True
+            Wait(500)
+            Assert.Equal("CAN25", grid(5, 0).Value)
+            Assert.Equal("", grid(6, 0).Value)
+            f.Close()
+        End Using
+        Common.ComData_Err = False
+    End Sub
+
+    <Fact>
+    Public Sub OldFormatFileConvertsToANewHgmThatOpens()
+        Dim contr = NewController()
+        Dim old = IO.Path.Combine(IO.Path.GetTempPath(), "p001old.cmd")
+        For Each f In IO.Directory.GetFiles(IO.Path.GetTempPath(), "p001old_*.hgm")
+            IO.File.Delete(f)
+        Next
+        Dim fields = Enumerable.Repeat("00000", 160).ToArray()
+        fields(3) = "00042"
+        fields(20) = "00015"
+        fields(106) = "00007"
+        Dim text = "OLDCONFIG:" & String.Concat(fields)
+        Assert.True(contr.ConvertConfigFile(old, text))
+        ' A second conversion takes the next free name.
+        Assert.True(contr.ConvertConfigFile(old, text))
+        Dim stem = IO.Path.ChangeExtension(old, Nothing)
+        Assert.True(IO.File.Exists(stem & "_2.hgm"))
+        BigConfig_1000.ConfigList(3).IndataValue = 0
+        BigConfig_1106.ConfigList(0).IndataValue = 0
+        Assert.True(contr.LoadFile(stem & "_1.hgm"))
+        Assert.Equal(42US, BigConfig_1000.ConfigList(3).IndataValue)
+        Assert.Equal(150US, BigConfig_1000.ConfigList(20).IndataValue)
+        Assert.Equal(7US, BigConfig_1106.ConfigList(0).IndataValue)
+    End Sub
 End Class
