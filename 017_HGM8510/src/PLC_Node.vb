@@ -60,8 +60,10 @@ Public Class Frm_PLC
         ShowRows()
     End Sub
 
-    Private Sub BtnRead_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnRead.Click
-        If ReadPLCData() Then ShowRows()
+    ''' <summary>Shows the rows the last configuration read brought in, on opening and on the button. The read itself runs in the
+    ''' communication cycle (读取配置): a read from here would cut into the cycle's own exchange.</summary>
+    Private Sub BtnRead_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnRead.Click, Me.Load
+        ShowRows()
     End Sub
 
     ''' <summary>Lists the logic lines held in PLC_Logic_Data, 16 bytes each.</summary>

@@ -249,4 +249,56 @@ Public Class Part_017_Tests
         Assert.False(contr.LoadFile(file))
         IO.File.Delete(file)
     End Sub
+
+    <Fact>
+    Public Sub SyncSetButtonWritesItsRegisterThroughTheCycleAndTheScreenShowsTheControllerValue()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        Assert.True(Common_8510.ReadWriteData(1, 6, Addr_Config_Sync + 5, 11) AndAlso Common_8510.ReadWriteData(1, 6, Addr_Config_Module + 3, 0))
+        InputPassword = 0
+        Using mdi As New Form With {.IsMdiContainer = True}
+            Common.Frm_MDI = mdi
+            mdi.Show()
+            Dim tv As New TreeView
+            contr.LoadTree(tv)
+            contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes.Find("SyncControl", True)(0)))
+            Dim screen = Assert.IsType(Of Frm_2SyncControl)(Common.fr)
+            CycleUntil(contr, Function() BigConfig_Sync.ConfigList(5).ModValue = 11)
+            Assert.Equal(11, BigConfig_Sync.ConfigList(5).ModValue)
+            ' Slip frequency 0.25 Hz goes out as 25 to register 4305 on the next pass of the cycle.
+            screen.MyConAdjust1.CTrackValue = 25
+            screen.MyConAdjust1.Controls.OfType(Of Button).First().PerformClick()
+            Assert.Equal(CUInt(Addr_Config_Sync + 5), Common.ComCmd.WriteJZData)
+            CycleUntil(contr, Function() Common.ComCmd.WriteJZData = 0)
+            Assert.True(Common_8510.ReadWriteData(1, 3, Addr_Config_Sync + 5, 1))
+            Assert.Equal(25US, InData(0))
+            CycleUntil(contr, Function() BigConfig_Sync.ConfigList(5).ModValue = 25)
+            Dim until = Now.AddSeconds(3)
+            Do Until screen.MyConAdjust1.CShow = "0.25Hz" OrElse Now > until
+                Application.DoEvents()
+            Loop
+            Assert.Equal("0.25Hz", screen.MyConAdjust1.CShow)
+            screen.Close()
+            Assert.False(Common.ComCmd.ReadSyncConfig)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PlcTablesAreReadFromTheControllerAndACountPast800IsRefused()
+        Line.UseStandIn()
+        NewController()
+        ' Count 2, timer bytes 7 and 8, two logic rows starting 01 02 and 03 04 (low byte first).
+        Assert.True(Common_8510.ReadWriteData(1, 6, 40000, 2) AndAlso Common_8510.ReadWriteData(1, 6, 40001, &H807) AndAlso
+                    Common_8510.ReadWriteData(1, 6, 42048, &H201) AndAlso Common_8510.ReadWriteData(1, 6, 42056, &H403))
+        Try
+            Assert.True(HGM8510.Mod_PLCReadWrite.ReadPLCData())
+            Assert.Equal(2, PLC_Count)
+            Assert.Equal({7, 8}, {CInt(PLC_Timer_Data(0)), CInt(PLC_Timer_Data(1))})
+            Assert.Equal({1, 2, 3, 4}, {CInt(PLC_Logic_Data(0, 0)), CInt(PLC_Logic_Data(0, 1)), CInt(PLC_Logic_Data(1, 0)), CInt(PLC_Logic_Data(1, 1))})
+            Assert.True(Common_8510.ReadWriteData(1, 6, 40000, 801))
+            Assert.False(HGM8510.Mod_PLCReadWrite.ReadPLCData())
+        Finally
+            Common_8510.ReadWriteData(1, 6, 40000, 0)
+        End Try
+    End Sub
 End Class
