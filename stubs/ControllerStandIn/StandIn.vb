@@ -449,9 +449,20 @@ Module StandIn
                     If Not ReadFull(s, head, 2) Then Exit Do
                     Dim report(Word(head, 0) - 1) As Byte
                     If Not ReadFull(s, report, report.Length) Then Exit Do
-                    ' The frame is the shortest start of the report that ends in its CRC.
+                    ' The frame's length follows from its function code; for other codes it is the
+                    ' shortest start of the report that ends in its CRC (a shorter start may end in a
+                    ' valid CRC too when the frame's CRC has a zero high byte).
+                    Dim known As Integer = 0
+                    If report.Length >= 8 Then
+                        Select Case report(1)
+                            Case 1 To 6 : known = 8
+                            Case 9 : known = 10
+                            Case 11 : known = 9
+                            Case 10, 15, 16 : known = 9 + report(6)
+                        End Select
+                    End If
                     Dim reply() As Byte = Nothing
-                    For n As Integer = 4 To report.Length
+                    For n As Integer = If(known > 0 And known <= report.Length, known, 4) To report.Length
                         Dim crc As Integer = Crc16(report, n - 2)
                         If report(n - 2) = (crc And &HFF) And report(n - 1) = (crc >> 8) Then
                             ReDim Preserve report(n - 1)
