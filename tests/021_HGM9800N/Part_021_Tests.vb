@@ -229,4 +229,47 @@ Public Class Part_021_Tests
         Assert.True(contr.ConvertConfigFile(file, text))
         Assert.True(IO.File.Exists(Path.Combine(dir, "old_2.hgm")))
     End Sub
+
+    <Fact>
+    Public Sub TreeInTraditionalChineseAndEnglish()
+        Dim tv As New TreeView
+        Dim contr = NewController()
+        Common.Language = Common._Language.繁体中文
+        contr.LoadTree(tv)
+        Assert.Equal({"模塊配置", "定時器設置"}, {tv.Nodes(0).Text, tv.Nodes("Config").Nodes("Timer").Text})
+        Common.Language = Common._Language.英文
+        contr.LoadTree(tv)
+        Assert.Equal({"Module", "Timers"}, {tv.Nodes(0).Text, tv.Nodes("Config").Nodes("Timer").Text})
+        Common.Language = Common._Language.简体中文
+    End Sub
+
+    <Fact>
+    Public Sub ReadingFillsTheOpenScreenAndItsEditIsWritten()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        Assert.True(ReadWriteData(1, 6, 1103, 9) AndAlso ReadWriteData(1, 6, 1107, 0))
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        Using mdi As New Form With {.IsMdiContainer = True}
+            Common.Frm_MDI = mdi
+            contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes("Config").Nodes("Timer")))
+            Dim grid = Common.fr.Controls.OfType(Of DataGridView).Single()
+            Dim Cycle = Function() Line.Closing(Sub()
+                                                    WorkNum = 1
+                                                    For i As Integer = 1 To 6
+                                                        contr.Main_Cycle()
+                                                    Next
+                                                End Sub)
+            Common.ComCmd.RConfig = True
+            Assert.Equal({"读取配置完成"}, Cycle())
+            Assert.Equal("9", CStr(grid.Rows(3).Cells(1).Value))
+            grid.Rows(7).Cells(1).Value = "12"
+            IFWriteContrPassword = False
+            Common.ComCmd.WConfig = True
+            Assert.Equal({"模块配置写入完成"}, Cycle())
+            Common.fr.Close()
+        End Using
+        Assert.True(ReadWriteData(1, 3, 1107, 1))
+        Assert.Equal(12US, InData(0))
+    End Sub
 End Class
