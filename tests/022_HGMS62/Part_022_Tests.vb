@@ -188,4 +188,53 @@ Public Class Part_022_Tests
             Common.Com_Err = False
         End Try
     End Sub
+
+    <Theory>
+    <InlineData(Common._Language.简体中文, "模块配置", "发动机设置", "发动机选项", "00 非电喷机组")>
+    <InlineData(Common._Language.繁体中文, "模塊配置", "發動機設置", "發動機選項", "00 非電噴機組")>
+    <InlineData(Common._Language.英文, "Module", "Engine", "Engine Options", "00 Conventional Engine")>
+    Public Sub TreeAndEngineScreenFollowTheLanguage(lang As Common._Language, root As String, node As String, group As String, engineType As String)
+        Dim contr = NewController()
+        Common.Language = lang
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        Assert.Equal(root, tv.Nodes(0).Text)
+        Using mdi As New Form With {.IsMdiContainer = True}
+            Common.Frm_MDI = mdi
+            mdi.Show()
+            contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes(0).Nodes("Engine")))
+            Dim engine = Assert.IsType(Of Frm_Engine)(Common.fr)
+            Assert.Equal({node, group, engineType}, {engine.Text, engine.GroupBox1.Text, CStr(engine.ComboBox1.Items(0))})
+            engine.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReadThroughTheCycleFillsTheOpenEngineScreen()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        Dim speed As UShort = 1700
+        For i = 0 To BigConfig_1200.ConfigList.Count - 1
+            Assert.True(ReadWriteData(1, 6, Addr_Config_1200 + i, If(i = 2, speed, BigConfig_1200.ConfigList(i).InitValue)))
+        Next
+        Using mdi As New Form With {.IsMdiContainer = True}
+            Common.Frm_MDI = mdi
+            mdi.Show()
+            Dim tv As New TreeView
+            contr.LoadTree(tv)
+            contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes(0).Nodes("Engine")))
+            Dim engine = Assert.IsType(Of Frm_Engine)(Common.fr)
+            Common.ComCmd.ReadMonitorData = False
+            Common.ComCmd.RConfig = True
+            WorkNum = 1
+            Dim shown = Line.Closing(Sub()
+                                         While Common.ComCmd.RConfig
+                                             contr.Main_Cycle()
+                                         End While
+                                     End Sub)
+            Assert.Equal({"Read configuration completed"}, shown)
+            Assert.Equal(CInt(speed), engine.EditConfig_12.CValue)
+            engine.Close()
+        End Using
+    End Sub
 End Class
