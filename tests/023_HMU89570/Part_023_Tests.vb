@@ -2,6 +2,22 @@ Imports HMU8_9570
 
 ''' <summary>The HMU8-9570 controller as FrmMain creates it.</summary>
 Public Class Part_023_Tests
+    Implements IDisposable
+
+    ' The shared state these tests change, put back after each for the parts' tests that follow.
+    Private ReadOnly OldCmd As Common.Cmd = Common.ComCmd
+    Private ReadOnly OldMDI As Form = Common.Frm_MDI
+    Private ReadOnly OldLabel As Label = Common.TopLable
+    Private ReadOnly OldLanguage As Common._Language = Common.Language
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Common.Frm_MDI IsNot OldMDI Then Common.Frm_MDI.Dispose()
+        Common.Frm_MDI = OldMDI
+        Common.ComCmd = OldCmd
+        Common.TopLable = OldLabel
+        Common.Language = OldLanguage
+        Common.ComData_Err = False
+    End Sub
 
     Private Shared Function AllNodes(ByVal nodes As TreeNodeCollection) As IEnumerable(Of TreeNode)
         Return nodes.Cast(Of TreeNode)().SelectMany(Function(n) {n}.Concat(AllNodes(n.Nodes)))
@@ -81,6 +97,27 @@ Public Class Part_023_Tests
         Assert.False(scr.Label181.Visible)
         scr.Close()
         Assert.False(Common.ComCmd.ReadMonitorData)
+    End Sub
+
+    <Fact>
+    Public Sub MonitorScreenFollowsTheControllerOnItsTimer()
+        Line.UseStandIn()
+        Dim contr As New HMU89570("HMU8-9570", True)
+        Dim tv = NewTree(contr)
+        Assert.True(Common_U89570.ReadWriteData(1, 6, 66, 0))
+        Common.ComCmd.ReadMonitorData = True
+        contr.Main_Cycle()
+        Dim scr = CType(Open(contr, tv, "SystemStatus"), Frm_Monitor)
+        Assert.Equal("0", scr.Label82.Text)
+        ' The SOC changes on the controller; the next cycle reads it and the timer shows it.
+        Assert.True(Common_U89570.ReadWriteData(1, 6, 66, 77))
+        contr.Main_Cycle()
+        Dim Until = Now.AddSeconds(2)
+        Do Until scr.Label82.Text <> "0" OrElse Now > Until
+            Application.DoEvents()
+        Loop
+        Assert.Equal("77", scr.Label82.Text)
+        scr.Close()
     End Sub
 
     <Fact>
