@@ -50,6 +50,15 @@ Partial Public Class FrmMain
     End Sub
 
     ''' <summary>
+    ''' A screen that sets AutoSize (and AutoScroll, as the system tools screen does) before it joins
+    ''' this window has it turned off as it joins: shown so under Mono, it lays itself out off
+    ''' its own area or fails to show.
+    ''' </summary>
+    Private Sub FrmMain_JoinChildren(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddHandler Controls.OfType(Of MdiClient)().First().ControlAdded, Sub(o, ce) ce.Control.AutoSize = False
+    End Sub
+
+    ''' <summary>
     ''' One step of the communication cycle per tick. A step waits for replies with DoEvents, so the
     ''' timer is held while it runs; otherwise a tick would start the next step inside the current one.
     ''' </summary>
