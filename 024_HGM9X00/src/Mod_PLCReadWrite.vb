@@ -157,7 +157,7 @@ Module Mod_PLCReadWrite
     ''' type and byte 5 is the index. Byte 7 is the operator. Bytes 8-11 and 12-15 are two
     ''' little-endian 32-bit values.
     ''' </summary>
-    Private Sub RestoreNode(ByRef tempNode As PLC_Condition_Node, ByVal i As Integer, ByVal tempPLCData(,) As Byte)
+    Friend Sub RestoreNode(ByRef tempNode As PLC_Condition_Node, ByVal i As Integer, ByVal tempPLCData(,) As Byte)
         Dim unit As String
 
         tempNode.NodeType = Enum_NodeType.Leaf
@@ -380,6 +380,37 @@ Module Mod_PLCReadWrite
                     tempNode.LblTop.Text = GetDisplayStr(tempNode.Buttons, Str_Button_20_C, Str_Button_20_E, Str_Button_20_TW)
                 End If
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' The inverse of RestoreNode: stores the node's fields into logic row i in the layout RestoreNode
+    ''' reads. Bytes 0-3, and the bytes the node's type does not use, stay as they are.
+    ''' </summary>
+    Friend Sub StoreNode(ByVal tempNode As PLC_Condition_Node, ByVal i As Integer, ByVal tempPLCData(,) As Byte)
+        Dim b() As Byte = {}
+        Dim at As Integer = 8
+        tempPLCData(i, 4) = tempNode.NodeConditionType
+        Select Case tempNode.NodeConditionType
+            Case 0 : b = BitConverter.GetBytes(tempNode.Source) : at = 5
+            Case 1 : tempPLCData(i, 5) = tempNode.Counter
+            Case 2 : tempPLCData(i, 5) = tempNode.Timer
+            Case 3
+                tempPLCData(i, 5) = tempNode.Instrument : tempPLCData(i, 7) = tempNode.InstrumentOperator_ID
+                b = BitConverter.GetBytes(tempNode.Operator_Value1).Concat(BitConverter.GetBytes(tempNode.Operator_Value2)).ToArray()
+            Case 4
+                tempPLCData(i, 5) = tempNode.VariableNum : tempPLCData(i, 7) = tempNode.VariableOperator_ID
+                b = BitConverter.GetBytes(tempNode.VariableValue1).Concat(BitConverter.GetBytes(tempNode.VariableValue2)).ToArray()
+            Case 5 : b = BitConverter.GetBytes(tempNode.StartTime).Concat(BitConverter.GetBytes(tempNode.EndTime)).ToArray()
+            Case 6 : tempPLCData(i, 8) = tempNode.DayOfWeek
+            Case 7 : b = BitConverter.GetBytes(tempNode.DayOfMonth)
+            Case 8 : tempPLCData(i, 8) = tempNode.WeekInMonth
+            Case 9 : b = BitConverter.GetBytes(CUShort(tempNode.Month))
+            Case 10 : tempPLCData(i, 8) = tempNode.Year
+            Case 11 : b = BitConverter.GetBytes(CUShort(tempNode.Buttons))
+        End Select
+        For j As Integer = 0 To b.Length - 1
+            tempPLCData(i, at + j) = b(j)
+        Next
     End Sub
 
     Private Function WritePLCData(ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As ULong, ByVal DataLeng As UShort, Optional ByVal ByteDatas() As Byte = Nothing) As Boolean

@@ -146,14 +146,14 @@ Public Class CboChkList
 End Class
 
 ''' <summary>
-''' The PLC screen the tree's "PLC" node opens, in its plainest form: the PLC program the
-''' controller holds (read when the screen opens, ListBox2 one row per logic line) and the count of
-''' lines.
+''' The PLC screen the tree's "PLC" node opens, in its plainest form: the PLC program the last
+''' configuration read brought in, ListBox2 one row per logic line; a double-click edits a row's
+''' condition, and the next configuration write sends the program (ComCmd.WritePLC).
 ''' </summary>
 Public Class Frm_PLC
     Inherits Form
 
-    Friend ListBox2 As New ListBox With {.Dock = DockStyle.Fill, .Font = New Font(FontFamily.GenericMonospace, 9)}
+    Friend WithEvents ListBox2 As New ListBox With {.Dock = DockStyle.Fill, .Font = New Font(FontFamily.GenericMonospace, 9)}
     Private WithEvents BtnRead As New Button With {.Dock = DockStyle.Top, .Text = "PLC"}
 
     Public Sub New()
@@ -161,8 +161,27 @@ Public Class Frm_PLC
         Controls.Add(BtnRead)
     End Sub
 
-    Private Sub BtnRead_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnRead.Click
-        If ReadPLCData() Then ShowRows()
+    ''' <summary>The read itself runs in the communication cycle (读取配置): a read from here would cut into its exchange.</summary>
+    Private Sub BtnRead_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnRead.Click, MyBase.Load
+        ShowRows()
+    End Sub
+
+    ''' <summary>
+    ''' Opens the condition editor on the double-clicked row, restored by RestoreNode; on OK the
+    ''' edited condition goes back into that row, which the next configuration write sends.
+    ''' </summary>
+    Private Sub ListBox2_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles ListBox2.DoubleClick
+        Dim i As Integer = ListBox2.SelectedIndex
+        If i < 0 Then Exit Sub
+        Dim Node As New PLC_Condition_Node
+        RestoreNode(Node, i, PLC_Logic_Data)
+        Using f As New Frm_PLC_Condition With {.EditNode = Node}
+            If f.ShowDialog() <> DialogResult.OK Then Exit Sub
+        End Using
+        StoreNode(Node, i, PLC_Logic_Data)
+        Define.ComCmd.WritePLC = True
+        ShowRows()
+        ListBox2.SelectedIndex = i
     End Sub
 
     ''' <summary>Lists the logic lines held in PLC_Logic_Data, 16 bytes each.</summary>

@@ -178,4 +178,26 @@ Public Class Part_015_Tests
             Common.Com_Err = False
         End Try
     End Sub
+
+    <Fact>
+    Public Sub TranslateScreenShowsInItsWindowAndWritesOnlyOverUsb()
+        NewController("HGM7110N")
+        Line.UseStandIn()
+        Common.ComData_Err = False
+        Using mdi As New Form With {.IsMdiContainer = True, .Size = New Drawing.Size(1000, 800)}
+            AddHandler mdi.MdiChildActivate, Sub() If mdi.ActiveMdiChild IsNot Nothing Then mdi.ActiveMdiChild.AutoSize = False
+            mdi.Show()
+            ' As FrmMain's system tools menu opens it.
+            Dim fr As New Frm_Translate With {.AutoScroll = True, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .MdiParent = mdi, .ControlBox = False, .WindowState = FormWindowState.Maximized}
+            fr.Show()
+            Application.DoEvents()
+            Assert.True(fr.ClientRectangle.Contains(fr.Panel1.Bounds))
+            Assert.Equal("Language", fr.Button1.Text)
+            ' Write is enabled once a language file is read; on the serial line it only tells of USB.
+            fr.Button2.Enabled = True
+            Assert.Equal({"This function is available,only when the ports via the USB connection!"}, Line.Closing(Sub() fr.Button2.PerformClick()))
+            Assert.False(Common.ComCmd.WriteLangString)
+            fr.Close()
+        End Using
+    End Sub
 End Class

@@ -270,4 +270,41 @@ Public Class Part_025_Tests
             Line.UseStandIn()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub TreeFollowsEachOfTheThreeLanguages()
+        Dim contr = NewController()
+        Dim tv As New TreeView
+        For Each l In {(Common._Language.Simplified, "模块配置", "供电电池电压设置"), (Common._Language.Traditional, "模塊配置", "供電電池電壓設置"), (Common._Language.英文, "Module", "Supply Voltage")}
+            Common.Language = l.Item1
+            contr.LoadTree(tv)
+            Assert.Equal(l.Item2, tv.Nodes("Config").Text)
+            Assert.Equal(l.Item3, tv.Nodes("Config").Nodes("Battery").Text)
+            Assert.Equal(3, tv.Nodes.Count)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub BmsScreenShowsTheStandInsValuesAfterARead()
+        Line.UseStandIn()
+        NewController()
+        Dim v() As UShort = {1, 2, 1, 77, 10, 0, 0, 9, 503, 9, 1}
+        For i = 0 To v.Length - 1
+            SetReg(CUShort(Addr_Config_BMS + i), v(i))
+        Next
+        Using screen As New Frm_BMS
+            Common.fr = screen
+            screen.Show()
+            Assert.True(WorkMain_PCC95.ReadAllConfig())
+            Assert.Equal(1, screen.ComboBox1.SelectedIndex)
+            Assert.Equal(2, screen.ComboBox2.SelectedIndex)
+            Assert.Equal(1, screen.ComboBox4.SelectedIndex)
+            Assert.Equal(77L, screen.EditConfig_1.CValue)
+            Assert.Equal(9L, screen.IpAddr1.Addr4)
+            Assert.Equal(503D, screen.NumericUpDown1.Value)
+            Assert.Equal(9L, screen.EditConfig_3.CValue)
+            screen.Close()
+        End Using
+        Common.fr = New Form
+    End Sub
 End Class

@@ -1,6 +1,7 @@
-' Plain stand-in for the chart ActiveX control the running-data screen hosts (its COM component is
-' not to be had here): it takes the designer's settings, keeps the points its series are given and
-' the axis ranges, and draws nothing. Only the members Frm_RunData uses are here.
+' Plain stand-in for the chart ActiveX control that 025's running-data screen and 027's oscilloscope
+' host (its COM component is not to be had here): it takes the designer's settings, keeps the points
+' its series are given and the axis ranges, and draws the active series as lines. Only the members
+' the screens use are here.
 Namespace AxTeeChart
     Public Class ITChartEvents_OnMouseDownEvent
         Public x As Integer
@@ -18,19 +19,24 @@ Namespace AxTeeChart
         Public Property Title As String = ""
         Public ReadOnly Property Marks As New ChartMarks
         Public ReadOnly Property Values As New List(Of Double)
+        ''' <summary>The chart that redraws when the points change.</summary>
+        Friend Owner As Control
 
         Public Sub Clear()
             Values.Clear()
+            Owner?.Invalidate()
         End Sub
 
         Public Sub Add(ByVal AValue As Double, ByVal ALabel As String, ByVal Value As Integer)
             Values.Add(AValue)
+            Owner?.Invalidate()
         End Sub
 
         Public Sub AddArray(ByVal ArraySize As Integer, ByVal YArray As Object, ByVal XArray As Object)
             For i As Integer = 0 To ArraySize - 1
                 Values.Add(CDbl(YArray(i)))
             Next
+            Owner?.Invalidate()
         End Sub
     End Class
 
@@ -89,9 +95,29 @@ Namespace AxTeeChart
         ''' <summary>The screen's ten curves, one a channel combo box.</summary>
         Public Sub New()
             For i As Integer = 0 To 9
-                SeriesList.Add(New ChartSeries)
+                SeriesList.Add(New ChartSeries With {.Owner = Me})
             Next
             Axis.Bottom.Owner = Me
+            DoubleBuffered = True
+        End Sub
+
+        ''' <summary>Each active series as a line: point i at x = i on the bottom axis, its value on the left axis.</summary>
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            Dim B As ChartAxis = Axis.Bottom, L As ChartAxis = Axis.Left
+            If B.Maximum <= B.Minimum OrElse L.Maximum <= L.Minimum Then Exit Sub
+            Dim Colors() As Color = {Color.Red, Color.Lime, Color.Yellow, Color.Cyan, Color.Magenta, Color.Orange, Color.White, Color.DodgerBlue, Color.Pink, Color.GreenYellow}
+            For s As Integer = 0 To SeriesList.Count - 1
+                Dim V As List(Of Double) = SeriesList(s).Values
+                If Not SeriesList(s).Active OrElse V.Count = 0 Then Continue For
+                Dim Pts(V.Count - 1) As PointF
+                For i As Integer = 0 To V.Count - 1
+                    Pts(i) = New PointF(CSng((i - B.Minimum) * Width / (B.Maximum - B.Minimum)), CSng(Height - (V(i) - L.Minimum) * Height / (L.Maximum - L.Minimum)))
+                Next
+                Using P As New Pen(Colors(s Mod Colors.Length), 2)
+                    If Pts.Length = 1 Then e.Graphics.DrawEllipse(P, Pts(0).X - 2, Pts(0).Y - 2, 4, 4) Else e.Graphics.DrawLines(P, Pts)
+                End Using
+            Next
         End Sub
 
         Public Property OcxState As AxHost.State

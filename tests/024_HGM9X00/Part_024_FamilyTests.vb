@@ -1,0 +1,83 @@
+Imports HGM9X00
+
+''' <summary>The HGM9000 family's screens as FrmMain opens them: PLC conditions and the event log.</summary>
+Public Class Part_024_FamilyTests
+
+    Private Shared Function NewMain() As FrmMain
+        Define.InitValue(1) = "0"
+        Define.InitValue(2) = "USB"
+        ' The monitor block, as the cycle's first step sizes it.
+        ReDim Define.RealTimeData(265)
+        Dim f As New FrmMain
+        NorleNix.Common.Frm_MDI = f
+        NorleNix.Common.TopLable = f.Label1
+        Return f
+    End Function
+
+    ''' <summary>
+    ''' A stored logic row becomes a condition node (RestoreNode) and goes back unchanged
+    ''' (StoreNode); a value edited in the condition dialog lands in the row, bytes 0-3 kept.
+    ''' </summary>
+    <Fact>
+    Public Sub PlcConditionEditGoesBackIntoItsRow()
+        Define.InitValue(0) = "HGM9510"
+        Define.InitValue(1) = "0"
+        Dim Rows()() As Byte = {New Byte() {1, 2, 3, 4, 3, 6, 0, 1, &H88, &H13, 0, 0, &HEC, &H13, 0, 0},
+                                New Byte() {5, 6, 7, 8, 5, 0, 0, 0, &H15, 8, &H1E, &H11, 0, 0, 0, 0},
+                                New Byte() {0, 0, 0, 0, 11, 0, 0, 0, 5, 1, 0, 0, 0, 0, 0, 0}}
+        For i As Integer = 0 To 2
+            For j As Integer = 0 To 15
+                PLC_Logic_Data(i, j) = Rows(i)(j)
+            Next
+            Dim Node As New PLC_Condition_Node
+            Mod_PLCReadWrite.RestoreNode(Node, i, PLC_Logic_Data)
+            Mod_PLCReadWrite.StoreNode(Node, i, PLC_Logic_Data)
+            For j As Integer = 0 To 15
+                Assert.Equal(Rows(i)(j), PLC_Logic_Data(i, j))
+            Next
+        Next
+
+        Dim Edited As New PLC_Condition_Node
+        Mod_PLCReadWrite.RestoreNode(Edited, 0, PLC_Logic_Data)
+        Assert.Equal(5000, Edited.Operator_Value1)
+        Using f As New Frm_PLC_Condition With {.EditNode = Edited}
+            f.Show()
+            Assert.Equal(50D, f.Nud_Value1.Value)
+            f.Nud_Value1.Value = 45D
+            f.Btn_OK.PerformClick()
+        End Using
+        Mod_PLCReadWrite.StoreNode(Edited, 0, PLC_Logic_Data)
+        Assert.Equal(New Byte() {1, 2, 3, 4, 3, 6, 0, 1, &H94, &H11, 0, 0, &HEC, &H13, 0, 0},
+                     Enumerable.Range(0, 16).Select(Function(j) PLC_Logic_Data(0, j)).ToArray())
+    End Sub
+
+    ''' <summary>The event log page's Read button has the cycle (step 8) read the controller's log into the page.</summary>
+    <Fact>
+    Public Sub EventLogPageReadsTheLogThroughTheCycle()
+        Line.UseStandIn()
+        Define.COM = NorleNix.Common.COM
+        Using f = NewMain()
+            f.HGM9210MenuItem.PerformClick()
+            f.中文ToolStripMenuItem.PerformClick()
+            Define.ModAddr = 1
+            ' One record: a shutdown alarm (type 1, code 0) on 2024-12-14 at 16:30:05, a byte each.
+            For Each Reg In {({10000, 1}), ({10002, &H100}), ({10003, &H180C}), ({10004, &HE10}), ({10005, &H1E05})}
+                Assert.True(HGM9X00.Common.ReadWriteData(1, 6, Reg(0), Reg(1)))
+            Next
+            f.TreeView1.SelectedNode = f.TreeView1.Nodes(1).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "历史记录及模块信息")
+            Dim Page = Assert.IsType(Of Frm_Event)(Define.fr)
+            ' What the page's Read button asks (PerformClick needs the window shown).
+            Define.ComCmd.ReadEventLog = True
+            Define.ComCmd.ReadUcode = False
+            Define.WorkNum = 7
+            Dim Shown = Line.Closing(Sub() WorkMain.HGM7200_Main())
+            Assert.Equal({HGM9X00.Common.Info(ParaSet.info_Text.读历史记录成功)}, Shown)
+            Assert.False(Define.ComCmd.ReadEventLog)
+            Assert.Equal(1, Page.DataGridView1.Rows.Count)
+            Assert.Equal(HGM9X00.Common.Info(ParaSet.info_Text.停机报警事件), Page.DataGridView1.Rows(0).Cells(0).Value)
+            Assert.Equal("2024-12-14", Page.DataGridView1.Rows(0).Cells(2).Value)
+            Assert.Equal("16:30:05", Page.DataGridView1.Rows(0).Cells(3).Value)
+            Define.fr.Close()
+        End Using
+    End Sub
+End Class
