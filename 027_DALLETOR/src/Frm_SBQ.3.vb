@@ -101,6 +101,25 @@ Partial Public Class Frm_SBQ
         Label_QA.Text = DataList(Monitor.q轴电流)
         Label_JDTemp.Text = DataList(Monitor.电机温度数值)
         Label_QDQTemp.Text = DataList(Monitor.驱动器温度数值)
+        AxTChart1.Invalidate()
+    End Sub
+
+    ''' <summary>Plots curve 1 and each ticked curve (曲线2-8), its last points four pixels apart, scaled to their range.</summary>
+    Private Sub AxTChart1_Paint(ByVal sender As Object, ByVal e As PaintEventArgs) Handles AxTChart1.Paint
+        If Cures Is Nothing Then Exit Sub
+        Dim ticks() As CheckBox = {Nothing, CheckBox1, CheckBox2, CheckBox3, CheckBox4, CheckBox5, CheckBox6, CheckBox7}
+        Dim pens() As Color = {Color.Red, Color.Lime, Color.Yellow, Color.Cyan, Color.Magenta, Color.Orange, Color.White, Color.DeepSkyBlue}
+        Dim w As Integer = Math.Max(AxTChart1.Width, 2), h As Integer = AxTChart1.Height - 1
+        Dim shown = Enumerable.Range(0, Cures.Length).Where(Function(i) (ticks(i) Is Nothing OrElse ticks(i).Checked) AndAlso Cures(i).Data.Count > 1).ToList()
+        If shown.Count = 0 Then Exit Sub
+        Dim pts = shown.Select(Function(i) Cures(i).Data.Skip(Math.Max(0, Cures(i).Data.Count - w \ 4)).ToList()).ToList()
+        Dim lo As Double = pts.Min(Function(l) l.Min()), hi As Double = pts.Max(Function(l) l.Max())
+        If hi = lo Then hi = lo + 1
+        For k As Integer = 0 To shown.Count - 1
+            Using pen As New Pen(pens(shown(k)))
+                e.Graphics.DrawLines(pen, pts(k).Select(Function(v, x) New PointF(4 * x, CSng(h - (v - lo) * h / (hi - lo)))).ToArray())
+            End Using
+        Next
     End Sub
 
     ''' <summary>Block 1200 was read again: each settings group shows its loop's P, I, MAX and the live value.</summary>

@@ -80,7 +80,7 @@ Public Class Part_007_Tests
         Dim contr = NewController()
         Poke(Addr_Config_Sync + 52, 750)
         Poke(Addr_Config_Sync + 67, 1)
-        ' A negative active target (-300) lies below the slider's range and shows as its magnitude.
+        ' In Mains mode the active target may be negative (-300).
         Poke(Addr_Config_Sync + 68, &HFED4US)
         Poke(Addr_Config_Sync + 165, 505)
         WithPage(contr, Sub()
@@ -89,7 +89,7 @@ Public Class Part_007_Tests
                             Assert.False(Common.ComCmd.RConfig)
                             Assert.Equal(750, Find(Of TrackBar)("TrackBar1").Value)
                             Assert.Equal("Mains", Find(Of ComboBox)("ComboBox1").Text)
-                            Assert.Equal(300, Find(Of TrackBar)("TrackBar2").Value)
+                            Assert.Equal(-300, Find(Of TrackBar)("TrackBar2").Value)
                             Assert.Equal(505L, Find(Of UserControl.EditConfig_)("EditConfig_1").CValue)
                         End Sub)
     End Sub
@@ -118,6 +118,25 @@ Public Class Part_007_Tests
                             Assert.Equal({"Write data failed!"}, Line.Closing(Sub() contr.Main_Cycle()))
                             Common.CancelFlag = False
                             Assert.Equal(600US, Peek(Addr_Config_Sync + 52))
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub StepButtonMovesTheTargetAndTheWriteSendsIt()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        Poke(Addr_Config_Sync + 67, 1)
+        Poke(Addr_Config_Sync + 68, &HFED4US)
+        Poke(Addr_Config_Sync + 75, 500)
+        WithPage(contr, Sub()
+                            Common.ComCmd.RConfig = True
+                            Line.Closing(Sub() contr.Main_Cycle())
+                            Find(Of Button)("Button8").PerformClick()
+                            Assert.Equal(-301, Find(Of TrackBar)("TrackBar2").Value)
+                            Assert.Equal("-30.1%(-150.5kW)", Find(Of Label)("Label24").Text)
+                            Common.ComCmd.WConfig = True
+                            Assert.Equal({"Write configuration completed!"}, Line.Closing(Sub() contr.Main_Cycle()))
+                            Assert.Equal(&HFED3US, Peek(Addr_Config_Sync + 68))
                         End Sub)
     End Sub
 

@@ -127,4 +127,67 @@ Public Class Part_027_Tests
         Common.ComCmd.SQBJZData = False
         NotifyStart = False
     End Sub
+
+    <Fact>
+    Public Sub TreeIsTheSameInEachLanguage()
+        Dim contr = NewController()
+        Dim texts As New List(Of String)
+        For Each lang In {Common._Language.简体中文, Common._Language.繁体中文}
+            Common.Language = lang
+            Dim tv As New TreeView
+            contr.LoadTree(tv)
+            Assert.Equal({"Timer", "Engine", "Motor", "Module", "Sensor", "Input", "Output"}, tv.Nodes("Config").Nodes.Cast(Of TreeNode).Select(Function(n) n.Name))
+            texts.Add(tv.Nodes("Monitor").Nodes("SBQ").Text & tv.Nodes("Config").Nodes("Engine").Text)
+        Next
+        Assert.Equal({"示波器发动机设置", "示波器發動機設置"}, texts)
+    End Sub
+
+    <Fact>
+    Public Sub ReadingTheConfigurationThroughTheCycleFillsTheOpenScreen()
+        Dim contr = NewController()
+        If Not Common._CAN_StartStatus Then Assert.True(CAN_BOOT.OpenClose_CAN(False))
+        Common.ModAddr = 1
+        Assert.True(CAN_BOOT.CAN_Write1Reg(1, 1101, 1234))
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        Using mdi As New Form With {.IsMdiContainer = True}
+            Common.Frm_MDI = mdi
+            mdi.Show()
+            contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes("Config").Nodes("Engine")))
+            contr.Main_Cycle()
+            Common.ComCmd.RConfig = True
+            Dim shown = Line.Closing(Sub()
+                                         For i As Integer = 1 To 20
+                                             If Not Common.ComCmd.RConfig Then Exit For
+                                             contr.Main_Cycle()
+                                         Next
+                                     End Sub)
+            Assert.Equal({Common_1548.Info(ParaSet_1548.info_Text.读取配置完成)}, shown)
+            Assert.Equal(1234US, Common.fr.Controls.OfType(Of DataGridView)().Single()(1, 1).Value)
+            Common.fr.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OscilloscopePlotsCurveOneAndTheTickedCurves()
+        NewController()
+        Array.Clear(CheckCurve, 0, CheckCurve.Length)
+        Using screen As New Frm_SBQ
+            screen.Show()
+            screen.DoStartCmd(True)
+            For Each v In {100US, 300US, 200US}
+                Dim words As New List(Of UShort)(New UShort(79) {})
+                words(Monitor.转速) = v
+                screen.DoDataNewList(words)
+            Next
+            Using bmp As New Bitmap(screen.AxTChart1.Width, screen.AxTChart1.Height)
+                screen.AxTChart1.DrawToBitmap(bmp, New Rectangle(Point.Empty, bmp.Size))
+                ' Curve 1 (speed, red) runs from the bottom (100) to the top (300).
+                Assert.Equal(Color.Red.ToArgb(), bmp.GetPixel(0, bmp.Height - 1).ToArgb())
+                Assert.Equal(Color.Red.ToArgb(), bmp.GetPixel(4, 0).ToArgb())
+            End Using
+            screen.Close()
+        End Using
+        NotifyStart = False
+    End Sub
 End Class
