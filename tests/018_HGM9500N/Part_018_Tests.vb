@@ -187,4 +187,35 @@ Public Class Part_018_Tests
         Assert.False(contr.LoadFile(file))
         IO.File.Delete(file)
     End Sub
+
+    <Fact>
+    Public Sub GenStatusShowsTheLiveEngineSpeedAndFollowsIt()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        Try
+            Poke(Addr_Monitor + 169, 15)
+            Using mdi As New Form With {.IsMdiContainer = True}
+                Common.Frm_MDI = mdi
+                mdi.Show()
+                contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes.Find("GenStatus", True)(0)))
+                Dim screen = Assert.IsType(Of Frm_GenStatus)(Common.fr)
+                For Each speed As UShort In {1500US, 1800US}
+                    Poke(212, speed)
+                    Cycle(contr, Function() RealTimeData(92) = speed)
+                    Dim until = Now.AddSeconds(3)
+                    Do Until screen.Label9.Text = speed & "r/min" OrElse Now > until
+                        Application.DoEvents()
+                    Loop
+                    Assert.Equal(speed & "r/min", screen.Label9.Text)
+                Next
+                screen.Close()
+            End Using
+        Finally
+            Poke(212, 0)
+            Poke(Addr_Monitor + 169, 0)
+            RealTimeData(169) = 0
+        End Try
+    End Sub
 End Class
