@@ -76,6 +76,21 @@ Public Class Part_020_Tests
     End Sub
 
     <Fact>
+    Public Sub TreeInBothChinesesHasTheEnglishKeysWithTheirOwnTexts()
+        Dim contr = NewController()
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        Dim keys = AllNodes(tv.Nodes).Select(Function(n) n.Name).ToList()
+        For Each lang In {Common._Language.简体中文, Common._Language.繁体中文}
+            Common.Language = lang
+            contr.LoadTree(tv)
+            Assert.Equal(keys, AllNodes(tv.Nodes).Select(Function(n) n.Name))
+            Assert.Equal(If(lang = Common._Language.简体中文, "模块配置", "模塊配置"), tv.Nodes(0).Text)
+        Next
+        Common.Language = Common._Language.英文
+    End Sub
+
+    <Fact>
     Public Sub ReadConfigFillsTheBlocksAndWriteAsksThePasswordFirst()
         Line.UseStandIn()
         Dim contr = NewController()
