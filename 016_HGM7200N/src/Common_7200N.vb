@@ -98,7 +98,14 @@ Module Common_7200N
         Dim SndByte() As Byte = {Addr, FunNum, CByte(StartAddr >> 8), CByte(StartAddr And &HFF), CByte(Count >> 8), CByte(Count And &HFF), 0, 0}
         AddCrc(SndByte)
         Dim RevBuff(ByteNum - 1) As Byte
-        If ComStyle = _ComType.COM Then
+        If USB_Com Then
+            ' USB HID: the address byte carries the rolling code the reply comes back with.
+            If YzCode = 255 Then YzCode = 0
+            YzCode += 1
+            SndByte(0) = YzCode
+            AddCrc(SndByte)
+            If Not HidDevice.WriteReport(SndByte) OrElse Not HidDevice.ReadReply(RevBuff, YzCode) Then Return Nothing
+        ElseIf ComStyle = _ComType.COM Then
             If COM Is Nothing OrElse Not COM.IsOpen Then Return Nothing
             COM.DiscardInBuffer()
             COM.Write(SndByte, 0, 8)
@@ -127,8 +134,6 @@ Module Common_7200N
             If Not Cloud_RetrunData.ReadData_SuccessFlag OrElse Cloud_RetrunData.ReadDataBuf.Length < ByteNum Then Return Nothing
             Array.Copy(Cloud_RetrunData.ReadDataBuf, RevBuff, ByteNum)
         Else
-            ' USB: the HID device is reached through the Windows HID API, which this build does
-            ' not have, so nothing is sent, as with the cable unplugged.
             Return Nothing
         End If
         If Not CrcOk(RevBuff, ByteNum) Or RevBuff(1) <> FunNum Then Return Nothing
@@ -166,13 +171,13 @@ Module Common_7200N
     ''' DataLeng (0 and 1 prepare the area at StartAddr, 2 ends a write); FunNum 10 writes ByteNum,
     ''' hex text of DataLeng characters (two a byte), from StartAddr on in pieces of 160 bytes;
     ''' FunNum 11 reads DataLeng / 2 bytes into readzkList. The bar moves from startProgressBar to
-    ''' endProgressBar when they are given. The frames go over the serial line only: over USB (no
-    ''' HID in this build) and other links nothing is sent and the result is False.
+    ''' endProgressBar when they are given. The frames go over the serial line or USB: over other
+    ''' links nothing is sent and the result is False.
     ''' </summary>
     Public Function ReadWriteZiKu(ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As ULong, ByVal DataLeng As Integer, Optional ByVal ByteNum As String = "0",
                                   Optional ByVal startProgressBar As Integer = -1, Optional ByVal endProgressBar As Integer = -1) As Boolean
         Const PieceBytes As Integer = 160
-        If ComStyle <> _ComType.COM OrElse COM Is Nothing OrElse Not COM.IsOpen OrElse Com_Err Then Return False
+        If Com_Err OrElse Not USB_Com AndAlso (ComStyle <> _ComType.COM OrElse COM Is Nothing OrElse Not COM.IsOpen) Then Return False
         Com_Hold = True
         Try
             If FunNum = 9 Then
@@ -229,6 +234,15 @@ Module Common_7200N
     Private Function ZiKuFrame(ByVal Frame() As Byte, ByVal FunNum As Byte, ByVal ReplyLength As Integer) As Byte()
         AddCrc(Frame)
         For Retry As Integer = 1 To 3
+            If USB_Com Then
+                If YzCode = 255 Then YzCode = 0
+                YzCode += 1
+                Frame(0) = YzCode
+                AddCrc(Frame)
+                Dim R() As Byte = If(HidDevice.WriteReport(Frame), HidDevice.ReadReport(1000), Nothing)
+                If R IsNot Nothing AndAlso R.Length >= If(ReplyLength > 0, ReplyLength, 8) AndAlso R(0) = YzCode AndAlso R(1) = FunNum AndAlso CrcOk(R, R.Length) Then Return R
+                Continue For
+            End If
             Dim Watch As Stopwatch = Stopwatch.StartNew()
             COM.DiscardInBuffer()
             COM.Write(Frame, 0, Frame.Length)

@@ -207,6 +207,25 @@ Public Class Part_016_Tests
         Common.Com_Err = False
     End Sub
     <Fact>
+    Public Sub UsbLinkCarriesTheRegistersAndTheFlash()
+        NewController()
+        ' As FrmMain's port box sets the USB item.
+        Common.ComStyle = Common._ComType.USB
+        Common.USB_Com = True
+        Try
+            Assert.True(ReadWriteData(1, 6, 1606, 9))
+            Assert.True(ReadWriteData(1, 3, 1606, 1))
+            Assert.Equal(9US, InData(0))
+            Assert.True(ReadWriteZiKu(1, 10, Mod_Enum_7200N.mainotherString_Addr, 6, "FA0042"))
+            Assert.True(ReadWriteZiKu(1, 11, Mod_Enum_7200N.mainotherString_Addr, 6))
+            Assert.Equal(New Byte() {&HFA, 0, &H42}, readzkList.ToArray())
+        Finally
+            Common.USB_Com = False
+            Common.ComStyle = Common._ComType.COM
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub LanguagePackBecomesMenuCodesAndNewGlyphs()
         NewController()
         RealTimeData(171) = 44
