@@ -386,7 +386,12 @@ Module StandIn
             Thread.Sleep(2)
             Dim frame() As Byte = Nothing
             SyncLock pending
-                If pending.Count > 0 AndAlso Environment.TickCount - lastRx >= GapMs Then
+                Dim n As Integer = FrameLength(pending)
+                If n > 0 AndAlso n <= pending.Count AndAlso CrcEnds(pending.ToArray(), n) Then
+                    ' A whole frame is answered at once, and one sent right after it stays apart.
+                    frame = pending.GetRange(0, n).ToArray()
+                    pending.RemoveRange(0, n)
+                ElseIf pending.Count > 0 AndAlso Environment.TickCount - lastRx >= GapMs Then
                     frame = pending.ToArray()
                     pending.Clear()
                 End If
@@ -400,6 +405,27 @@ Module StandIn
             End If
         Loop
     End Sub
+
+    ''' <summary>
+    ''' The length of the request frame that Frame starts with, by its function code: 0 when the
+    ''' code does not tell it or fewer than 8 bytes are there.
+    ''' </summary>
+    Function FrameLength(ByVal Frame As IList(Of Byte)) As Integer
+        If Frame.Count < 8 Then Return 0
+        Select Case Frame(1)
+            Case 1 To 6 : Return 8
+            Case 9 : Return 10
+            Case 11 : Return 9
+            Case 10, 15, 16 : Return 9 + Frame(6)
+        End Select
+        Return 0
+    End Function
+
+    ''' <summary>True when the first n bytes of Frame end in their CRC.</summary>
+    Function CrcEnds(ByVal Frame() As Byte, ByVal n As Integer) As Boolean
+        Dim crc As Integer = Crc16(Frame, n - 2)
+        Return Frame(n - 2) = (crc And &HFF) And Frame(n - 1) = (crc >> 8)
+    End Function
 
     Sub ServeTcp(ByVal listener As TcpListener, ByVal serve As Action(Of TcpClient))
         Do
@@ -452,19 +478,10 @@ Module StandIn
                     ' The frame's length follows from its function code; for other codes it is the
                     ' shortest start of the report that ends in its CRC (a shorter start may end in a
                     ' valid CRC too when the frame's CRC has a zero high byte).
-                    Dim known As Integer = 0
-                    If report.Length >= 8 Then
-                        Select Case report(1)
-                            Case 1 To 6 : known = 8
-                            Case 9 : known = 10
-                            Case 11 : known = 9
-                            Case 10, 15, 16 : known = 9 + report(6)
-                        End Select
-                    End If
+                    Dim known As Integer = FrameLength(report)
                     Dim reply() As Byte = Nothing
                     For n As Integer = If(known > 0 And known <= report.Length, known, 4) To report.Length
-                        Dim crc As Integer = Crc16(report, n - 2)
-                        If report(n - 2) = (crc And &HFF) And report(n - 1) = (crc >> 8) Then
+                        If CrcEnds(report, n) Then
                             ReDim Preserve report(n - 1)
                             reply = AnswerRtu(report)
                             Exit For
