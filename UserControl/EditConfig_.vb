@@ -277,6 +277,17 @@ Public Class EditConfig_
 
     Private Sub DoLayout()
         Dim h As Integer = Me.ClientSize.Height
+        ' A field sized narrower than the row is its caption and its number box, side by side.
+        Dim Narrow As Boolean = Me.ClientSize.Width < 320
+        For Each c As Control In {Track, LblUnit, LblRange}
+            c.Visible = Not Narrow
+        Next
+        If Narrow Then
+            Dim w As Integer = Math.Min(70, Me.ClientSize.Width \ 2)
+            LblName.SetBounds(0, 0, Me.ClientSize.Width - w, h)
+            Num.SetBounds(Me.ClientSize.Width - w, Math.Max(0, (h - Num.Height) \ 2), w, Num.Height)
+            Return
+        End If
         LblName.SetBounds(0, 0, 130, h)
         Track.SetBounds(130, Math.Max(0, (h - 24) \ 2), 180, 24)
         Num.SetBounds(320 + CInt(_numRightMove), Math.Max(0, (h - Num.Height) \ 2), 70, Num.Height)

@@ -80,4 +80,34 @@ Public Class Part_024_FamilyTests
             Define.fr.Close()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' The MIO14 sensor and speed screens, set on module 2 as FrmMain's tree sets them, show its block
+    ''' (217 words on) and store an edit back into it as FrmMain's write has them do.
+    ''' </summary>
+    <Fact>
+    Public Sub Mio14ScreensShowModuleTwosBlockAndStoreAnEdit()
+        Define.InitValue(0) = "HGM9310MPU(CAN)"
+        Define.InitValue(1) = "0"
+        Initial_Value.IndataConfig_Init()
+        Define.MIO14Module = 1
+        Define.FlexSensor8 = Define.FlexibleSensor_Num8.扩展AIN8模块可编程传感器2
+        Define.IndataConfig(3324 + 43 + 217) = 1 : Define.IndataConfig(3326 + 43 + 217) = 1 : Define.IndataConfig(3328 + 43 + 217) = 98
+        Define.IndataConfig(3511 + 217) = 118 : Define.IndataConfig(3528 + 217) = 1
+        Define.ReadWriteFlag = False
+        Using Sensor As New Frm_EXPSensorMIO14, Speed As New Frm_Speed_MIO14
+            Sensor.Show()
+            Assert.Equal(98L, Sensor.EditConfig_2.CValue)
+            Assert.Equal(1, Sensor.ComboBox3.SelectedIndex)
+            Sensor.ComboBox3.SelectedIndex = 2
+            Sensor.Enabled = False : Sensor.Enabled = True
+            Assert.Equal(2US, Define.IndataConfig(3326 + 43 + 217))
+            Speed.Show()
+            Assert.Equal(118L, Speed.EditConfig_13.CValue)
+            Speed.ComboBox0.SelectedIndex = 0
+            Speed.Enabled = False : Speed.Enabled = True
+            Assert.Equal(0US, Define.IndataConfig(3528 + 217))
+            Assert.Equal(118US, Define.IndataConfig(3511 + 217))
+        End Using
+    End Sub
 End Class
