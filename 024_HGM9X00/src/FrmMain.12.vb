@@ -250,6 +250,7 @@ Partial Public Class FrmMain
                 Me.TLSBtn_WriteConfig.Enabled = True
             End If
             Init_StrName()
+            ShowCanState()
         End Try
     End Sub
 

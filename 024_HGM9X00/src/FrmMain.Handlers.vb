@@ -321,6 +321,7 @@ Partial Public Class FrmMain
                 Me.TLSBtn_WriteConfig.Enabled = True
             End If
             Init_StrName()
+            ShowCanState()
         End Try
     End Sub
 #End Region
@@ -477,6 +478,11 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub ToolStripMenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem10.Click
         NorleNix.CAN_BOOT.OpenClose_CAN()
+        ShowCanState()
+    End Sub
+
+    ''' <summary>The CAN item offers to close the adapter while it is open, in the window's language.</summary>
+    Private Sub ShowCanState()
         If NorleNix.Common._CAN_StartStatus Then
             ToolStripMenuItem10.Text = IIf(InitValue(1) = 1, "Close CAN", IIf(InitValue(1) = 2, "關閉CAN", "关闭CAN"))
         Else
