@@ -15,8 +15,8 @@ Module Define_7200N
     End Structure
     Public ComCmd_Loc As Cmd_Loc
 
-    ''' <summary>Step of the communication cycle, see WorkMain_7200N.Main_BigCycle.</summary>
-    Public WorkNum As Byte = 1
+    ''' <summary>Step of the communication cycle, see WorkMain_7200N.Main_BigCycle; 0 starts it at the reset (case 1).</summary>
+    Public WorkNum As Byte = 0
     ''' <summary>0 makes the next remote command send 0 instead of &amp;HFF00.</summary>
     Public RemoteContorlFlag As Byte = 1
     ''' <summary>Status words 0 to 46 and the 307 monitor words from Addr_Monitor on.</summary>
