@@ -42,36 +42,11 @@ Public Class Frm_Config2070_6100N
     End Function
 End Class
 
-''' <summary>
-''' The live data (registers 0 to 114) as Main_BigCycle last read them, shown again every second.
-''' While it is open the cycle also refreshes the module's blocks 1000 and 2000
-''' (ComCmd.ReadMonitorData).
-''' </summary>
+''' <summary>The live data (registers 0 to 114) as Main_BigCycle last read them, in the shared live list.</summary>
 Public Class Frm_GenStatus_6100N
-    Inherits NorleNix.Frm_RegList
-    Private Shared ReadOnly Monitor As New BigConfig(RealTimeData, Addr_Monitor, RealTimeData.Length, "Monitor")
-    Private WithEvents Timer1 As New Timer With {.Interval = 1000, .Enabled = True}
+    Inherits NorleNix.Frm_LiveList
     Public Sub New()
-        MyBase.New(Monitor)
-        Grid.ReadOnly = True
-        ComCmd.ReadMonitorData = True
-        ShowLiveData()
-    End Sub
-    Protected Overrides Function ReadFlag() As Boolean
-        Return True
-    End Function
-    Public Sub ShowLiveData()
-        For i As Integer = 0 To Monitor.ConfigList.Count - 1
-            Monitor.ConfigList(i).IndataValue = RealTimeData(i)
-        Next
-        LoadValues()
-    End Sub
-    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
-        ShowLiveData()
-    End Sub
-    Private Sub Frm_GenStatus_6100N_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
-        Timer1.Enabled = False
-        ComCmd.ReadMonitorData = False
+        MyBase.New(Function() RealTimeData, Addr_Monitor)
     End Sub
 End Class
 

@@ -210,11 +210,11 @@ Public Class Part_014_Tests
             Dim Screen = Assert.IsType(Of Frm_GenStatus_6100N_4G)(Common.fr)
             Dim Grid = Screen.Controls.OfType(Of DataGridView).Single()
             Assert.Empty(Cycle(contr, Function() RealTimeData(3) = 2301))
-            Screen.ShowLiveData()
+            Screen.ShowValues()
             Assert.Equal(2301, CInt(Grid.Rows(3).Cells(1).Value))
             Poke(3, 2400)
             Cycle(contr, Function() RealTimeData(3) = 2400)
-            Screen.ShowLiveData()
+            Screen.ShowValues()
             Assert.Equal(2400, CInt(Grid.Rows(3).Cells(1).Value))
             Screen.Close()
         End Using
