@@ -124,60 +124,13 @@ Public Class Frm_Charger8600 : Inherits Frm_RegList_9500N
     End Sub
 End Class
 
-''' <summary>
-''' Live words of one monitor area, address and value, refreshed twice a second from the array the
-''' cycle fills while the screen is open.
-''' </summary>
+''' <summary>Live words of one monitor area in the shared live list, refreshed twice a second.</summary>
 Public Class Frm_WordList
-    Inherits Form
-    Protected Grid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .RowHeadersVisible = False}
-    Private WithEvents Tmr As New Timer With {.Interval = 500}
-    Private ReadOnly Words As Func(Of UShort())
-    Private ReadOnly Start As Integer
+    Inherits NorleNix.Frm_LiveList
 
     Public Sub New(ByVal Words As Func(Of UShort()), ByVal Start As Integer)
-        Me.Words = Words
-        Me.Start = Start
-        Grid.Columns.Add("Address", "Address")
-        Grid.Columns.Add("Value", "Value")
-        Controls.Add(Grid)
-    End Sub
-
-    Public Overrides Property AutoSize As Boolean
-        Get
-            Return False
-        End Get
-        Set(ByVal value As Boolean)
-        End Set
-    End Property
-
-    Private Sub Frm_WordList_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
-        ComCmd.ReadMonitorData = True
-        ShowWords()
-        Tmr.Enabled = True
-    End Sub
-
-    Private Sub Frm_WordList_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
-        Tmr.Enabled = False
-        ComCmd.ReadMonitorData = False
-    End Sub
-
-    Private Sub Tmr_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Tmr.Tick
-        ShowWords()
-    End Sub
-
-    Public Sub ShowWords()
-        Dim w() As UShort = Words()
-        If Grid.Rows.Count <> w.Length Then
-            Grid.Rows.Clear()
-            For i As Integer = 0 To w.Length - 1
-                Grid.Rows.Add(Start + i, w(i))
-            Next
-        Else
-            For i As Integer = 0 To w.Length - 1
-                Grid.Rows(i).Cells(1).Value = w(i)
-            Next
-        End If
+        MyBase.New(Words, Start)
+        Timer1.Interval = 500
     End Sub
 End Class
 

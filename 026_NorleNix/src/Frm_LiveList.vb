@@ -9,7 +9,7 @@ Public Class Frm_LiveList
     Private ReadOnly BaseAddr As Integer
     Private ReadOnly Request As Action(Of Boolean)
     Protected Grid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .RowHeadersVisible = False}
-    Private WithEvents Timer1 As New Timer With {.Interval = 1000}
+    Protected WithEvents Timer1 As New Timer With {.Interval = 1000}
 
     Public Sub New(ByVal Source As Func(Of UShort()), ByVal BaseAddr As Integer, Optional ByVal Request As Action(Of Boolean) = Nothing)
         Me.Source = Source
