@@ -99,12 +99,7 @@ Module Common_7200N
         AddCrc(SndByte)
         Dim RevBuff(ByteNum - 1) As Byte
         If USB_Com Then
-            ' USB HID: the address byte carries the rolling code the reply comes back with.
-            If YzCode = 255 Then YzCode = 0
-            YzCode += 1
-            SndByte(0) = YzCode
-            AddCrc(SndByte)
-            If Not HidDevice.WriteReport(SndByte) OrElse Not HidDevice.ReadReply(RevBuff, YzCode) Then Return Nothing
+            If Not UsbSend(SndByte) OrElse Not HidDevice.ReadReply(RevBuff, YzCode) Then Return Nothing
         ElseIf ComStyle = _ComType.COM Then
             If COM Is Nothing OrElse Not COM.IsOpen Then Return Nothing
             COM.DiscardInBuffer()
@@ -140,6 +135,18 @@ Module Common_7200N
         Dim Data(DataNum - 1) As Byte
         Array.Copy(RevBuff, If(FunNum = 3, 3, 4), Data, 0, DataNum)
         Return Data
+    End Function
+
+    ''' <summary>
+    ''' Sends Frame over USB HID: its address byte carries the next rolling code, which the reply
+    ''' comes back with, and its CRC is filled in.
+    ''' </summary>
+    Private Function UsbSend(ByVal Frame() As Byte) As Boolean
+        If YzCode = 255 Then YzCode = 0
+        YzCode += 1
+        Frame(0) = YzCode
+        AddCrc(Frame)
+        Return HidDevice.WriteReport(Frame)
     End Function
 
     ''' <summary>Puts the Modbus CRC of all bytes but the last two into the last two.</summary>
@@ -235,11 +242,7 @@ Module Common_7200N
         AddCrc(Frame)
         For Retry As Integer = 1 To 3
             If USB_Com Then
-                If YzCode = 255 Then YzCode = 0
-                YzCode += 1
-                Frame(0) = YzCode
-                AddCrc(Frame)
-                Dim R() As Byte = If(HidDevice.WriteReport(Frame), HidDevice.ReadReport(1000), Nothing)
+                Dim R() As Byte = If(UsbSend(Frame), HidDevice.ReadReport(1000), Nothing)
                 If R IsNot Nothing AndAlso R.Length >= If(ReplyLength > 0, ReplyLength, 8) AndAlso R(0) = YzCode AndAlso R(1) = FunNum AndAlso CrcOk(R, R.Length) Then Return R
                 Continue For
             End If
