@@ -8,6 +8,7 @@ Imports NorleNix.Common
 Partial Public Class Frm_Calibrate_VoltCurrent
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents Label2, Label3, Label5, Label11, Label33, Label35, Label39, Label41, Label43, Label50 As System.Windows.Forms.Label
+    Friend WithEvents Label1, Label4, Label6, Label12, Label32, Label34, Label36, Label40, Label42, Label44 As System.Windows.Forms.Label
     Friend WithEvents Button1, Button2, Button3, Button6, Button12, Button13, Button14, Button17, Button18, Button20 As System.Windows.Forms.Button
     Friend WithEvents Button25, Button27, Button28, Button33, Button50, Button51 As System.Windows.Forms.Button
     Friend WithEvents NumericUpDown1, NumericUpDown2, NumericUpDown3, NumericUpDown6, NumericUpDown16, NumericUpDown17, NumericUpDown18 As System.Windows.Forms.NumericUpDown
@@ -55,27 +56,31 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         GroupBox9 = Group(Panel1, 420, 400, 2)
         GroupBox1 = Group(Panel1, 420, 490, 2)
 
-        Row(GroupBox2, 0, Label62, Label2, NumericUpDown1, Button1)
-        Row(GroupBox2, 1, Label14, Label3, NumericUpDown2, Button2)
-        Row(GroupBox2, 2, Label16, Label5, NumericUpDown3, Button3)
-        Row(GroupBox2, 3, Label18, Label33, NumericUpDown16, Button17)
-        Row(GroupBox2, 4, Label10, Label35, NumericUpDown17, Button18)
-        Row(GroupBox2, 5, Label8, Label39, NumericUpDown18, Button25)
+        Row(GroupBox2, 0, Label1, Label2, NumericUpDown1, Button1)
+        Row(GroupBox2, 1, Label4, Label3, NumericUpDown2, Button2)
+        Row(GroupBox2, 2, Label6, Label5, NumericUpDown3, Button3)
+        Row(GroupBox2, 3, Label32, Label33, NumericUpDown16, Button17)
+        Row(GroupBox2, 4, Label34, Label35, NumericUpDown17, Button18)
+        Row(GroupBox2, 5, Label36, Label39, NumericUpDown18, Button25)
         Row(GroupBox2, 6, Nothing, Nothing, Button20, Button28)
 
-        Row(GroupBox3, 0, Nothing, Label11, NumericUpDown6, Button6)
-        Row(GroupBox3, 1, Nothing, Label9, NumericUpDown5, Button5)
-        Row(GroupBox3, 2, Nothing, Label7, NumericUpDown4, Button4)
-        Row(GroupBox3, 3, Nothing, Label41, NumericUpDown21, Button46)
-        Row(GroupBox3, 4, Nothing, Label43, NumericUpDown22, Button47)
-        Row(GroupBox3, 5, Nothing, Label50, NumericUpDown23, Button48)
+        Row(GroupBox3, 0, Label12, Label11, NumericUpDown6, Button6)
+        Row(GroupBox3, 1, Label10, Label9, NumericUpDown5, Button5)
+        Row(GroupBox3, 2, Label8, Label7, NumericUpDown4, Button4)
+        Row(GroupBox3, 3, Label40, Label41, NumericUpDown21, Button46)
+        Row(GroupBox3, 4, Label42, Label43, NumericUpDown22, Button47)
+        Row(GroupBox3, 5, Label44, Label50, NumericUpDown23, Button48)
         Row(GroupBox3, 6, Nothing, Nothing, Button21, Button29)
 
-        Row(GroupBox4, 0, Nothing, Label17, NumericUpDown9, Button9)
-        Row(GroupBox4, 1, Nothing, Label15, NumericUpDown8, Button8)
-        Row(GroupBox4, 2, Nothing, Label13, NumericUpDown7, Button7)
-        Row(GroupBox4, 3, Nothing, Label63, NumericUpDown12, Button43)
+        Row(GroupBox4, 0, Label18, Label17, NumericUpDown9, Button9)
+        Row(GroupBox4, 1, Label16, Label15, NumericUpDown8, Button8)
+        Row(GroupBox4, 2, Label14, Label13, NumericUpDown7, Button7)
+        Row(GroupBox4, 3, Label62, Label63, NumericUpDown12, Button43)
         Row(GroupBox4, 4, Nothing, Nothing, Button22, Button30)
+        ' The rows' captions, phase and line, the same in every language (017's copy of the screen).
+        Label1.Text = "U1" : Label4.Text = "U2" : Label6.Text = "U3" : Label32.Text = "U12" : Label34.Text = "U23" : Label36.Text = "U31"
+        Label12.Text = "U1" : Label10.Text = "U2" : Label8.Text = "U3" : Label40.Text = "U12" : Label42.Text = "U23" : Label44.Text = "U31"
+        Label18.Text = "I1" : Label16.Text = "I2" : Label14.Text = "I3" : Label62.Text = "In"
 
         Row(GroupBox7, 0, Label48, Label47, NumericUpDown20, Button26)
         Row(GroupBox7, 1, Label22, Label21, NumericUpDown11, Button11)

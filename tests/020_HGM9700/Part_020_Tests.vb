@@ -256,4 +256,21 @@ Public Class Part_020_Tests
         End Using
         Common.ComCmd.ReadJZData = False
     End Sub
+
+    <Fact>
+    Public Sub CalibrationRowsAreCaptionedInTheOrderTheValuesAreRead()
+        Dim contr = NewController()
+        Using mdi As New Form With {.IsMdiContainer = True}
+            Common.Frm_MDI = mdi
+            contr.TreeViewEvents(New TreeViewEventArgs(New TreeNode With {.Name = "DataAdjust"}))
+            Dim frm = CType(Common.fr, Frm_Calibrate_VoltCurrent)
+            ' The value labels of MainVolt(0..5), GenVolt(0..5), Current(0..3); each row's caption is left of its value.
+            Dim values = {frm.Label2, frm.Label3, frm.Label5, frm.Label33, frm.Label35, frm.Label39, frm.Label11, frm.Label9,
+                          frm.Label7, frm.Label41, frm.Label43, frm.Label50, frm.Label17, frm.Label15, frm.Label13, frm.Label63}
+            Assert.Equal({"U1", "U2", "U3", "U12", "U23", "U31", "U1", "U2", "U3", "U12", "U23", "U31", "I1", "I2", "I3", "In"},
+                         values.Select(Function(v) v.Parent.Controls.Cast(Of Control).Single(Function(c) c.Top = v.Top AndAlso c.Right <= v.Left).Text))
+            frm.Close()
+        End Using
+        Common.ComCmd.ReadJZData = False
+    End Sub
 End Class
