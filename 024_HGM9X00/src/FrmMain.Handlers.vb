@@ -22,17 +22,27 @@ Partial Public Class FrmMain
     End Function
 
     Private InTreeEvent As Boolean
+    Private ShownModel As String
 
     ''' <summary>
     ''' A selection cleared (no node) opens nothing, nor does one the tree makes while a selection
     ''' is being handled (when its handling rebuilds the nodes, the tree selects others meanwhile).
+    ''' As every other family's TreeViewEvents does, the screen left is closed once another opens:
+    ''' its FormClosed stores its values, and the next time it opens it loads them anew. A screen
+    ''' of the model before (a read or a file switched the model) is put away without storing, as
+    ''' its values belong to that model.
     ''' </summary>
     Private Sub TreeView1_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
         If e.Node Is Nothing Or InTreeEvent Then Return
         InTreeEvent = True
         Try
             If HGM9000Family() Then
+                Dim Shown As Form = Define.fr, ShownFor As String = ShownModel
                 TreeViewEvents(e)
+                ShownModel = InitValue(0)
+                If Shown IsNot Define.fr Then
+                    If ShownFor = ShownModel Then Shown.Close() Else Shown.Dispose()
+                End If
             Else
                 CurrentContr.TreeViewEvents(e)
             End If
@@ -41,22 +51,47 @@ Partial Public Class FrmMain
         End Try
     End Sub
 
+    Private Shared ReadOnly EnabledChangedKey As Object = GetType(Control).GetField("EnabledChangedEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)?.GetValue(Nothing)
+    Private Shared ReadOnly EventsOf As Reflection.PropertyInfo = GetType(System.ComponentModel.Component).GetProperty("Events", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
     ''' <summary>
-    ''' The screens set AutoSize before they are shown maximised in this window; under Mono such a
-    ''' child re-lays itself out without end and DoEvents, which every reply wait calls, never returns.
+    ''' The screens join this window through its MdiClient.
+    ''' They set AutoSize (and AutoScroll, as the system tools screen does) each time they are
+    ''' shown maximised here. Under Mono such a child re-lays itself out without end and DoEvents,
+    ''' which every reply wait calls, never returns; it lays itself out off its own area or fails
+    ''' to show; and a screen shown again keeps its AutoSize size instead of filling the window.
+    ''' AutoSize is turned off as a screen joins and whenever it is set again.
+    ''' Under Mono a modal box (MsgBox, ShowDialog) also sets Enabled False on every open form as
+    ''' it opens and True again as it closes; Windows leaves their Enabled as it is. The screens
+    ''' take an Enabled toggle as the cycle's word to reload or store their values, so the box's
+    ''' toggles are kept from their EnabledChanged handlers; the program's own toggles reach them.
     ''' </summary>
-    Private Sub FrmMain_MdiChildActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MdiChildActivate
-        If Me.ActiveMdiChild IsNot Nothing Then Me.ActiveMdiChild.AutoSize = False
+    Protected Overrides Sub OnControlAdded(ByVal e As System.Windows.Forms.ControlEventArgs)
+        MyBase.OnControlAdded(e)
+        If TypeOf e.Control Is MdiClient Then AddHandler e.Control.ControlAdded, AddressOf JoinScreen
+    End Sub
+
+    Private Sub JoinScreen(ByVal sender As Object, ByVal e As System.Windows.Forms.ControlEventArgs)
+        Dim Screen As Control = e.Control
+        Screen.AutoSize = False
+        AddHandler Screen.AutoSizeChanged, Sub() Screen.AutoSize = False
+        If EnabledChangedKey Is Nothing Then Return
+        Dim Handlers = CType(EventsOf.GetValue(Screen), System.ComponentModel.EventHandlerList)
+        Dim Held = CType(Handlers(EnabledChangedKey), EventHandler)
+        If Held IsNot Nothing Then Handlers(EnabledChangedKey) = New EventHandler(Sub(s, a) If Not SetByModalBox() Then Held(s, a))
     End Sub
 
     ''' <summary>
-    ''' A screen that sets AutoSize (and AutoScroll, as the system tools screen does) before it joins
-    ''' this window has it turned off as it joins: shown so under Mono, it lays itself out off
-    ''' its own area or fails to show.
+    ''' True when the Enabled change being handled was set by Mono's Form itself: the box's
+    ''' ShowDialog as it opens, or its OnFormClosed.
     ''' </summary>
-    Private Sub FrmMain_JoinChildren(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        AddHandler Controls.OfType(Of MdiClient)().First().ControlAdded, Sub(o, ce) ce.Control.AutoSize = False
-    End Sub
+    Private Shared Function SetByModalBox() As Boolean
+        Dim Frames() As StackFrame = New StackTrace().GetFrames()
+        For i As Integer = 0 To Frames.Length - 2
+            If Frames(i).GetMethod()?.Name = "set_Enabled" Then Return Frames(i + 1).GetMethod()?.DeclaringType Is GetType(Form)
+        Next
+        Return False
+    End Function
 
     ''' <summary>
     ''' One step of the communication cycle per tick. A step waits for replies with DoEvents, so the

@@ -7,11 +7,21 @@ Public Class Part_024_Tests
     Private Shared Function NewMain() As FrmMain
         Define.InitValue(1) = "0"
         Define.InitValue(2) = "USB"
+        If Define.RealTimeData Is Nothing Then ReDim Define.RealTimeData(265)
         Dim f As New FrmMain
         NorleNix.Common.Frm_MDI = f
         NorleNix.Common.TopLable = f.Label1
         Return f
     End Function
+
+    ''' <summary>
+    ''' Shows the window as the program does, so that its screens load and show; its Load takes
+    ''' the test runner's arguments for the cloud's, and finds no font table: both are set aside.
+    ''' </summary>
+    Private Shared Sub Shown(ByVal f As FrmMain)
+        Line.Closing(Sub() f.Show())
+        NorleNix.Mod_HTTP.Cloud_Flag = False
+    End Sub
 
     <Fact>
     Public Sub ModelItemsPickTheControllerTheTreeAndANodeItsScreen()
@@ -185,5 +195,55 @@ Public Class Part_024_Tests
         Assert.Equal(3, CInt(InPW.Power("33")))
         Assert.Equal(0, CInt(InPW.Power("")))
         Assert.Equal(0, CInt(InPW.Power("44")))
+    End Sub
+
+    ''' <summary>
+    ''' A modal box leaves the open screen's edit alone (under Mono it toggles every form's
+    ''' Enabled, which the screens take as the cycle's word to reload); the cycle's own toggle
+    ''' still stores the edit.
+    ''' </summary>
+    <Fact>
+    Public Sub ABoxLeavesTheScreensEditAndTheCyclesToggleStoresIt()
+        Using f = NewMain()
+            Shown(f)
+            f.HGM9220MenuItem.PerformClick()
+            Initial_Value.IndataConfig_Init()
+            Define.IndataConfig(142) = 25
+            f.TreeView1.SelectedNode = f.TreeView1.Nodes(0).Nodes("Switch")
+            Dim Ats = CType(Define.fr, Frm_ATS1)
+            Ats.TrackBar1.Value = 32
+            Define.ReadWriteFlag = True
+            Line.Closing(Sub() MsgBox("?", MsgBoxStyle.OkCancel))
+            Assert.Equal(32, Ats.TrackBar1.Value)
+            Define.ReadWriteFlag = False
+            Define.fr.Enabled = False
+            Define.fr.Enabled = True
+            Assert.Equal(32US, Define.IndataConfig(142))
+            Define.fr.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The screen left is closed as another opens, storing its values; a screen shown again for
+    ''' another node fills the window.
+    ''' </summary>
+    <Fact>
+    Public Sub AScreenLeftStoresItsValuesAndOneShownAgainFillsTheWindow()
+        Using f = NewMain()
+            Shown(f)
+            f.HGM9220MenuItem.PerformClick()
+            Initial_Value.IndataConfig_Init()
+            f.TreeView1.SelectedNode = f.TreeView1.Nodes(0).Nodes("Switch")
+            Dim Ats = CType(Define.fr, Frm_ATS1)
+            Ats.TrackBar1.Value = 33
+            f.TreeView1.SelectedNode = f.TreeView1.Nodes(0).Nodes("Mains")
+            Assert.True(Ats.IsDisposed)
+            Assert.Equal(33US, Define.IndataConfig(142))
+            Dim Mains = Define.fr
+            f.TreeView1.SelectedNode = f.TreeView1.Nodes(0).Nodes("Mains").Nodes(1)
+            Assert.Same(Mains, Define.fr)
+            Assert.True(Mains.Width >= f.Controls.OfType(Of MdiClient)().First().ClientSize.Width)
+            Define.fr.Close()
+        End Using
     End Sub
 End Class

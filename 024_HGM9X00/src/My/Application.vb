@@ -29,9 +29,11 @@ Namespace My
 
         ''' <summary>
         ''' Under Mono the window system can still send mouse messages to a screen just closed; the
-        ''' ObjectDisposedException that follows must not end the program.
+        ''' ObjectDisposedException that follows must not end the program. Every exception that
+        ''' reaches here is written to standard error, so that its cause can be found.
         ''' </summary>
         Private Sub MyApplication_UnhandledException(ByVal sender As Object, ByVal e As Global.Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
+            Console.Error.WriteLine(e.Exception.ToString())
             e.ExitApplication = Not TypeOf e.Exception Is Global.System.ObjectDisposedException
         End Sub
     End Class
