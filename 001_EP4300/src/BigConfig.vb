@@ -46,12 +46,13 @@ Public Class BigConfig
 
     ''' <summary>
     ''' Writes each entry whose IndataValue differs from ModValue with function 6, moving the
-    ''' progress bar from BarValue over AvgBar. Cancel stops it.
+    ''' progress bar from BarValue over AvgBar. Cancel stops it. Entry 73 of block 1000 (the module
+    ''' password) is written only when IFWriteContrPassword is set.
     ''' </summary>
     Public Function WriteConfig(ByVal BarValue As Byte, ByVal AvgBar As Byte) As Boolean
         Dim tempInt As Double = AvgBar / ConfigList.Count
         For i As Integer = 0 To ConfigList.Count - 1
-            If ConfigList(i).IndataValue <> ConfigList(i).ModValue Then
+            If ConfigList(i).IndataValue <> ConfigList(i).ModValue AndAlso Not (Me Is BigConfig_1000 And i = 73 And Not IFWriteContrPassword) Then
                 If NorleNix.Common.CancelFlag Then
                     Return False
                 End If
