@@ -200,4 +200,32 @@ Public Class Part_001_Tests
         Assert.Equal(150US, BigConfig_1000.ConfigList(20).IndataValue)
         Assert.Equal(7US, BigConfig_1106.ConfigList(0).IndataValue)
     End Sub
+
+    ''' <summary>Runs the cycle as FrmMain's timer does until Done holds, closing the message boxes it shows.</summary>
+    Private Shared Function Cycle(ByVal contr As Common, ByVal Done As Func(Of Boolean)) As List(Of String)
+        Return Line.Closing(Sub()
+                                WorkNum = 1
+                                For i As Integer = 1 To 30
+                                    contr.Main_Cycle()
+                                    If Done() Then Exit For
+                                Next
+                            End Sub)
+    End Function
+
+    <Fact>
+    Public Sub WriteAfterReadSendsTheEditButLeavesTheControllersPassword()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        Poke(Addr_Config_1000 + 73, 1234)
+        ContrPassword = 1234
+        Common.ComCmd.ReadMonitorData = False
+        Common.ComCmd.RConfig = True
+        Assert.Equal({Info(info_Text.读取配置完成)}, Cycle(contr, Function() Not Common.ComCmd.RConfig))
+        BigConfig_1000.ConfigList(1).IndataValue = 333
+        Common.ComCmd.WConfig = True
+        Assert.Equal({Info(info_Text.模块配置写入完成)}, Cycle(contr, Function() Not Common.ComCmd.WConfig))
+        Assert.True(Common_EP4300.ReadWriteData(1, 3, Addr_Config_1000, 74))
+        Assert.Equal(333US, InData(1))
+        Assert.Equal(1234US, InData(73))
+    End Sub
 End Class
