@@ -499,7 +499,7 @@ Partial Public Class Frm_GenStatus
         Me.Label136.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Label136.Location = New System.Drawing.Point(116, 49)
         Me.Label136.Name = "Label136"
-        Me.Label136.Size = New System.Drawing.Size(183, 19)
+        Me.Label136.Size = New System.Drawing.Size(183, 21)
         Me.Label136.TabIndex = 15
         Me.Label136.Text = "- - -"
         Me.Label136.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -560,7 +560,7 @@ Partial Public Class Frm_GenStatus
         Me.Label132.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Label132.Location = New System.Drawing.Point(116, 23)
         Me.Label132.Name = "Label132"
-        Me.Label132.Size = New System.Drawing.Size(183, 19)
+        Me.Label132.Size = New System.Drawing.Size(183, 21)
         Me.Label132.TabIndex = 1
         Me.Label132.Text = "- - -"
         Me.Label132.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -572,7 +572,7 @@ Partial Public Class Frm_GenStatus
         Me.Label134.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Label134.Location = New System.Drawing.Point(116, 75)
         Me.Label134.Name = "Label134"
-        Me.Label134.Size = New System.Drawing.Size(183, 19)
+        Me.Label134.Size = New System.Drawing.Size(183, 21)
         Me.Label134.TabIndex = 1
         Me.Label134.Text = "- - -"
         Me.Label134.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

@@ -512,7 +512,7 @@ Partial Class Frm_GenStatus
         Me.Label121.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Label121.Location = New System.Drawing.Point(8, 167)
         Me.Label121.Name = "Label121"
-        Me.Label121.Size = New System.Drawing.Size(111, 17)
+        Me.Label121.Size = New System.Drawing.Size(111, 19)
         Me.Label121.TabIndex = 43
         Me.Label121.Text = "可编程传感器6"
         Me.Label121.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -524,7 +524,7 @@ Partial Class Frm_GenStatus
         Me.Label45.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Label45.Location = New System.Drawing.Point(8, 143)
         Me.Label45.Name = "Label45"
-        Me.Label45.Size = New System.Drawing.Size(111, 17)
+        Me.Label45.Size = New System.Drawing.Size(111, 19)
         Me.Label45.TabIndex = 43
         Me.Label45.Text = "可编程传感器5"
         Me.Label45.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -536,7 +536,7 @@ Partial Class Frm_GenStatus
         Me.Label47.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Label47.Location = New System.Drawing.Point(8, 119)
         Me.Label47.Name = "Label47"
-        Me.Label47.Size = New System.Drawing.Size(111, 17)
+        Me.Label47.Size = New System.Drawing.Size(111, 19)
         Me.Label47.TabIndex = 42
         Me.Label47.Text = "可编程传感器4"
         Me.Label47.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -574,7 +574,7 @@ Partial Class Frm_GenStatus
         Me.Label3.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Label3.Location = New System.Drawing.Point(8, 95)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(111, 17)
+        Me.Label3.Size = New System.Drawing.Size(111, 19)
         Me.Label3.TabIndex = 38
         Me.Label3.Text = "可编程传感器3"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -586,7 +586,7 @@ Partial Class Frm_GenStatus
         Me.Label4.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Label4.Location = New System.Drawing.Point(8, 71)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(111, 17)
+        Me.Label4.Size = New System.Drawing.Size(111, 19)
         Me.Label4.TabIndex = 39
         Me.Label4.Text = "可编程传感器2"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -611,7 +611,7 @@ Partial Class Frm_GenStatus
         Me.Label41.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Label41.Location = New System.Drawing.Point(8, 47)
         Me.Label41.Name = "Label41"
-        Me.Label41.Size = New System.Drawing.Size(111, 17)
+        Me.Label41.Size = New System.Drawing.Size(111, 19)
         Me.Label41.TabIndex = 36
         Me.Label41.Text = "可编程传感器1"
         Me.Label41.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -623,7 +623,7 @@ Partial Class Frm_GenStatus
         Me.Label31.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Label31.Location = New System.Drawing.Point(8, 191)
         Me.Label31.Name = "Label31"
-        Me.Label31.Size = New System.Drawing.Size(111, 17)
+        Me.Label31.Size = New System.Drawing.Size(111, 19)
         Me.Label31.TabIndex = 27
         Me.Label31.Text = "充电机电压"
         Me.Label31.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -674,7 +674,7 @@ Partial Class Frm_GenStatus
         Me.Label113.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Label113.Location = New System.Drawing.Point(8, 215)
         Me.Label113.Name = "Label113"
-        Me.Label113.Size = New System.Drawing.Size(111, 17)
+        Me.Label113.Size = New System.Drawing.Size(111, 19)
         Me.Label113.TabIndex = 24
         Me.Label113.Text = "电池电压"
         Me.Label113.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -686,7 +686,7 @@ Partial Class Frm_GenStatus
         Me.Label110.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Label110.Location = New System.Drawing.Point(8, 23)
         Me.Label110.Name = "Label110"
-        Me.Label110.Size = New System.Drawing.Size(111, 17)
+        Me.Label110.Size = New System.Drawing.Size(111, 19)
         Me.Label110.TabIndex = 23
         Me.Label110.Text = "发动机转速"
         Me.Label110.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -713,7 +713,7 @@ Partial Class Frm_GenStatus
         Me.Label94.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Label94.Location = New System.Drawing.Point(202, 25)
         Me.Label94.Name = "Label94"
-        Me.Label94.Size = New System.Drawing.Size(53, 18)
+        Me.Label94.Size = New System.Drawing.Size(53, 19)
         Me.Label94.TabIndex = 10
         Me.Label94.Text = "次数"
         Me.Label94.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -725,7 +725,7 @@ Partial Class Frm_GenStatus
         Me.Label93.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Label93.Location = New System.Drawing.Point(14, 24)
         Me.Label93.Name = "Label93"
-        Me.Label93.Size = New System.Drawing.Size(53, 18)
+        Me.Label93.Size = New System.Drawing.Size(53, 19)
         Me.Label93.TabIndex = 9
         Me.Label93.Text = "时间"
         Me.Label93.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
