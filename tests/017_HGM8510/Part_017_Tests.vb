@@ -39,6 +39,18 @@ Public Class Part_017_Tests
         Return nodes.Cast(Of TreeNode).SelectMany(Function(n) {n}.Concat(AllNodes(n.Nodes)))
     End Function
 
+    ''' <summary>Whether the control draws anything in the area (its whole face if none is given) other
+    ''' than the colour the area starts with: Mono draws no line of text that its box cannot hold whole.</summary>
+    Private Shared Function Inked(ByVal c As Control, Optional ByVal area As Rectangle = Nothing) As Boolean
+        If area.IsEmpty Then area = c.ClientRectangle
+        area.Inflate(-2, -2)
+        Using bmp As New Bitmap(c.Width, c.Height)
+            c.DrawToBitmap(bmp, New Rectangle(Point.Empty, bmp.Size))
+            Dim ground = bmp.GetPixel(area.Left, area.Top)
+            Return Enumerable.Range(area.Left, area.Width).Any(Function(x) Enumerable.Range(area.Top, area.Height).Any(Function(y) bmp.GetPixel(x, y) <> ground))
+        End Using
+    End Function
+
     <Fact>
     Public Sub EveryTreeNodeOpensItsScreen()
         Dim contr = NewController()
@@ -219,6 +231,81 @@ Public Class Part_017_Tests
         Assert.True(ClearEvent())
         Assert.True(ReadEventlog())
         Assert.Empty(EventRecord)
+    End Sub
+
+    <Fact>
+    Public Sub GenStatusShowsTheLiveReadingsAndFollowsThem()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        Common.Language = Common._Language.简体中文
+        ' Register 267 (load, RealTimeData(112)) and 295 (the generator's state, 9 normal running).
+        Assert.True(Common_8510.ReadWriteData(1, 6, 295, 9))
+        Try
+            Using mdi As New Form With {.IsMdiContainer = True}
+                Common.Frm_MDI = mdi
+                mdi.Show()
+                Dim tv As New TreeView
+                contr.LoadTree(tv)
+                contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes.Find("GenStatus", True)(0)))
+                Dim screen = Assert.IsType(Of Frm_GenStatus)(Common.fr)
+                For Each load As UShort In {55US, 66US}
+                    Assert.True(Common_8510.ReadWriteData(1, 6, 267, load))
+                    CycleUntil(contr, Function() RealTimeData(112) = load)
+                    Dim until = Now.AddSeconds(3)
+                    Do Until screen.Label26.Text = load & " %" OrElse Now > until
+                        Application.DoEvents()
+                    Loop
+                    Assert.Equal(load & " %", screen.Label26.Text)
+                Next
+                Assert.Equal("正常运行", screen.Label132.Text)
+                Assert.True(Inked(screen.Label132) AndAlso Inked(screen.Label110))
+                screen.Close()
+            End Using
+        Finally
+            Common.Language = Common._Language.英文
+            Common_8510.ReadWriteData(1, 6, 267, 0)
+            Common_8510.ReadWriteData(1, 6, 295, 0)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EventLogScreenListsEveryRecordInEachLanguage()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        ' Three records, newest last: a safety stop (class 7, item 1), a block (3, 2) and a trip (9, 3).
+        Dim regs() As Integer = {3, 0, &H701, &H1805, &H60A, &HB0C, 0, 0, &H302, &H1805, &H70B, &HC0D, 0, 0, &H903, &H1805, &H80C, &HD0E, 0, 0}
+        For i = 0 To regs.Length - 1
+            Assert.True(Common_8510.ReadWriteData(1, 6, &H2710 + i, regs(i)))
+        Next
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        Try
+            Using mdi As New Form With {.IsMdiContainer = True}
+                Common.Frm_MDI = mdi
+                mdi.Show()
+                CycleUntil(contr, Function() Not Common.ComData_Err)
+                For Each lan In {Common._Language.简体中文, Common._Language.繁体中文, Common._Language.英文}
+                    Common.Language = lan
+                    contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes.Find("EventLog", True)(0)))
+                    Dim screen = Assert.IsType(Of Frm_Event)(Common.fr)
+                    screen.Button1.PerformClick()
+                    CycleUntil(contr, Function() Not Common.ComCmd.ReadEventLog)
+                    Dim grid = screen.DataGridView1
+                    Assert.Equal(3, grid.Rows.Count)
+                    Assert.Equal(SharedFun.GetLanString(1, AlarmStr_C, AlarmStr_TW, AlarmStr_E), grid.Item(2, 2).Value)
+                    For r As Integer = 0 To 2
+                        For Each col In {1, 2}
+                            Assert.Equal(If(col = 1, EventRecord(r).EventType, EventRecord(r).EventItem), grid.Item(col, r).Value)
+                            Assert.True(Inked(grid, grid.GetCellDisplayRectangle(col, r, False)), lan & ": row " & r & ", column " & col)
+                        Next
+                    Next
+                    screen.Close()
+                Next
+            End Using
+        Finally
+            Common.Language = Common._Language.英文
+            Common_8510.ReadWriteData(1, 6, &H2710, 0)
+        End Try
     End Sub
 
     <Fact>
