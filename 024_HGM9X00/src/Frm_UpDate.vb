@@ -19,9 +19,9 @@ Public Class Frm_UpDate
         网络连接超时
     End Enum
 
-    Private httpURL_XML As String = "http://www.vendor.example/data/download/iGMP6.xml"
-    Private httpURL_Exe As String = "http://www.vendor.example/data/download/iGMP6"
-    Private httpIP_Ping As String = "203.0.113.10"
+    Private httpURL_XML As String = My.Settings.UpDateURL_XML
+    Private httpURL_Exe As String = My.Settings.UpDateURL_Exe
+    Private httpIP_Ping As String = My.Settings.UpDateIP_Ping
     Private xmlDoc As New XmlDocument()
     Private xmlNode As XmlNode
     Private Net_Info As ReturnInfo
