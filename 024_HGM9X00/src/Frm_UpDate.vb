@@ -333,6 +333,7 @@ Public Class Frm_UpDate
         Catch ex As Exception
             Return ReturnInfo.网络连接失败
         Finally
+            If hWebResponse IsNot Nothing Then hWebResponse.Close()
             m_WC.Dispose()
         End Try
     End Function

@@ -186,4 +186,45 @@ Public Class Part_024_Tests
         Assert.Equal(0, CInt(InPW.Power("")))
         Assert.Equal(0, CInt(InPW.Power("44")))
     End Sub
+
+    ''' <summary>
+    ''' 在线更新 reads the version file at the address its settings name (a plain HTTP/1.0 server on
+    ''' 127.0.0.1 here): a higher VersionNumber offers the upgrade, an equal one is up to date, and
+    ''' with the server stopped the network check fails (not a timeout: each check gives its
+    ''' connection back).
+    ''' </summary>
+    <Fact>
+    Public Sub OnlineUpdateComparesTheServedVersionWithTheProgramsOwn()
+        Dim Server As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        Server.Start()
+        Dim Url = "http://127.0.0.1:" & CType(Server.LocalEndpoint, Net.IPEndPoint).Port & "/"
+        Global.HGM9X00.My.MySettings.Default("UpDateIP_Ping") = "127.0.0.1"
+        Global.HGM9X00.My.MySettings.Default("UpDateURL_XML") = Url & "iGMP6.xml"
+        Define.InitValue(1) = "0"
+        Define.Click_OnLineUpdate = True
+        Dim Check = Function(Version As String) As String
+                        If Version <> "" Then
+                            Task.Run(Sub()
+                                         Using c = Server.AcceptTcpClient()
+                                             c.GetStream().Read(New Byte(4095) {}, 0, 4096)
+                                             Dim Xml = "<Controller><VersionNumber>" & Version & "</VersionNumber><Chinese><V1><Item>-</Item></V1></Chinese></Controller>"
+                                             Dim b = Text.Encoding.UTF8.GetBytes("HTTP/1.0 200 OK" & vbCrLf & "Content-Length: " & Xml.Length & vbCrLf & vbCrLf & Xml)
+                                             c.GetStream().Write(b, 0, b.Length)
+                                         End Using
+                                     End Sub)
+                        End If
+                        Using f As New Frm_UpDate
+                            f.Show()
+                            Return f.Button1.Enabled & " " & f.Label1.Text
+                        End Using
+                    End Function
+        Dim Ver = Application.ProductVersion
+        Try
+            Assert.Equal("True 当前版本:V" & Ver & vbNewLine & "最新版本:9.9.9.9", Check("9.9.9.9"))
+            Assert.Equal("False 当前版本:V" & Ver & vbNewLine & "您的测试软件已经是最新版本!", Check(" V" & Ver))
+        Finally
+            Server.Stop()
+        End Try
+        Assert.Equal("False 网络检测失败!", Check(""))
+    End Sub
 End Class
