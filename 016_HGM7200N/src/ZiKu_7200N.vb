@@ -1,38 +1,12 @@
 Imports NorleNix.Common
-Imports System.Drawing.Imaging
 
 ''' <summary>
 ''' The newer font method's flash (firmware RealTimeData(171) &gt;= 44): the glyphs of
 ''' ZK_Info.NewZK_Str from NewZK_Addr on, 72 bytes each, and their Unicode codes from 20008 on
-''' (HGM7200NMain_F.WriteUcode_New).
+''' (HGM7200NMain_F.WriteUcode_New); GetZiku (NorleNix's Mod_Flash) draws the glyphs.
 ''' </summary>
 Module ZiKu_7200N
     Public Const NewZK_Addr As ULong = &H8010000UL
-
-    ''' <summary>
-    ''' The 24 x 24 glyph of a character as the controller's tables hold it: 24 rows of three bytes,
-    ''' the leftmost pixel in the high bit, as 144 hex characters.
-    ''' </summary>
-    Public Function GetZiku(ByVal Code As Integer) As String
-        Dim sb As New System.Text.StringBuilder(144)
-        Using bmp As New Bitmap(24, 24, PixelFormat.Format32bppArgb)
-            Using g As Graphics = Graphics.FromImage(bmp), f As New Font(FontFamily.GenericSansSerif, 16, GraphicsUnit.Pixel)
-                g.Clear(Color.White)
-                g.TextRenderingHint = Drawing.Text.TextRenderingHint.SingleBitPerPixelGridFit
-                g.DrawString(ChrW(Code), f, Brushes.Black, 0, 1)
-            End Using
-            For y As Integer = 0 To 23
-                For b As Integer = 0 To 2
-                    Dim v As Integer = 0
-                    For x As Integer = 0 To 7
-                        If bmp.GetPixel(b * 8 + x, y).GetBrightness() < 0.5 Then v = v Or (&H80 >> x)
-                    Next
-                    sb.Append(v.ToString("X2"))
-                Next
-            Next
-        End Using
-        Return sb.ToString()
-    End Function
 
     ''' <summary>Prepares the glyph area (commands 0 and 1); False at the first failing step.</summary>
     Public Function ClrFlashZK_New() As Boolean
