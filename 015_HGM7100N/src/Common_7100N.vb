@@ -34,11 +34,11 @@ Module Common_7100N
     End Sub
 
     ''' <summary>
-    ''' One Modbus exchange over the serial port (ComStyle COM, RTU frame with CRC), the cloud
-    ''' (ComStyle Cloud, the same frame through Mod_HTTP) or TCP/IP (ComStyle TCP_IP,
-    ''' Common.TCPClient). FunNum 3 reads DataLeng registers from StartAddr into
-    ''' InData, in requests of 120 registers at most; FunNum 5 and 6 write the value DataLeng to the
-    ''' coil or register StartAddr. Each request is tried three times. ComData_Err tells the result.
+    ''' One Modbus exchange over the serial port (ComStyle COM, RTU frame with CRC), USB (USB_Com,
+    ''' the same frame through Mod_Flash.UsbSend), the cloud (ComStyle Cloud, the same frame
+    ''' through Mod_HTTP) or TCP/IP (ComStyle TCP_IP, Common.TCPClient). FunNum 3 reads DataLeng
+    ''' registers from StartAddr into InData, in requests of 120 registers at most; FunNum 5 and 6
+    ''' write the value DataLeng to the coil or register StartAddr. Each request is tried three times. ComData_Err tells the result.
     ''' </summary>
     Public Function ReadWriteData(ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As UInt32, ByVal DataLeng As UInt32) As Boolean
         Const ReadDataNum As Integer = 120
@@ -91,7 +91,7 @@ Module Common_7100N
                 Thread.Sleep(1)
             End While
             Return TCPClient.ReadData
-        ElseIf ComStyle = _ComType.COM Or ComStyle = _ComType.Cloud Then
+        ElseIf USB_Com Or ComStyle = _ComType.COM Or ComStyle = _ComType.Cloud Then
             Dim SndByte() As Byte = {Addr, FunNum, CByte(StartAddr >> 8), CByte(StartAddr And &HFF), CByte(Count >> 8), CByte(Count And &HFF), 0, 0}
             CRCH = 255
             CRCL = 255
@@ -104,7 +104,10 @@ Module Common_7100N
             ' write echoes the request.
             Dim ReplyLen As Integer = If(FunNum = 3, Count * 2 + 5, 8)
             Dim RevBuff(ReplyLen - 1) As Byte
-            If ComStyle = _ComType.COM Then
+            If USB_Com Then
+                ' The reply comes back with the rolling code in place of the address.
+                If Not UsbSend(SndByte) OrElse Not HidDevice.ReadReply(RevBuff, YzCode) Then Return Nothing
+            ElseIf ComStyle = _ComType.COM Then
                 If COM Is Nothing OrElse Not COM.IsOpen Then Return Nothing
                 COM.DiscardInBuffer()
                 COM.Write(SndByte, 0, 8)

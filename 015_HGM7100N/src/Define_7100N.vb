@@ -76,6 +76,12 @@ Module Define_7100N
     Public OtherStrWordUcode As String = ""
     Public LabelStrWord As String = ""
     Public MenuString As String = ""
+    ''' <summary>
+    ''' The font flash, as the HGM7200N family's map (Mod_Enum_7200N) has it: the glyph area and the
+    ''' translated menu strings. The table's codes lie at byte 20008 on, register 20004 on.
+    ''' </summary>
+    Public Const Chinese_Addr As ULong = 134234112
+    Public Const mainotherString_Addr As ULong = 134266880
     ''' <summary>The characters WriteZiKu found missing from the table, in order.</summary>
     Public ByteNum As String = ""
     Public ZK_Num_OHZ As Integer

@@ -1,7 +1,8 @@
 ''' <summary>
 ''' The communication cycle of the HGM7100N controller, one step a call (the main window's timer
 ''' calls Main_Cycle): the live status and monitor words, remote commands, reading and writing the
-''' configuration and reading the controller's character table.
+''' configuration, reading the controller's character table and writing a translation
+''' (Frm_Translate) to its font flash.
 ''' </summary>
 Module WorkMain_7100N
     ''' <summary>The blocks in the order they are read and written.</summary>
@@ -23,7 +24,6 @@ Module WorkMain_7100N
                 ComCmd.WConfig = False
                 ComCmd.RemoteControl = 0
                 ComCmd.RModeConfig = True
-                ' A translation write needs the USB link, which this program has no transport for.
                 ComCmd.WriteLangString = False
                 ComCmd.WriteFlag = False
                 ComCmd.WriteChars = False
@@ -59,6 +59,8 @@ Module WorkMain_7100N
                         WorkNum = 5
                     ElseIf ComCmd.ReadUnicode Then
                         WorkNum = 6
+                    ElseIf ComCmd.WriteFlag Or ComCmd.WriteChars Or ComCmd.WriteLangString Then
+                        WorkNum = 7
                     Else
                         WorkNum = 1
                     End If
@@ -104,6 +106,37 @@ Module WorkMain_7100N
                     Else
                         WorkNum = 0
                     End If
+                End If
+            Case 8
+                ' A translation's write: the glyph area is prepared, then its glyphs and codes
+                ' are written, then its strings. A failure drops all three at step 1.
+                If ComCmd.WriteFlag Then
+                    SetProgress(35)
+                    If Not ReadWriteZiKu(0, 9, Chinese_Addr, 0) OrElse Not ReadWriteZiKu(0, 9, Chinese_Addr, 1) Then
+                        WriteFailed()
+                        Exit Select
+                    End If
+                    ComCmd.WriteFlag = False
+                End If
+            Case 9
+                If ComCmd.WriteChars Then
+                    If Not WriteCharTable() Then
+                        WriteFailed()
+                        Exit Select
+                    End If
+                    ComCmd.WriteChars = False
+                    ' The table is read back on a later pass.
+                    ComCmd.ReadUnicode = True
+                End If
+            Case 10
+                If ComCmd.WriteLangString Then
+                    If Not WriteMenuStrings() Then
+                        WriteFailed()
+                        Exit Select
+                    End If
+                    ComCmd.WriteLangString = False
+                    If NorleNix.Common.ProgressBar IsNot Nothing Then NorleNix.Common.ProgressBar.Visible = False
+                    MsgBox(Info(ParaSet_7100N.info_Text.模块配置写入完成), MsgBoxStyle.Information, Info(ParaSet_7100N.info_Text.提示))
                 End If
             Case Else
                 WorkNum = 1
@@ -167,6 +200,33 @@ Module WorkMain_7100N
             If Not Blocks(i).WriteConfig(i * 100 \ Blocks.Length, 100 \ Blocks.Length) Then Return False
         Next
         Return True
+    End Function
+
+    Private Sub WriteFailed()
+        WorkNum = 0
+        MsgBox(Info(ParaSet_7100N.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_7100N.info_Text.提示))
+    End Sub
+
+    ''' <summary>
+    ''' Writes the glyphs of the table from Chinese_Addr on, fixed characters then added ones (the
+    ''' order of WriteZiKu's codes from 64000 on), then the count of added characters (register
+    ''' 20001) and their codes after the fixed ones' (two bytes a character from byte 20008 on).
+    ''' </summary>
+    Public Function WriteCharTable() As Boolean
+        Dim Glyphs As String = ""
+        For Each c As Char In StrWord & OtherStrWord
+            Glyphs &= GetZiku(AscW(c))
+        Next
+        If Not ReadWriteZiKu(0, 10, Chinese_Addr, Len(Glyphs), Glyphs, 40, 45) Then Return False
+        If Not ReadWriteData(0, 6, 20001, Len(OtherStrWord)) Then Return False
+        Return OtherStrWordUcode = "" OrElse ReadWriteZiKu(0, 10, CULng(20008 + Len(StrWord) * 2), Len(OtherStrWordUcode), OtherStrWordUcode)
+    End Function
+
+    ''' <summary>Prepares the string area and writes MenuString, the translated lines, to it.</summary>
+    Public Function WriteMenuStrings() As Boolean
+        If Not ReadWriteZiKu(0, 9, mainotherString_Addr, 0) OrElse Not ReadWriteZiKu(0, 9, mainotherString_Addr, 1) Then Return False
+        System.Threading.Thread.Sleep(200)
+        Return ReadWriteZiKu(0, 10, mainotherString_Addr, Len(MenuString), MenuString, 50, 100)
     End Function
 
     ''' <summary>

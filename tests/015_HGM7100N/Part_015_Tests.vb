@@ -200,4 +200,48 @@ Public Class Part_015_Tests
             fr.Close()
         End Using
     End Sub
+    <Fact>
+    Public Sub TranslateWriteOverUsbPutsTheStringsAndTheNewCharacterInTheFlash()
+        Dim contr = NewController("HGM7120N")
+        ' As FrmMain's port box sets the USB item.
+        Common.ComStyle = Common._ComType.USB
+        Common.USB_Com = True
+        Common.Com_Err = False
+        Common.ComData_Err = False
+        Common.ComCmd.ReadUnicode = False
+        StrWord = "中"
+        LanguagePath = IO.Path.Combine(IO.Path.GetTempPath(), "p015.lang")
+        Try
+            Using mdi As New Form With {.IsMdiContainer = True}
+                mdi.Show()
+                Dim fr As New Frm_Translate With {.MdiParent = mdi}
+                fr.Show()
+                fr.DataGridView1.RowCount = 2
+                fr.DataGridView1.Item(2, 0).Value = "中油 Run"
+                fr.DataGridView1.Item(2, 1).Value = "Stop"
+                fr.Button2.Enabled = True
+                fr.Button2.PerformClick()
+                fr.Close()
+            End Using
+            ' The cycle prepares the glyph area, writes the glyphs and codes, then the strings.
+            WorkNum = 1
+            Assert.Equal({"Write configuration completed!"}, Line.Closing(Sub()
+                                                                             For i = 1 To 9
+                                                                                 contr.Main_Cycle()
+                                                                             Next
+                                                                         End Sub))
+            Assert.StartsWith("FA00FA012052756E20", MenuString)
+            Assert.True(ReadWriteZiKu(1, 11, mainotherString_Addr, Len(MenuString)))
+            Assert.Equal(MenuString, String.Concat(readzkList.Select(Function(b) b.ToString("X2"))))
+            ' 油 (6CB9) follows the one fixed character's code, and the table counts one added.
+            Assert.True(ReadWriteZiKu(1, 11, 20010, 4))
+            Assert.Equal(New Byte() {&H6C, &HB9}, readzkList.ToArray())
+            Assert.True(ReadWriteData(1, 3, 20001, 1))
+            Assert.Equal(1US, InData(0))
+        Finally
+            ReadWriteData(1, 6, 20001, 0)
+            Common.USB_Com = False
+            Common.ComStyle = Common._ComType.COM
+        End Try
+    End Sub
 End Class
