@@ -117,23 +117,25 @@ Partial Public Class Frm_4LoadLevels
                 End If
             End If
             Label16.Text = Format(BigConfig_Sync.ConfigList(52).ModValue / 10, "###0.0") & "%(" & Format((Val(Q) * (BigConfig_Sync.ConfigList(52).ModValue)) / 1000, "###0.0") & "kW)"
-            ' ConfigList(67) is used directly as an item index, so it must be below ComboBox1's
-            ' item count or this throws.
-            Label17.Text = ComboBox1.Items(BigConfig_Sync.ConfigList(67).ModValue).ToString
+            Label17.Text = ItemText(ComboBox1, BigConfig_Sync.ConfigList(67).ModValue)
 
             If ComboBox1.SelectedIndex = 3 Then
                 Label19.Text = Format(Cint16(H5) / 10, "###0.0") & "%(" & Mains_Str & Format(H5 / 10, "0.0") & "%:" & Gen_Str & Format((1000 - H5) / 10, "0.0") & "%)"
             Else
                 Label19.Text = Format((Cint16(H5) / 10), "###0.0") & "%(" & Format(Q * Cint16(H5) / 1000, "###0.0") & " kW)"
             End If
-            ' Each stored value is used as an item index and must be below its combo box's item
-            ' count.
-            Label1.Text = ComboBox2.Items(BigConfig_Sync.ConfigList(121).ModValue).ToString
-            Label3.Text = ComboBox4.Items(BigConfig_Sync.ConfigList(120).ModValue).ToString
-            Label2.Text = ComboBox3.Items(BigConfig_Sync.ConfigList(139).ModValue).ToString
-            Label4.Text = ComboBox5.Items(BigConfig_Sync.ConfigList(138).ModValue).ToString
+            Label1.Text = ItemText(ComboBox2, BigConfig_Sync.ConfigList(121).ModValue)
+            Label3.Text = ItemText(ComboBox4, BigConfig_Sync.ConfigList(120).ModValue)
+            Label2.Text = ItemText(ComboBox3, BigConfig_Sync.ConfigList(139).ModValue)
+            Label4.Text = ItemText(ComboBox5, BigConfig_Sync.ConfigList(138).ModValue)
         End If
     End Sub
+
+    ''' <summary>The item of List that a stored mode names, or "---" for a value past the list.</summary>
+    Private Function ItemText(ByVal List As ComboBox, ByVal Index As UShort) As String
+        If Index >= List.Items.Count Then Return "---"
+        Return List.Items(Index).ToString
+    End Function
 
     Private Sub TrackBar1_ValueChanged(sender As Object, e As EventArgs) Handles TrackBar1.ValueChanged
         If ComboBox1.SelectedIndex = 0 Then
@@ -372,12 +374,13 @@ Partial Public Class Frm_4LoadLevels
     ''' <summary>
     ''' Loads the controls from BigConfig_Sync: 52 minimum load, 67 load mode, 68 active target
     ''' (signed), 69 reactive unit (1 PF), 70 reactive target, 120/121/138/139 the output modes, and
-    ''' 165 to 172 the frequency and voltage settings of EditConfig_1 to EditConfig_8.
+    ''' 165 to 172 the frequency and voltage settings of EditConfig_1 to EditConfig_8. A mode past
+    ''' its list shows the list's first item.
     ''' </summary>
     Private Sub ReadValue()
         Try
             TrackBar1.Value = BigConfig_Sync.ConfigList(52).IndataValue
-            ComboBox1.SelectedIndex = BigConfig_Sync.ConfigList(67).IndataValue
+            SetComboboxIndex(ComboBox1, BigConfig_Sync.ConfigList(67).IndataValue)
             Try
                 TrackBar2.Value = Cint16(BigConfig_Sync.ConfigList(68).IndataValue)
             Catch ex As Exception
@@ -390,10 +393,10 @@ Partial Public Class Frm_4LoadLevels
             Else
                 RadioButton3.Checked = True
             End If
-            ComboBox2.SelectedIndex = BigConfig_Sync.ConfigList(121).IndataValue
-            ComboBox4.SelectedIndex = BigConfig_Sync.ConfigList(120).IndataValue
-            ComboBox3.SelectedIndex = BigConfig_Sync.ConfigList(139).IndataValue
-            ComboBox5.SelectedIndex = BigConfig_Sync.ConfigList(138).IndataValue
+            SetComboboxIndex(ComboBox2, BigConfig_Sync.ConfigList(121).IndataValue)
+            SetComboboxIndex(ComboBox4, BigConfig_Sync.ConfigList(120).IndataValue)
+            SetComboboxIndex(ComboBox3, BigConfig_Sync.ConfigList(139).IndataValue)
+            SetComboboxIndex(ComboBox5, BigConfig_Sync.ConfigList(138).IndataValue)
             Dim Edits() As UserControl.EditConfig_ = {EditConfig_1, EditConfig_2, EditConfig_3, EditConfig_4, EditConfig_5, EditConfig_6, EditConfig_7, EditConfig_8}
             For i As Integer = 0 To Edits.Length - 1
                 Edits(i).CValue = BigConfig_Sync.ConfigList(165 + i).IndataValue
