@@ -402,6 +402,9 @@ Partial Public Class Frm_4LoadLevels
                 Edits(i).CValue = BigConfig_Sync.ConfigList(165 + i).IndataValue
             Next
         Catch ex As Exception
+            ' The message's closing enables the page again (Mono); the dropped request keeps it from
+            ' loading again, and so from showing the message again.
+            ReadValueFlag = False
             MsgBox(ex.Message)
         End Try
     End Sub

@@ -200,4 +200,36 @@ Public Class Part_007_Tests
         Assert.False(contr.SaveFile(IO.Path.ChangeExtension(file, ".txt")))
         Assert.False(contr.LoadFile(file & ".missing.hgm"))
     End Sub
+    <Fact>
+    Public Sub ReadWithModesPastTheirListsCompletesAndAFailedReloadShowsOnce()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        ' The output modes of issue 41's register file, each past its list of four.
+        Poke(Addr_Config_Sync + 120, 20, 21)
+        Poke(Addr_Config_Sync + 138, 38, 39)
+        Poke(Addr_Config_Sync + 165, 505)
+        WithPage(contr, Sub()
+                            Common.ComCmd.RConfig = True
+                            Assert.Equal({"Read configuration completed!"}, Line.Closing(Sub() contr.Main_Cycle()))
+                            Poke(Addr_Config_Sync + 120, 0, 0)
+                            Poke(Addr_Config_Sync + 138, 0, 0)
+                            Assert.Equal(0, Find(Of ComboBox)("ComboBox2").SelectedIndex)
+                            Assert.Equal(505L, Find(Of UserControl.EditConfig_)("EditConfig_1").CValue)
+                            Assert.True(Shows("Label1", "---"))
+                            ' A slider value out of range fails the reload: its message shows once, and closing it
+                            ' does not load the page again (else the watchdog ends the loop of messages).
+                            Poke(Addr_Config_Sync + 52, 2000)
+                            Common.ComCmd.RConfig = True
+                            Dim Again As Boolean = False
+                            Using Watchdog As New Threading.Timer(Sub() Common.fr.BeginInvoke(New Action(Sub()
+                                                                                                             Again = True
+                                                                                                             ReadValueFlag = False
+                                                                                                             Application.OpenForms(Application.OpenForms.Count - 1).Close()
+                                                                                                         End Sub)), Nothing, 3000, Threading.Timeout.Infinite)
+                                Assert.Equal(2, Line.Closing(Sub() contr.Main_Cycle()).Count)
+                            End Using
+                            Poke(Addr_Config_Sync + 52, 0)
+                            Assert.False(Again)
+                        End Sub)
+    End Sub
 End Class
