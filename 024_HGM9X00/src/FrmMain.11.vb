@@ -629,7 +629,7 @@ labex2:         Next
                 Dim j As Long = 499
                 Dim newIndex As Long = GetMystring.GetUpperBound(0)
                 ' Preserve keeps every line stored so far; only the new upper bound is added.
-                ReDim Preserve GetMystring(638)
+                ReDim Preserve GetMystring(646)
                 TempString = Nothing
                 For GetIndex = 922 To 1092
                     '20100329整理参数

@@ -110,4 +110,21 @@ Public Class Part_024_FamilyTests
             Assert.Equal(118US, Define.IndataConfig(3511 + 217))
         End Using
     End Sub
+
+    ''' <summary>
+    ''' 文件 → 打印 for HGM9520 writes the file it prints with the synchroniser block's lines (slots 500
+    ''' to 646) to its last, 1092; the printing itself needs a printer, which CI has not.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintWritesTheHGM9520sWholeConfiguration()
+        Initial_Value.IndataConfig_Init()
+        Array.Clear(Define.IndataConfig, 0, Define.IndataConfig.Length)
+        Using f = NewMain()
+            f.HGM9520MenuItem.PerformClick()
+            Line.Closing(Sub() f.打印PToolStripMenuItem.PerformClick())
+            Dim Lines = IO.File.ReadAllLines(Application.StartupPath & "\PrintConfigHGM7XXXTemp.hgm")
+            Assert.Equal(Define.GetName(1092) & "=0", Lines.Last())
+            Define.fr.Close()
+        End Using
+    End Sub
 End Class
