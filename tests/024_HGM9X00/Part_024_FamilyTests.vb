@@ -127,4 +127,26 @@ Public Class Part_024_FamilyTests
             Define.fr.Close()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' The MIO14 speed screen picked again from the tree, while it is still in the window, is shown
+    ''' without AutoSize: Mono then raises neither the join nor the activation that turn it off, and
+    ''' a maximised AutoSize screen re-lays itself out without end in the write's reply wait.
+    ''' </summary>
+    <Fact>
+    Public Sub Mio14SpeedScreenPickedAgainIsShownWithoutAutoSize()
+        Initial_Value.IndataConfig_Init()
+        Using f = NewMain()
+            Define.RealTimeData(170) = 9311 : Define.RealTimeData(171) = 98
+            f.HGM9310MPUMenuItem.PerformClick()
+            Dim Mio14 = f.TreeView1.Nodes(0).Nodes("MIO14_1")
+            Dim Speed = Mio14.Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "转速设置")
+            f.TreeView1.SelectedNode = Speed
+            f.TreeView1.SelectedNode = Mio14.Nodes(0)
+            f.TreeView1.SelectedNode = Speed
+            Assert.IsType(Of Frm_Speed_MIO14)(Define.fr)
+            Assert.False(Define.fr.AutoSize)
+            Define.fr.Close()
+        End Using
+    End Sub
 End Class
