@@ -96,10 +96,15 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' One step of the communication cycle per tick. A step waits for replies with DoEvents, so the
     ''' timer is held while it runs; otherwise a tick would start the next step inside the current one.
+    ''' A step that failed on the link and told the user so in a box is not run again until the
+    ''' user's next attempt (a port picked, connect, read or write): each tick would bring the box
+    ''' back as soon as it closed, and the port box could never be reached.
     ''' </summary>
     Private Sub TmrMain_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrMain.Tick
+        If CycleHeld Then Return
         TmrMain.Enabled = False
         InCycleStep = True
+        BoxInStep = False
         Try
             If HGM9000Family() Then
                 WorkMain.HGM7200_Main()
@@ -108,11 +113,21 @@ Partial Public Class FrmMain
             End If
         Finally
             InCycleStep = False
+            CycleHeld = BoxInStep And (NorleNix.Common.Com_Err Or NorleNix.Common.ComData_Err)
             TmrMain.Enabled = True
         End Try
     End Sub
 
-    Private InCycleStep As Boolean
+    Private InCycleStep, BoxInStep, CycleHeld As Boolean
+
+    ''' <summary>A box opened (under Mono a modal box disables this window as it opens).</summary>
+    Private Sub FrmMain_BoxOpened(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
+        If Not Enabled Then BoxInStep = True
+    End Sub
+
+    Private Sub FrmMain_Attempt(ByVal sender As Object, ByVal e As System.EventArgs) Handles PortCboMain.SelectedIndexChanged, 连接EToolStripMenuItem.Click, TLSBtn_WriteConfig.Click, 写入配置WToolStripMenuItem.Click
+        CycleHeld = False
+    End Sub
     Private WithEvents ReadConfigLater As New Timer With {.Interval = 100}
 
     ''' <summary>
@@ -123,6 +138,7 @@ Partial Public Class FrmMain
     Private Sub ReadConfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 读取配置RToolStripMenuItem.Click, TLSBtn_ReadConfig.Click, ReadConfigLater.Tick
         ReadConfigLater.Stop()
         If InCycleStep Then ReadConfigLater.Start() : Return
+        CycleHeld = False
         Dim CycleOn As Boolean = TmrMain.Enabled
         TmrMain.Enabled = False
         Try

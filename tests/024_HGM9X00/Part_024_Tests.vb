@@ -287,4 +287,39 @@ Public Class Part_024_Tests
         End Try
         Assert.Equal("False 网络检测失败!", Check(""))
     End Sub
+
+    ''' <summary>
+    ''' A cycle step that fails on the link and says so in a box (6120N/CAN-4G's version read over
+    ''' USB, which its link has no path for) says it once, not at every tick; a port picked then
+    ''' runs the cycle again.
+    ''' </summary>
+    <Fact>
+    Public Sub AFailedStepsBoxComesOncePerAttempt()
+        Line.UseStandIn()
+        Define.COM = NorleNix.Common.COM
+        Define.InitValue(1) = "0"
+        Define.InitValue(2) = "USB"
+        ' The cycle runs on the program's own window, FrmMain's default instance.
+        Using f = HGM9X00.My.MyProject.Forms.FrmMain
+            NorleNix.Common.Frm_MDI = f
+            Shown(f)
+            Dim Boxes = Line.Closing(Sub()
+                                         f.HGM6120NNCCAN4GToolStripMenuItem.PerformClick()
+                                         Pump(2)
+                                     End Sub)
+            Assert.Single(Boxes.Where(Function(b) b = "读取数据失败!"))
+            f.PortCboMain.SelectedItem = Line.StandInPort
+            Assert.Empty(Line.Closing(Sub() Pump(1)))
+            Assert.False(NorleNix.Common.ComData_Err)
+            NorleNix.Common.fr.Close()
+        End Using
+    End Sub
+
+    Private Shared Sub Pump(ByVal Seconds As Integer)
+        Dim Until = Now.AddSeconds(Seconds)
+        Do While Now < Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
 End Class
