@@ -80,16 +80,9 @@ Public Class Frm_MonitorReg
     Public Sub New(ByVal ParamArray Blocks() As Object)
         MyBase.New(Blocks)
     End Sub
-    ''' <summary>Puts the values read since into the rows, changing only those that differ.</summary>
+    ''' <summary>Puts the values read since into the rows.</summary>
     Private Sub Tmr_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Tmr.Tick
-        If Not Visible Or Grid.IsCurrentCellInEditMode Then Return
-        Dim i As Integer = 0
-        For Each b In Blocks
-            For Each c In b.ConfigList
-                If i < Grid.Rows.Count AndAlso Not Equals(Grid.Rows(i).Cells(1).Value, c.IndataValue) Then Grid.Rows(i).Cells(1).Value = c.IndataValue
-                i += 1
-            Next
-        Next
+        If Visible Then LoadValues()
     End Sub
 End Class
 

@@ -42,14 +42,27 @@ Public Class Frm_RegList
         Return True
     End Function
 
+    ''' <summary>
+    ''' Shows the blocks' registers. The rows there are refreshed in place (the live lists call
+    ''' this every second), so the scroll position, the selected row and a cell being edited stay.
+    ''' </summary>
     Public Sub LoadValues()
         If IsDisposed Then Return
-        Grid.Rows.Clear()
+        Dim i As Integer = 0
         For Each b In Blocks
             For Each c In b.ConfigList
-                Grid.Rows.Add(c.Address, c.IndataValue)
+                If i = Grid.Rows.Count Then
+                    Grid.Rows.Add(c.Address, c.IndataValue)
+                Else
+                    Grid.Rows(i).Cells(0).Value = c.Address
+                    If Not (Grid.IsCurrentCellInEditMode AndAlso Grid.CurrentCell.RowIndex = i) Then Grid.Rows(i).Cells(1).Value = c.IndataValue
+                End If
+                i += 1
             Next
         Next
+        While Grid.Rows.Count > i
+            Grid.Rows.RemoveAt(i)
+        End While
     End Sub
 
     ''' <summary>A value that is not a number from 0 to 65535 leaves its register as it was.</summary>

@@ -15,13 +15,21 @@ Public Class Part_024_Tests
     End Function
 
     ''' <summary>
-    ''' Shows the window as the program does, so that its screens load and show; its Load takes
-    ''' the test runner's arguments for the cloud's, and finds no font table: both are set aside.
+    ''' The program's own window, FrmMain's default instance (its Load starts the cycle on it),
+    ''' shown as the program shows it, so that its screens load and show. Its Load takes the test
+    ''' runner's arguments for the cloud's, and finds no font table: both are set aside.
     ''' </summary>
-    Private Shared Sub Shown(ByVal f As FrmMain)
+    Private Shared Function ShownMain() As FrmMain
+        Define.InitValue(1) = "0"
+        Define.InitValue(2) = "USB"
+        If Define.RealTimeData Is Nothing Then ReDim Define.RealTimeData(265)
+        Dim f As FrmMain = HGM9X00.My.MyProject.Forms.FrmMain
+        NorleNix.Common.Frm_MDI = f
+        NorleNix.Common.TopLable = f.Label1
         Line.Closing(Sub() f.Show())
         NorleNix.Mod_HTTP.Cloud_Flag = False
-    End Sub
+        Return f
+    End Function
 
     <Fact>
     Public Sub ModelItemsPickTheControllerTheTreeAndANodeItsScreen()
@@ -76,8 +84,9 @@ Public Class Part_024_Tests
     End Sub
 
     ''' <summary>
-    ''' The line items set the serial line; the port list opens it; the communication cycle then
-    ''' reads the controller's model and the configuration it holds (steps 1 to 3).
+    ''' The port list opens the serial line; the line items set it while it is open (the line
+    ''' goes on answering); the communication cycle then reads the controller's model and the
+    ''' configuration it holds (steps 1 to 3).
     ''' </summary>
     <Fact>
     Public Sub PortItemsSetTheLineAndTheCycleReadsTheController()
@@ -85,22 +94,22 @@ Public Class Part_024_Tests
         Define.COM = NorleNix.Common.COM
         Using f = NewMain()
             f.HGM9210MenuItem.PerformClick()
+            f.PortCboMain.SelectedItem = Line.StandInPort
+            Assert.Equal(Line.StandInPort, Define.InitValue(2))
+            Assert.True(Define.COM.IsOpen)
+            Assert.Equal(CByte(NorleNix.Common._ComType.COM), NorleNix.Common.ComStyle)
+
             f.BpsToolStripMenuItem2.PerformClick()
             f.偶校验ToolStripMenuItem.PerformClick()
             f.ToolStripMenuItem5.PerformClick()
             Assert.Equal(9600, Define.COM.BaudRate)
             Assert.Equal(IO.Ports.Parity.Even, Define.COM.Parity)
             Assert.Equal(IO.Ports.StopBits.One, Define.COM.StopBits)
-            f.无校验ToolStripMenuItem.PerformClick()
-
-            f.PortCboMain.SelectedItem = Line.StandInPort
-            Assert.Equal(Line.StandInPort, Define.InitValue(2))
-            Assert.True(Define.COM.IsOpen)
-            Assert.Equal(CByte(NorleNix.Common._ComType.COM), NorleNix.Common.ComStyle)
-
             Define.ModAddr = 1
             Assert.True(HGM9X00.Common.ReadWriteData(1, 6, Mod_Addr_HGM9000.JianKongAddr + 170, 9520))
+            f.奇校验ToolStripMenuItem.PerformClick()
             Assert.True(HGM9X00.Common.ReadWriteData(1, 6, 1500, 37))
+            f.无校验ToolStripMenuItem.PerformClick()
             ' The display's character table: one character, as a controller holds at least.
             Assert.True(HGM9X00.Common.ReadWriteData(1, 6, &H4E20, 1))
             Assert.True(HGM9X00.Common.ReadWriteData(1, 6, &H4E24, &H4E2D))
@@ -204,8 +213,7 @@ Public Class Part_024_Tests
     ''' </summary>
     <Fact>
     Public Sub ABoxLeavesTheScreensEditAndTheCyclesToggleStoresIt()
-        Using f = NewMain()
-            Shown(f)
+        Using f = ShownMain()
             f.HGM9220MenuItem.PerformClick()
             Initial_Value.IndataConfig_Init()
             Define.IndataConfig(142) = 25
@@ -229,8 +237,7 @@ Public Class Part_024_Tests
     ''' </summary>
     <Fact>
     Public Sub AScreenLeftStoresItsValuesAndOneShownAgainFillsTheWindow()
-        Using f = NewMain()
-            Shown(f)
+        Using f = ShownMain()
             f.HGM9220MenuItem.PerformClick()
             Initial_Value.IndataConfig_Init()
             f.TreeView1.SelectedNode = f.TreeView1.Nodes(0).Nodes("Switch")
@@ -297,12 +304,7 @@ Public Class Part_024_Tests
     Public Sub AFailedStepsBoxComesOncePerAttempt()
         Line.UseStandIn()
         Define.COM = NorleNix.Common.COM
-        Define.InitValue(1) = "0"
-        Define.InitValue(2) = "USB"
-        ' The cycle runs on the program's own window, FrmMain's default instance.
-        Using f = HGM9X00.My.MyProject.Forms.FrmMain
-            NorleNix.Common.Frm_MDI = f
-            Shown(f)
+        Using f = ShownMain()
             Dim Boxes = Line.Closing(Sub()
                                          f.HGM6120NNCCAN4GToolStripMenuItem.PerformClick()
                                          Pump(2)

@@ -152,4 +152,23 @@ Public Class NorleNixTests
         Assert.Equal(3, infos(1))
         Assert.False(refused.Connected)
     End Sub
+
+    ''' <summary>
+    ''' A live register list (015's monitoring list, refreshed every second) refreshes in place: the
+    ''' row scrolled to stays the first shown, and shows the new value.
+    ''' </summary>
+    <Fact>
+    Public Sub LiveRegisterListKeepsItsPlaceAsItRefreshes()
+        Dim contr As New HGM7100N.HGM7100N("HGM7120N", True)
+        Using f As New HGM7100N.Frm_LiveRegs With {.ClientSize = New Size(300, 300)}
+            f.Show()
+            Dim Grid = f.Controls.OfType(Of DataGridView)().First()
+            Grid.FirstDisplayedScrollingRowIndex = 40
+            Dim Monitor = HGM7100N.Define_7100N.BigConfig_Monitor.ConfigList
+            Monitor(5).IndataValue = 777
+            f.LoadValues()
+            Assert.Equal(40, Grid.FirstDisplayedScrollingRowIndex)
+            Assert.Equal(777US, Grid.Rows(Grid.Rows.Count - Monitor.Count + 5).Cells(1).Value)
+        End Using
+    End Sub
 End Class
