@@ -305,11 +305,14 @@ Public Class Part_024_Tests
         Line.UseStandIn()
         Define.COM = NorleNix.Common.COM
         Using f = ShownMain()
+            HGM6100N_4G.Define_6100N_4G.RealTimeData(50) = 0    ' the version not yet read
             Dim Boxes = Line.Closing(Sub()
                                          f.HGM6120NNCCAN4GToolStripMenuItem.PerformClick()
+                                         f.PortCboMain.SelectedItem = Line.StandInPort
+                                         f.PortCboMain.SelectedItem = "USB"
                                          Pump(2)
                                      End Sub)
-            Assert.Single(Boxes.Where(Function(b) b = "读取数据失败!"))
+            Assert.Single(Boxes)
             f.PortCboMain.SelectedItem = Line.StandInPort
             Assert.Empty(Line.Closing(Sub() Pump(1)))
             Assert.False(NorleNix.Common.ComData_Err)
