@@ -155,7 +155,7 @@ Public Class NorleNixTests
 
     ''' <summary>
     ''' A live register list (015's monitoring list, refreshed every second) refreshes in place: the
-    ''' row scrolled to stays the first shown, and shows the new value.
+    ''' row scrolled to stays the first shown, the selected row stays, and shows the new value.
     ''' </summary>
     <Fact>
     Public Sub LiveRegisterListKeepsItsPlaceAsItRefreshes()
@@ -164,10 +164,13 @@ Public Class NorleNixTests
             f.Show()
             Dim Grid = f.Controls.OfType(Of DataGridView)().First()
             Grid.FirstDisplayedScrollingRowIndex = 40
+            Grid.CurrentCell = Grid.Rows(45).Cells(1)
             Dim Monitor = HGM7100N.Define_7100N.BigConfig_Monitor.ConfigList
             Monitor(5).IndataValue = 777
             f.LoadValues()
+            Application.DoEvents()
             Assert.Equal(40, Grid.FirstDisplayedScrollingRowIndex)
+            Assert.Equal(45, Grid.CurrentCell.RowIndex)
             Assert.Equal(777US, Grid.Rows(Grid.Rows.Count - Monitor.Count + 5).Cells(1).Value)
         End Using
     End Sub
