@@ -125,9 +125,11 @@ Partial Public Class FrmMain
         If Not Enabled Then BoxInStep = True
     End Sub
 
+    ''' <summary>The user's next attempt lets a held cycle run again.</summary>
     Private Sub FrmMain_Attempt(ByVal sender As Object, ByVal e As System.EventArgs) Handles PortCboMain.SelectedIndexChanged, 连接EToolStripMenuItem.Click, TLSBtn_WriteConfig.Click, 写入配置WToolStripMenuItem.Click
         CycleHeld = False
     End Sub
+
     Private WithEvents ReadConfigLater As New Timer With {.Interval = 100}
 
     ''' <summary>
