@@ -54,7 +54,7 @@ Module Common_9500N
         NoCount = 3 '发完数据后，读取数据的重读次数
 
         StartEnd = 3    '根据功能码计算出每一单位数据所占字节数
-        'On Error GoTo L1
+        On Error GoTo L1
         Com_Hold = True
         ' Over USB the Addr argument is replaced by a rolling YzCode, and each frame is limited to
         ' 54 units for function 0x0A or 93 for others. Serial and TCP allow 120.

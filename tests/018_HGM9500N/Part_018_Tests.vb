@@ -218,4 +218,36 @@ Public Class Part_018_Tests
             RealTimeData(169) = 0
         End Try
     End Sub
+
+    <Fact>
+    Public Sub ALineThatDropsFailsTheStepAndTheCycleGoesOn()
+        ' A serial line of its own, whose far end then goes away as when the stand-in stops.
+        Dim link = IO.Path.Combine(IO.Path.GetTempPath(), "part018-line")
+        IO.File.Delete(link)
+        IO.File.Delete(link & "-far")
+        Dim socat = Process.Start(New ProcessStartInfo("socat", "pty,rawer,link=" & link & " pty,rawer,link=" & link & "-far") With {.UseShellExecute = False})
+        Dim until = Now.AddSeconds(5)
+        Do Until IO.File.Exists(link & "-far") OrElse Now > until
+            Threading.Thread.Sleep(10)
+        Loop
+        Dim standIn = Common.COM
+        Common.COM = New IO.Ports.SerialPort(link, 9600, IO.Ports.Parity.None, 8, IO.Ports.StopBits.One)
+        Try
+            Common.COM.Open()
+            Common.ComStyle = Common._ComType.COM
+            Common.Com_Err = False
+            socat.Kill()
+            socat.WaitForExit()
+            Dim contr = NewController()
+            Common.ComCmd.ReadUnicode = False
+            Cycle(contr, Function() True)
+            Assert.True(Common.ComData_Err)
+        Finally
+            Common.COM.Dispose()
+            Common.COM = standIn
+            If Not socat.HasExited Then socat.Kill()
+            IO.File.Delete(link)
+            IO.File.Delete(link & "-far")
+        End Try
+    End Sub
 End Class
