@@ -250,9 +250,7 @@ Public Class Frm_4LoadLevels
         ' 25.0%(25.0kW).
         Label16.Text = Format(BigConfig_Sync.ConfigList(52).ModValue / 10.0, "###0.0") & "%(" & _
         Format(Val(HGM8500_KW) * BigConfig_Sync.ConfigList(52).ModValue / 1000.0, "###0.0") & "kW)"
-        ' The stored mode is used directly as an item index, so it must lie within ComboBox1's
-        ' items. The same holds for configs 121, 120, 139 and 138 below.
-        Label17.Text = ComboBox1.Items(BigConfig_Sync.ConfigList(67).ModValue).ToString
+        Label17.Text = ItemText(ComboBox1, BigConfig_Sync.ConfigList(67).ModValue)
 
         If ComboBox1.SelectedIndex = 3 Then
             Label19.Text = Format(Cint16(Num_) / 10.0, "###0.0") & "%(" & Mains_Str & Format(Num_ / 10.0, "0.0") & "%:" _
@@ -262,11 +260,17 @@ Public Class Frm_4LoadLevels
         End If
 
 
-        Label1.Text = ComboBox2.Items(BigConfig_Sync.ConfigList(121).ModValue).ToString
-        Label3.Text = ComboBox4.Items(BigConfig_Sync.ConfigList(120).ModValue).ToString
-        Label2.Text = ComboBox3.Items(BigConfig_Sync.ConfigList(139).ModValue).ToString
-        Label4.Text = ComboBox5.Items(BigConfig_Sync.ConfigList(138).ModValue).ToString
+        Label1.Text = ItemText(ComboBox2, BigConfig_Sync.ConfigList(121).ModValue)
+        Label3.Text = ItemText(ComboBox4, BigConfig_Sync.ConfigList(120).ModValue)
+        Label2.Text = ItemText(ComboBox3, BigConfig_Sync.ConfigList(139).ModValue)
+        Label4.Text = ItemText(ComboBox5, BigConfig_Sync.ConfigList(138).ModValue)
     End Sub
+
+    ''' <summary>The item of List that a stored mode names, or "---" for a value past the list.</summary>
+    Private Function ItemText(ByVal List As ComboBox, ByVal Index As UShort) As String
+        If Index >= List.Items.Count Then Return "---"
+        Return List.Items(Index).ToString
+    End Function
 
     Private Sub TrackBar1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.ValueChanged
         ' Modes 2 and 3 leave the label as it was.
@@ -653,7 +657,7 @@ Public Class Frm_4LoadLevels
             ' TrackBar2.Minimum. A negative stored target is only accepted once the minimum is
             ' -1000. An out-of-range Value throws, which skips the remaining reads and ends in the
             ' message box.
-            ComboBox1.SelectedIndex = BigConfig_Sync.ConfigList(67).IndataValue
+            SetComboboxIndex(ComboBox1, BigConfig_Sync.ConfigList(67).IndataValue)
             TrackBar2.Value = Cint16(BigConfig_Sync.ConfigList(68).IndataValue)
             TrackBar3.Value = BigConfig_Sync.ConfigList(70).IndataValue
             If BigConfig_Sync.ConfigList(69).IndataValue = 1 Then
@@ -667,10 +671,10 @@ Public Class Frm_4LoadLevels
             ' These combos are set after ComboBox1. When their index changes, their handlers have
             ' the last say over Panel6, Panel7 and the curve buttons that ComboBox1 has just
             ' enabled or disabled.
-            ComboBox2.SelectedIndex = BigConfig_Sync.ConfigList(121).IndataValue
-            ComboBox4.SelectedIndex = BigConfig_Sync.ConfigList(120).IndataValue
-            ComboBox3.SelectedIndex = BigConfig_Sync.ConfigList(139).IndataValue
-            ComboBox5.SelectedIndex = BigConfig_Sync.ConfigList(138).IndataValue
+            SetComboboxIndex(ComboBox2, BigConfig_Sync.ConfigList(121).IndataValue)
+            SetComboboxIndex(ComboBox4, BigConfig_Sync.ConfigList(120).IndataValue)
+            SetComboboxIndex(ComboBox3, BigConfig_Sync.ConfigList(139).IndataValue)
+            SetComboboxIndex(ComboBox5, BigConfig_Sync.ConfigList(138).IndataValue)
 
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -388,4 +388,38 @@ Public Class Part_017_Tests
             Common_8510.ReadWriteData(1, 6, 40000, 0)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub LoadLevelsWithModesPastTheirListsReadsAndKeepsRunning()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        ' Load mode 67 and output mode 121 past their lists; the active target 68 after the mode.
+        Assert.True(Common_8510.ReadWriteData(1, 6, Addr_Config_Sync + 52, 0) AndAlso Common_8510.ReadWriteData(1, 6, Addr_Config_Sync + 67, 20) AndAlso Common_8510.ReadWriteData(1, 6, Addr_Config_Sync + 68, 300) AndAlso
+                    Common_8510.ReadWriteData(1, 6, Addr_Config_Sync + 121, 21))
+        Try
+            Using mdi As New Form With {.IsMdiContainer = True}
+                Common.Frm_MDI = mdi
+                mdi.Show()
+                Dim tv As New TreeView
+                contr.LoadTree(tv)
+                contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes.Find("LoadLevels", True)(0)))
+                Dim screen = Assert.IsType(Of Frm_4LoadLevels)(Common.fr)
+                Common.ComCmd.RConfig = True
+                Assert.Equal("Read configuration completed!", CycleUntil(contr, Function() Not Common.ComCmd.RConfig))
+                Assert.Equal(0, screen.ComboBox1.SelectedIndex)
+                Assert.Equal(300, screen.TrackBar2.Value)
+                ' The page's timer shows the modes it cannot name as "---".
+                Dim until = Now.AddSeconds(3)
+                Do Until (screen.Label17.Text = "---" AndAlso screen.Label1.Text = "---") OrElse Now > until
+                    Application.DoEvents()
+                Loop
+                Assert.Equal({"---", "---"}, {screen.Label17.Text, screen.Label1.Text})
+                screen.Close()
+            End Using
+        Finally
+            Common_8510.ReadWriteData(1, 6, Addr_Config_Sync + 67, 0)
+            Common_8510.ReadWriteData(1, 6, Addr_Config_Sync + 68, 0)
+            Common_8510.ReadWriteData(1, 6, Addr_Config_Sync + 121, 0)
+        End Try
+    End Sub
 End Class
