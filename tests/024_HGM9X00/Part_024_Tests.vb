@@ -17,19 +17,28 @@ Public Class Part_024_Tests
     ''' <summary>
     ''' The program's own window, FrmMain's default instance (its Load starts the cycle on it),
     ''' shown as the program shows it, so that its screens load and show. Its Load takes the test
-    ''' runner's arguments for the cloud's, and finds no font table: both are set aside.
+    ''' runner's arguments for the cloud's, and finds no font table: both are set aside. Its Load
+    ''' takes Define.COM for the serial line: the one the tests opened.
     ''' </summary>
-    Private Shared Function ShownMain() As FrmMain
+    Private Shared Sub OnShownMain(ByVal Work As Action(Of FrmMain))
+        Line.UseStandIn()
+        Define.COM = NorleNix.Common.COM
         Define.InitValue(1) = "0"
         Define.InitValue(2) = "USB"
         If Define.RealTimeData Is Nothing Then ReDim Define.RealTimeData(265)
-        Dim f As FrmMain = HGM9X00.My.MyProject.Forms.FrmMain
-        NorleNix.Common.Frm_MDI = f
-        NorleNix.Common.TopLable = f.Label1
-        Line.Closing(Sub() f.Show())
-        NorleNix.Mod_HTTP.Cloud_Flag = False
-        Return f
-    End Function
+        Using f As FrmMain = HGM9X00.My.MyProject.Forms.FrmMain
+            NorleNix.Common.Frm_MDI = f
+            NorleNix.Common.TopLable = f.Label1
+            Line.Closing(Sub() f.Show())
+            NorleNix.Mod_HTTP.Cloud_Flag = False
+            Work(f)
+            ' As the program's exit closes them: a screen only disposed keeps its timer and its
+            ' request to the cycle.
+            For Each Screen In f.MdiChildren
+                Screen.Close()
+            Next
+        End Using
+    End Sub
 
     <Fact>
     Public Sub ModelItemsPickTheControllerTheTreeAndANodeItsScreen()
@@ -213,7 +222,7 @@ Public Class Part_024_Tests
     ''' </summary>
     <Fact>
     Public Sub ABoxLeavesTheScreensEditAndTheCyclesToggleStoresIt()
-        Using f = ShownMain()
+        OnShownMain(Sub(f)
             f.HGM9220MenuItem.PerformClick()
             Initial_Value.IndataConfig_Init()
             Define.IndataConfig(142) = 25
@@ -228,7 +237,7 @@ Public Class Part_024_Tests
             Define.fr.Enabled = True
             Assert.Equal(32US, Define.IndataConfig(142))
             Define.fr.Close()
-        End Using
+        End Sub)
     End Sub
 
     ''' <summary>
@@ -237,7 +246,7 @@ Public Class Part_024_Tests
     ''' </summary>
     <Fact>
     Public Sub AScreenLeftStoresItsValuesAndOneShownAgainFillsTheWindow()
-        Using f = ShownMain()
+        OnShownMain(Sub(f)
             f.HGM9220MenuItem.PerformClick()
             Initial_Value.IndataConfig_Init()
             f.TreeView1.SelectedNode = f.TreeView1.Nodes(0).Nodes("Switch")
@@ -251,7 +260,7 @@ Public Class Part_024_Tests
             Assert.Same(Mains, Define.fr)
             Assert.True(Mains.Width >= f.Controls.OfType(Of MdiClient)().First().ClientSize.Width)
             Define.fr.Close()
-        End Using
+        End Sub)
     End Sub
 
     ''' <summary>
@@ -302,9 +311,7 @@ Public Class Part_024_Tests
     ''' </summary>
     <Fact>
     Public Sub AFailedStepsBoxComesOncePerAttempt()
-        Line.UseStandIn()
-        Define.COM = NorleNix.Common.COM
-        Using f = ShownMain()
+        OnShownMain(Sub(f)
             HGM6100N_4G.Define_6100N_4G.RealTimeData(50) = 0    ' the version not yet read
             Dim Boxes = Line.Closing(Sub()
                                          f.HGM6120NNCCAN4GToolStripMenuItem.PerformClick()
@@ -317,7 +324,7 @@ Public Class Part_024_Tests
             Assert.Empty(Line.Closing(Sub() Pump(1)))
             Assert.False(NorleNix.Common.ComData_Err)
             NorleNix.Common.fr.Close()
-        End Using
+        End Sub)
     End Sub
 
     Private Shared Sub Pump(ByVal Seconds As Integer)
