@@ -68,7 +68,7 @@ Module Common_HES9570
             Case _ComType.COM
                 ' Request: address, function, start register, count (or value), CRC low byte first.
                 Dim Frame() As Byte = {Addr, FunNum, StartAddr >> 8, StartAddr And 255, ComLeng >> 8, ComLeng And 255, 0, 0}
-                SetCRC(Frame)
+                AddCrc(Frame)
                 ' A read replies address, function, byte count, two bytes a register and the CRC;
                 ' a write echoes the request.
                 Dim ByteNum As Integer = If(FunNum = 6, 8, ComLeng * 2 + 5)
@@ -86,7 +86,7 @@ Module Common_HES9570
                     Got += COM.Read(Reply, Got, ByteNum - Got)
                 Loop
                 Dim Sum() As Byte = Reply.Clone()
-                SetCRC(Sum)
+                AddCrc(Sum)
                 If Reply(0) <> Addr OrElse Reply(1) <> FunNum OrElse Sum(ByteNum - 2) <> Reply(ByteNum - 2) OrElse Sum(ByteNum - 1) <> Reply(ByteNum - 1) Then Return Nothing
                 Dim Data(ByteNum - StartOs - 3) As Byte
                 Array.Copy(Reply, StartOs, Data, 0, Data.Length)
@@ -105,15 +105,4 @@ Module Common_HES9570
                 Return Nothing
         End Select
     End Function
-
-    ''' <summary>Puts the Modbus CRC of all bytes but the last two into the last two, low byte first.</summary>
-    Private Sub SetCRC(ByVal Frame() As Byte)
-        CRCH = 255
-        CRCL = 255
-        For i As Integer = 0 To Frame.Length - 3
-            Calc_CRC(Frame(i))
-        Next
-        Frame(Frame.Length - 2) = CRCL
-        Frame(Frame.Length - 1) = CRCH
-    End Sub
 End Module

@@ -56,31 +56,6 @@ Module Mod_Addr_HGM9000
     End Enum
 
     ''' <summary>
-    ''' The 24 x 24 glyph of a character as the controller's tables hold it: 24 rows of three bytes,
-    ''' the leftmost pixel in the high bit, as 144 hex characters.
-    ''' </summary>
-    Public Function GetZiku(ByVal Code As Integer) As String
-        Dim sb As New System.Text.StringBuilder(144)
-        Using bmp As New Bitmap(24, 24, PixelFormat.Format32bppArgb)
-            Using g As Graphics = Graphics.FromImage(bmp), f As New Font(FontFamily.GenericSansSerif, 16, GraphicsUnit.Pixel)
-                g.Clear(Color.White)
-                g.TextRenderingHint = Drawing.Text.TextRenderingHint.SingleBitPerPixelGridFit
-                g.DrawString(ChrW(Code), f, Brushes.Black, 0, 1)
-            End Using
-            For y As Integer = 0 To 23
-                For b As Integer = 0 To 2
-                    Dim v As Integer = 0
-                    For x As Integer = 0 To 7
-                        If bmp.GetPixel(b * 8 + x, y).GetBrightness() < 0.5 Then v = v Or (&H80 >> x)
-                    Next
-                    sb.Append(v.ToString("X2"))
-                Next
-            Next
-        End Using
-        Return sb.ToString()
-    End Function
-
-    ''' <summary>
     ''' ReadWriteData for the second channel (COMShow or TCPClientShow, station Addr): a function 3
     ''' or 4 read of DataLeng words from StartAddr into InDataShow. ComDataShow_Err tells the outcome.
     ''' </summary>
