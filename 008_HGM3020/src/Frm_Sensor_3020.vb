@@ -563,6 +563,7 @@ Public Class Frm_Sensor_3020
         ' On OK any curve above index 1 is moved to 1, which in both list layouts is the custom
         ' resistance curve. Index 0 cannot reach here because Button2 is disabled for it. Cancel
         ' leaves the selection unchanged.
+        Common.FrmSelectCurve.DialogResult = Windows.Forms.DialogResult.None ' Mono keeps the last answer when it is closed
         If Common.FrmSelectCurve.ShowDialog() = Windows.Forms.DialogResult.OK Then
             If Me.ComboBox1.SelectedIndex > 1 Then
                 Me.ComboBox1.SelectedIndex = 1

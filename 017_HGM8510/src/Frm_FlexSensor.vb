@@ -715,6 +715,7 @@ Public Class Frm_FlexSensor
     End Function
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        FrmSelectCurve.DialogResult = Windows.Forms.DialogResult.None ' Mono keeps the last answer when it is closed
         If FrmSelectCurve.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' A loaded curve forces the curve choice to index 1 when it was 2 or 3, and leaves
             ' index 0 or 1 as is. Button1_Click maps index 1 to the custom resistance curve.

@@ -98,6 +98,7 @@ Partial Public Class FrmMain
         TreeView1.SelectedNode = TreeView1.Nodes(0)
     End Sub
     Private Sub 密码修改ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 操作权限ToolStripMenuItem.Click
+        InPW.DialogResult = Windows.Forms.DialogResult.None ' Mono keeps the last answer when it is closed
         If InPW.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
         Else
             ' The settings dialog opens only when OperatePower is above zero after the password

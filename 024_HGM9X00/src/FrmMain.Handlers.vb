@@ -97,7 +97,7 @@ Partial Public Class FrmMain
     ''' One step of the communication cycle per tick. A step waits for replies with DoEvents, so the
     ''' timer is held while it runs; otherwise a tick would start the next step inside the current one.
     ''' A step that failed on the link and told the user so in a box is not run again until the
-    ''' user's next attempt (a port picked, connect, read or write): each tick would bring the box
+    ''' user's next attempt (a port picked, read or write): each tick would bring the box
     ''' back as soon as it closed, and the port box could never be reached.
     ''' </summary>
     Private Sub TmrMain_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrMain.Tick
@@ -126,7 +126,7 @@ Partial Public Class FrmMain
     End Sub
 
     ''' <summary>The user's next attempt lets a held cycle run again.</summary>
-    Private Sub FrmMain_Attempt(ByVal sender As Object, ByVal e As System.EventArgs) Handles PortCboMain.SelectedIndexChanged, 连接EToolStripMenuItem.Click, TLSBtn_WriteConfig.Click, 写入配置WToolStripMenuItem.Click
+    Private Sub FrmMain_Attempt(ByVal sender As Object, ByVal e As System.EventArgs) Handles PortCboMain.SelectedIndexChanged, TLSBtn_WriteConfig.Click, 写入配置WToolStripMenuItem.Click
         CycleHeld = False
     End Sub
 
@@ -207,6 +207,7 @@ Partial Public Class FrmMain
             End If
         Else
             If NorleNix.Common.ComCmd.WConfig Or NorleNix.Common.ComCmd.RConfig Then Exit Sub
+            tempWarnfr.DialogResult = DialogResult.None ' Mono keeps the last answer, OK, when 取消 closes it
             If tempWarnfr.ShowDialog() = DialogResult.OK Then
                 NorleNix.Common.CancelFlag = False
                 NorleNix.Common.ComCmd.WConfig = True

@@ -131,11 +131,13 @@ Public Class FrmWarning
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If ContrConfigName = "HGM3020" Then
+            warnFrm64.DialogResult = DialogResult.None ' Mono keeps the last answer when it is closed
             If warnFrm64.ShowDialog() = DialogResult.OK Then
                 CheckBox3.Enabled = True
                 PictureBox2.Image = userPagePic
             End If
         Else
+            warnFrm.DialogResult = DialogResult.None
             If warnFrm.ShowDialog() = DialogResult.OK Then
                 CheckBox3.Enabled = True
                 PictureBox2.Image = userPagePic

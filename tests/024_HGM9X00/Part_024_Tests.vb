@@ -306,8 +306,8 @@ Public Class Part_024_Tests
 
     ''' <summary>
     ''' A cycle step that fails on the link and says so in a box (6120N/CAN-4G's version read over
-    ''' USB, which its link has no path for) says it once, not at every tick; a port picked then
-    ''' runs the cycle again.
+    ''' USB, which its link has no path for) says it once, not at every tick nor when the 连接 menu
+    ''' opens; a port picked then runs the cycle again.
     ''' </summary>
     <Fact>
     Public Sub AFailedStepsBoxComesOncePerAttempt()
@@ -317,7 +317,9 @@ Public Class Part_024_Tests
                                          f.HGM6120NNCCAN4GToolStripMenuItem.PerformClick()
                                          f.PortCboMain.SelectedItem = Line.StandInPort
                                          f.PortCboMain.SelectedItem = "USB"
-                                         Pump(2)
+                                         Pump(1)
+                                         f.连接EToolStripMenuItem.PerformClick()   ' the menu opened is no attempt
+                                         Pump(1)
                                      End Sub)
             Assert.Single(Boxes)
             f.PortCboMain.SelectedItem = Line.StandInPort
@@ -325,6 +327,47 @@ Public Class Part_024_Tests
             Assert.False(NorleNix.Common.ComData_Err)
             NorleNix.Common.fr.Close()
         End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' 取消 on the write confirmation asks no write, also once a write was confirmed before (Mono
+    ''' kept the box's last answer, OK).
+    ''' </summary>
+    <Fact>
+    Public Sub AWriteCancelledAfterAConfirmedOneAsksNone()
+        OnShownMain(Sub(f)
+            f.HGM6120NNCCAN4GToolStripMenuItem.PerformClick()
+            Using Confirm As New Timer With {.Interval = 50}
+                AddHandler Confirm.Tick, Sub()
+                                             For Each w In Application.OpenForms.OfType(Of NorleNix.FrmWarning).Where(Function(x) x.Visible).ToList()
+                                                 w.Button1.PerformClick()
+                                             Next
+                                         End Sub
+                Confirm.Start()
+                Line.Closing(Sub() f.TLSBtn_WriteConfig.PerformClick())
+            End Using
+            Assert.True(NorleNix.Common.ComCmd.WConfig)
+            NorleNix.Common.ComCmd.WConfig = False
+            Line.Closing(Sub() f.TLSBtn_WriteConfig.PerformClick(), GetType(NorleNix.FrmWarning))
+            Assert.False(NorleNix.Common.ComCmd.WConfig)
+        End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The settings as the first start saves them (read, the model not chosen, the passwords at
+    ''' their defaults) read back as saved: under Mono they came back blank.
+    ''' </summary>
+    <Fact>
+    Public Sub SettingsSavedAtTheirDefaultsReadBackAsSaved()
+        For Each Saved In IO.Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData, Environment.SpecialFolderOption.Create), "user.config", IO.SearchOption.AllDirectories)
+            If Saved.Contains(IO.Path.DirectorySeparatorChar & "Tests_") Then IO.File.Delete(Saved)   ' none saved yet, as at a first start
+        Next
+        Dim Values = Function(s As HGM9X00.My.MySettings) String.Join("|", s.ModName, s.Technician1, s.Technician2, s.Engineer, s.IpAddress)
+        Dim First As New HGM9X00.My.MySettings
+        Assert.Equal("|0|0|0|127.0.0.1", Values(First))     ' read as the start reads them
+        First.CloudSet = True
+        First.Save()
+        Assert.Equal("|0|0|0|127.0.0.1", Values(New HGM9X00.My.MySettings))
     End Sub
 
     Private Shared Sub Pump(ByVal Seconds As Integer)
