@@ -12,8 +12,8 @@ Module WorkMain_8510
     Sub Main_BigCycle()
 
         ' WorkNum is incremented on entry, so setting it to n anywhere selects Case n+1 on the
-        ' next call. Setting 0 leads to Case 1, which clears every pending request, so any failed
-        ' transfer drops all queued commands.
+        ' next call. Setting 0 leads to Case 1, which clears every pending request but a read (Case
+        ' 5 clears its own on every path), so any failed transfer drops the other queued commands.
         WorkNum += 1
         ' These overrides run after the increment and pick the case directly in this same call.
         ' Calibration write wins over config read, and config read over config write. They are
@@ -33,7 +33,6 @@ Module WorkMain_8510
     Select Case WorkNum
             '----------------------------------------------------------------------------------------------
         Case 1   '初始化
-            ComCmd.RConfig = False
             ComCmd.WConfig = False
             ComCmd.RData = 0
             ComCmd.RLCDDisPlay = True

@@ -16,7 +16,7 @@ Public Class Part_017_Tests
 
     ''' <summary>Runs the communication cycle as FrmMain's timer does until the request is served; closes
     ''' the message box that ends it and returns that message's text.</summary>
-    Private Shared Function CycleUntil(ByVal contr As Common, ByVal served As Func(Of Boolean)) As String
+    Private Shared Function CycleUntil(ByVal contr As Common, ByVal served As Func(Of Boolean), Optional ByVal FromStep As Integer = 1) As String
         Dim shown As String = Nothing
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
@@ -26,7 +26,7 @@ Public Class Part_017_Tests
                                    Next
                                End Sub
             t.Start()
-            WorkNum = 1
+            WorkNum = FromStep
             For i As Integer = 1 To 20
                 contr.Main_Cycle()
                 If served() Then Exit For
@@ -137,6 +137,23 @@ Public Class Part_017_Tests
         CycleUntil(contr, Function() True)
         Common.ComCmd.ReadJZData = False
         Assert.Equal(3, JZSJData(68))
+    End Sub
+
+    ''' <summary>
+    ''' The first read after the port is picked: until a read finds the HGM8510-M every step is
+    ''' refused and leaves WorkNum at 0, and the one request still reads.
+    ''' </summary>
+    <Fact>
+    Public Sub TheFirstReadAfterStepsRefusedReads()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        Common.MainConnContrType = ""
+        WorkNum = 0
+        contr.Main_Cycle()
+        contr.Main_Cycle()
+        Common.MainConnContrType = "HGM8510-M"
+        Common.ComCmd.RConfig = True
+        Assert.Equal("Read configuration completed!", CycleUntil(contr, Function() Not Common.ComCmd.RConfig, WorkNum))
     End Sub
 
     <Fact>
