@@ -100,9 +100,13 @@ Public Class EditConfig_
         End Set
     End Property
 
-    ''' <summary>Raw value, clamped to CTrackMin-CTrackMax.</summary>
+    ''' <summary>Raw value, clamped to CTrackMin-CTrackMax. A number typed into the box counts before
+    ''' the box has taken it: Mono's box may not count a keystroke as typed once it was shown its value
+    ''' again unchanged, and so never takes it.</summary>
     Public Property CValue() As Long
         Get
+            Dim Typed As Decimal
+            If Decimal.TryParse(Num.Text, Typed) AndAlso Typed <> Num.Value Then Num.Value = Math.Min(Num.Maximum, Math.Max(Num.Minimum, Typed))
             Return _value
         End Get
         Set(ByVal value As Long)

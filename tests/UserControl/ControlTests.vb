@@ -17,6 +17,15 @@ Public Class ControlTests
         Assert.Equal(1, changes)
     End Sub
 
+    ''' <summary>A number typed into the box counts before the box has taken it (the tool strip's
+    ''' write takes no focus), also once the box was shown its value again unchanged.</summary>
+    <Fact>
+    Public Sub EditConfig_GivesANumberTypedAndNotYetTaken()
+        Dim field As New Global.UserControl.EditConfig_() With {.CTrackMax = 200, .CNumMax = 200, .CValue = 6, .CNTScale = 1}
+        field.Controls.OfType(Of NumericUpDown)().Single().Controls.OfType(Of TextBox)().Single().Text = "8"
+        Assert.Equal(8L, field.CValue)
+    End Sub
+
     <Fact>
     Public Sub IpAddr_ParsesClampsAndGivesBackTheAddress()
         Dim ip As New Global.UserControl.IpAddr()
