@@ -125,8 +125,8 @@ Partial Public Class FrmMain
         If Not Enabled Then BoxInStep = True
     End Sub
 
-    ''' <summary>The user's next attempt lets a held cycle run again.</summary>
-    Private Sub FrmMain_Attempt(ByVal sender As Object, ByVal e As System.EventArgs) Handles PortCboMain.SelectedIndexChanged, TLSBtn_WriteConfig.Click, 写入配置WToolStripMenuItem.Click
+    ''' <summary>The user's next attempt lets a held cycle run again (a write once it is confirmed).</summary>
+    Private Sub FrmMain_Attempt(ByVal sender As Object, ByVal e As System.EventArgs) Handles PortCboMain.SelectedIndexChanged
         CycleHeld = False
     End Sub
 
@@ -204,6 +204,7 @@ Partial Public Class FrmMain
             If MsgBox(Info(ParaSet.info_Text.确认将配置写入模块_非专业人员请勿操作), MsgBoxStyle.OkCancel Or MsgBoxStyle.Exclamation, Info(ParaSet.info_Text.警告)) = MsgBoxResult.Ok Then
                 CancelFlag = 1
                 ComCmd.WConfig = True
+                CycleHeld = False
             End If
         Else
             If NorleNix.Common.ComCmd.WConfig Or NorleNix.Common.ComCmd.RConfig Then Exit Sub
@@ -211,6 +212,7 @@ Partial Public Class FrmMain
             If tempWarnfr.ShowDialog() = DialogResult.OK Then
                 NorleNix.Common.CancelFlag = False
                 NorleNix.Common.ComCmd.WConfig = True
+                CycleHeld = False
             End If
         End If
     End Sub

@@ -307,7 +307,7 @@ Public Class Part_024_Tests
     ''' <summary>
     ''' A cycle step that fails on the link and says so in a box (6120N/CAN-4G's version read over
     ''' USB, which its link has no path for) says it once, not at every tick nor when the 连接 menu
-    ''' opens; a port picked then runs the cycle again.
+    ''' or the write confirmation opens; a port picked then runs the cycle again.
     ''' </summary>
     <Fact>
     Public Sub AFailedStepsBoxComesOncePerAttempt()
@@ -322,6 +322,14 @@ Public Class Part_024_Tests
                                          Pump(1)
                                      End Sub)
             Assert.Single(Boxes)
+            Using Later As New Timer With {.Interval = 1000}   ' the write confirmation left open a while, then 取消
+                AddHandler Later.Tick, Sub()
+                                           Later.Stop()
+                                           Application.OpenForms.OfType(Of NorleNix.FrmWarning).First(Function(w) w.Visible).Close()
+                                       End Sub
+                Later.Start()
+                Assert.Empty(Line.Closing(Sub() f.TLSBtn_WriteConfig.PerformClick()))
+            End Using
             f.PortCboMain.SelectedItem = Line.StandInPort
             Assert.Empty(Line.Closing(Sub() Pump(1)))
             Assert.False(NorleNix.Common.ComData_Err)
