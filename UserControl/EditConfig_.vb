@@ -111,7 +111,7 @@ Public Class EditConfig_
         End Get
         Set(ByVal value As Long)
             value = CLng(Math.Min(_trackMax, Math.Max(_trackMin, value)))
-            If value = _value Then Exit Property
+            If value = _value Then ShowValue() : Exit Property   ' a number typed and not taken gives way to it
             _value = value
             ShowValue()
             RaiseEvent CValueChange(Me, EventArgs.Empty)
@@ -265,7 +265,9 @@ Public Class EditConfig_
         Num.Increment = CDec(_numIncrement)
         Num.Minimum = CDec(_numMin)
         Num.Maximum = CDec(_numMax)
-        Num.Value = Math.Min(Num.Maximum, Math.Max(Num.Minimum, CDec(_value) / _scale))
+        Dim Shown As Decimal = Math.Min(Num.Maximum, Math.Max(Num.Minimum, CDec(_value) / _scale))
+        Num.Text = Shown.ToString("F" & Num.DecimalPlaces)   ' drops a number typed and not taken: Mono's box would take it
+        Num.Value = Shown
         Track.SetRange(CInt(_trackMin), CInt(Math.Max(_trackMin, _trackMax)))
         Track.Value = CInt(Math.Min(Track.Maximum, Math.Max(Track.Minimum, _value)))
         _busy = False

@@ -18,12 +18,18 @@ Public Class ControlTests
     End Sub
 
     ''' <summary>A number typed into the box counts before the box has taken it (the tool strip's
-    ''' write takes no focus), also once the box was shown its value again unchanged.</summary>
+    ''' write takes no focus), also once the box was shown its value again unchanged; a read that
+    ''' gives the field the value it holds drops a number typed and not written.</summary>
     <Fact>
     Public Sub EditConfig_GivesANumberTypedAndNotYetTaken()
         Dim field As New Global.UserControl.EditConfig_() With {.CTrackMax = 200, .CNumMax = 200, .CValue = 6, .CNTScale = 1}
-        field.Controls.OfType(Of NumericUpDown)().Single().Controls.OfType(Of TextBox)().Single().Text = "8"
+        Dim Box = field.Controls.OfType(Of NumericUpDown)().Single().Controls.OfType(Of TextBox)().Single()
+        Box.Text = "8"
         Assert.Equal(8L, field.CValue)
+        Box.Text = "55"
+        field.CValue = 8
+        Assert.Equal(8L, field.CValue)
+        Assert.Equal("8", Box.Text)
     End Sub
 
     <Fact>
