@@ -231,7 +231,13 @@ Public Class Frm_DownLoadPic
         Array.Clear(NorleNix.Common.PicData, 0, NorleNix.Common.PicData.Length)
     End Sub
 
+    ''' <summary>The file dialog opens once the form is shown: closed inside its Shown, the form gets
+    ''' no Shown at its next showing under Mono.</summary>
     Private Sub Frm_DownLoadPic_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
+        BeginInvoke(New MethodInvoker(AddressOf PickPicture))
+    End Sub
+
+    Private Sub PickPicture()
         Dim Open As New OpenFileDialog With {.Filter = "*.bmp;*.png;*.jpg|*.bmp;*.png;*.jpg"}
         If Open.ShowDialog(Me) <> DialogResult.OK Then
             DialogResult = DialogResult.Cancel

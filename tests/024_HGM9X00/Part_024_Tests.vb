@@ -362,6 +362,23 @@ Public Class Part_024_Tests
     End Sub
 
     ''' <summary>
+    ''' The write confirmation's picture picker opens its file dialog at each showing, and Cancel
+    ''' there closes it (under Mono every second showing had none and could not be left).
+    ''' </summary>
+    <Fact>
+    Public Sub ThePicturePickerOpensItsFileDialogAtEachShowing()
+        Dim FileDialogForm = GetType(CommonDialog).GetNestedType("DialogForm", Reflection.BindingFlags.NonPublic)
+        Using Picker As New HGM9X00.Frm_DownLoadPic64, Stuck As New Timer With {.Interval = 3000}
+            AddHandler Stuck.Tick, Sub() Picker.Close()   ' no file dialog came
+            For i = 1 To 2
+                Stuck.Start()
+                Assert.Equal({"DialogForm"}, Line.Closing(Sub() Picker.ShowDialog(), FileDialogForm))
+                Stuck.Stop()
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' The settings as the first start saves them (read, the model not chosen, the passwords at
     ''' their defaults) read back as saved: under Mono they came back blank.
     ''' </summary>
