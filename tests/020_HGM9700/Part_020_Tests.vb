@@ -58,6 +58,7 @@ Public Class Part_020_Tests
         Dim opened As New Dictionary(Of String, Form)
         Using mdi As New Form With {.IsMdiContainer = True}
             Common.Frm_MDI = mdi
+            mdi.Show()
             For Each n As TreeNode In AllNodes(tv.Nodes)
                 contr.TreeViewEvents(New TreeViewEventArgs(n))
                 Assert.Same(mdi, Common.fr.MdiParent)
