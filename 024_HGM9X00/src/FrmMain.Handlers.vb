@@ -98,7 +98,9 @@ Partial Public Class FrmMain
     ''' timer is held while it runs; otherwise a tick would start the next step inside the current one.
     ''' A step that failed on the link and told the user so in a box is not run again until the
     ''' user's next attempt (a port picked, read or write): each tick would bring the box
-    ''' back as soon as it closed, and the port box could never be reached.
+    ''' back as soon as it closed, and the port box could never be reached. The step after it still
+    ''' runs first: a failed step sends each model's cycle to the step that clears every request,
+    ''' which would otherwise clear the one of the attempt.
     ''' </summary>
     Private Sub TmrMain_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrMain.Tick
         If CycleHeld Then Return
@@ -113,16 +115,27 @@ Partial Public Class FrmMain
             End If
         Finally
             InCycleStep = False
-            CycleHeld = BoxInStep And (NorleNix.Common.Com_Err Or NorleNix.Common.ComData_Err)
+            CycleHeld = HoldAfterStep And (NorleNix.Common.Com_Err Or NorleNix.Common.ComData_Err)
+            HoldAfterStep = BoxInStep And (NorleNix.Common.Com_Err Or NorleNix.Common.ComData_Err) And Not CycleHeld
             TmrMain.Enabled = True
         End Try
     End Sub
 
-    Private InCycleStep, BoxInStep, CycleHeld As Boolean
+    Private InCycleStep, BoxInStep, HoldAfterStep, CycleHeld As Boolean
 
-    ''' <summary>A box opened (under Mono a modal box disables this window as it opens).</summary>
+    ''' <summary>
+    ''' The step opened a box (under Mono a modal box disables this window as it opens). One the
+    ''' user opened while the step waits for a reply in DoEvents, as the write confirmation, is not
+    ''' the step's.
+    ''' </summary>
     Private Sub FrmMain_BoxOpened(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
-        If Not Enabled Then BoxInStep = True
+        If Enabled Then Return
+        For Each Frame As StackFrame In New StackTrace().GetFrames()
+            Select Case Frame.GetMethod()?.Name
+                Case "DoEvents" : Return
+                Case "TmrMain_Tick" : BoxInStep = True : Return
+            End Select
+        Next
     End Sub
 
     ''' <summary>The user's next attempt lets a held cycle run again (a write once it is confirmed).</summary>

@@ -307,7 +307,8 @@ Public Class Part_024_Tests
     ''' <summary>
     ''' A cycle step that fails on the link and says so in a box (6120N/CAN-4G's version read over
     ''' USB, which its link has no path for) says it once, not at every tick nor when the 连接 menu
-    ''' or the write confirmation opens; a port picked then runs the cycle again.
+    ''' or the write confirmation opens; the write of the next attempt is not lost, and a port picked
+    ''' then runs the cycle again.
     ''' </summary>
     <Fact>
     Public Sub AFailedStepsBoxComesOncePerAttempt()
@@ -330,8 +331,43 @@ Public Class Part_024_Tests
                 Later.Start()
                 Assert.Empty(Line.Closing(Sub() f.TLSBtn_WriteConfig.PerformClick()))
             End Using
+            Line.UseStandIn()   ' the controller answers again: the first write after the hold writes
+            Using Confirm As New Timer With {.Interval = 50}
+                AddHandler Confirm.Tick, Sub() Application.OpenForms.OfType(Of NorleNix.FrmWarning).FirstOrDefault(Function(w) w.Visible)?.Button1.PerformClick()
+                Confirm.Start()
+                Dim Written = Line.Closing(Sub()
+                                               f.TLSBtn_WriteConfig.PerformClick()
+                                               Pump(3)
+                                           End Sub, GetType(HGM6100N_4G.InPW))
+                Assert.Contains(Written.FirstOrDefault(), {"InPW", "模块配置写入完成!"})  ' asks the password, unless the one given is the controller's
+            End Using
             f.PortCboMain.SelectedItem = Line.StandInPort
             Assert.Empty(Line.Closing(Sub() Pump(1)))
+            Assert.False(NorleNix.Common.ComData_Err)
+            ' The controller falls silent: the write confirmation, opened and cancelled while a step
+            ' waits for it, is not the step's box, and the cycle follows the controller once it answers.
+            HGM6100N_4G.Define_6100N_4G.RealTimeData(50) = 1    ' the version read: the step fails without a box
+            Dim Silent As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+            Silent.Start()
+            NorleNix.Common.TCPClient = New NorleNix.ModbusTCP("127.0.0.1", CType(Silent.LocalEndpoint, Net.IPEndPoint).Port)
+            NorleNix.Common.TCPClient.Connect()
+            Do Until NorleNix.Common.TCPClient.Connected
+                Threading.Thread.Sleep(10)
+            Loop
+            NorleNix.Common.ComStyle = NorleNix.Common._ComType.TCP_IP
+            Using Click As New Timer With {.Interval = 50}
+                AddHandler Click.Tick, Sub()
+                                           If Not NorleNix.Common.Com_Hold Then Return
+                                           Click.Stop()
+                                           f.TLSBtn_WriteConfig.PerformClick()
+                                       End Sub
+                Click.Start()
+                Assert.Equal({"FrmWarning"}, Line.Closing(Sub() Pump(1), GetType(NorleNix.FrmWarning)))
+            End Using
+            Silent.Stop()
+            NorleNix.Common.TCPClient.DisConnect()
+            Line.UseStandIn()
+            Pump(1)
             Assert.False(NorleNix.Common.ComData_Err)
             NorleNix.Common.fr.Close()
         End Sub)
