@@ -99,8 +99,8 @@ Partial Public Class FrmMain
     ''' A step that failed on the link and told the user so in a box is not run again until the
     ''' user's next attempt (a port picked, read or write): each tick would bring the box
     ''' back as soon as it closed, and the port box could never be reached. The step after it still
-    ''' runs first: a failed step sends each model's cycle to the step that clears every request,
-    ''' which would otherwise clear the one of the attempt.
+    ''' runs first: a failed step that sets WorkNum to 0, as the models' steps do, is followed by the
+    ''' step that clears every request, which would otherwise clear the one of the attempt.
     ''' </summary>
     Private Sub TmrMain_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrMain.Tick
         If CycleHeld Then Return
