@@ -212,7 +212,7 @@ Module Common_EP4301
                     Mod_HTTP.Cloud_RetrunData.ReadData_SuccessFlag = False
                     Mod_HTTP.Cloud_RetrunData.Retrun_SuccessFlag = False
                     Do Until Tmr_Rxd_Flag
-                        If Common.CancelFlag Then Return True
+                        If Common.CancelFlag Then Tmr_Rxd.Enabled = False : GoTo Ending
                         If Mod_HTTP.Cloud_RetrunData.Retrun_SuccessFlag Then
                             If Not Mod_HTTP.Cloud_RetrunData.ReadData_SuccessFlag Then
 
@@ -622,7 +622,7 @@ Ending:
                 EventRecord(FirstAddr).Sensor5 = SharedFun.GetMonitorValue(InData(k + 10))
                 EventRecord(FirstAddr).Sensor6 = SharedFun.GetMonitorValue(InData(k + 11))
                 ' A zero SPN or FMI is shown as "---". Words 15 to 17 of each record are not used.
-                EventRecord(FirstAddr).SPN = IIf((InData(k + 13) * 65535 + InData(k + 12)) = 0, "---", (InData(k + 13) * 65535 + InData(k + 12)))
+                EventRecord(FirstAddr).SPN = IIf((InData(k + 13) * 65536 + InData(k + 12)) = 0, "---", (InData(k + 13) * 65536 + InData(k + 12)))
                 EventRecord(FirstAddr).FMI = IIf((InData(k + 14)) = 0, "---", (InData(k + 14)))
                 FirstAddr = FirstAddr + 1
             Next
@@ -676,12 +676,13 @@ Ending:
         ' A matching password skips the prompt. Otherwise the result depends only on the dialog
         ' returning OK.
         If ModPassword <> ContrPassword Then '比较密码
-            Dim InPW As New InPW '密码输入
-            If InPW.ShowDialog() = DialogResult.OK Then
-                Return ReadPWResult.密码正确
-            Else
-                Return ReadPWResult.密码错误
-            End If
+            Using InPW As New InPW '密码输入
+                If InPW.ShowDialog() = DialogResult.OK Then
+                    Return ReadPWResult.密码正确
+                Else
+                    Return ReadPWResult.密码错误
+                End If
+            End Using
         Else
             Return ReadPWResult.密码正确
         End If
@@ -837,7 +838,7 @@ Ending:
         End If
         ' Bytes are packed in pairs, low byte first, so "AB" becomes 0x4241. With an odd Count the
         ' last byte is not stored.
-        For p As Integer = 0 To Count / 2 - 1
+        For p As Integer = 0 To Count \ 2 - 1
             ConfigList(StartIndex + p).IndataValue = (CUShort(tmpByte(p * 2 + 1)) << 8) + tmpByte(p * 2)
         Next
     End Sub
