@@ -24,10 +24,12 @@ Public Class ModbusTCP
     Private _port As UShort = 502
     Private write_data() As Byte
     Private tcpSyncClBuffer As Byte() = New Byte(256) {}
-    Private ReadByteLen As Byte = 2
+    Private ReadByteLen As Integer = 2
     Private StartByte As Byte = 9
     Private DataByteLen As Byte = 2
     Public AsynConnecting As Boolean = False
+    Private _asyncBusy As Integer = 0
+    Private _received As Integer = 0
 
     Public Delegate Sub RetrunInfo(id As UShort, funNum As Byte, ErrorNum As Byte)
 
@@ -76,6 +78,8 @@ Public Class ModbusTCP
                 Return False
             End If
 
+            Dispose()
+            Interlocked.Exchange(_asyncBusy, 0)
             Me.tcpAsyCl = New Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)
             Me.tcpAsyCl.SetSocketOption(SocketOptionLevel.Socket, SocketOptionName.SendTimeout, CInt(_timeout))
             Me.tcpAsyCl.SetSocketOption(SocketOptionLevel.Socket, SocketOptionName.ReceiveTimeout, CInt(_timeout))
@@ -83,6 +87,7 @@ Public Class ModbusTCP
             Dim ipep As New IPEndPoint(IP_ADD, CInt(_port))
             AsynConnecting = True
             Me.tcpAsyCl.BeginConnect(ipep, New AsyncCallback(AddressOf Me.ConnectCallback), tcpAsyCl)
+            Return True
         Catch ex As Exception
             _connected = False
             Return False
@@ -166,8 +171,6 @@ Public Class ModbusTCP
         ' the value at bytes 10-11.
         Select Case write_data(7)
             Case 3
-                ' ReadByteLen is a Byte, so a count above 123 overflows it (124 * 2 + 9 = 257) and
-                ' throws here, outside the Try.
                 ReadByteLen = write_data(11) * 2 + 9
                 StartByte = 9
                 DataByteLen = write_data(11) * 2
@@ -187,9 +190,14 @@ Public Class ModbusTCP
         If Not tcpAsyCl Is Nothing AndAlso tcpAsyCl.Connected Then
             Try
                 ReDim tcpSyncClBuffer(0 To ReadByteLen - 1)
-                ' Blocks for up to Timeout milliseconds; a timeout throws and is reported as code
-                ' 5.
-                tcpAsyCl.Receive(tcpSyncClBuffer, tcpSyncClBuffer.Length, SocketFlags.None)
+                ' Blocks for up to Timeout milliseconds per receive; a timeout or a closed
+                ' connection throws and is reported as code 5.
+                Dim received As Integer = 0
+                While received < tcpSyncClBuffer.Length
+                    Dim n As Integer = tcpAsyCl.Receive(tcpSyncClBuffer, received, tcpSyncClBuffer.Length - received, SocketFlags.None)
+                    If n = 0 Then Throw New SocketException(CInt(SocketError.ConnectionReset))
+                    received += n
+                End While
                 ReDim inData(0 To DataByteLen - 1)
                 Array.Copy(tcpSyncClBuffer, StartByte, inData, 0, inData.Length)
                 Return True
@@ -207,11 +215,18 @@ Public Class ModbusTCP
     Public Sub WriteAsyncData(startAddress As UShort, length As UShort, FunNum As Byte, Optional WriteData As Byte() = Nothing)
         ' Cleared first so a caller polling ReadSuccess does not take the previous reply's
         ' ReadData for this one.
+        If Interlocked.CompareExchange(_asyncBusy, 1, 0) <> 0 Then
+            ' The previous reply has not come: the connection is made again, so that it cannot be
+            ' taken for a later request's reply.
+            Connect()
+            CallReturnInfo(FunNum, FunNum, 4)
+            Return
+        End If
         ReadSuccess = False
         If Not tcpAsyCl Is Nothing AndAlso tcpAsyCl.Connected Then
             write_data = CreateReadHeader(FunNum, startAddress, length, FunNum, WriteData)
             Try
-                tcpAsyCl.BeginSend(write_data, 0, write_data.Length, SocketFlags.None, New AsyncCallback(AddressOf OnSend), Nothing)
+                tcpAsyCl.BeginSend(write_data, 0, write_data.Length, SocketFlags.None, New AsyncCallback(AddressOf OnSend), tcpAsyCl)
                 Select Case write_data(7)
                     Case 3
                         ReadByteLen = write_data(11) * 2 + 9
@@ -236,33 +251,58 @@ Public Class ModbusTCP
                         DataByteLen = write_data(11) * 2
                 End Select
                 ' OnReceive copies out of this buffer using the StartByte and DataByteLen set
-                ' here. A new request started before the reply arrives replaces them.
+                ' here. A new request is refused until that reply has arrived.
                 ReDim tcpSyncClBuffer(0 To ReadByteLen - 1)
-
+                _received = 0
                 tcpAsyCl.BeginReceive(tcpSyncClBuffer, 0, tcpSyncClBuffer.Length, SocketFlags.None, New AsyncCallback(AddressOf OnReceive), tcpAsyCl)
             Catch ex As Exception
+                Interlocked.Exchange(_asyncBusy, 0)
                 If Not tcpAsyCl.Connected Then
                     Connect()
                 End If
             End Try
+        Else
+            Interlocked.Exchange(_asyncBusy, 0)
         End If
     End Sub
 
     Private Sub OnSend(result As IAsyncResult)
-        If Not result.IsCompleted Then
+        Try
+            DirectCast(result.AsyncState, Socket).EndSend(result)
+        Catch ex As Exception
             CallReturnInfo(255, 255, 4)
-        End If
+        End Try
     End Sub
 
     Private Sub OnReceive(result As IAsyncResult)
-        If Not result.IsCompleted Then
+        Dim n As Integer = 0
+        Try
+            n = DirectCast(result.AsyncState, Socket).EndReceive(result)
+        Catch ex As Exception
+            n = 0
+        End Try
+        ' The receive of a connection closed since is no reply to the requests of this one.
+        If result.AsyncState IsNot tcpAsyCl Then Return
+        _received += n
+        ' A reply split across segments is read on until the length in its header is in.
+        If n > 0 AndAlso _received < tcpSyncClBuffer.Length AndAlso (_received < 6 OrElse _received < 6 + tcpSyncClBuffer(4) * 256 + tcpSyncClBuffer(5)) Then
+            Try
+                DirectCast(result.AsyncState, Socket).BeginReceive(tcpSyncClBuffer, _received, tcpSyncClBuffer.Length - _received, SocketFlags.None, New AsyncCallback(AddressOf OnReceive), result.AsyncState)
+                Return
+            Catch ex As Exception
+                n = 0
+            End Try
+        End If
+        If n = 0 Then
             ReadSuccess = False
+            Interlocked.Exchange(_asyncBusy, 0)
             CallReturnInfo(255, 255, 5)
             Return
         End If
         ReDim ReadData(0 To DataByteLen - 1)
         Array.Copy(tcpSyncClBuffer, StartByte, ReadData, 0, ReadData.Length)
         ReadSuccess = True
+        Interlocked.Exchange(_asyncBusy, 0)
     End Sub
     '断开连接
     Public Sub DisConnect()
