@@ -67,9 +67,9 @@ Module WorkMain_EP4301
 
 
                     If Common_EP4301.ReadWriteData(Common.ModAddr, 3, &H53, 1, &H0) = False Then
-                        RealTimeData(&H53) = InData(0)
                         WorkNum = 0
                     Else
+                        RealTimeData(&H53) = InData(0)
                         ' Register 83 (&H53) decides the block size. From 18 up, &H144 = 324
                         ' registers are read into indices 0 to 323; below that, &H12D = 301
                         ' registers go into 0 to 300.
