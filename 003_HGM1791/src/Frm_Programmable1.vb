@@ -609,12 +609,13 @@ Public Class Frm_Programmable1
                     CurveDefine.Curve_DefineName = _Curve_DefineName.自定义电阻曲线
                 End If
         End Select
-        Dim CurveFrm As New Frm_curve
-        CurveFrm.ShowDialog()
-        ' Reads the curve index back from CurveDefine after the dialog closes, so a curve picked
-        ' in the dialog replaces the current selection.
-        ComboBox1.SelectedIndex = CurveDefine.Curve_Index
-        CurveFrm.Close()
+        Using CurveFrm As New Frm_curve
+            CurveFrm.ShowDialog()
+            ' Reads the curve index back from CurveDefine after the dialog closes, so a curve picked
+            ' in the dialog replaces the current selection.
+            ComboBox1.SelectedIndex = CurveDefine.Curve_Index
+            CurveFrm.Close()
+        End Using
     End Sub
 
 
