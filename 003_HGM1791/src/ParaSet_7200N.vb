@@ -782,8 +782,8 @@ Module ParaSet_7200N
     Public Alarm2_E() As String = {"Input Warn", "Lost Speed Warn", "Coolant Level Warn", "Temp Sensor Open Warn", "Oil Sensor  Open Warn", "Maintenance Warn", "Failed to Charge IN", "Over Power Warn"}
 
     Public Alarm3_C() As String = {"发电正常", "发电过压", "发电欠压", "发电过频", "发电欠频", "发电过流警告", "定时不开机时间内", "ECU警告"}
-    Public Alarm3_TW() As String = {"发电正常", "发电过压", "发电欠压", "发电过频", "发电欠频", "发电过流警告", "定时不开机时间内", "ECU警告"}
-    Public Alarm3_E() As String = {"发电正常", "发电过压", "发电欠压", "发电过频", "发电欠频", "发电过流警告", "定时不开机时间内", "ECU Warn"}
+    Public Alarm3_TW() As String = {"發電正常", "發電過壓", "發電欠壓", "發電過頻", "發電欠頻", "發電過流警告", "定時不開機時間內", "ECU警告"}
+    Public Alarm3_E() As String = {"Gens Normal", "Gens Over Voltage", "Gens Under Voltage", "Gens Over Freq.", "Gens Under Freq.", "Gens Over Current Warn", "During Inhibit Start", "ECU Warn"}
 
     ''' <summary>
     ''' Uses the same positions as EventTripandShutDown_* for 0 to 50, except that index 32 holds no
