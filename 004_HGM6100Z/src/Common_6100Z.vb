@@ -40,13 +40,13 @@ Module Common_6100Z
                     If TCPYzCode = 250 Then TCPYzCode = 0
                     TCPYzCode += 1
                     ' Registers per packet are 120 on the cloud link and 93 otherwise. Only
-                    ' function 3 reads are cut to this size.
+                    ' function 3 and 4 reads are cut to this size.
                     PakNum = 120
                 Else
                     PakNum = 93 '每包数据个数,USB接口发送寄存器个数事先设定最大93个，接收时采用寄存器数。
                 End If
             End If
-            If DataLeng > PakNum And FunNum = &H3 Then
+            If DataLeng > PakNum And (FunNum = &H3 Or FunNum = 4) Then
                 RxdPakNum = PakNum
             Else
                 RxdPakNum = DataLeng
