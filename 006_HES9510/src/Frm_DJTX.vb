@@ -43,12 +43,12 @@ Public Class Frm_DJTX
 
         Try
 
-            ' The stored value is used directly as the list index; any exception skips the
-            ' remaining reads, leaving those editors unchanged.
-            ComboBox5.SelectedIndex = CInt(BigConfig_Energy.ConfigList(243).IndataValue)
             EditConfig_1.CValue = CLng(BigConfig_Energy.ConfigList(242).IndataValue)
             EditConfig_3.CValue = CLng(BigConfig_Energy.ConfigList(244).IndataValue)
             EditConfig_4.CValue = CLng(BigConfig_Energy.ConfigList(245).IndataValue)
+            ' The stored value is used directly as the list index; read last, so that one out of
+            ' range leaves the combo without a selection but the editors above loaded.
+            ComboBox5.SelectedIndex = CInt(BigConfig_Energy.ConfigList(243).IndataValue)
 
         Catch ex As Exception
             MsgBox(Me.Text & " - ReadValue() Error!", vbInformation, "提示")
@@ -60,9 +60,11 @@ Public Class Frm_DJTX
 
         Try
 
-            ' A SelectedIndex of -1 makes CUShort throw, so the message shows and entries 242, 244
-            ' and 245 keep their old values.
-            BigConfig_Energy.ConfigList(243).IndataValue = CUShort(ComboBox5.SelectedIndex)
+            ' With no selection (SelectedIndex -1) entry 243 keeps its old value; entries 242, 244
+            ' and 245 are still stored.
+            If ComboBox5.SelectedIndex >= 0 Then
+                BigConfig_Energy.ConfigList(243).IndataValue = CUShort(ComboBox5.SelectedIndex)
+            End If
             BigConfig_Energy.ConfigList(242).IndataValue = CUShort(EditConfig_1.CValue)
             BigConfig_Energy.ConfigList(244).IndataValue = CUShort(EditConfig_3.CValue)
             BigConfig_Energy.ConfigList(245).IndataValue = CUShort(EditConfig_4.CValue)
