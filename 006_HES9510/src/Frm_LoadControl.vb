@@ -35,12 +35,6 @@ Public Class Frm_LoadControl
     ''' </summary>
     Private Sub ReadValue()
         Try
-            ' Setting SelectedIndex throws if the stored mode exceeds the item count. The catch
-            ' then skips every later field, so the form is only partly loaded.
-            ComboBox1.SelectedIndex = (Define_HES9510.BigConfig_Energy.ConfigList(116).IndataValue)
-            ComboBox3.SelectedIndex = (Define_HES9510.BigConfig_Energy.ConfigList(117).IndataValue)
-            ComboBox4.SelectedIndex = (Define_HES9510.BigConfig_Energy.ConfigList(118).IndataValue)
-
             EditConfig_1.CValue = (Define_HES9510.BigConfig_Energy.ConfigList(119).IndataValue)
             EditConfig_2.CValue = (Define_HES9510.BigConfig_Energy.ConfigList(120).IndataValue)
             EditConfig_3.CValue = (Define_HES9510.BigConfig_Energy.ConfigList(121).IndataValue)
@@ -52,6 +46,11 @@ Public Class Frm_LoadControl
 
             EditConfig_18.CValue = (Define_HES9510.BigConfig_Energy.ConfigList(249).IndataValue)
             EditConfig_19.CValue = (Define_HES9510.BigConfig_Energy.ConfigList(250).IndataValue)
+            ' Setting SelectedIndex throws if the stored mode exceeds the item count; read last, so
+            ' that the fields above are loaded and WriteValue keeps the mode's old value.
+            ComboBox1.SelectedIndex = (Define_HES9510.BigConfig_Energy.ConfigList(116).IndataValue)
+            ComboBox3.SelectedIndex = (Define_HES9510.BigConfig_Energy.ConfigList(117).IndataValue)
+            ComboBox4.SelectedIndex = (Define_HES9510.BigConfig_Energy.ConfigList(118).IndataValue)
 
 
         Catch ex As Exception
@@ -62,9 +61,10 @@ Public Class Frm_LoadControl
         Try
 
 
-            Define_HES9510.BigConfig_Energy.ConfigList(116).IndataValue = ComboBox1.SelectedIndex
-            Define_HES9510.BigConfig_Energy.ConfigList(117).IndataValue = ComboBox3.SelectedIndex
-            Define_HES9510.BigConfig_Energy.ConfigList(118).IndataValue = ComboBox4.SelectedIndex
+            ' With no selection (SelectedIndex -1) the mode keeps its old value.
+            If ComboBox1.SelectedIndex >= 0 Then Define_HES9510.BigConfig_Energy.ConfigList(116).IndataValue = ComboBox1.SelectedIndex
+            If ComboBox3.SelectedIndex >= 0 Then Define_HES9510.BigConfig_Energy.ConfigList(117).IndataValue = ComboBox3.SelectedIndex
+            If ComboBox4.SelectedIndex >= 0 Then Define_HES9510.BigConfig_Energy.ConfigList(118).IndataValue = ComboBox4.SelectedIndex
             ' Values are stored as the control's scaled integers. With CNTScale 10, 50.0% is
             ' stored as 500. The power factor uses CNTScale 100, so 0.95 is stored as 95.
             Define_HES9510.BigConfig_Energy.ConfigList(119).IndataValue = EditConfig_1.CValue
@@ -135,7 +135,7 @@ Public Class Frm_LoadControl
             EditConfig_1.CName = "Fix Power Per(kW)"
             EditConfig_2.CName = "Fix Power Per(kvar)"
             EditConfig_3.CName = "Fix PF"
-            EditConfig_4.CName = "Limit Adjust kW"
+            EditConfig_4.CName = "Min Load Per"
             EditConfig_5.CName = "Bus Add 1 Power"
             EditConfig_6.CName = "Bus Add 2 Power"
             EditConfig_8.CName = "Bus Add 3 Power"
