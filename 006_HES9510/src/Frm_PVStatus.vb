@@ -645,7 +645,7 @@ Partial Public Class Frm_PVStatus
             lblStr.Enabled = False
             lblValue.Text = "- - -"
             lblValue.Enabled = False
-        ElseIf BigConfig_Sensor.ConfigList(CureType).ModValue = 0 Then
+        ElseIf BigConfig_Sensor.ConfigList(SensorType).ModValue = 0 Then
             lblStr.Enabled = True
             lblValue.Text = "- - -"
             lblValue.Enabled = False
