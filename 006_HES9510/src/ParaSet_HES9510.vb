@@ -119,7 +119,7 @@ Module ParaSet_HES9510
     ''' Indexes 4 to 7 follow the same pattern for opening.
     ''' </summary>
     Public NEState_TW() As String = {"等待新能源合閘", "新能源合閘延時", "等待新能源合閘輸入", "新能源已合閘", "等待新能源分閘", "新能源分閘延時", "等待新能源分閘輸入", "新能源已分閘"}
-    Public NEState_E() As String = {"Wait For NE Closed", "Closing NE", "Wait For NE Closed", "NE Closed", "NE Ramp off-Load", "Opening NE", "Wait For NE Closed", "NE Opened"}
+    Public NEState_E() As String = {"Wait For NE Closed", "Closing NE", "Wait For NE Closed", "NE Closed", "Wait For NE Open", "Opening NE", "Wait For NE Opened", "NE Opened"}
 
     ''' <summary>
     ''' 0 means no remote delay is running, 1 a start delay and 2 a stop delay.
@@ -390,7 +390,7 @@ Module ParaSet_HES9510
     Public Input_10_E() As String = {"00 User Configured", "01 Reserved", "02 Alarm Mute", "03 Reset Alarm", "04 Reserved", "05 Lamp Test", "06 Panel Lock", "07 Reserved", "08 Reserved", "09 Auto Stop Inhibit ", _
                                     "10 Auto Start Inhibit ", "11 Reserved", "12 Reserved", "13 NE ClosedAux ", "14 NE Load Inhibit ", "15 Reserved", "16 Reserved", "17 Auto Mode Lock", "18 Auto Mode Inhibit", "19 Reserved", _
                                     "20 Reserved", "21 Alarm Stop Inhibit", "22 Instrument Mode", "23 Reserved", "24 Reserved", "25 Reserved", "26 Reserved", "27 Reserved", "28 RemoteStart OnLoad", "29 RemoteStart OffLoad", "30 Manual Start Aux ", _
-                                    "31 RemoteStart Demand", "32 Reserved", "33 Simulate Stop Btn", "34 Simulate Manual Btn", "35 Reserved", "36 Simulate Auto Btn", "37 Simulate Start Btn", "38 Simulate N-Load Btn", "39 Simulate N-Load Btn", "40 Simulate Bus OK", _
+                                    "31 RemoteStart Demand", "32 Reserved", "33 Simulate Stop Btn", "34 Simulate Manual Btn", "35 Reserved", "36 Simulate Auto Btn", "37 Simulate Start Btn", "38 Simulate N-Load Btn", "39 Simulate N-Unload Btn", "40 Simulate Bus OK", _
                                     "41 Simulate Bus Fail ", "42 Mains Disable", "43 PV Disable", "44 Gens Disable", "45 ES Disable", "46 Mains No Priority", "47 PV No Priority", "48 Gens No Priority", "49 ES No Priority",
                                     "50 PV1 Closed Aux", "51 PV2 Closed Aux", "52 PV3 Closed Aux", "53 PV4 Closed Aux", "54 Reserved", "55 Reserved", "56 Reserved", "57 Reserved", "58 Reserved", "59 Reserved", _
                                     "60 Reserved", "61 Reserved", "62 Reserved", "63 Reserved", "64 Reserved", "65 Reserved", "66 Reserved", "67 Reserved", "68 Reserved", "69 Reserved", "70 Reserved"}
@@ -515,8 +515,8 @@ Module ParaSet_HES9510
     Public Output_10_E() As String = {"000 Not Used", "001 Reserved", "002 Reserved", "003 Reserved", "004 Reserved", "005 Reserved", "006 Reserved", "007 Custom Combined 1", "008 Custom Combined 2", "009 Custom Combined 3", _
                                    "010 Custom Combined 4", "011 Custom Combined 5", "012 Custom Combined 6", "013 Reserved", "014 Reserved", "015 Reserved", "016 Reserved", "017 Reserved", "018 Audible Alarm", "019 Reserved", _
                                    "020 Reserved", "021 Reserved", "022 Reserved", "023 Reserved", "024 Reserved", "025 Reserved", "026 Remote Control ", "027 Reserved", "028 Reserved", "029 Close New Energe", _
-                                    "030 Open New Energe", "031 Reserved", "032 Reserved", "033 Start Relay", "034 New Energe OK", "035 Reserved", "036 Bus OK", "037 Close PV1 Output", "038 Open PV1 Output", "039 Close PV2 Output", _
-                                    "040 Open PV2 Output", "041 Close PV3 Output", "042 Open PV3 Output", "043 Close PV4 Output", "044 Open PV2 Output", "045 Close Converter", "046 Open Converter", "047 Reserved", "048 Common Alarm", "049 Common Trip and Stop ", _
+                                    "030 Open New Energe", "031 Reserved", "032 Reserved", "033 Start Relay", "034 New Energe OK", "035 PV Generation Valid", "036 Bus OK", "037 Close PV1 Output", "038 Open PV1 Output", "039 Close PV2 Output", _
+                                    "040 Open PV2 Output", "041 Close PV3 Output", "042 Open PV3 Output", "043 Close PV4 Output", "044 Open PV4 Output", "045 Close Converter", "046 Open Converter", "047 Reserved", "048 Common Alarm", "049 Common Trip and Stop ", _
                                     "050 Common Shutdown ", "051 Common Trip ", "052 Common Warning", "053 Common Block", "054 Power Over Volt", "055 Power Under Volt", "056 Reserved", "057 Common Safety Stop", "058 Common Safety Trip", "059 Reserved", _
                                     "060 Reserved", "061 Failed To Start", "062 Failed To Stop", "063 VoltUnbalance Warn", "064 VoltUnbalance Alarm", "065 Reserved", "066 Reserved", "067 Reserved", "068 Reserved", "069 Input 1 Active", _
                                     "070 Input 2 Active", "071 Input 3 Active", "072 Input 4 Active", "073 Input 5 Active", "074 Input 6 Active", "075 Input 7 Active", "076 Input 8 Active", "077 Input 9 Active", "078 Input 10 Active", "079 Reserved", _
