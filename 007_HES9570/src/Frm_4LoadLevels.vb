@@ -305,7 +305,7 @@ Partial Public Class Frm_4LoadLevels
                         TrackBar3.Value = CInt(pfvalue * 1000)
                     End If
 
-                    If ((((TrackBar2.Value * Qg) ^ 2 / (TrackBar3.Value / 100) ^ 2) - ((TrackBar2.Value * Qg) ^ 2)) = 0) Or ((TrackBar3.Value / 100) = 0) Then
+                    If ((((TrackBar2.Value * Qg) ^ 2 / (TrackBar3.Value / 1000) ^ 2) - ((TrackBar2.Value * Qg) ^ 2)) = 0) Or ((TrackBar3.Value / 1000) = 0) Then
                     Else
                         H5 = Math.Sqrt(((TrackBar2.Value * Qg / 1000) ^ 2 / ((TrackBar3.Value / 1000) ^ 2)) - ((TrackBar2.Value * Qg / 1000) ^ 2))
                     End If
@@ -316,15 +316,15 @@ Partial Public Class Frm_4LoadLevels
                         H7Value = (CInt((H5 / Qmaxkw * 10000))) / 10000
                     Else
                         If (H5 / Qmaxkw * 100 > 100) Then
-                            If (Qg <> 0) And (TrackBar3.Value <> 100) Then
-                                TrackBar2.Value = CInt(Qmaxkw * TrackBar3.Value * 1000 / (Qg * Math.Sqrt((1000000 - TrackBar3.Value * TrackBar3.Value))))
+                            If (Qg <> 0) And (TrackBar3.Value <> 1000) Then
+                                TrackBar2.Value = CInt(CDbl(Qmaxkw) * TrackBar3.Value * 1000 / (Qg * Math.Sqrt((1000000 - TrackBar3.Value * TrackBar3.Value))))
                             End If
 
                             If H5 > Qmaxkw Then
                                 Label22.Text = Format(TrackBar3.Value / 1000, "0.00") & " lag(" & Format(Qmaxkw, "0.0") & " kvar: 100.0%)"
                                 H7Value = 1
                             Else
-                                If ((((TrackBar2.Value * Qg) ^ 2 / (TrackBar3.Value / 100) ^ 2) - ((TrackBar2.Value * Qg) ^ 2)) = 0) Or ((TrackBar3.Value / 100) = 0) Then
+                                If ((((TrackBar2.Value * Qg) ^ 2 / (TrackBar3.Value / 1000) ^ 2) - ((TrackBar2.Value * Qg) ^ 2)) = 0) Or ((TrackBar3.Value / 1000) = 0) Then
                                 Else
                                     H5 = Math.Sqrt(((TrackBar2.Value * Qg / 1000) ^ 2 / ((TrackBar3.Value / 1000) ^ 2)) - ((TrackBar2.Value * Qg / 1000) ^ 2))
                                 End If
