@@ -163,8 +163,11 @@ Send_Data:
                     Mod_HTTP.Cloud_RetrunData.ReadData_SuccessFlag = False
                     Mod_HTTP.Cloud_RetrunData.Retrun_SuccessFlag = False
                     Do Until Tmr_Rxd_Flag = True
-                        ' CancelFlag ends the wait and returns True without checking any reply.
-                        If CancelFlag = True Then Return True
+                        ' CancelFlag ends the wait and returns False without checking any reply.
+                        If CancelFlag = True Then
+                            Tmr_Rxd.Enabled = False
+                            GoTo Err
+                        End If
                         If Mod_HTTP.Cloud_RetrunData.Retrun_SuccessFlag = True Then
                             If Mod_HTTP.Cloud_RetrunData.ReadData_SuccessFlag = False Then Exit Do
                             SendData = Mod_HTTP.Cloud_RetrunData.ReadDataBuf
@@ -360,8 +363,8 @@ Rec_Data:
             Application.DoEvents()
         Loop
         Tmr_Rxd.Enabled = False
-        ' The read happens even after a timeout, and the CRC check below decides whether to retry.
-        COM.Read(SendData, 0, SendData.Length)
+        ' The read happens only once the whole reply has arrived, and the CRC check below decides whether to retry.
+        If COM.BytesToRead >= SendData.Length Then COM.Read(SendData, 0, SendData.Length)
         COM.DiscardInBuffer()
         CRCH = &HFF
         CRCL = &HFF
