@@ -77,6 +77,7 @@ Partial Public Class Frm_GenStatus_3020
             Label36.Visible = False
             Label30.Visible = False
             Label48.Visible = False
+            Label45.Visible = False
         Else
             Label9.Text = GetMonitorValue(RealTimeData(23), -1) & " r/min"
             Label10.Text = GetMonitorValue(RealTimeData(24), 1) & " V"
