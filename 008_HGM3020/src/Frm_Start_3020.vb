@@ -114,7 +114,7 @@ Public Class Frm_Start_3020
             If (ComboBox002.SelectedIndex = 1) Then
                 ComboBox003.SelectedIndex = BigConfig_1700.ConfigList(4).IndataValue '开机时刻(日)
             ElseIf (ComboBox002.SelectedIndex = 0) Then
-                ComboBox003.SelectedIndex = BigConfig_1700.ConfigList(3).IndataValue  '开机时刻(日)
+                ComboBox003.SelectedIndex = BigConfig_1700.ConfigList(3).IndataValue - 1  '开机时刻(日)
             End If
 
             ComboBox005.SelectedIndex = BigConfig_1700.ConfigList(5).IndataValue '开机时刻(时)
