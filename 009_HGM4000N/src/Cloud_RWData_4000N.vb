@@ -56,7 +56,12 @@ Module Cloud_RWData_4000N
     Public Sub Cloud_ReadData()
         ' Register 50 is read on its own first, and its value is stored before any configuration
         ' block is touched.
-        If Not ReadWriteData(ModAddr, &H3, 50, 1, 0) Then Exit Sub
+        If Not ReadWriteData(ModAddr, &H3, 50, 1, 0) Then
+            ComCmd.RConfig = False
+            ProgressBar.Visible = False
+            Unlock_Cloud()
+            Exit Sub
+        End If
         RealTimeData(50) = InData(0) '版本信息
 
 
@@ -115,7 +120,12 @@ Module Cloud_RWData_4000N
         fr.Enabled = False
         fr.Enabled = True
 
-        If Not ReadWriteData(ModAddr, &H3, 50, 1, 0) Then Exit Sub
+        If Not ReadWriteData(ModAddr, &H3, 50, 1, 0) Then
+            ComCmd.WConfig = False
+            ProgressBar.Visible = False
+            Unlock_Cloud()
+            Exit Sub
+        End If
         RealTimeData(50) = InData(0) '版本信息
 
         ' Module values are read only when no full read or write has completed yet. After that,
