@@ -300,6 +300,19 @@ Public Class HGM4100LT
         Dim XmlDoc As New XmlDocument
         Try
             XmlDoc.Load(FileName)
+            ' The picture string is decoded before any value is changed, so a malformed one leaves
+            ' everything as it was.
+            Dim picValues(,) As UInteger = Nothing
+            Dim picNode As XmlNode = XmlDoc.SelectSingleNode("//PicData")
+            If picNode IsNot Nothing Then
+                Dim picStr As String = picNode.ChildNodes(0).Attributes("Value").Value
+                picValues = New UInteger(PicData.GetLength(0) - 1, PicData.GetLength(1) - 1) {}
+                For k1 As Integer = 0 To PicData.GetLength(0) - 1
+                    For k2 As Integer = 0 To PicData.GetLength(1) - 1
+                        picValues(k1, k2) = CUInt("&H" & picStr.Substring((k1 * PicData.GetLength(1) + k2) * 2, 2))
+                    Next
+                Next
+            End If
             'Info
             Dim tempNode As XmlNode = XmlDoc.SelectSingleNode("//IFWriteContrPassword")
             ' A file without this element gives Nothing here; the resulting exception makes
@@ -322,21 +335,16 @@ Public Class HGM4100LT
             '大配置2060  Flexible设置
             Call LoadBigConfig(BigConfig_2060, XmlDoc)
 
-            Dim tempStr As String = ""
             '用户页
             tempNode = XmlDoc.SelectSingleNode("//PicData")
             If Not (tempNode Is Nothing) Then
-                tempStr = tempNode.ChildNodes(0).Attributes("Value").Value
                 Dim tempPic As Bitmap = New Bitmap(132, 64)       '创建一个图片
                 Dim tempData(,) As Boolean = New Boolean(131, 63) {}     '图标中每个点的值。只用于显示
-                Dim indexStr As Integer = 0
                 For k1 As Integer = 0 To PicData.GetLength(0) - 1    '转换数组值
                     For k2 As Integer = 0 To PicData.GetLength(1) - 1
                         ' The hex string must hold two characters per PicData element; a shorter
-                        ' one throws here, caught below, after the parameter blocks and part of
-                        ' PicData were already overwritten.
-                        PicData(k1, k2) = CUInt("&H" & tempStr.Substring(indexStr, 2))
-                        indexStr += 2
+                        ' one already threw above, before any value was changed.
+                        PicData(k1, k2) = picValues(k1, k2)
                     Next
                 Next
                 For k1 As Integer = 0 To PicData.GetLength(0) - 1
