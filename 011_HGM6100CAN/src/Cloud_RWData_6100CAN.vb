@@ -61,6 +61,9 @@ Module Cloud_RWData_6100CAN
 
         ' RealTimeData(50) is refreshed from the single value read before any configuration block.
         If ReadWriteData(ModAddr, 3, 50, 1, 0) = False Then
+            ComCmd.RConfig = False
+            ProgressBar.Visible = False
+            Unlock_Cloud()
             Exit Sub
         End If
         RealTimeData(50) = InData(0)
@@ -129,6 +132,9 @@ Module Cloud_RWData_6100CAN
         fr.Enabled = True
 
         If ReadWriteData(ModAddr, 3, 50, 1, 0) = False Then
+            ComCmd.WConfig = False
+            ProgressBar.Visible = False
+            Unlock_Cloud()
             Exit Sub
         End If
         RealTimeData(50) = InData(0)
