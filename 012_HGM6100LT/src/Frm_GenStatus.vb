@@ -29,6 +29,8 @@ Partial Public Class Frm_GenStatus
             Label34.Text = "- - -"
 
             TextBox1.Text = ""
+            BarCode = ""
+            Btn_print.Enabled = False
 
             ' While offline, the input and output labels fall back to the InputStr and OutputStr
             ' names instead of the configured function names.
@@ -175,6 +177,24 @@ Partial Public Class Frm_GenStatus
                     Label58.Visible = False
                     Label48.Visible = False
                     Label50.Visible = False
+                Else
+                    Label31.Visible = True
+                    Label36.Visible = True
+                    Label51.Visible = True
+
+                    Label44.Visible = True
+                    Label57.Visible = True
+                    Label47.Visible = True
+                    Label49.Visible = True
+
+                    Label35.Visible = True
+                    Label41.Visible = True
+                    Label52.Visible = True
+
+                    Label45.Visible = True
+                    Label58.Visible = True
+                    Label48.Visible = True
+                    Label50.Visible = True
                 End If
 
                 Label35.Text = GetPressValueU(RealTimeData1(2), 1, False, -1)
