@@ -62,7 +62,13 @@ Module Cloud_RWData_6100N
     Public Sub Cloud_ReadData()
         ''Reading register values of the real-time data
         'Identify control version
-        If ReadWriteData(ModAddr, 3, 50, 1, 0) = False Then Exit Sub
+        If ReadWriteData(ModAddr, 3, 50, 1, 0) = False Then
+            ComCmd.RConfig = False
+            ProgressBar.Visible = False
+            Unlock_Cloud()
+            MsgBox(Info(info_Text.读取数据失败) & "-" & Cloud_RetrunData.errorMsg, MsgBoxStyle.Information, Info(info_Text.提示))
+            Exit Sub
+        End If
         RealTimeData(50) = InData(0)
 
         If (ReadConfig_Cloud(BigConfig_1000, 40) = False) Then Exit Sub
@@ -118,7 +124,13 @@ Module Cloud_RWData_6100N
         ReadValueFlag = False
         fr.Enabled = False
         fr.Enabled = True
-        If ReadWriteData(ModAddr, 3, 50, 1, 0) = False Then Exit Sub
+        If ReadWriteData(ModAddr, 3, 50, 1, 0) = False Then
+            ComCmd.WConfig = False
+            ProgressBar.Visible = False
+            Unlock_Cloud()
+            MsgBox(Info(info_Text.写入数据失败) & "-" & Cloud_RetrunData.errorMsg, MsgBoxStyle.Information, Info(info_Text.提示))
+            Exit Sub
+        End If
         RealTimeData(50) = InData(0)
         ' If the configuration has not been read yet, the module's values are loaded before
         ' writing. The flag is then set so later writes skip this.
