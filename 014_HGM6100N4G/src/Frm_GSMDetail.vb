@@ -128,8 +128,8 @@ Public Class Frm_GSMDetail
                 chks(18).Text = "Mains Over" '市电过压
                 chks(19).Text = "Over Volt" '市电欠压
                 chks(20).Text = "Under Volt" '市电缺相
-                chks(19).Text = "Mains OK" '市电欠压
-                chks(20).Text = "At Auto Mode" '市电缺相
+                chks(19).Text = "Mains Under Volt" '市电欠压
+                chks(20).Text = "Mains Phase Loss" '市电缺相
                 chks(21).Text = "Mains Normal" '市电正常
                 chks(22).Text = "In Auto" '系统在自动模式
                 chks(23).Text = "Gen Start" '发电机开机
