@@ -87,7 +87,7 @@ Public Class Frm_Translate
         Try
             writestream = My.Computer.FileSystem.OpenTextFileWriter(filename, False, System.Text.Encoding.Unicode)
             For readedline = 0 To DataGridView1.RowCount - 1
-                linecount = Len(DataGridView1.Item(2, readedline).Value.ToString)
+                linecount = Len(Convert.ToString(DataGridView1.Item(2, readedline).Value))
 
                 Dim readcout As Integer = 0
                 For i = 0 To linecount - 1
@@ -117,7 +117,7 @@ Public Class Frm_Translate
                 strout = ""
                 ' Covers 15 to 30 of the bar, after the 0 to 15 used by the send loop in
                 ' Button2_Click.
-                ProgressBar.Value = 15 + readedline * 15 \ (DataGridView1.RowCount - 1)
+                ProgressBar.Value = 15 + readedline * 15 \ Math.Max(1, DataGridView1.RowCount - 1)
             Next
 
             writestream.Close()
@@ -125,6 +125,7 @@ Public Class Frm_Translate
             FillDataGridView(filename, 2)
         Catch ex As Exception
             If writestream IsNot Nothing Then writestream.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, Info(ParaSet_7100N.info_Text.提示))
         End Try
     End Sub
 
@@ -164,8 +165,8 @@ Public Class Frm_Translate
             For c As Integer = 0 To DataGridView1.RowCount - 1
                 ' Each translation line is passed with a width of 22, matching the cut in
                 ' SaveOtherChange.
-                WriteZiKu(DataGridView1.Item(2, c).Value.ToString, False, 22)
-                ProgressBar.Value = c * 15 \ (DataGridView1.RowCount - 1)
+                WriteZiKu(Convert.ToString(DataGridView1.Item(2, c).Value), False, 22)
+                ProgressBar.Value = c * 15 \ Math.Max(1, DataGridView1.RowCount - 1)
             Next
             ' The character write is flagged only when OtherStrWord is non-empty after the loop.
             If Len(OtherStrWord) Then
