@@ -68,6 +68,7 @@ Module WorkMain_7200N
             Case 2
                 If PD_ZK_NewMethod() Then
                     If ZK_Info.Restore_ZK = True Then
+                        ZK_Info.Restore_ZK = False
                         Select Case ReadModulePassword()
                             Case ReadPWResult.通讯失败
                                 ComCmd_Loc.RestoreCharacterDB = False
@@ -93,6 +94,7 @@ Module WorkMain_7200N
 
                     End If
                     If ZK_Info.Restore_BZZK = True Then
+                        ZK_Info.Restore_BZZK = False
                         Select Case ReadModulePassword()
                             Case ReadPWResult.通讯失败
                                 ComCmd_Loc.RestoreCharacterDB = False
@@ -640,7 +642,7 @@ Module WorkMain_7200N
 
                     If ClearMoreEvent() = False Then
                         MsgBox(Info(ParaSet_7200N.info_Text.清除历史记录失败), MsgBoxStyle.Information, Info(ParaSet_7200N.info_Text.提示))
-                        ComCmd.ClrEventLog = False
+                        ComCmd.ClrMoreEventLog = False
                     Else
                         MsgBox(Info(ParaSet_7200N.info_Text.清除历史记录成功), MsgBoxStyle.Information, Info(ParaSet_7200N.info_Text.提示))
                     End If
@@ -730,7 +732,7 @@ Module WorkMain_7200N
                     Else
                         If PD_ZK_NewMethod() Then
                             If ReadUnicode() = False Then
-                                WorkNum = 0
+                                ComCmd.ReadUnicode = False
                                 Exit Select
                             End If
                             If USB_Com Then
@@ -844,7 +846,7 @@ Module WorkMain_7200N
 
             End If
         End If
-
+        Return True
     End Function
     ''' <summary>
     ''' Returns False and requests a reset when the two version words cannot be read.
