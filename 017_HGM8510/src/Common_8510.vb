@@ -115,7 +115,8 @@ Module Common_8510
                 ElseIf FunNum = 10 Then
                     If MaxBytes = 0 Then
                         ' A zero-length block write sends no frame and reports success.
-                        Return True
+                        ReadWriteData = True
+                        GoTo EndFun
                     End If
                     ' Frame layout: address, function, 4 address bytes, 1 count byte, MaxBytes
                     ' data bytes and CRC. That is 9 + MaxBytes bytes, or 105 for a full 96-byte
@@ -190,6 +191,7 @@ Module Common_8510
                 ReDim ValueArry(ReturnLen - 1)
                 ' Tmr_Rxd_Tick sets Tmr_Rxd_Flag when the timer elapses. The loops below pump
                 ' DoEvents until a reply arrives or that flag is set.
+                Tmr_Rxd_ArmTime = Date.UtcNow
                 Tmr_Rxd_Flag = False
                 Tmr_Rxd.Interval = 2000
                 Tmr_Rxd.Enabled = True
@@ -264,7 +266,7 @@ Module Common_8510
                         Exit Do
                     End If
                     ReadWriteData = False
-                    Exit Do
+                    GoTo EndFun
                 End If
                 ' InData grows with each chunk to hold every register received so far, and
                 ' Preserve keeps the earlier chunks.
@@ -414,12 +416,14 @@ EndFun:
             ElseIf FunNum = 10 Then
                 ReDim ValueArry(8 + MaxBytes)
             End If
+            Tmr_Rxd_ArmTime = Date.UtcNow
             Tmr_Rxd_Flag = False
             ' Each frame waits up to 1 s for a report.
             Tmr_Rxd.Interval = 1000
             Tmr_Rxd.Enabled = True
             While Not Tmr_Rxd_Flag
                 If USB_HID_8510.ReadReport(ValueArry) Then
+                    ReadWritePic = True
                     Exit While
                 Else
                     If Tmr_Rxd_Flag Then
@@ -429,12 +433,17 @@ EndFun:
                 End If
             End While
             Tmr_Rxd.Enabled = False
+            If Not ReadWritePic Then GoTo EndFun
             CRCH = 255
             CRCL = 255
             For int_i = 0 To ValueArry.Length - 3
                 Calc_CRC(ValueArry(int_i))
                 System.Windows.Forms.Application.DoEvents()
             Next
+            If ValueArry(ValueArry.Length - 2) <> CRCL Or ValueArry(ValueArry.Length - 1) <> CRCH Then
+                ReadWritePic = False
+                GoTo EndFun
+            End If
             ReadWritePic = True
             If startProgressBar <> -1 Then
                 ProgressBar.Value = startProgressBar + Math.Floor((LastPos \ MaxLength + 1) * (endProgressBar - startProgressBar) / PackNum)
@@ -459,6 +468,8 @@ EndFun:
     ''' this module polls Tmr_Rxd_Flag.
     ''' </summary>
     Public Sub Tmr_Rxd_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tmr_Rxd.Elapsed
+        Dim te As System.Timers.ElapsedEventArgs = TryCast(e, System.Timers.ElapsedEventArgs)
+        If te IsNot Nothing AndAlso te.SignalTime.ToUniversalTime() <= Tmr_Rxd_ArmTime Then Exit Sub
         Tmr_Rxd_Flag = True
         Tmr_Rxd.Enabled = False
     End Sub
@@ -467,6 +478,7 @@ EndFun:
     ''' time.
     ''' </summary>
     Public WithEvents Tmr_Rxd As New System.Timers.Timer
+    Private Tmr_Rxd_ArmTime As Date
 
     ''' <summary>
     ''' 获取信息固定文本
@@ -900,11 +912,13 @@ EndFun:
             If FunNum = 10 Then
                 ReDim ValueArry(7 + MaxBytes + 1)
             End If
+            Tmr_Rxd_ArmTime = Date.UtcNow
             Tmr_Rxd_Flag = False
             Tmr_Rxd.Interval = 500
             Tmr_Rxd.Enabled = True
             While Not Tmr_Rxd_Flag
                 If USB_HID_8510.ReadReport(ValueArry) Then
+                    ReadWriteZiKu = True
                     Exit While
                 Else
                     If Tmr_Rxd_Flag Then
@@ -916,8 +930,12 @@ EndFun:
             ' Progress moves from 30 toward 100 by completed chunks. With 1040 characters (10
             ' chunks), the second frame shows 37.
             Tmr_Rxd.Enabled = False
+            If Not ReadWriteZiKu OrElse ValueArry(0) <> Addr OrElse ValueArry(1) <> FunNum Then
+                ReadWriteZiKu = False
+                GoTo EndFun
+            End If
             '检验
-            If NowWriteZK Then ProgressBar.Value = 30 + ((realDataLeng \ MaxLenght - (DataLeng \ MaxLenght)) * 70 / (realDataLeng \ MaxLenght))
+            If NowWriteZK Then ProgressBar.Value = 30 + ((realDataLeng \ MaxLenght - (DataLeng \ MaxLenght)) * 70 / IIf((realDataLeng \ MaxLenght) = 0, 1, (realDataLeng \ MaxLenght)))
 
             If DataLeng > MaxLenght Then
                 LastPos = LastPos + MaxLenght
@@ -1022,11 +1040,13 @@ EndFun:
             If FunNum = 10 Then
                 ReDim ValueArry(7 + MaxBytes + 1)
             End If
+            Tmr_Rxd_ArmTime = Date.UtcNow
             Tmr_Rxd_Flag = False
             Tmr_Rxd.Interval = 300
             Tmr_Rxd.Enabled = True
             While Not Tmr_Rxd_Flag
                 If USB_HID_8510.ReadReport(ValueArry) Then
+                    ReadWriteZiKu = True
                     Exit While
                 Else
                     If Tmr_Rxd_Flag Then
@@ -1036,6 +1056,10 @@ EndFun:
                 End If
             End While
             Tmr_Rxd.Enabled = False
+            If Not ReadWriteZiKu OrElse ValueArry(0) <> Addr OrElse ValueArry(1) <> FunNum Then
+                ReadWriteZiKu = False
+                GoTo EndFun
+            End If
             '检验
             If writeFont Then
                 ' Progress is start + completed chunks * (end - start) / total chunks, with total
