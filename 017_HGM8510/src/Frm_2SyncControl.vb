@@ -343,6 +343,7 @@ Public Class Frm_2SyncControl
             MyConAdjust20.CBtnText = "设置"
             MyConAdjust21.CBtnText = "设置"
             MyConAdjust22.CBtnText = "设置"
+            MyConAdjust23.CBtnText = "设置"
 
 
         ElseIf Language = _Language.TraditionalChinese Then
@@ -409,6 +410,7 @@ Public Class Frm_2SyncControl
             MyConAdjust20.CBtnText = "設置"
             MyConAdjust21.CBtnText = "設置"
             MyConAdjust22.CBtnText = "設置"
+            MyConAdjust23.CBtnText = "設置"
 
 
         Else
@@ -475,6 +477,7 @@ Public Class Frm_2SyncControl
             MyConAdjust20.CBtnText = "Set"
             MyConAdjust21.CBtnText = "Set"
             MyConAdjust22.CBtnText = "Set"
+            MyConAdjust23.CBtnText = "Set"
 
         End If
     End Sub
