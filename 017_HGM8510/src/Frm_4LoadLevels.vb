@@ -348,14 +348,14 @@ Public Class Frm_4LoadLevels
                         Format(varXiShu / power_cos * 100.0F, "0.0") & "%)"
                         H7Value = CInt(varXiShu / power_cos * 10000.0F) / 10000.0
                     ElseIf varXiShu / power_cos * 100.0F > 100.0F Then
-                        If HGM8500_KW <> 0 And TrackBar3.Value <> 100 Then
+                        If HGM8500_KW <> 0 And TrackBar3.Value <> 1000 Then
                             ' When that Q exceeds the rating, the active target is cut to the
                             ' largest P whose Q at this power factor equals the rating. In
                             ' permille of the kW rating this is rated kvar × PF / (kW × sqrt(1 -
                             ' PF^2)). With 75 kvar, 100 kW and PF 0.600 it is 75 × 600 × 1000 /
                             ' (100 × 800) = 562.5, stored as 562 after rounding. Setting TrackBar2
                             ' raises its own ValueChanged handler.
-                            TrackBar2.Value = CInt(power_cos * TrackBar3.Value * 1000 / (HGM8500_KW * (Math.Sqrt(1000000 - TrackBar3.Value * TrackBar3.Value))))
+                            TrackBar2.Value = Math.Sign(TrackBar2.Value) * CInt(power_cos * TrackBar3.Value * 1000 / (HGM8500_KW * (Math.Sqrt(1000000 - TrackBar3.Value * TrackBar3.Value))))
                         End If
                         If varXiShu > power_cos Then
                             Label22.Text = Format(TrackBar3.Value / 1000.0, "###0.00") & " lag(" & Format(power_cos, "###0.0") & " kvar: 100.0%)"
@@ -440,8 +440,8 @@ Public Class Frm_4LoadLevels
                         Format(varXiShu / power_cos * 100.0F, "0.0") & "%)"
                         H7Value = CInt(CSng(varXiShu / power_cos * 10000.0F)) / 10000.0
                     ElseIf varXiShu / power_cos * 100.0F > 100.0F Then
-                        If active_power <> 0 And TrackBar3.Value <> 100 Then
-                            TrackBar2.Value = CInt(power_cos * TrackBar3.Value * 1000 / (active_power * (Math.Sqrt(1000000 - TrackBar3.Value * TrackBar3.Value))))
+                        If active_power <> 0 And TrackBar3.Value <> 1000 Then
+                            TrackBar2.Value = Math.Sign(TrackBar2.Value) * CInt(power_cos * TrackBar3.Value * 1000 / (active_power * (Math.Sqrt(1000000 - TrackBar3.Value * TrackBar3.Value))))
                         End If
                         If varXiShu > power_cos Then
                             Label22.Text = Format(TrackBar3.Value / 1000.0, "0.00") & " lag(" & Format(power_cos, "0.0") & " kvar: 100.0%)"
@@ -488,7 +488,7 @@ Public Class Frm_4LoadLevels
                         Format(varXiShu / BigConfig_Load.ConfigList(3).IndataValue * 100.0F, "0.0") & "%)"
                         H7Value = CInt(varXiShu / BigConfig_Load.ConfigList(3).IndataValue * 1000.0F) / 1000.0
                     ElseIf varXiShu / BigConfig_Load.ConfigList(3).IndataValue * 100.0F > 100.0F Then
-                        If BigConfig_Load.ConfigList(2).IndataValue <> 0 And TrackBar3.Value <> 100 Then
+                        If BigConfig_Load.ConfigList(2).IndataValue <> 0 And TrackBar3.Value <> 1000 Then
                             TrackBar2.Value = CInt(BigConfig_Load.ConfigList(3).IndataValue * TrackBar3.Value * 1000 / (BigConfig_Load.ConfigList(2).IndataValue * (Math.Sqrt(1000000 - TrackBar3.Value * TrackBar3.Value))))
                         End If
                         If varXiShu > BigConfig_Load.ConfigList(3).IndataValue Then
@@ -659,12 +659,14 @@ Public Class Frm_4LoadLevels
             ' message box.
             SetComboboxIndex(ComboBox1, BigConfig_Sync.ConfigList(67).IndataValue)
             TrackBar2.Value = Cint16(BigConfig_Sync.ConfigList(68).IndataValue)
+            RadioButton3.Checked = True
             TrackBar3.Value = BigConfig_Sync.ConfigList(70).IndataValue
+            TrackBar3_ValueChanged(TrackBar3, System.EventArgs.Empty)
             If BigConfig_Sync.ConfigList(69).IndataValue = 1 Then
                 ' Assigning Checked does not raise Click, so the unit conversion in
-                ' RadioButton3_Click does not run here.
+                ' RadioButton3_Click is called here.
                 RadioButton4.Checked = True
-
+                RadioButton3_Click(RadioButton4, System.EventArgs.Empty)
             Else
                 RadioButton3.Checked = True
             End If
