@@ -414,8 +414,8 @@ Public Class Frm_AnalogOut
                     EditCfg2.CValue = cfg2unp
                 End If
 
-                editcfg1.CView = Format(cfg1unp / 10, "0.0") & "A" & "(" & GetDoubleNum(editcfg1.CValue / BigConfig_Load.ConfigList(1).IndataValue * 100, 1, Add_Cut.Add) & "%)"
-                EditCfg2.CView = Format(cfg2unp / 10, "0.0") & "A" & "(" & GetDoubleNum(EditCfg2.CValue / BigConfig_Load.ConfigList(1).IndataValue * 100, 1, Add_Cut.Add) & "%)"
+                editcfg1.CView = Format(cfg1unp / 10, "0.0") & "A" & "(" & GetDoubleNum(editcfg1.CValue / 10 / BigConfig_Load.ConfigList(1).IndataValue * 100, 1, Add_Cut.Add) & "%)"
+                EditCfg2.CView = Format(cfg2unp / 10, "0.0") & "A" & "(" & GetDoubleNum(EditCfg2.CValue / 10 / BigConfig_Load.ConfigList(1).IndataValue * 100, 1, Add_Cut.Add) & "%)"
             ' kW in tenths, unlike the whole-kW scaling of index 3 and 9.
             Case 17, 18
                 If flag = 0 Then
