@@ -110,6 +110,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
 
 
     Private Sub Button43_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button43.Click
+        If ComCmd.WriteJZData > 0 Then Return
         ReDim JZDataBuf(0)
         Try
             JZDataBuf(0) = NumericUpDown12.Value * 10 * RXishu.Current(3) / (Math.Abs(RValue.Current(3) - 1) + 1)
