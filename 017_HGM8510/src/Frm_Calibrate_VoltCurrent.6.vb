@@ -235,6 +235,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         Load_I3 = 500
         Load_IN = 500
         Sensor_Flexible1 = 300
+        Sensor_Flexible2 = 300
         Sensor_Flexible3 = 300
         Sensor_Flexible4 = 300
         Sensor_Flexible5 = 300
