@@ -113,8 +113,8 @@ Public Class Frm_Data
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
+        Dim hFile As Integer
         Try
-            Dim hFile As Integer
             ' If loading stopped early, the first cell holds Nothing. Trim turns that into "", so
             ' the export is refused.
             If Trim(CType(DataGridView1.Rows(0).Cells(0).Value, String)) = "" Then
@@ -183,6 +183,7 @@ Public Class Frm_Data
             MsgBox(Common_8510.Info(ParaSet_8510.info_Text.保存历史记录成功), MsgBoxStyle.Information + MsgBoxStyle.OkOnly, Common_8510.Info(ParaSet_8510.info_Text.提示))
         Catch ex As Exception
             ' Any failure, including file access errors, is shown as the full exception text.
+            If hFile <> 0 Then FileClose(hFile)
             MsgBox(ex.ToString)
         End Try
     End Sub
