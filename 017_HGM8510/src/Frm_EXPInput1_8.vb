@@ -105,8 +105,11 @@ Friend Class Frm_EXPInput1_8
             Me.TrackBar8.Value = BigConfig_EXPInput.ConfigList(111).IndataValue
 
             ' Each assignment raises SelectedIndexChanged, so JC_ITEM and the show/hide logic run
-            ' during loading. The other boxes still hold their previous values at that point, so
-            ' the duplicate check compares against those.
+            ' during loading. All boxes are first set to 0, which may repeat, so the duplicate
+            ' check compares only against values already loaded.
+            For Each cboReset As ComboBox In New ComboBox() {Me.cboInput_1, Me.cboInput_2, Me.cboInput_3, Me.cboInput_4, Me.cboInput_5, Me.cboInput_6, Me.cboInput_7, Me.cboInput_8}
+                cboReset.SelectedIndex = 0
+            Next
             Me.cboInput_1.SelectedIndex = BigConfig_EXPInput.ConfigList(2).IndataValue
             Me.cboInput_2.SelectedIndex = BigConfig_EXPInput.ConfigList(17).IndataValue
             Me.cboInput_3.SelectedIndex = BigConfig_EXPInput.ConfigList(32).IndataValue
