@@ -47,7 +47,7 @@ Friend Class Frm_EXPInput9_16
         ' Built before ReadValue, which uses it to put in the placeholder text.
         combs1 = New ComboBox() {cboStr_1, cboStr_2, cboStr_3, cboStr_4, cboStr_5, cboStr_6, cboStr_7, cboStr_8}
         ' The lists must be filled before ReadValue sets SelectedIndex. An index past the end of a
-        ' list throws, and ReadValue then stops at that line.
+        ' list is skipped, and that control keeps its default.
         AddComboItem(cboInput_1, ParaSet_8510.Input_10_C, ParaSet_8510.Input_10_TW, ParaSet_8510.Input_10_E)
         AddComboItem(cboInput_2, ParaSet_8510.Input_10_C, ParaSet_8510.Input_10_TW, ParaSet_8510.Input_10_E)
         AddComboItem(cboInput_3, ParaSet_8510.Input_10_C, ParaSet_8510.Input_10_TW, ParaSet_8510.Input_10_E)
@@ -87,55 +87,58 @@ Friend Class Frm_EXPInput9_16
 
     ''' <summary>
     ''' Copies one block of configuration into the controls. A value outside a track bar's 0..200 or
-    ''' past the end of a list throws. The single Try then skips all later assignments and shows one
-    ''' message.
+    ''' past the end of a list is skipped, and the later assignments still run.
     ''' </summary>
     Private Sub ReadValue()
         Try
             ' Delays go first. Setting Value raises ValueChanged, which also refreshes the seconds
             ' label next to each bar.
-            TrackBar1.Value = BigConfig_EXPInput.ConfigList(126).IndataValue
-            TrackBar2.Value = BigConfig_EXPInput.ConfigList(141).IndataValue
-            TrackBar3.Value = BigConfig_EXPInput.ConfigList(156).IndataValue
-            TrackBar4.Value = BigConfig_EXPInput.ConfigList(171).IndataValue
-            TrackBar5.Value = BigConfig_EXPInput.ConfigList(186).IndataValue
-            TrackBar6.Value = BigConfig_EXPInput.ConfigList(201).IndataValue
-            TrackBar7.Value = BigConfig_EXPInput.ConfigList(216).IndataValue
-            TrackBar8.Value = BigConfig_EXPInput.ConfigList(231).IndataValue
+            SetBar(TrackBar1, BigConfig_EXPInput.ConfigList(126).IndataValue)
+            SetBar(TrackBar2, BigConfig_EXPInput.ConfigList(141).IndataValue)
+            SetBar(TrackBar3, BigConfig_EXPInput.ConfigList(156).IndataValue)
+            SetBar(TrackBar4, BigConfig_EXPInput.ConfigList(171).IndataValue)
+            SetBar(TrackBar5, BigConfig_EXPInput.ConfigList(186).IndataValue)
+            SetBar(TrackBar6, BigConfig_EXPInput.ConfigList(201).IndataValue)
+            SetBar(TrackBar7, BigConfig_EXPInput.ConfigList(216).IndataValue)
+            SetBar(TrackBar8, BigConfig_EXPInput.ConfigList(231).IndataValue)
             ' Each assignment raises SelectedIndexChanged. That runs the duplicate check and the
-            ' show/hide logic, and records the accepted index in Tag.
-            cboInput_1.SelectedIndex = BigConfig_EXPInput.ConfigList(122).IndataValue
-            cboInput_2.SelectedIndex = BigConfig_EXPInput.ConfigList(137).IndataValue
-            cboInput_3.SelectedIndex = BigConfig_EXPInput.ConfigList(152).IndataValue
-            cboInput_4.SelectedIndex = BigConfig_EXPInput.ConfigList(167).IndataValue
-            cboInput_5.SelectedIndex = BigConfig_EXPInput.ConfigList(182).IndataValue
-            cboInput_6.SelectedIndex = BigConfig_EXPInput.ConfigList(197).IndataValue
-            cboInput_7.SelectedIndex = BigConfig_EXPInput.ConfigList(212).IndataValue
-            cboInput_8.SelectedIndex = BigConfig_EXPInput.ConfigList(227).IndataValue
-            cboInputAv_1.SelectedIndex = BigConfig_EXPInput.ConfigList(123).IndataValue
-            cboInputAv_2.SelectedIndex = BigConfig_EXPInput.ConfigList(138).IndataValue
-            cboInputAv_3.SelectedIndex = BigConfig_EXPInput.ConfigList(153).IndataValue
-            cboInputAv_4.SelectedIndex = BigConfig_EXPInput.ConfigList(168).IndataValue
-            cboInputAv_5.SelectedIndex = BigConfig_EXPInput.ConfigList(183).IndataValue
-            cboInputAv_6.SelectedIndex = BigConfig_EXPInput.ConfigList(198).IndataValue
-            cboInputAv_7.SelectedIndex = BigConfig_EXPInput.ConfigList(213).IndataValue
-            cboInputAv_8.SelectedIndex = BigConfig_EXPInput.ConfigList(228).IndataValue
-            cboAction_1.SelectedIndex = BigConfig_EXPInput.ConfigList(125).IndataValue
-            cboAction_2.SelectedIndex = BigConfig_EXPInput.ConfigList(140).IndataValue
-            cboAction_3.SelectedIndex = BigConfig_EXPInput.ConfigList(155).IndataValue
-            cboAction_4.SelectedIndex = BigConfig_EXPInput.ConfigList(170).IndataValue
-            cboAction_5.SelectedIndex = BigConfig_EXPInput.ConfigList(185).IndataValue
-            cboAction_6.SelectedIndex = BigConfig_EXPInput.ConfigList(200).IndataValue
-            cboAction_7.SelectedIndex = BigConfig_EXPInput.ConfigList(215).IndataValue
-            cboAction_8.SelectedIndex = BigConfig_EXPInput.ConfigList(230).IndataValue
-            cboInputRanage_1.SelectedIndex = BigConfig_EXPInput.ConfigList(124).IndataValue
-            cboInputRanage_2.SelectedIndex = BigConfig_EXPInput.ConfigList(139).IndataValue
-            cboInputRanage_3.SelectedIndex = BigConfig_EXPInput.ConfigList(154).IndataValue
-            cboInputRanage_4.SelectedIndex = BigConfig_EXPInput.ConfigList(169).IndataValue
-            cboInputRanage_5.SelectedIndex = BigConfig_EXPInput.ConfigList(184).IndataValue
-            cboInputRanage_6.SelectedIndex = BigConfig_EXPInput.ConfigList(199).IndataValue
-            cboInputRanage_7.SelectedIndex = BigConfig_EXPInput.ConfigList(214).IndataValue
-            cboInputRanage_8.SelectedIndex = BigConfig_EXPInput.ConfigList(229).IndataValue
+            ' show/hide logic, and records the accepted index in Tag. All boxes are first set to 0,
+            ' which may repeat, so the duplicate check compares only against values already loaded.
+            For Each cboReset As ComboBox In New ComboBox() {cboInput_1, cboInput_2, cboInput_3, cboInput_4, cboInput_5, cboInput_6, cboInput_7, cboInput_8}
+                cboReset.SelectedIndex = 0
+            Next
+            SetIndex(cboInput_1, BigConfig_EXPInput.ConfigList(122).IndataValue)
+            SetIndex(cboInput_2, BigConfig_EXPInput.ConfigList(137).IndataValue)
+            SetIndex(cboInput_3, BigConfig_EXPInput.ConfigList(152).IndataValue)
+            SetIndex(cboInput_4, BigConfig_EXPInput.ConfigList(167).IndataValue)
+            SetIndex(cboInput_5, BigConfig_EXPInput.ConfigList(182).IndataValue)
+            SetIndex(cboInput_6, BigConfig_EXPInput.ConfigList(197).IndataValue)
+            SetIndex(cboInput_7, BigConfig_EXPInput.ConfigList(212).IndataValue)
+            SetIndex(cboInput_8, BigConfig_EXPInput.ConfigList(227).IndataValue)
+            SetIndex(cboInputAv_1, BigConfig_EXPInput.ConfigList(123).IndataValue)
+            SetIndex(cboInputAv_2, BigConfig_EXPInput.ConfigList(138).IndataValue)
+            SetIndex(cboInputAv_3, BigConfig_EXPInput.ConfigList(153).IndataValue)
+            SetIndex(cboInputAv_4, BigConfig_EXPInput.ConfigList(168).IndataValue)
+            SetIndex(cboInputAv_5, BigConfig_EXPInput.ConfigList(183).IndataValue)
+            SetIndex(cboInputAv_6, BigConfig_EXPInput.ConfigList(198).IndataValue)
+            SetIndex(cboInputAv_7, BigConfig_EXPInput.ConfigList(213).IndataValue)
+            SetIndex(cboInputAv_8, BigConfig_EXPInput.ConfigList(228).IndataValue)
+            SetIndex(cboAction_1, BigConfig_EXPInput.ConfigList(125).IndataValue)
+            SetIndex(cboAction_2, BigConfig_EXPInput.ConfigList(140).IndataValue)
+            SetIndex(cboAction_3, BigConfig_EXPInput.ConfigList(155).IndataValue)
+            SetIndex(cboAction_4, BigConfig_EXPInput.ConfigList(170).IndataValue)
+            SetIndex(cboAction_5, BigConfig_EXPInput.ConfigList(185).IndataValue)
+            SetIndex(cboAction_6, BigConfig_EXPInput.ConfigList(200).IndataValue)
+            SetIndex(cboAction_7, BigConfig_EXPInput.ConfigList(215).IndataValue)
+            SetIndex(cboAction_8, BigConfig_EXPInput.ConfigList(230).IndataValue)
+            SetIndex(cboInputRanage_1, BigConfig_EXPInput.ConfigList(124).IndataValue)
+            SetIndex(cboInputRanage_2, BigConfig_EXPInput.ConfigList(139).IndataValue)
+            SetIndex(cboInputRanage_3, BigConfig_EXPInput.ConfigList(154).IndataValue)
+            SetIndex(cboInputRanage_4, BigConfig_EXPInput.ConfigList(169).IndataValue)
+            SetIndex(cboInputRanage_5, BigConfig_EXPInput.ConfigList(184).IndataValue)
+            SetIndex(cboInputRanage_6, BigConfig_EXPInput.ConfigList(199).IndataValue)
+            SetIndex(cboInputRanage_7, BigConfig_EXPInput.ConfigList(214).IndataValue)
+            SetIndex(cboInputRanage_8, BigConfig_EXPInput.ConfigList(229).IndataValue)
             ' Each label is read from 10 configuration entries, starting at the group's base + 5.
             cboStr_1.Text = stringFromConfig(BigConfig_EXPInput, 127, 10, False)
             cboStr_2.Text = stringFromConfig(BigConfig_EXPInput, 142, 10, False)
@@ -160,6 +163,14 @@ Friend Class Frm_EXPInput9_16
         Catch ex As Exception
             MsgBox(Me.Text + " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
+    End Sub
+
+    Private Sub SetBar(ByVal bar As TrackBar, ByVal v As Integer)
+        If v >= bar.Minimum AndAlso v <= bar.Maximum Then bar.Value = v
+    End Sub
+
+    Private Sub SetIndex(ByVal cbo As ComboBox, ByVal v As Integer)
+        If v >= -1 AndAlso v < cbo.Items.Count Then cbo.SelectedIndex = v
     End Sub
 
     ''' <summary>
