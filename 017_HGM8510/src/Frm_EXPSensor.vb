@@ -8,6 +8,11 @@
 Public Class Frm_EXPSensor
 
     ''' <summary>
+    ''' Set when the last ReadValue stopped part way, so the controls do not match the table.
+    ''' </summary>
+    Private ReadFailed As Boolean = False
+
+    ''' <summary>
     ''' Only a change to enabled does anything. ReadValueFlag then decides whether the form reloads
     ''' from the table or pushes its current state into it.
     ''' </summary>
@@ -22,7 +27,8 @@ Public Class Frm_EXPSensor
     End Sub
 
     ''' <summary>
-    ''' Closing always commits the form's state to the table. There is no cancel path.
+    ''' Closing commits the form's state to the table unless the last load failed. There is no
+    ''' cancel path.
     ''' </summary>
     Private Sub Frm_EXPSensor_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         WriteValue()
@@ -59,6 +65,7 @@ Public Class Frm_EXPSensor
     ''' </summary>
     Private Sub ReadValue()
         Try
+            ReadFailed = False
 
             ' Both 24-input modules use the same offsets. They differ only in which table is read.
             If SensorType = _SensorType.EXPAIN24_1 Then
@@ -159,6 +166,7 @@ Public Class Frm_EXPSensor
         Catch ex As Exception
             ' The first failing assignment stops the load. Controls after it keep whatever they
             ' showed before, and no exception leaves this method.
+            ReadFailed = True
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
     End Sub
@@ -168,6 +176,7 @@ Public Class Frm_EXPSensor
     ''' Button1_Click.
     ''' </summary>
     Private Sub WriteValue()
+        If ReadFailed Then Exit Sub
         Try
 
             If SensorType = _SensorType.EXPAIN24_1 Then
@@ -573,6 +582,7 @@ Public Class Frm_EXPSensor
         ' curve list here.
         ComboBox1.SelectedIndex = CurveDefine.Curve_Index
         Fm_curve.Close()
+        Fm_curve.Dispose()
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
