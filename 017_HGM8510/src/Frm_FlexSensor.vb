@@ -558,14 +558,14 @@ Public Class Frm_FlexSensor
         '非模拟量
         If ComboBox0.SelectedIndex = 4 Then
             ' Index 4 turns off the name and curve row and all four alarm groups. Any other index
-            ' turns them back on.
+            ' turns the alarm groups back on, and the name and curve row too unless it is index 0.
             Panel5.Enabled = False
             GroupBox2.Enabled = False
             GroupBox5.Enabled = False
             GroupBox6.Enabled = False
             GroupBox3.Enabled = False
         Else
-            Panel5.Enabled = True
+            Panel5.Enabled = (ComboBox0.SelectedIndex <> 0)
             GroupBox3.Enabled = True
             GroupBox5.Enabled = True
             GroupBox6.Enabled = True
