@@ -6,6 +6,11 @@ Partial Friend Class Frm_Input_11_20
     ''' The ten display-text boxes in input order (11 to 20), filled in Load.
     ''' </summary>
     Dim combs1() As ComboBox
+    ''' <summary>
+    ''' True while ReadValue reloads the controls, so the function boxes on this page are not
+    ''' compared with each other before all of them hold the reloaded values.
+    ''' </summary>
+    Dim readingValues As Boolean
 
     ''' <summary>
     ''' When the form becomes enabled again, ReadValueFlag picks the direction: reload the controls
@@ -87,6 +92,7 @@ Partial Friend Class Frm_Input_11_20
     ''' unchanged.
     ''' </summary>
     Private Sub ReadValue()
+        readingValues = True
         Try
 
             ' The delay is stored in tenths of a second, and the track bars accept 0 to 200. A
@@ -103,8 +109,8 @@ Partial Friend Class Frm_Input_11_20
             TrackBar10.Value = BigConfig_Input.ConfigList(289).IndataValue
 
             ' Each assignment raises SelectedIndexChanged, which runs the duplicate check and sets
-            ' visibility. A stored function that clashes with another input is warned about and
-            ' reverted.
+            ' visibility. A stored function that clashes with a stored input outside this page is
+            ' warned about and reverted. The boxes on this page are not compared while reloading.
             cboInput_1.SelectedIndex = BigConfig_Input.ConfigList(150).IndataValue 'Input function
             cboInput_2.SelectedIndex = BigConfig_Input.ConfigList(165).IndataValue
             cboInput_3.SelectedIndex = BigConfig_Input.ConfigList(180).IndataValue
@@ -176,6 +182,7 @@ Partial Friend Class Frm_Input_11_20
         Catch ex As Exception
             MsgBox(Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
+        readingValues = False
 
     End Sub
 
@@ -457,7 +464,7 @@ Partial Friend Class Frm_Input_11_20
         Next
         For i3 = 0 To Combox.Length - 1
             ' i1 <> i3 keeps the box from matching itself. Input numbers on this page are i3 + 11.
-            If i1 <> i3 AndAlso ComBox1.SelectedIndex = Combox(i3).SelectedIndex AndAlso ComBox1.SelectedIndex > 0 Then
+            If Not readingValues AndAlso i1 <> i3 AndAlso ComBox1.SelectedIndex = Combox(i3).SelectedIndex AndAlso ComBox1.SelectedIndex > 0 Then
                 MsgBox(Info(info_Text.同样的设置已经存在输入口) & " " & (i3 + 11), MsgBoxStyle.Exclamation, Info(info_Text.警告))
                 ComBox1.SelectedIndex = CInt(ComBox1.Tag)
                 Exit Sub
