@@ -10,6 +10,11 @@ Partial Class Frm_Input_1_10
     Private combs1() As ComboBox
 
     ''' <summary>
+    ''' True when the last ReadValue stopped partway, so the controls do not hold the stored values.
+    ''' </summary>
+    Private readFailed As Boolean
+
+    ''' <summary>
     ''' Each time the form is enabled again it syncs with the shared table. When ReadValueFlag is
     ''' true the values are pulled into the controls; when it is false the controls' values are
     ''' pushed out.
@@ -25,8 +30,9 @@ Partial Class Frm_Input_1_10
     End Sub
 
     Private Sub Frm_Mains_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' Closing always writes back, so edits made since the last enable are kept.
-        WriteValue()
+        ' Closing writes back, so edits made since the last enable are kept, unless the last read
+        ' stopped partway and the controls do not hold the stored values.
+        If Not readFailed Then WriteValue()
     End Sub
 
     Private Sub Frm_Mains_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -90,6 +96,7 @@ Partial Class Frm_Input_1_10
     ''' 30, so its delay is entry 34 and its label is entries 35 to 44.
     ''' </summary>
     Private Sub ReadValue()
+        readFailed = False
 
         ' The read stops at the first value outside its control's range, because TrackBar.Value
         ' and SelectedIndex throw for such values. The catch shows one message and every later
@@ -114,6 +121,11 @@ Partial Class Frm_Input_1_10
             ' Each assignment raises SelectedIndexChanged. That runs the duplicate check in
             ' JC_ITEM and shows or hides the input's detail controls, so loading can already pop
             ' up a warning.
+            ' All ten boxes are cleared first, so each stored function is compared only with
+            ' functions already loaded from the table.
+            For Each box As ComboBox In New ComboBox() {cboInput_1, cboInput_2, cboInput_3, cboInput_4, cboInput_5, cboInput_6, cboInput_7, cboInput_8, cboInput_9, cboInput_10}
+                box.SelectedIndex = -1
+            Next
             cboInput_1.SelectedIndex = BigConfig_Input.ConfigList(0).IndataValue
             cboInput_2.SelectedIndex = BigConfig_Input.ConfigList(15).IndataValue
             cboInput_3.SelectedIndex = BigConfig_Input.ConfigList(30).IndataValue
@@ -185,6 +197,7 @@ Partial Class Frm_Input_1_10
 
 
         Catch ex As Exception
+            readFailed = True
             MsgBox(Me.Text + " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
 
