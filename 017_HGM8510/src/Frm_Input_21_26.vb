@@ -7,6 +7,7 @@ Imports NorleNix.Common
 ''' </summary>
 Friend Class Frm_Input_21_26
     Private combs1() As ComboBox
+    Private readingValues As Boolean
 
     Private Sub Frm_Mains_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         If Me.Enabled = True Then
@@ -56,6 +57,7 @@ Friend Class Frm_Input_21_26
         ReadValue()
     End Sub
     Private Sub ReadValue()
+        readingValues = True
         Try
             ' The first value that fails to fit (delay above 200, or an index past the item count)
             ' throws. The fields after it keep their old contents, and only the message box
@@ -116,6 +118,8 @@ Friend Class Frm_Input_21_26
             Next
         Catch ex As Exception
             MsgBox(Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
+        Finally
+            readingValues = False
         End Try
     End Sub
 
@@ -299,7 +303,7 @@ Friend Class Frm_Input_21_26
         For k1 = 0 To ComBox.Length - 1
             ' Inputs 21–26 are compared by their on-screen selections rather than stored values,
             ' so unsaved changes count. k1 + 21 turns the array position into the input number.
-            If s1 <> k1 AndAlso ComBox1.SelectedIndex = ComBox(k1).SelectedIndex AndAlso ComBox1.SelectedIndex > 0 Then
+            If s1 <> k1 AndAlso Not readingValues AndAlso ComBox1.SelectedIndex = ComBox(k1).SelectedIndex AndAlso ComBox1.SelectedIndex > 0 Then
                 MsgBox(Info(info_Text.同样的设置已经存在输入口) & " " & k1 + 21, MsgBoxStyle.Exclamation, Info(info_Text.警告))
                 ComBox1.SelectedIndex = ComBox1.Tag
                 Exit Sub
