@@ -13,6 +13,11 @@ Public Class Frm_Maintenance
     ''' loading.
     ''' </summary>
     Private frmLoad As Boolean = False '''''''''''''''  窗体是否加载完毕----2012-08-26
+    ''' <summary>
+    ''' True only after ReadValue has loaded every field, so WriteValue never stores a partly
+    ''' loaded page.
+    ''' </summary>
+    Private valueLoaded As Boolean = False
 #End Region
 #Region "窗体加载"
 
@@ -57,6 +62,7 @@ Public Class Frm_Maintenance
     ''' list, throws and leaves all later fields unloaded.
     ''' </summary>
     Private Sub ReadValue()
+        valueLoaded = False
         Try
             ' The designer starts each switch checked and its panel enabled, so only a stored 0
             ' fires CheckedChanged. Both states stay in step.
@@ -103,6 +109,7 @@ Public Class Frm_Maintenance
             Next
 
 
+            valueLoaded = True
         Catch ex As Exception
             MsgBox(ex.Message & vbCr & "Error:" & Me.Name & ".ReadValue", MsgBoxStyle.Critical)
         End Try
@@ -112,6 +119,9 @@ Public Class Frm_Maintenance
     ''' A combo with no selection writes -1.
     ''' </summary>
     Private Sub WriteValue()
+        If Not valueLoaded Then
+            Exit Sub
+        End If
         Try
             BigConfig_Maintenance.ConfigList(0).IndataValue = IIf(chkWH1.Checked, 1, 0)
             BigConfig_Maintenance.ConfigList(1).IndataValue = nudTime1.Value
