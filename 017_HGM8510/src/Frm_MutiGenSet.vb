@@ -23,7 +23,12 @@ Public Class Frm_MutiGenSet
             FlowLayoutPanel1.Enabled = True
         End If
         If MultiGenSetData(0) = 0 Then
+            Dim oldCards(FlowLayoutPanel1.Controls.Count - 1) As Control
+            FlowLayoutPanel1.Controls.CopyTo(oldCards, 0)
             FlowLayoutPanel1.Controls.Clear()
+            For Each ctl As Control In oldCards
+                ctl.Dispose()
+            Next
             Exit Sub
         End If
 
@@ -37,7 +42,9 @@ Public Class Frm_MutiGenSet
         ' cards stay and keep their order.
         If N < FlowLayoutPanel1.Controls.Count Then
             For i = N To FlowLayoutPanel1.Controls.Count - 1
-                FlowLayoutPanel1.Controls.Remove(FlowLayoutPanel1.Controls(FlowLayoutPanel1.Controls.Count - 1))
+                Dim lastCard As Control = FlowLayoutPanel1.Controls(FlowLayoutPanel1.Controls.Count - 1)
+                FlowLayoutPanel1.Controls.Remove(lastCard)
+                lastCard.Dispose()
             Next
         ElseIf N > FlowLayoutPanel1.Controls.Count Then
             For i = 0 To N - FlowLayoutPanel1.Controls.Count - 1
