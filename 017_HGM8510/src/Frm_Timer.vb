@@ -2,6 +2,8 @@ Imports NorleNix
 
 Public Class Frm_Timer
 
+    Private readFailed As Boolean = False
+
     ''' <summary>
     ''' Only the change to enabled does anything; disabling the form is ignored.
     ''' Define_8510.ReadValueFlag picks the direction: True reloads the controls from the shared
@@ -40,10 +42,11 @@ Public Class Frm_Timer
     ''' 读取参数
     ''' </summary>
     Private Sub ReadValue()
-        ' Any exception skips every later assignment, so the page is left partly loaded and the
-        ' message box is the only sign of it. A checkbox is ticked only when its stored value is
+        ' Any exception skips every later assignment, so the page is left partly loaded and
+        ' WriteValue then leaves the table untouched. A checkbox is ticked only when its stored value is
         ' exactly 1; any other value clears it. Clearing a box fires CheckedChanged, which
         ' disables the matching panel.
+        readFailed = False
         Try
             '定时器页面 “开机定时器”的值
             CheckBox1.Checked = IIf(Define_8510.BigConfig_Timer.ConfigList(13).IndataValue = 1, True, False)
@@ -96,6 +99,7 @@ Public Class Frm_Timer
 
 
         Catch ex As Exception
+            readFailed = True
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
     End Sub
@@ -107,6 +111,7 @@ Public Class Frm_Timer
         ' This mirrors ReadValue, so every index here must pair with the same control as there.
         ' Checkboxes are stored as 1 or 0. Values inside disabled panels are still written, so
         ' unticking a box keeps its timers in the table.
+        If readFailed Then Exit Sub
         Try
 
             '定时器页面 “开机定时器”的值
