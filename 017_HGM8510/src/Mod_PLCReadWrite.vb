@@ -177,11 +177,12 @@ Module Mod_PLCReadWrite
         Dim i, j As Int16
         Dim k As Integer
         Dim m As UInt16
-        PLC_Count = InData(0)
-        ' A count above 800 is rejected before any definition data is read.
-        If PLC_Count > 800 Then
+        ' A count above the number of logic rows is rejected before any definition data is read,
+        ' and the previous count is kept.
+        If InData(0) > PLC_Logic_Data.GetLength(0) Then
             Return False
         End If
+        PLC_Count = InData(0)
         i = -1
         j = -1
         ' 1440 registers are 2880 bytes, exactly the six definition arrays. The count is not
@@ -325,8 +326,8 @@ Module Mod_PLCReadWrite
             Case 4 '变量
                 tempNode.VariableNum = tempPLCData(i, 5)
                 tempNode.VariableOperator_ID = tempPLCData(i, 7)
-                tempNode.VariableValue1 = CInt(tempPLCData(i, 11) * 16777216.0 + tempPLCData(i, 10) * 65536.0 + tempPLCData(i, 9) * 256.0 + tempPLCData(i, 8))
-                tempNode.VariableValue2 = CInt(tempPLCData(i, 15) * 16777216.0 + tempPLCData(i, 14) * 65536.0 + tempPLCData(i, 13) * 256.0 + tempPLCData(i, 12))
+                tempNode.VariableValue1 = SharedFun.Cint32(tempPLCData(i, 11) * 16777216.0 + tempPLCData(i, 10) * 65536.0 + tempPLCData(i, 9) * 256.0 + tempPLCData(i, 8))
+                tempNode.VariableValue2 = SharedFun.Cint32(tempPLCData(i, 15) * 16777216.0 + tempPLCData(i, 14) * 65536.0 + tempPLCData(i, 13) * 256.0 + tempPLCData(i, 12))
                 tempNode.LblTop.Text = "X" & tempNode.VariableNum + 1
                 If tempNode.VariableOperator_ID = 5 Then
                     tempNode.LblBottom.Text = tempNode.VariableValue1 _
@@ -366,8 +367,8 @@ Module Mod_PLCReadWrite
             Case 13
                 tempNode.Parameter_Address = tempPLCData(i, 6) * 256 + tempPLCData(i, 5)
                 tempNode.VariableOperator_ID = tempPLCData(i, 7)
-                tempNode.VariableValue1 = CInt(tempPLCData(i, 11) * 16777216.0 + tempPLCData(i, 10) * 65536.0 + tempPLCData(i, 9) * 256.0 + tempPLCData(i, 8))
-                tempNode.VariableValue2 = CInt(tempPLCData(i, 15) * 16777216.0 + tempPLCData(i, 14) * 65536.0 + tempPLCData(i, 13) * 256.0 + tempPLCData(i, 12))
+                tempNode.VariableValue1 = SharedFun.Cint32(tempPLCData(i, 11) * 16777216.0 + tempPLCData(i, 10) * 65536.0 + tempPLCData(i, 9) * 256.0 + tempPLCData(i, 8))
+                tempNode.VariableValue2 = SharedFun.Cint32(tempPLCData(i, 15) * 16777216.0 + tempPLCData(i, 14) * 65536.0 + tempPLCData(i, 13) * 256.0 + tempPLCData(i, 12))
                 tempNode.LblTop.Text = "P" & tempNode.Parameter_Address
                 If tempNode.VariableOperator_ID = 5 Then
                     tempNode.LblBottom.Text = tempNode.VariableValue1 _
@@ -383,8 +384,8 @@ Module Mod_PLCReadWrite
             Case 14
                 tempNode.VariableNum = tempPLCData(i, 5)
                 tempNode.VariableOperator_ID = tempPLCData(i, 7)
-                tempNode.VariableValue1 = CInt(tempPLCData(i, 11) * 16777216.0 + tempPLCData(i, 10) * 65536.0 + tempPLCData(i, 9) * 256.0 + tempPLCData(i, 8))
-                tempNode.VariableValue2 = CInt(tempPLCData(i, 15) * 16777216.0 + tempPLCData(i, 14) * 65536.0 + tempPLCData(i, 13) * 256.0 + tempPLCData(i, 12))
+                tempNode.VariableValue1 = SharedFun.Cint32(tempPLCData(i, 11) * 16777216.0 + tempPLCData(i, 10) * 65536.0 + tempPLCData(i, 9) * 256.0 + tempPLCData(i, 8))
+                tempNode.VariableValue2 = SharedFun.Cint32(tempPLCData(i, 15) * 16777216.0 + tempPLCData(i, 14) * 65536.0 + tempPLCData(i, 13) * 256.0 + tempPLCData(i, 12))
                 tempNode.LblTop.Text = Str_CommRT(tempNode.VariableNum)
                 If tempNode.VariableOperator_ID = 5 Then
                     tempNode.LblBottom.Text = tempNode.VariableValue1 _
@@ -448,7 +449,7 @@ Module Mod_PLCReadWrite
             Case 34 '转速
                 Return "r/min"
             Case 35, 46 '温度
-                Return "V"
+                Return "°C"
             Case 36, 37, 38, 39, 40 ' 功率因数
                 Return ""
             Case 41, 44, 45 '有功电能 
