@@ -379,6 +379,7 @@ Module Mod_WriteFont
         Dim tmp_1 As String = ""
 
         StrWord = ""
+        StrWordUcode = ""
         For tt = 0 To Unicode_Contr_Normal.Count - 1
             ' Adding &H10000 forces five hex digits, so Mid takes exactly four with leading zeros,
             ' e.g. &H41 gives "10041" and then "0041".
@@ -398,6 +399,7 @@ Module Mod_WriteFont
         '显示厂家自定义Unicode码
         tmp_1 = ""
         MenuString = ""
+        OtherStrWordUcode = ""
         For tt = 0 To Unicode_Contr_New.Count - 1
             tmp_1 = Mid(Hex(Unicode_Contr_New.Item(tt) + &H10000), 2, 4)
             OtherStrWordUcode += tmp_1
@@ -697,6 +699,8 @@ Module Mod_WriteFont
         ' afterwards so the lists match the device.
         If Not ReadAllUnicode() Then
             WorkNum = 0
+            ProgressBar.Visible = False
+            MsgBox(Info(ParaSet_8510.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_8510.info_Text.提示))
             Exit Sub
         End If
         If Not WriteFont(True) Then
