@@ -56,6 +56,10 @@ Module USB_HID_8510
 
         LastDevice = False
         MyDeviceDetected = False
+        If (HIDHandle <> 0) Then Result = USB_HID_API_8510.CloseHandle(HIDHandle)
+        If (ReadHandle <> 0) Then Result = USB_HID_API_8510.CloseHandle(ReadHandle)
+        HIDHandle = 0
+        ReadHandle = 0
 
         Security.lpSecurityDescriptor = 0
         Security.bInheritHandle = True
@@ -199,6 +203,7 @@ Module USB_HID_8510
                 Else
                     MyDeviceDetected = False
                     Result = USB_HID_API_8510.CloseHandle(HIDHandle)
+                    HIDHandle = 0
                 End If 'If ((DeviceAttributes...
             End If 'If (Result<> 0)
             MemberIndex = MemberIndex + 1
@@ -409,6 +414,8 @@ Module USB_HID_8510
     Sub CloseUsb()
         Result = USB_HID_API_8510.CloseHandle(HIDHandle)
         Result = USB_HID_API_8510.CloseHandle(ReadHandle)
+        HIDHandle = 0
+        ReadHandle = 0
 
     End Sub
     ''' <summary>
