@@ -609,6 +609,7 @@ Partial Public Class Frm_GenStatus
         Dim f As New Frm_Printer
         f.ShowDialog()
         f.Close()
+        f.Dispose()
     End Sub
 
     ''' <summary>
