@@ -844,7 +844,7 @@ Module Mod_Def_XY
                                                "210 Online Number", "211 Reserved", "212 Engine Speed", "213 Battrey Voltage", "214 Charge Voltage", "215 Reserved", "216 Reserved", "217 Reserved", "218 Reserved", _
                                                "219 Temperature Sensor Resistance", "220 Temperature Sensor Value", "221 Oil Sensor Resistance", "222 Oil Sensor Value", "223 Fuel Level Sensor Resistance", _
                                                "224 Fuel Level Sensor Value", "225 Flex. Sensor 1 Resistance", "226 Flex. Sensor 1 Value", "227 Flex. Sensor 2 Resistance", "228 Flex. Sensor 2 Value", "229 Reserved", _
-                                               "230 Reserved", "231 Reserved", "232 Precent Load", "233 Coolant Level", "234 Coolant Level", "235 Coolant Pressure", "236 Fuel Pressure", "237 Fuel Temperature", _
+                                               "230 Reserved", "231 Reserved", "232 Precent Load", "233 Coolant Level", "234 Oil Temperature", "235 Coolant Pressure", "236 Fuel Pressure", "237 Fuel Temperature", _
                                                "238 Inlet Temperature", "239 Exhaust Temperature", "240 Turbo Pressure", "241 Fuel Consumption", "242 Total Fuel Consumption Low", "243 Total Fuel Consumption High", _
                                                "244 Reserved", "245 Reserved", "246 Reserved", "247 Reserved", "248 Reserved", "249 Reserved", "250 Reserved", "251 Reserved", "252 Reserved", "253 Reserved", _
                                                "254 Reserved", "255 Reserved", "256 Reserved", "257 Reserved", "258 Reserved", "259 Reserved", "260 Gen Status", "261 Gen Delay", _
