@@ -192,12 +192,12 @@ Module Mod_PLCReadWrite
             Define_9500N.WorkNum = 0
             Return False
         End If
-        PLC_Count = Define_9500N.InData(0)
         ' Anything above 690 would run past PLC_Logic_Data. Unlike the other failures, WorkNum is
         ' left unchanged here.
-        If PLC_Count > 690 Then
+        If Define_9500N.InData(0) > 690 Then
             Return False
         End If
+        PLC_Count = Define_9500N.InData(0)
         DelayTimeLow = -1
         DelayTimeHight = -1
         ' With more than 10 logic rows the last two arguments become 40 and 100 instead of -1.
