@@ -727,7 +727,7 @@ Public Module PLC_Define
    }
     Public Str_Button_10_E() As String =
         {
-        "STOP", "MANU", "Alarm Mute", "START", "Gen Open", "Gen Closed", "UP", "DOWN", "LEFT", "RIGHT", "SEL", "ESC", "AUTO", "Fn"
+        "STOP", "MANU", "Alarm Mute", "START", "Gen Closed", "Gen Open", "UP", "DOWN", "LEFT", "RIGHT", "SEL", "ESC", "AUTO", "Fn"
     }
     Public Str_Button_10_TW() As String =
         {
