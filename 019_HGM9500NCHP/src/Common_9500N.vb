@@ -1203,7 +1203,7 @@ L1:
             If NowWriteZK Then
                 ' The bar runs from 30 to 100 by chunks done. For example, with 520 characters it
                 ' reads 30 on the first pass and 86 on the last.
-                ProgressBar.Value = CInt(30 + (((LittleLeng1 \ MaxLeng) - (DataLeng \ MaxLeng)) * 70 / (LittleLeng1 \ MaxLeng)))
+                ProgressBar.Value = CInt(30 + (((LittleLeng1 \ MaxLeng) - (DataLeng \ MaxLeng)) * 70 / IIf((LittleLeng1 \ MaxLeng) = 0, 1, (LittleLeng1 \ MaxLeng))))
             End If
 
 
