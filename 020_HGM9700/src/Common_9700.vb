@@ -461,6 +461,7 @@ L1:
                 ' This waits up to 1 s for a report.
                 Do While Not Tmr_Rxd_Flag '现用通讯接收
                     If USB_HID_9700.ReadReport(RData) Then
+                        Data_TrueLord = True
                         Exit Do
                     End If
                     If Tmr_Rxd_Flag Then '超时，提前终止
@@ -476,9 +477,8 @@ L1:
                     Calc_CRC(RData(Sxh))
                     Application.DoEvents()
                 Next
-                ' Success is set after the wait whether or not a report arrived. Only a failed
-                ' WriteReport or a runtime error aborts the transfer.
-                Data_TrueLord = True
+                ' Success is set only when a report arrived within the wait. Otherwise the packet
+                ' is sent again, up to three attempts in total.
                 If Data_TrueLord Then
                     Exit Do
                 End If
@@ -609,7 +609,7 @@ L1:
             Tmr_Rxd.Enabled = False
             If NowWriteZK Then
                 ' The bar runs from 30 to 100 according to the number of packets sent.
-                ProgressBar.Value = 30 + (70 * ((oDataLeng \ MaxPackNum) - (DataLeng \ MaxPackNum))) / (oDataLeng \ MaxPackNum)
+                ProgressBar.Value = 30 + (70 * ((oDataLeng \ MaxPackNum) - (DataLeng \ MaxPackNum))) / IIf(oDataLeng \ MaxPackNum = 0, 1, oDataLeng \ MaxPackNum)
             End If
             If DataLeng > MaxPackNum Then
                 HaveYeildDataNum += MaxPackNum
@@ -869,12 +869,12 @@ L1:
                 cAscNum = System.Text.Encoding.Default.GetBytes(Left(sender.Text, i)).Length
                 If cAscNum = MaxByte Then
                     sender.Text = Left(sender.Text, i)
-                    Exit Sub
+                    Exit For
                 ElseIf cAscNum > MaxByte Then
                     ' One character is dropped when the prefix overshoots the limit, such as a
                     ' double-byte character that straddles it.
                     sender.Text = Left(sender.Text, i - 1)
-                    Exit Sub
+                    Exit For
                 End If
             Next
         End If
@@ -991,14 +991,15 @@ L1:
         If Not ReadWriteData(ModAddr, 3, Addr_Config_Module + 3, 1) Then Return ReadPWResult.通讯失败
         ModPassword = InData(0)
         If ModPassword <> InputPassword Then
-            Dim Success As New InPW
-            If Success.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                '密码正确
-                InputPassword = ModPassword
-                Return ReadPWResult.密码正确
-            Else
-                Return ReadPWResult.密码错误
-            End If
+            Using Success As New InPW
+                If Success.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                    '密码正确
+                    InputPassword = ModPassword
+                    Return ReadPWResult.密码正确
+                Else
+                    Return ReadPWResult.密码错误
+                End If
+            End Using
         End If
         Return ReadPWResult.密码正确
     End Function
