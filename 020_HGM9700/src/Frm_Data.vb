@@ -106,6 +106,7 @@ Public Class Frm_Data
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim FileNum As Integer = 0
         Try
             Dim kk As Integer = 0
             ' The first cell holds the 1-based serial set on load, so a blank first cell means
@@ -129,7 +130,6 @@ Public Class Frm_Data
             End If
 
             Dim filepath As String = savefile.FileName
-            Dim FileNum As Integer
             FileNum = FreeFile() ' Get unused file number.
             ' Output mode creates the file or overwrites an existing one.
             FileOpen(FileNum, filepath, OpenMode.Output)
@@ -173,6 +173,7 @@ Public Class Frm_Data
             MsgBox(Info(info_Text.保存历史记录成功), MsgBoxStyle.Information, Info(info_Text.提示))
 
         Catch ex As Exception
+            If FileNum <> 0 Then FileClose(FileNum)
             MsgBox(ex.ToString)
         End Try
 
