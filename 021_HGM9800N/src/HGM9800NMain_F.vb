@@ -137,7 +137,8 @@ Module HGM9800NMain_F
                         ' character is not in OtherStrWord either.
                         dependFlag2 = InStr(OtherStrWord, ContentStr) + Len(StrWord)
                         If (dependFlag2 = Len(StrWord)) Then
-                            dependFlag2 = InStr(LabelStrWord, ContentStr) + Len(StrWord) + Len(OtherStrWord)
+                            dependFlag2 = InStr(LabelStrWord, ContentStr)
+                            If dependFlag2 <> 0 Then dependFlag2 = dependFlag2 + Len(StrWord) + Len(OtherStrWord)
                         End If
                     End If
 
@@ -164,9 +165,9 @@ Module HGM9800NMain_F
 
                 End If
                 If dependFlag2 <> &H1FF Then
-                    ' In the last word a high byte of &HFA or more is written as a space.
+                    ' In the last word a lead byte in the high half is written as a space.
                     If index = Length - 1 Then
-                        If dependFlag2 >= &HFA Then
+                        If dependFlag2 >= &HFA And dependFlag1 <> &H1FF Then
                             dependFlag2 = &H20
                         End If
                     End If
