@@ -161,7 +161,7 @@ Friend Module FontUtil
         availaibeAddress = 0
         addresCurrent = 0
         ' New Byte(0) {} holds one zero byte, not an empty array.
-        If fontsList Is Nothing Then
+        If fontsList Is Nothing OrElse fontsList.Count = 0 Then
             Return New Byte(0) {}
         End If
         byteListTemp = New List(Of Byte)
