@@ -244,7 +244,7 @@ Module HGM7200NMain_F
 			' A byte of 250 or more starts a two-byte index. For example, 251, 43 gives index 299,
 			' the 300th character of the table.
 			If ByteList(i) >= 250 Then
-				ChrAtIndex = (ByteList(i) - 250) * 256 + ByteList(i + 1)
+				ChrAtIndex = If(i + 1 < ByteList.Count, (ByteList(i) - 250) * 256 + ByteList(i + 1), Len(AllChineseString))
 				If ChrAtIndex >= Len(AllChineseString) Then	'20150204 汉字越界时，置为空格
 					OutString &= " "
 				Else
