@@ -46,6 +46,7 @@ Public Class Frm_BatAdjust
     End Sub
 
     Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
+        If ComCmd.WriteJZData > 0 Then Exit Sub
         ReDim JZDataBuf(0)
         JZDataBuf(0) = 1000
         ComCmd.WriteJZData = 1 + Addr_Adjust_9000
