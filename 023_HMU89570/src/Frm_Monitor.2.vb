@@ -647,10 +647,10 @@ Partial Public Class Frm_Monitor
                 Me.Label79.Text = ("Acc.Parallel Run ")
                 Me.Label184.Text = ("PCS Work Mode")
                 Me.Label178.Text = ("PCS Work Status")
-                Me.Label186.Text = ("告警运行状态1")
-                Me.Label188.Text = ("告警运行状态2")
-                Me.Label190.Text = ("故障状态1")
-                Me.Label192.Text = ("故障状态2")
+                Me.Label186.Text = ("Alarm Run Status 1")
+                Me.Label188.Text = ("Alarm Run Status 2")
+                Me.Label190.Text = ("Fault Status 1")
+                Me.Label192.Text = ("Fault Status 2")
                 Me.Label200.Text = ("Grid Freq")
 
                 Me.GroupBox3.Text = ("GEN")
@@ -662,7 +662,7 @@ Partial Public Class Frm_Monitor
 
                 Me.Label99.Text = ("Total Active Power")
                 Me.l11.Text = ("Total Reactive  Power")
-                Me.l10.Text = ("Total PF")
+                Me.l10.Text = ("Total Apparent Power")
                 Me.l12.Text = ("Average Power Factor")
                 Me.Label103.Text = ("Acc.Run")
                 Me.Label106.Text = ("Gen Status")
@@ -798,9 +798,9 @@ Partial Public Class Frm_Monitor
         ' With On Error Resume Next a failing statement is skipped and the loop continues, so the
         ' text built so far is returned instead of an exception.
         On Error Resume Next
-        ' Starts with one element; each pair widens the array by one while keeping the bytes
+        ' Starts empty; each pair widens the array by one while keeping the bytes
         ' already stored.
-        Dim ba(0) As Byte
+        Dim ba() As Byte = New Byte() {}
         Dim j As Long = 0
         Dim x As String = ""
         Dim i As Long
@@ -827,7 +827,7 @@ Partial Public Class Frm_Monitor
             'bit7  0XXX XXXX
             If ba(i) < &H80 Then
                 x += Chr(ba(i))
-            Else
+            ElseIf i + 1 < ba.Length Then
                 ' &H100 is an Integer, so the product is computed as Integer and cannot overflow
                 ' Byte. For example, bytes &HB0 and &HA1 give 45056 + 161 = 45217, which Chr
                 ' converts through the ANSI code page as a double-byte character.
