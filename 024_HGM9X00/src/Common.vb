@@ -179,7 +179,7 @@ Module Common
                     End If
                     TCPClientShow = Nothing
                 End If
-                ComStyle = 1
+                ComStyleShow = 1
                 If COMShow.IsOpen Then
                     If COMShow.PortName <> PortShowSelectItemStr Then
                         COMShow.Close()
@@ -855,7 +855,10 @@ Module Common
                 Addr = YzCode
 
             ElseIf ComStyle = _ComType.YunMao Then
-                If YunMaoID = "" Then Return False
+                If YunMaoID = "" Then
+                    Com_Hold = False
+                    Return False
+                End If
                 ' TCPYzCode cycles 1 to 250 and goes with each cloud request.
                 If TCPYzCode = 250 Then
                     TCPYzCode = 0
@@ -2573,6 +2576,7 @@ CommErrorExit:
         Catch ex As Exception
             Com.DropDownWidth = MaxLength
         End Try
+        g.Dispose()
     End Sub
 
     Public Sub Check_MonitoringControl()
@@ -2581,7 +2585,7 @@ CommErrorExit:
             SetMonitoringControl()
         Else
             If RealTimeData(170) = 9311 Then
-                If MonitoringControl.ConName <> "HGM9310" Then
+                If MonitoringControl.ConName <> "HGM9310MPU(CAN)" Then
                     SetMonitoringControl()
                 End If
             ElseIf RealTimeData(170) = 9321 Then
@@ -2833,9 +2837,11 @@ CommErrorExit:
         Dim result As Boolean = False
         data(0) = 254
         data(1) = QXLX
-        TCPCloudClient.WriteAsyncData(data)
+        If TCPCloudClient IsNot Nothing Then
+            TCPCloudClient.WriteAsyncData(data)
+        End If
         Dim stime As Long = Now.Ticks
-        If TCPCloudClient Is Nothing = False And TCPCloudClient.ReadData Is Nothing = False Then
+        If TCPCloudClient Is Nothing = False AndAlso TCPCloudClient.ReadData Is Nothing = False Then
             Do
                 If TCPCloudClient.ReadSuccess = True And TCPCloudClient.ReadData(0) = 254 Then
                     result = True
@@ -2871,43 +2877,46 @@ CommErrorExit:
             Dim MyRegis As Microsoft.Win32.RegistryKey
             MyRegis = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6", True)
             If MyRegis Is Nothing Then
-                Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("CloudStartiGMP6\DefaultIcon")
-                Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("CloudStartiGMP6\shell\open\command")
-                Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6", True).SetValue("", "CloudStartiGMP6 Protocol")
-                Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6", True).SetValue("URL Protocol", "")
-                Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\DefaultIcon", True).SetValue("", stra)
-                Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\shell", True).SetValue("", "")
-                Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\shell\open", True).SetValue("", "")
-                Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\shell\open\command", True).SetValue("", """" & stra & """ ""%1""")
+                Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("CloudStartiGMP6\DefaultIcon").Close()
+                Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("CloudStartiGMP6\shell\open\command").Close()
+                SetRegValue("CloudStartiGMP6", "", "CloudStartiGMP6 Protocol")
+                SetRegValue("CloudStartiGMP6", "URL Protocol", "")
+                SetRegValue("CloudStartiGMP6\DefaultIcon", "", stra)
+                SetRegValue("CloudStartiGMP6\shell", "", "")
+                SetRegValue("CloudStartiGMP6\shell\open", "", "")
+                SetRegValue("CloudStartiGMP6\shell\open\command", "", """" & stra & """ ""%1""")
             Else '进行注册表操作
+                MyRegis.Close()
                 MyRegis = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\DefaultIcon", True)
                 If MyRegis Is Nothing Then
-                    Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("CloudStartiGMP6\DefaultIcon")
-                    Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("CloudStartiGMP6\shell\open\command")
-                    Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6", True).SetValue("", "CloudStartiGMP6 Protocol")
-                    Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6", True).SetValue("URL Protocol", "")
-                    Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\DefaultIcon", True).SetValue("", stra)
-                    Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\shell", True).SetValue("", "")
-                    Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\shell\open", True).SetValue("", "")
-                    Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\shell\open\command", True).SetValue("", """" & stra & """ ""%1""")
+                    Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("CloudStartiGMP6\DefaultIcon").Close()
+                    Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("CloudStartiGMP6\shell\open\command").Close()
+                    SetRegValue("CloudStartiGMP6", "", "CloudStartiGMP6 Protocol")
+                    SetRegValue("CloudStartiGMP6", "URL Protocol", "")
+                    SetRegValue("CloudStartiGMP6\DefaultIcon", "", stra)
+                    SetRegValue("CloudStartiGMP6\shell", "", "")
+                    SetRegValue("CloudStartiGMP6\shell\open", "", "")
+                    SetRegValue("CloudStartiGMP6\shell\open\command", "", """" & stra & """ ""%1""")
                 Else
                     If MyRegis.GetValue("") <> stra Then
                         MyRegis.SetValue("", stra)
                     End If
+                    MyRegis.Close()
                     MyRegis = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\shell\open\command", True)
                     If MyRegis Is Nothing Then
-                        Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("CloudStartiGMP6\DefaultIcon")
-                        Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("CloudStartiGMP6\shell\open\command")
-                        Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6", True).SetValue("", "CloudStartiGMP6 Protocol")
-                        Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6", True).SetValue("URL Protocol", "")
-                        Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\DefaultIcon", True).SetValue("", stra)
-                        Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\shell", True).SetValue("", "")
-                        Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\shell\open", True).SetValue("", "")
-                        Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\shell\open\command", True).SetValue("", """" & stra & """ ""%1""")
+                        Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("CloudStartiGMP6\DefaultIcon").Close()
+                        Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("CloudStartiGMP6\shell\open\command").Close()
+                        SetRegValue("CloudStartiGMP6", "", "CloudStartiGMP6 Protocol")
+                        SetRegValue("CloudStartiGMP6", "URL Protocol", "")
+                        SetRegValue("CloudStartiGMP6\DefaultIcon", "", stra)
+                        SetRegValue("CloudStartiGMP6\shell", "", "")
+                        SetRegValue("CloudStartiGMP6\shell\open", "", "")
+                        SetRegValue("CloudStartiGMP6\shell\open\command", "", """" & stra & """ ""%1""")
                     Else
                         If MyRegis.GetValue("") <> """" & stra & """ ""%1""" Then
                             MyRegis.SetValue("", """" & stra & """ ""%1""")
                         End If
+                        MyRegis.Close()
                     End If
                 End If
             End If
@@ -2928,6 +2937,12 @@ CommErrorExit:
         End Try
     End Sub
 
+
+    Private Sub SetRegValue(ByVal SubKey As String, ByVal Name As String, ByVal Value As String)
+        Using Key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(SubKey, True)
+            Key.SetValue(Name, Value)
+        End Using
+    End Sub
 
     ''' <summary>
     ''' Replaces all items with the list for Language; any language other than Chinese and TW gets
