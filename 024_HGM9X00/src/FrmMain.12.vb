@@ -166,6 +166,12 @@ Partial Public Class FrmMain
 
     Private Sub 繁体中文ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 繁体中文ToolStripMenuItem.Click, 繁体中文ToolStripMenuItem1.Click
         Try
+            ' The two addresses are saved before the language switch and written back afterwards,
+            ' so the switch does not lose them. Non-numeric text throws here and goes to the
+            ' Catch, which skips the language change.
+            Dim addresscp = CInt(ShowModAddr.Text)
+            Dim addressSy = CInt(MainModAddr.Text)
+
             Me.英文ToolStripMenuItem.Checked = Not True
             Me.中文ToolStripMenuItem.Checked = Not True
             Me.繁体中文ToolStripMenuItem.Checked = True
@@ -177,11 +183,6 @@ Partial Public Class FrmMain
             InitValue(1) = 2
             NorleNix.Common.Language = CType(2, NorleNix.Common._Language)
 
-            ' The two addresses are saved before the language switch and written back afterwards,
-            ' so the switch does not lose them. Non-numeric text throws here and goes to the
-            ' Catch, which skips the language change.
-            Dim addresscp = CInt(ShowModAddr.Text)
-            Dim addressSy = CInt(MainModAddr.Text)
             Select Case InitValue(0)
                 Case "HGM9120", "HGM9210", "HGM9220", "HGM9310", "HGM9320", "HGM9310MPU(CAN)", "HGM9320MPU(CAN)", "HGM9410", "HGM9420", "HGM9510", _
                 "HGM9520", "HGM9560", "HGM9580", "HGM9610", "HGM9620", "HGM9530", "HGM9540"
@@ -263,13 +264,18 @@ Partial Public Class FrmMain
 
         Dim f As Font = New Font("宋体", 14)
         Dim b1 As SolidBrush = New SolidBrush(Color.Black)
-        g.Clear(Me.Splitter1.BackColor)
-        If (SplitState = True) Then
-            g.DrawString("<", f, b1, Me.Splitter1.Width / 2 - 8, Me.Splitter1.Height / 2 - 20)
-        Else
-            g.DrawString(">", f, b1, Me.Splitter1.Width / 2 - 8, Me.Splitter1.Height / 2 - 20)
-        End If
-        g.Dispose()
+        Try
+            g.Clear(Me.Splitter1.BackColor)
+            If (SplitState = True) Then
+                g.DrawString("<", f, b1, Me.Splitter1.Width / 2 - 8, Me.Splitter1.Height / 2 - 20)
+            Else
+                g.DrawString(">", f, b1, Me.Splitter1.Width / 2 - 8, Me.Splitter1.Height / 2 - 20)
+            End If
+        Finally
+            g.Dispose()
+            f.Dispose()
+            b1.Dispose()
+        End Try
     End Sub
     Private Sub Splitter1_MouseCaptureChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Splitter1.MouseCaptureChanged
     End Sub
