@@ -40,6 +40,10 @@ Partial Public Class FrmMain
                 Dim bytebuf As Byte()
                 Dim stitle As String
                 bytebuf = My.Computer.FileSystem.ReadAllBytes(myopen.FileName)
+                If bytebuf.Length < 20 Then
+                    MsgBox(Info(info_Text.文件类型错误), MsgBoxStyle.Exclamation, Info(info_Text.提示))
+                    Exit Sub
+                End If
                 N = 0
                 ' The model name sits in the first 20 bytes, one character per byte. The file must
                 ' be at least 20 bytes long for this loop to stay in range.
@@ -102,6 +106,7 @@ Partial Public Class FrmMain
 
                 j = FreeFile()
                 FileOpen(j, myfile, OpenMode.Input)
+                Try
 
                 ' Header pass: every leading Ver field is consumed, and the first field that is
                 ' not a Ver field is taken as the model name.
@@ -124,7 +129,12 @@ Partial Public Class FrmMain
                 ' 0. The data pass uses it to decide how many header fields to skip.
                 If myver3 > 0 Then version_weight += 1
 
-                FileClose(j)
+                Catch ex As Exception
+                    MsgBox(Info(info_Text.文件类型错误), MsgBoxStyle.Exclamation, Info(info_Text.提示))
+                    Exit Sub
+                Finally
+                    FileClose(j)
+                End Try
                 ' Only these model names are accepted for the text format. Any other name goes to
                 ' the error branch at the end.
                 If ss = "HGM9220" Or ss = "HGM9210" Or ss = "HGM9310" Or ss = "HGM9320" Or ss = "HGM9410" Or ss = "HGM9420" Or ss = "HGM9510" Or ss = "HGM9520" _
@@ -173,6 +183,7 @@ Partial Public Class FrmMain
 
                     j = FreeFile()
                     FileOpen(j, myfile, OpenMode.Input)
+                    Try
                     ' Data pass: the file is read from the start again. Fields are numbered into
                     ' IndataConfig by N, and the header fields are skipped by counting.
                     Do While Not EOF(j)  '行循环
@@ -632,7 +643,12 @@ Partial Public Class FrmMain
                             End If
                         End If
                     Loop
-                    FileClose(j)
+                    Catch ex As Exception
+                        MsgBox(Info(info_Text.文件类型错误), MsgBoxStyle.Exclamation, Info(info_Text.提示))
+                        Exit Sub
+                    Finally
+                        FileClose(j)
+                    End Try
 
                     Config_string.GSM站点信息 = ReadValueDes(&H28)
 
