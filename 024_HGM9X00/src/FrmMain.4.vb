@@ -5,6 +5,8 @@ Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
 
 #Region ""
+    Private MainsGroupBox2Height As Integer = 0
+
     '2013-5-9
     'treeview子菜单
     Public Sub TreeViewEvents(ByVal e As System.Windows.Forms.TreeViewEventArgs)
@@ -177,12 +179,14 @@ Partial Public Class FrmMain
                     End Select
                     .Panel2.Visible = True
                     .Panel1.Visible = False
+                    .Panel7.Visible = True
                     .Panel8.Visible = False
+                    If MainsGroupBox2Height = 0 Then MainsGroupBox2Height = .GroupBox2.Height
                     ' Shrinks the group box by the hidden panel's height plus a 10 px margin, and
                     ' keeps the flow panel 35 px shorter than the group box. Example: a 300 px
                     ' group box with a 40 px Panel8 becomes 250 px, and the flow panel becomes 215
                     ' px.
-                    .GroupBox2.Height = .GroupBox2.Height - .Panel8.Height - 10 '根据需要隐藏最后面的控件
+                    .GroupBox2.Height = MainsGroupBox2Height - .Panel8.Height - 10 '根据需要隐藏最后面的控件
                     .FlowLayoutPanel1.Height = .GroupBox2.Height - 35
                 End With
                 fr = Frm_Mains
@@ -207,9 +211,11 @@ Partial Public Class FrmMain
                     End Select
                     .Panel2.Visible = True
                     .Panel1.Visible = False
+                    .Panel8.Visible = True
                     .Panel7.Visible = False
+                    If MainsGroupBox2Height = 0 Then MainsGroupBox2Height = .GroupBox2.Height
                     ' Same sizing as the voltage page, but Panel7 is hidden instead of Panel8.
-                    .GroupBox2.Height = .GroupBox2.Height - .Panel7.Height - 10 '根据需要隐藏最后面的控件
+                    .GroupBox2.Height = MainsGroupBox2Height - .Panel7.Height - 10 '根据需要隐藏最后面的控件
                     .FlowLayoutPanel1.Height = .GroupBox2.Height - 35
                 End With
                 fr = Frm_Mains
