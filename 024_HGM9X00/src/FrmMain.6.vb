@@ -346,7 +346,7 @@ Partial Public Class FrmMain
    
         Try
             ' UdpClient(5008) binds local UDP port 5008. If the bind fails, for example because
-            ' the port is already taken, the empty Catch swallows the error and the timer below is
+            ' the port is already taken, the Catch shows the error and the timer below is
             ' never created, so ComTimer_Timer never runs.
             Receive = New UdpClient(5008)
             ComTimer = New System.Timers.Timer(2000)
@@ -355,6 +355,7 @@ Partial Public Class FrmMain
             AddHandler ComTimer.Elapsed, AddressOf ComTimer_Timer
             ComTimer.Enabled = True
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly)
         End Try
     End Sub
 
