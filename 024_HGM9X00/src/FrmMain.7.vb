@@ -141,7 +141,7 @@ Partial Public Class FrmMain
 
         For i As Byte = 0 To Me.端口UToolStripMenuItem.DropDownItems.Count Step 1
             If Me.端口UToolStripMenuItem.DropDownItems.Item(i).Selected = True Then
-                PortCboMain.SelectedIndex = i : Exit For
+                PortCboMain.SelectedIndex = If(InitValue(0) = "HGM8510-M", i + 1, i) : Exit For
             End If
         Next
 
