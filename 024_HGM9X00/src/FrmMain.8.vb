@@ -72,6 +72,8 @@ Partial Public Class FrmMain
                     Case "HGM6110N/NC", "HGM6120N/NC", "HGM6110N/NC-5", "HGM6120N/NC-5", "HGM6110CAN", "HGM6120CAN", "HGM7220N", "HGM7220S", "HGM6110N/CAN-4G", "HGM6120N/CAN-4G", "HGM4010N-DC", "HGM4010N/NC/CAN", "HGM4020N/NC/CAN", "HGM4010N/NC-5", "HGM4020N/NC-5", "HGM3020", "HGM7110N", "HGM7120N"
 
                     Case Else
+                        ToolStripProgressBar1.Visible = False
+                        ToolStripProgressBar1.Value = 0
                         Exit Sub
                 End Select
             ElseIf ReadMoudleInfo() = False Then
@@ -125,7 +127,7 @@ Partial Public Class FrmMain
                     ToolStripTextBox4.Text = ""
                     ' The previous model name is kept in str1 so it can be restored if the new
                     ' model has no module.
-                    If InitValue(0) <> CurrentMonitorModuleName Then
+                    If InitValue(0) <> CurrentMonitorModuleName And Not (CurrentMonitorModuleName = "HGM8510-D" And InitValue(0) = "HGM8510-M") Then
                         Dim str1 As String
                         str1 = InitValue(0)
                         InitValue(0) = CurrentMonitorModuleName
