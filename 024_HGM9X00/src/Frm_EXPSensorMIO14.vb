@@ -490,9 +490,14 @@ Public Class Frm_EXPSensorMIO14
                 Me.EditConfig_8.CUnit = "kPa"
                 Me.EditConfig_11.CUnit = "kPa"
                 Me.EditConfig_9.CUnit = "kPa"
-                ' CTrackMax is not set for pressure. The range text follows whatever limit is
-                ' current: 1000 from the designer, or 6000/4000 if temperature was selected
-                ' earlier on this form.
+                ' CTrackMax is set back to the designer limit of 1000 for pressure, and the
+                ' range text follows it.
+                Me.EditConfig_2.CTrackMax = 1000
+                Me.EditConfig_5.CTrackMax = 1000
+                Me.EditConfig_7.CTrackMax = 1000
+                Me.EditConfig_8.CTrackMax = 1000
+                Me.EditConfig_11.CTrackMax = 1000
+                Me.EditConfig_9.CTrackMax = 1000
                 Me.EditConfig_2.CRange = "(0-" & Me.EditConfig_2.CTrackMax & ")kPa"
                 Me.EditConfig_5.CRange = "(0-" & Me.EditConfig_5.CTrackMax & ")kPa"
                 Me.EditConfig_7.CRange = "(0-" & Me.EditConfig_7.CTrackMax & ")kPa"
@@ -527,6 +532,12 @@ Public Class Frm_EXPSensorMIO14
                 Me.EditConfig_11.CUnit = "%"
                 Me.EditConfig_9.CUnit = "%"
 
+                Me.EditConfig_2.CTrackMax = 1000
+                Me.EditConfig_5.CTrackMax = 1000
+                Me.EditConfig_7.CTrackMax = 1000
+                Me.EditConfig_8.CTrackMax = 1000
+                Me.EditConfig_11.CTrackMax = 1000
+                Me.EditConfig_9.CTrackMax = 1000
                 ' The range text shows the stored limit divided by 10. For example, a CTrackMax of
                 ' 1000 gives "(0-100.0)%".
                 Me.EditConfig_2.CRange = "(0-" + Format(Me.EditConfig_2.CTrackMax / 10, "0.0") + ")" + "%"
