@@ -1641,8 +1641,8 @@ Public Class Frm_PLC_Condition
                     Nud_Value1.DecimalPlaces = 1
                     Nud_Value2.Increment = New Decimal(1, 0, 0, False, 1)
                     Nud_Value2.DecimalPlaces = 1
-                    Lbl_Value1_View.Text = Format(Tkb_Value1.Value / 10, "0.0") & "L/h"
-                    Lbl_Value2_View.Text = Format(Tkb_Value2.Value / 10, "0.0") & "L/h"
+                    Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0.0") & "L/h"
+                    Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0.0") & "L/h"
                 Case 87
                     Tkb_Value1.Visible = False
                     Tkb_Value2.Visible = False
@@ -1667,8 +1667,8 @@ Public Class Frm_PLC_Condition
                     Nud_Value1.DecimalPlaces = 1
                     Nud_Value2.Increment = New Decimal(1, 0, 0, False, 1)
                     Nud_Value2.DecimalPlaces = 1
-                    Lbl_Value1_View.Text = Format(Tkb_Value1.Value / 10, "0.0") & "%"
-                    Lbl_Value2_View.Text = Format(Tkb_Value2.Value / 10, "0.0") & "%"
+                    Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0.0") & "%"
+                    Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0.0") & "%"
 
             End Select
         End If
