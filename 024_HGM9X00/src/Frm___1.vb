@@ -85,6 +85,9 @@ Partial Public Class Frm_实时1
             Label88.Text = "- - -"
             Label98.Text = "- - -"
             Label116.Text = "- - -"
+            Label76.Text = "- - -"
+            Label78.Text = "- - -"
+            Label86.Text = "- - -"
             ' The date and clock placeholders keep the width of the real "20yy-mm-dd" and
             ' "hh:mm:ss" text.
             Label118.Text = "XX-XX-XX"
@@ -124,6 +127,11 @@ Partial Public Class Frm_实时1
             Call ControlTypeVisible()
             If ModConfig(39) = 0 Then
                 GroupBox11.Enabled = False
+                Label76.Text = "- - -"
+                Label78.Text = "- - -"
+                Label86.Text = "- - -"
+                Label38.Text = "- - -"
+                Label40.Text = "- - -"
                 Label1.Text = "- - -"
                 Label2.Text = "- - -"
                 Label3.Text = "- - -"
