@@ -149,10 +149,9 @@ Module HGM7200MainF
                 Dim lst As New List(Of Byte)
                 For M = 1 To Len(inString)
                     s = Mid(inString, M, 1)
-                    ' This branch sends characters from &HFA up, and those whose Asc value is
-                    ' negative, to the tables. The new-method PLC encoder uses &HF0 as its limit
-                    ' instead.
-                    If AscW(s) >= &HFA Or Asc(s) < 0 Then
+                    ' This branch sends characters from &HF0 up, and those whose Asc value is
+                    ' negative, to the tables. The new-method PLC encoder uses the same limit.
+                    If AscW(s) >= &HF0 Or Asc(s) < 0 Then
                         ' FixZk_Str is searched first and its codes start at FA00. NewZK_Str codes
                         ' start at F000, so the decoders split the two tables at a lead byte of
                         ' &HFA.
@@ -215,6 +214,7 @@ Module HGM7200MainF
                             wei = InStr(OtherStrWord, s) + Len(StrWord)
                             If wei = Len(StrWord) Then
                                 wei = InStr(LabelStrWord, s) + Len(StrWord) + Len(OtherStrWord)
+                                If wei = Len(StrWord) + Len(OtherStrWord) Then wei = 0
                             End If
                         End If
                         If wei = 0 Then
@@ -888,7 +888,7 @@ Module HGM7200MainF
     ''' later block overrides ADDR or suc set by an earlier one.
     ''' </summary>
     Public Function WriteConfig() As Boolean
-        Dim I As UInt16, ADDR As UInt16 = 0
+        Dim I As Integer, ADDR As UInt16 = 0
         Dim suc As Boolean = True
         ' Stays False unless the progress bar reads 100 at the end.
         WriteConfig = False
@@ -1611,7 +1611,8 @@ Module HGM7200MainF
     ''' </summary>
     Public Sub WriteFlashZK()
         NowWriteZK = True
-        ' Any model code above 9500, plus 9311 and 9321, takes all three tables at &H8010000.
+        ' Any model code above 9500, plus 9311 and 9321, takes all three tables at &H8010000,
+        ' and the other table alone at &H801D000.
         If RealTimeData(170) > 9500 Or RealTimeData(170) = 9311 Or RealTimeData(170) = 9321 Then
             If WriteChinese Then
                 ByteNum = ""
@@ -1638,12 +1639,12 @@ Module HGM7200MainF
                     Exit Sub
                 End If
             ElseIf WriteOther Then
-                If Not ReadWriteZiKu(0, 10, &H8010000, Len(ByteNum), ByteNum) Then
+                If Not ReadWriteZiKu(0, 10, &H801D000, Len(ByteNum), ByteNum) Then
                     WorkNum = 0
                     Exit Sub
                 End If
 
-                If Not ReadWriteZiKu(0, 9, &H8010000, 2, "0") Then
+                If Not ReadWriteZiKu(0, 9, &H801D000, 2, "0") Then
                     WorkNum = 0
                     Exit Sub
                 End If
