@@ -267,7 +267,7 @@ Module Mod_PLCReadWrite
                                 tempNode.LblBottom.Text = Format(tempNode.Operator_Value1 / 100, "0.00") & unit & Str_Operator_C(CInt(tempNode.InstrumentOperator_ID)) & Format(tempNode.Operator_Value2 / 100, "0.00") & unit
                             Case 14 To 29
                                 tempNode.LblBottom.Text = Format(tempNode.Operator_Value1 / 10, "0.0") & unit & Str_Operator_C(CInt(tempNode.InstrumentOperator_ID)) & Format(tempNode.Operator_Value2 / 10, "0.0") & unit
-                            Case 53, 54
+                            Case 53, 54, 86, 88, 91
                                 Select Case InitValue(0)
                                     Case "HGM9510", "HGM9520", "HGM9530", "HGM9540"
                                         tempNode.LblBottom.Text = Format(tempNode.Operator_Value1 / 10, "0.0") & unit & Str_Operator_C(CInt(tempNode.InstrumentOperator_ID)) & Format(tempNode.Operator_Value2 / 10, "0.0") & unit
@@ -748,6 +748,7 @@ hErr:
                 If ReadPLCData = True Then Exit Do
                 tryNum = tryNum - 1 : If tryNum <= 0 Then Exit Do
             Loop
+            If ReadPLCData = False Then GoTo hErr
             ' Move on to the next frame's register offset. Functions 1, 5 and 6 are never split.
             If AddrPerLeng > MegPerLeng And FunNum <> &H1 And FunNum <> &H5 And FunNum <> &H6 Then
                 lngData_Address = lngData_Address + MegPerLeng
