@@ -167,6 +167,11 @@ Public Module CAN_BOOT
         End If
 
         If CAN.VCI_InitCAN(_CAN_DeviceType, _CAN_DeviceInd, _CAN_CANInd, can_cfg) <> 1 Then '初始化
+            If (showMSG) Then
+                MsgBox(Mod_Define.Info(Mod_Define.info_Text.通讯失败), MsgBoxStyle.Information, Mod_Define.Info(Mod_Define.info_Text.提示))
+            End If
+            CAN.VCI_CloseDevice(_CAN_DeviceType, _CAN_DeviceInd)
+            Return False
         ElseIf CAN_BaudRate <> 0 Then
             If CAN.VCI_SetReference(_CAN_DeviceType, _CAN_DeviceInd, _CAN_CANInd, 0, CAN_BaudRate) <> 1 Then
                 If (showMSG) Then
@@ -331,10 +336,10 @@ Public Module CAN_BOOT
             '发送数据
             If (CAN.VCI_Transmit(_CAN_DeviceType, _CAN_DeviceInd, _CAN_CANInd, CANBuff(0), 1) <> 1) Then
                 CAN.VCI_CloseDevice(_CAN_DeviceType, _CAN_DeviceInd)
-                showMsg()
                 Com_Err = True
                 _CAN_ConnectStatus = False
                 _CAN_StartStatus = False
+                showMsg()
                 Return False
             End If
             Com_Err = False
@@ -406,10 +411,10 @@ Public Module CAN_BOOT
             '发送数据
             If (CAN.VCI_Transmit(_CAN_DeviceType, _CAN_DeviceInd, _CAN_CANInd, CANBuff(0), 1) <> 1) Then
                 CAN.VCI_CloseDevice(_CAN_DeviceType, _CAN_DeviceInd)
-                showMsg()
                 Com_Err = True
                 _CAN_ConnectStatus = False
                 _CAN_StartStatus = False
+                showMsg()
                 Return False
             End If
             Com_Err = False
@@ -482,11 +487,11 @@ Public Module CAN_BOOT
             '发送数据
             If (CAN.VCI_Transmit(_CAN_DeviceType, _CAN_DeviceInd, _CAN_CANInd, CANBuff(0), 1) <> 1) Then
                 CAN.VCI_CloseDevice(_CAN_DeviceType, _CAN_DeviceInd)
-                showMsg()
-
                 Com_Err = True
                 _CAN_ConnectStatus = False
                 _CAN_StartStatus = False
+                showMsg()
+
                 Return False
             End If
             Com_Err = False
@@ -570,11 +575,11 @@ Public Module CAN_BOOT
         '发送数据
         If (CAN.VCI_Transmit(_CAN_DeviceType, _CAN_DeviceInd, _CAN_CANInd, CANBuff(0), 1) <> 1) Then
             CAN.VCI_CloseDevice(_CAN_DeviceType, _CAN_DeviceInd)
-            showMsg()
 
             Com_Err = True
             _CAN_ConnectStatus = False
             _CAN_StartStatus = False
+            showMsg()
             Return False
         End If
         Com_Err = False
@@ -607,11 +612,11 @@ Public Module CAN_BOOT
         '发送数据
         If (CAN.VCI_Transmit(_CAN_DeviceType, _CAN_DeviceInd, _CAN_CANInd, CANBuff(0), 1) <> 1) Then
             CAN.VCI_CloseDevice(_CAN_DeviceType, _CAN_DeviceInd)
-            showMsg()
 
             Com_Err = True
             _CAN_ConnectStatus = False
             _CAN_StartStatus = False
+            showMsg()
             Return False
         End If
         Com_Err = False
@@ -646,11 +651,11 @@ Public Module CAN_BOOT
         '发送数据
         If (CAN.VCI_Transmit(_CAN_DeviceType, _CAN_DeviceInd, _CAN_CANInd, CANBuff(0), 1) <> 1) Then
             CAN.VCI_CloseDevice(_CAN_DeviceType, _CAN_DeviceInd)
-            showMsg()
-
             Com_Err = True
             _CAN_ConnectStatus = False
             _CAN_StartStatus = False
+            showMsg()
+
             Return False
         End If
 
@@ -693,11 +698,11 @@ Public Module CAN_BOOT
             '发送数据
             If (CAN.VCI_Transmit(_CAN_DeviceType, _CAN_DeviceInd, _CAN_CANInd, CANBuff(0), 1) <> 1) Then
                 CAN.VCI_CloseDevice(_CAN_DeviceType, _CAN_DeviceInd)
-                showMsg()
-
                 Com_Err = True
                 _CAN_ConnectStatus = False
                 _CAN_StartStatus = False
+                showMsg()
+
                 Return False
             End If
             Com_Err = False
@@ -761,7 +766,7 @@ Public Module CAN_BOOT
     End Function
     ''' <summary>
     ''' Sends the total frame count as a one-byte payload on priority 26 (&amp;H1A). No reply is
-    ''' read, and a transmit failure here leaves the device open.
+    ''' read, and a transmit failure after the last retry closes the device.
     ''' </summary>
     Public Function CAN_UpdataSendAll(ByVal ModAddr As UInt16, ByVal num As UInt16) As Boolean
         ModAddr = 1
@@ -787,11 +792,12 @@ Public Module CAN_BOOT
                 ' A failed transmit is retried while the counter runs 3, 2, 1, 0. That is up to 4
                 ' attempts before the error is reported.
                 If (retRecieveNum <= 0) Then
-                    showMsg()
+                    CAN.VCI_CloseDevice(_CAN_DeviceType, _CAN_DeviceInd)
 
                     Com_Err = True
                     _CAN_ConnectStatus = False
                     _CAN_StartStatus = False
+                    showMsg()
                     Return False
                 End If
                 retRecieveNum -= 1
@@ -878,11 +884,12 @@ Public Module CAN_BOOT
             '发送数据
             If (CAN.VCI_Transmit(_CAN_DeviceType, _CAN_DeviceInd, _CAN_CANInd, CANBuff(0), 1) <> 1) Then
                 If (retRecieveNum <= 0) Then
-                    showMsg()
+                    CAN.VCI_CloseDevice(_CAN_DeviceType, _CAN_DeviceInd)
 
                     Com_Err = True
                     _CAN_ConnectStatus = False
                     _CAN_StartStatus = False
+                    showMsg()
                     Return False
                 End If
                 retRecieveNum -= 1
@@ -940,11 +947,11 @@ Public Module CAN_BOOT
             '发送数据
             If (CAN.VCI_Transmit(_CAN_DeviceType, _CAN_DeviceInd, _CAN_CANInd, CANBuff(0), 1) <> 1) Then
                 CAN.VCI_CloseDevice(_CAN_DeviceType, _CAN_DeviceInd)
-                showMsg()
-
                 Com_Err = True
                 _CAN_ConnectStatus = False
                 _CAN_StartStatus = False
+                showMsg()
+
                 Return False
             End If
             Com_Err = False
