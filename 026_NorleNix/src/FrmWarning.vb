@@ -51,7 +51,7 @@ Public Class FrmWarning
 
         If ContrConfigName = "HPC9800" Then
             Panel1.Visible = True
-        ElseIf ContrConfigName = "HGM1790N" And ContrConfigName = "HGM1790CAN" Then
+        ElseIf ContrConfigName = "HGM1790N" Or ContrConfigName = "HGM1790CAN" Then
         Else
             If ComStyle = 4 Then
             Else
