@@ -352,6 +352,7 @@ Public Class SharedFun
                 re = re & tempStr.Substring(index, 1)
                 Exit For
             Else
+                curLen = GetStrByteNums(re)
                 Exit For
             End If
         Next
@@ -405,6 +406,8 @@ Public Class SharedFun
             Com.DropDownWidth = maxWidth
         Catch ex As Exception
             Com.DropDownWidth = maxWidth
+        Finally
+            g.Dispose()
         End Try
     End Sub
 
