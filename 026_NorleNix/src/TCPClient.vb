@@ -68,6 +68,7 @@ Public Class TCPClient
                 CallReturnInfo(&HFF, &HFF, InfoNum.Err_IP)
                 Return False
             End If
+            Dispose()
             tcpAsyCl = New Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)
             ' These timeouts govern the blocking Receive in ReadSyncData, not BeginConnect or
             ' BeginReceive.
@@ -76,6 +77,7 @@ Public Class TCPClient
             Dim remoteEndPoint As New IPEndPoint(remoteIP, _port)
             AsynConnecting = True
             tcpAsyCl.BeginConnect(remoteEndPoint, New AsyncCallback(AddressOf ConnectCallback), tcpAsyCl)
+            Return True
 
         Catch ex As Exception
             _connected = False
@@ -116,9 +118,9 @@ Public Class TCPClient
     End Sub
 
     Private tcpSyncClBuffer(256) As Byte
-    Dim ReadByteLen As Byte = 2
+    Dim ReadByteLen As Integer = 2
     Dim StartByte As Byte = 9
-    Dim DataByteLen As Byte = 2
+    Dim DataByteLen As Integer = 2
     Public ReadData() As Byte
     Public ReadSuccess As Boolean = False
 
@@ -155,7 +157,12 @@ Public Class TCPClient
             Try
                 ReDim tcpSyncClBuffer(0 To ReadByteLen - 1)
                 ' A receive timeout throws here and is reported as Err_ReadFail.
-                tcpAsyCl.Receive(tcpSyncClBuffer, tcpSyncClBuffer.Length, SocketFlags.None)
+                Dim received As Integer = 0
+                While received < tcpSyncClBuffer.Length
+                    Dim n As Integer = tcpAsyCl.Receive(tcpSyncClBuffer, received, tcpSyncClBuffer.Length - received, SocketFlags.None)
+                    If n = 0 Then Throw New SocketException(CInt(SocketError.ConnectionReset))
+                    received += n
+                End While
 
                 'GetReadValue
                 ReDim inData(0 To DataByteLen - 1)
@@ -188,7 +195,7 @@ Public Class TCPClient
                 Dim str As String = BitConverter.ToString(dataBuf).Replace("-", "")
                 str &= vbCrLf
                 Dim data As Byte() = System.Text.Encoding.UTF8.GetBytes(str)
-                tcpAsyCl.BeginSend(data, 0, data.Length, SocketFlags.None, AddressOf Me.OnSend, Nothing)
+                tcpAsyCl.BeginSend(data, 0, data.Length, SocketFlags.None, AddressOf Me.OnSend, tcpAsyCl)
                 ' OnReceive copies the whole buffer, so zeroing it makes the unfilled tail read as
                 ' zeros.
                 For i As Integer = 0 To tcpSyncClBuffer.Length - 1
@@ -201,6 +208,8 @@ Public Class TCPClient
             Catch ex As Exception
                 If Not tcpAsyCl.Connected Then
                     Connect()
+                Else
+                    CallReturnInfo(&HFF, &HFF, InfoNum.Err_SendFail)
                 End If
             End Try
         End If
@@ -209,14 +218,22 @@ Public Class TCPClient
     Public DataSuccess As Boolean = False
 
     Private Sub OnSend(ByVal result As IAsyncResult)
-        If Not result.IsCompleted Then
+        Try
+            CType(result.AsyncState, Socket).EndSend(result)
+        Catch ex As Exception
             ' 4 is InfoNum.Err_SendFail.
             CallReturnInfo(&HFF, &HFF, 4)
-        End If
+        End Try
     End Sub
 
     Private Sub OnReceive(ByVal result As IAsyncResult)
-        If result.IsCompleted Then
+        Dim count As Integer = 0
+        Try
+            count = CType(result.AsyncState, Socket).EndReceive(result)
+        Catch ex As Exception
+            count = 0
+        End Try
+        If count > 0 Then
             ReDim ReadData(0 To tcpSyncClBuffer.Length - 1)
             System.Array.Copy(tcpSyncClBuffer, 0, ReadData, 0, ReadData.Length)
             ReadSuccess = True
