@@ -73,7 +73,7 @@ Public Module Mod_QRcode
         PrinterPara.fontName = My.Settings.fontName
         PrinterPara.fontSize = My.Settings.fontSize
         PrinterPara.fontBolid = My.Settings.fontBolid
-        PrinterPara.fontU = New Font(PrinterPara.fontName, PrinterPara.fontSize, FontStyle.Bold)
+        PrinterPara.fontU = New Font(PrinterPara.fontName, PrinterPara.fontSize, If(PrinterPara.fontBolid, FontStyle.Bold, FontStyle.Regular))
     End Sub
 
 End Module
