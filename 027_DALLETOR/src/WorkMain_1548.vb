@@ -235,6 +235,7 @@ Module WorkMain_1548
                             Exit Sub
                         Else
                             _CAN_StartStatus = False
+                            reTry = reTry - 1
                         End If
                     Else
                         ' Scans the whole buffer rather than reclen entries and stops at the first
