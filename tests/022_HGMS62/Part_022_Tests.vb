@@ -143,6 +143,9 @@ Public Class Part_022_Tests
         ConstHZ_Str = ""
         NewHZ_Str = ""
         Assert.Equal("AB", HGM7200NMain_F.Config_Conversion_String(BigConfig_2500, 5, 10))
+        ' A lead byte as the last byte of the text has no trail and reads as a space.
+        BigConfig_2500.ConfigList(14).IndataValue = &HFA41
+        Assert.EndsWith("A", HGM7200NMain_F.Config_Conversion_String(BigConfig_2500, 5, 10))
     End Sub
 
     <Fact>
