@@ -596,7 +596,7 @@ Public Class Frm_Programmable3
       curveForm.ShowDialog()
       ' The editor can change the chosen curve, so its index is read back after the dialog closes.
       ComboBox1.SelectedIndex = CurveDefine.Curve_Index
-      curveForm.Close()
+      curveForm.Dispose()
    End Sub
 
 
