@@ -77,6 +77,53 @@ Public Class Part_016_Tests
     End Sub
 
     <Fact>
+    Public Sub CharacterSetOverItsLimitLetsTheCycleServeTheOtherRequests()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        Common.ComCmd.ReadMonitorData = True
+        WorkMain_7200N.ReadUnicodeFlag = False
+        Try
+            ' Newer font method, and a custom-character count (2) above its limit (1).
+            Assert.True(ReadWriteData(1, 6, Mod_Enum_7200N.Addr_Monitor + 171, 44))
+            Assert.True(ReadWriteData(1, 6, 20001, 2))
+            Assert.True(ReadWriteData(1, 6, 20003, 1))
+            WorkNum = 0
+            For i As Integer = 1 To 6
+                contr.Main_Cycle()
+            Next
+            Assert.False(Common.ComCmd.ReadUnicode)
+            ' Case 3 has run: the request that the reset raised is served.
+            Assert.False(Common.ComCmd.RModeConfig)
+        Finally
+            Common.ComCmd.ReadMonitorData = False
+            Zero(Mod_Enum_7200N.Addr_Monitor + 171, 1)
+            Zero(20000, 4)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FontRestoreWithThePasswordRefusedAsksOnlyOnce()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        Common.ComCmd.ReadMonitorData = False
+        WorkMain_7200N.ReadUnicodeFlag = False
+        RealTimeData(171) = 44
+        InputPassword = -1
+        ZK_Info.Restore_ZK = True
+        Try
+            Dim Shown = Line.Closing(Sub()
+                                         For i As Integer = 1 To 2
+                                             WorkNum = 1
+                                             contr.Main_Cycle()
+                                         Next
+                                     End Sub, GetType(InPW))
+            Assert.Equal({"InPW"}, Shown)
+        Finally
+            ZK_Info.Restore_ZK = False
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub WriteSendsTheLabelsButNotThePasswordAndReadBringsThemBack()
         Line.UseStandIn()
         NewController()
