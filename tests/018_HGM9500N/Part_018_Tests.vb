@@ -250,4 +250,30 @@ Public Class Part_018_Tests
             IO.File.Delete(link & "-far")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub AReadWithTooManyLogicRowsKeepsTheRowsHeld()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        Common.fr = New Form
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "part018-plc.hgm")
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        PLC_Count = 2
+        Poke(Addr_Monitor + 169, 59)
+        Poke(PLC_Addr_ReadDataV18, 700)
+        Try
+            Common.ComCmd.RConfig = True
+            Dim Shown = Cycle(contr, Function() Not Common.ComCmd.RConfig)
+            Assert.Single(Shown)
+            Assert.EndsWith("[PLC]", Shown(0))
+            ' The configuration held, with its two logic rows, can still be saved.
+            Assert.Equal(2, PLC_Count)
+            Assert.True(contr.SaveFile(file))
+        Finally
+            Poke(PLC_Addr_ReadDataV18, 0)
+            Poke(Addr_Monitor + 169, 0)
+            IO.File.Delete(file)
+        End Try
+    End Sub
 End Class
