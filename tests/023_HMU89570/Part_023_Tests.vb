@@ -100,6 +100,17 @@ Public Class Part_023_Tests
     End Sub
 
     <Fact>
+    Public Sub EnglishMonitorCaptionsTheTotalApparentPower()
+        Common.Language = Common._Language.English
+        Dim contr As New HMU89570("HMU8-9570", True)
+        Dim tv = NewTree(contr)
+        Dim scr = CType(Open(contr, tv, "SystemStatus"), Frm_Monitor)
+        ' The box of l10 shows the total apparent power (总视在功率), as the Chinese views say.
+        Assert.Equal("Total Apparent Power", scr.l10.Text)
+        scr.Close()
+    End Sub
+
+    <Fact>
     Public Sub MonitorScreenFollowsTheControllerOnItsTimer()
         Line.UseStandIn()
         Dim contr As New HMU89570("HMU8-9570", True)
