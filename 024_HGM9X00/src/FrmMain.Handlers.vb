@@ -327,6 +327,8 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub SwitchLanguage(ByVal Lang As Integer, ByVal CultureName As String)
         Try
+            Dim addresscp = CInt(ShowModAddr.Text)
+            Dim addressSy = CInt(MainModAddr.Text)
             Me.中文ToolStripMenuItem.Checked = (Lang = 0)
             Me.简体中文ToolStripMenuItem.Checked = (Lang = 0)
             Me.英文ToolStripMenuItem.Checked = (Lang = 1)
@@ -337,8 +339,6 @@ Partial Public Class FrmMain
             InitValue(1) = Lang
             NorleNix.Common.Language = CType(Lang, NorleNix.Common._Language)
 
-            Dim addresscp = CInt(ShowModAddr.Text)
-            Dim addressSy = CInt(MainModAddr.Text)
             If HGM9000Family() Then
                 If LFlag = False Then
                     Call TreeLanguage()
