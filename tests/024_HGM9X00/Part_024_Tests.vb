@@ -431,6 +431,80 @@ Public Class Part_024_Tests
         Assert.Equal("|0|0|0|127.0.0.1", Values(New HGM9X00.My.MySettings))
     End Sub
 
+    ''' <summary>
+    ''' A request over the cloud port before the cloud ID is known fails, and leaves the line free:
+    ''' the configuration read over the serial port picked next goes through.
+    ''' </summary>
+    <Fact>
+    Public Sub ACloudRequestWithoutIdLeavesTheNextReadFree()
+        Line.UseStandIn()
+        Define.COM = NorleNix.Common.COM
+        NorleNix.Mod_HTTP.Cloud_Flag = True
+        Try
+            Using f = NewMain()
+                f.HGM9210MenuItem.PerformClick()
+                Define.ModAddr = 1
+                NorleNix.Mod_HTTP.YunMaoID = ""
+                f.PortCboMain.SelectedItem = "Cloud"
+                Assert.Equal(CByte(NorleNix.Common._ComType.Cloud), NorleNix.Common.ComStyle)
+                Assert.False(HGM9X00.Common.ReadWriteData(1, 3, 1500, 1))
+                f.PortCboMain.SelectedItem = Line.StandInPort
+                Assert.True(HGM7200MainF.ReadConfig())
+            End Using
+        Finally
+            NorleNix.Mod_HTTP.Cloud_Flag = False
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The mains voltage and frequency pages share one screen: each shows its own panel and keeps
+    ''' the group box at the size less the other's panel, however often they are picked in turn.
+    ''' </summary>
+    <Fact>
+    Public Sub MainsVoltageAndFrequencyPagesKeepTheirLayoutWhenPickedInTurn()
+        Using f = NewMain()
+            f.HGM9220MenuItem.PerformClick()
+            Dim Mains = HGM9X00.My.MyProject.Forms.Frm_Mains
+            Mains.GroupBox2.Height = 300
+            Mains.Panel7.Height = 40
+            Mains.Panel8.Height = 40
+            Dim Node = f.TreeView1.Nodes(0).Nodes("Mains")
+            f.TreeView1.SelectedNode = Node.Nodes(1)
+            Assert.Equal(250, Mains.GroupBox2.Height)
+            f.TreeView1.SelectedNode = Node.Nodes(2)
+            Assert.Equal(250, Mains.GroupBox2.Height)
+            f.TreeView1.SelectedNode = Node.Nodes(1)
+            Assert.Equal(250, Mains.GroupBox2.Height)
+            Assert.True(Mains.Panel7.Visible)
+            Assert.False(Mains.Panel8.Visible)
+            Define.fr.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A label character that the older controllers' tables lack is written as spaces, not as
+    ''' another character of the tables.
+    ''' </summary>
+    <Fact>
+    Public Sub ALabelCharacterInNoTableIsWrittenAsSpaces()
+        ReDim Define.RealTimeData(265)
+        Define.RealTimeData(170) = 9220
+        Initial_Value.IndataConfig_Init()
+        Dim Tables = {Define.StrWord, Define.OtherStrWord, Define.LabelStrWord}
+        Define.StrWord = "中"
+        Define.OtherStrWord = "文"
+        Define.LabelStrWord = "字"
+        Try
+            HGM7200MainF.string_Conversion_A("A国", 1676)
+            Assert.Equal(&H2041US, Define.IndataConfig(1676))
+            Assert.Equal(&H2020US, Define.IndataConfig(1677))
+        Finally
+            Define.StrWord = Tables(0)
+            Define.OtherStrWord = Tables(1)
+            Define.LabelStrWord = Tables(2)
+        End Try
+    End Sub
+
     Private Shared Sub Pump(ByVal Seconds As Integer)
         Dim Until = Now.AddSeconds(Seconds)
         Do While Now < Until
