@@ -439,4 +439,38 @@ Public Class Part_017_Tests
             Common_8510.ReadWriteData(1, 6, Addr_Config_Sync + 121, 0)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub LoadLevelsStoredInPowerFactorUnitsShowsThePowerFactorAndKeepsTheStoredValue()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        ' Rated 100 kW and 75 kvar; active target 50.0%, reactive 50.0% of the rated kvar, shown in
+        ' power-factor units (69 = 1): 50 kW and 37.5 kvar make PF 0.800.
+        Assert.True(Common_8510.ReadWriteData(1, 6, Addr_Config_Load + 2, 100) AndAlso Common_8510.ReadWriteData(1, 6, Addr_Config_Load + 3, 75) AndAlso
+                    Common_8510.ReadWriteData(1, 6, Addr_Config_Sync + 52, 0) AndAlso Common_8510.ReadWriteData(1, 6, Addr_Config_Sync + 67, 0) AndAlso
+                    Common_8510.ReadWriteData(1, 6, Addr_Config_Sync + 68, 500) AndAlso Common_8510.ReadWriteData(1, 6, Addr_Config_Sync + 69, 1) AndAlso
+                    Common_8510.ReadWriteData(1, 6, Addr_Config_Sync + 70, 500))
+        Try
+            Using mdi As New Form With {.IsMdiContainer = True}
+                Common.Frm_MDI = mdi
+                mdi.Show()
+                Dim tv As New TreeView
+                contr.LoadTree(tv)
+                contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes.Find("LoadLevels", True)(0)))
+                Dim screen = Assert.IsType(Of Frm_4LoadLevels)(Common.fr)
+                Common.ComCmd.RConfig = True
+                Assert.Equal("Read configuration completed!", CycleUntil(contr, Function() Not Common.ComCmd.RConfig))
+                Assert.True(screen.RadioButton4.Checked)
+                Assert.Equal(800, screen.TrackBar3.Value)
+                screen.Close()
+                Assert.Equal(500, CInt(BigConfig_Sync.ConfigList(70).IndataValue))
+            End Using
+        Finally
+            Common_8510.ReadWriteData(1, 6, Addr_Config_Load + 2, 0)
+            Common_8510.ReadWriteData(1, 6, Addr_Config_Load + 3, 0)
+            Common_8510.ReadWriteData(1, 6, Addr_Config_Sync + 68, 0)
+            Common_8510.ReadWriteData(1, 6, Addr_Config_Sync + 69, 0)
+            Common_8510.ReadWriteData(1, 6, Addr_Config_Sync + 70, 0)
+        End Try
+    End Sub
 End Class
