@@ -244,4 +244,64 @@ Public Class Part_015_Tests
             Common.ComStyle = Common._ComType.COM
         End Try
     End Sub
+
+    <Fact>
+    Public Sub TranslateWriteOfAOneLineFileNotYetTranslatedSendsAndSavesAnEmptyLine()
+        NewController("HGM7120N")
+        Common.ComStyle = Common._ComType.USB
+        Common.USB_Com = True
+        Common.Com_Err = False
+        Common.ComData_Err = False
+        StrWord = "中"
+        LanguagePath = IO.Path.Combine(IO.Path.GetTempPath(), "p015one.lang")
+        Try
+            Using mdi As New Form With {.IsMdiContainer = True}
+                mdi.Show()
+                Dim fr As New Frm_Translate With {.MdiParent = mdi}
+                fr.Show()
+                ' A one-line reference file and a new, empty translation file.
+                fr.DataGridView1.RowCount = 1
+                fr.DataGridView1.Item(1, 0).Value = "Stop"
+                fr.Button2.Enabled = True
+                Assert.Empty(Line.Closing(Sub() fr.Button2.PerformClick()))
+                fr.Close()
+            End Using
+            Assert.True(Common.ComCmd.WriteLangString)
+            Assert.Equal(String.Concat(Enumerable.Repeat("20", 22)), MenuString)
+            Assert.Equal({""}, IO.File.ReadAllLines(LanguagePath, Text.Encoding.Unicode))
+        Finally
+            Common.ComCmd.WriteLangString = False
+            Common.USB_Com = False
+            Common.ComStyle = Common._ComType.COM
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TranslateWriteTellsWhenTheLanguageFileCannotBeSaved()
+        NewController("HGM7120N")
+        Common.ComStyle = Common._ComType.USB
+        Common.USB_Com = True
+        Common.Com_Err = False
+        Common.ComData_Err = False
+        ' The folder of the chosen language file is gone.
+        LanguagePath = IO.Path.Combine(IO.Path.GetTempPath(), "p015gone", "German.lang")
+        If IO.Directory.Exists(IO.Path.GetDirectoryName(LanguagePath)) Then IO.Directory.Delete(IO.Path.GetDirectoryName(LanguagePath), True)
+        Try
+            Using mdi As New Form With {.IsMdiContainer = True}
+                mdi.Show()
+                Dim fr As New Frm_Translate With {.MdiParent = mdi}
+                fr.Show()
+                fr.DataGridView1.RowCount = 2
+                fr.DataGridView1.Item(2, 0).Value = "Run"
+                fr.DataGridView1.Item(2, 1).Value = "Stop"
+                fr.Button2.Enabled = True
+                Assert.Single(Line.Closing(Sub() fr.Button2.PerformClick()))
+                fr.Close()
+            End Using
+        Finally
+            Common.ComCmd.WriteLangString = False
+            Common.USB_Com = False
+            Common.ComStyle = Common._ComType.COM
+        End Try
+    End Sub
 End Class
