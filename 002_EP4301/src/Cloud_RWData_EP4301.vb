@@ -49,6 +49,7 @@ Module Cloud_RWData_EP4301
             ComCmd.WConfig = False
             ProgressBar.Visible = False
             BtnCancel.Visible = False
+            CancelFlag = False
             Unlock_Cloud()
             MsgBox(Info(info_Text.写入数据失败) + "-" + Cloud_RetrunData.errorMsg, MsgBoxStyle.Information, Info(info_Text.提示))
             Return False
