@@ -60,6 +60,9 @@ Module Cloud_RWData_3020
     Public Sub Cloud_ReadData()
 
         If ReadWriteData(ModAddr, 3, 53, 1, 0) = False Then
+            ComCmd.RConfig = False
+            Common.ProgressBar.Visible = False
+            Unlock_Cloud()
             Return
         End If
         RealTimeData(53) = InData(0)
@@ -145,6 +148,9 @@ Module Cloud_RWData_3020
         fr.Enabled = False
         fr.Enabled = True
         If ReadWriteData(ModAddr, 3, 53, 1, 0) = False Then
+            ComCmd.WConfig = False
+            Common.ProgressBar.Visible = False
+            Unlock_Cloud()
             Return
         End If
         RealTimeData(53) = InData(0)
