@@ -50,6 +50,7 @@ Module Cloud_RWData_3020
             ComCmd.WConfig = False
             Common.ProgressBar.Visible = False
             BtnCancel.Visible = False
+            CancelFlag = False
             Unlock_Cloud()
             MsgBox(Info(ParaSet_3020.info_Text.写入数据失败) & "-" & Cloud_RetrunData.errorMsg, MsgBoxStyle.Information, Info(ParaSet_3020.info_Text.提示))
             Return False
