@@ -210,4 +210,41 @@ Public Class Part_008_Tests
             Next
         End Using
     End Sub
+
+    <Fact>
+    Public Sub CloudCancelEndsTheExchangeAsFailedAndTheNextReadGetsTheValue()
+        Line.UseStandIn()
+        NewController()
+        Assert.True(Common_3020.ReadWriteData(1, 6, 1010, 4242))
+        Assert.True(Common_3020.ReadWriteData(1, 6, 1011, 7))
+        Mod_HTTP.CloudServer_URL = Line.StandInCloud
+        Mod_HTTP.YunMaoID = "p008c"
+        Mod_HTTP.GuidStr = "first"
+        Common.ComStyle = Common._ComType.Cloud
+        ' The user has pressed 取消 during a cloud write.
+        Common.CancelFlag = True
+        Assert.False(Common_3020.ReadWriteData(1, 3, 1010, 1))
+        Assert.False(Common.Com_Hold)
+        BigConfig_1000.ConfigList(1).ModValue = 3
+        BigConfig_1000.ConfigList(1).IndataValue = 4
+        Line.Closing(Sub() Assert.False(Cloud_RWData_3020.WriteConfig_Cloud(BigConfig_1000, 30, 10)))
+        Assert.True(Common_3020.ReadWriteData(1, 3, 1010, 1))
+        Assert.Equal(4242US, InData(0))
+        Mod_HTTP.Unlock_Cloud()
+        Line.UseStandIn()
+    End Sub
+
+    <Fact>
+    Public Sub CloudReadThatCannotReachTheServerEndsTheRequest()
+        Line.UseStandIn()
+        Dim contr = NewController()
+        Mod_HTTP.CloudServer_URL = "http://127.0.0.1:1/"
+        Common.ComStyle = Common._ComType.Cloud
+        Common.ComCmd.RConfig = True
+        Cycle(contr, Function() Not Common.ComCmd.RConfig)
+        Dim pending = Common.ComCmd.RConfig
+        Common.ComCmd.RConfig = False
+        Line.UseStandIn()
+        Assert.False(pending)
+    End Sub
 End Class
