@@ -154,6 +154,107 @@ Public Class NorleNixTests
     End Sub
 
     ''' <summary>
+    ''' A read of 125 registers, the most function 3 takes, whose reply comes in two segments
+    ''' gives all 250 data bytes.
+    ''' </summary>
+    <Fact>
+    Public Sub ModbusTCP_ReadsAFullReplyThatComesInTwoParts()
+        Dim listener As New TcpListener(IPAddress.Loopback, 0)
+        listener.Start()
+        Dim client As New ModbusTCP("127.0.0.1", CType(listener.LocalEndpoint, IPEndPoint).Port)
+        client.Connect()
+        Using peer = listener.AcceptTcpClient(), s = peer.GetStream()
+            Assert.True(WaitFor(Function() client.Connected))
+            client.WriteAsyncData(0, 125, 3)
+            Dim req(11) As Byte
+            Assert.Equal(12, s.Read(req, 0, 12))
+            Dim reply(258) As Byte
+            reply(1) = 3 : reply(5) = 253 : reply(7) = 3 : reply(8) = 250
+            For i = 9 To 258
+                reply(i) = CByte(i And &HFF)
+            Next
+            s.Write(reply, 0, 100)
+            s.Flush()
+            Thread.Sleep(200)
+            Assert.False(client.ReadSuccess)
+            s.Write(reply, 100, 159)
+            Assert.True(WaitFor(Function() client.ReadSuccess))
+            Assert.Equal(reply.Skip(9).ToArray(), client.ReadData)
+        End Using
+        client.DisConnect()
+        listener.Stop()
+    End Sub
+
+    ''' <summary>
+    ''' The controller closes the connection before it answers: the read does not succeed.
+    ''' </summary>
+    <Fact>
+    Public Sub ModbusTCP_AClosedConnectionIsNoReply()
+        Dim listener As New TcpListener(IPAddress.Loopback, 0)
+        listener.Start()
+        Dim client As New ModbusTCP("127.0.0.1", CType(listener.LocalEndpoint, IPEndPoint).Port)
+        Dim infos As New List(Of Byte)
+        AddHandler client.OnRetrunInfo, Sub(id, fun, info)
+                                            SyncLock infos
+                                                infos.Add(info)
+                                            End SyncLock
+                                        End Sub
+        client.Connect()
+        Using peer = listener.AcceptTcpClient(), s = peer.GetStream()
+            Assert.True(WaitFor(Function() client.Connected))
+            client.WriteAsyncData(&H102, 2, 3)
+            Dim req(11) As Byte
+            Assert.Equal(12, s.Read(req, 0, 12))
+        End Using
+        Assert.True(WaitFor(Function()
+                                SyncLock infos
+                                    Return infos.Contains(5)
+                                End SyncLock
+                            End Function))
+        Assert.False(client.ReadSuccess)
+        client.DisConnect()
+        listener.Stop()
+    End Sub
+
+    ''' <summary>
+    ''' A request made again before the reply to the first one came (the caller's wait ran out):
+    ''' the late reply is not taken as the answer to it, and the next request is answered.
+    ''' </summary>
+    <Fact>
+    Public Sub ModbusTCP_ALateReplyIsNotTheAnswerToTheNextRequest()
+        Dim listener As New TcpListener(IPAddress.Loopback, 0)
+        listener.Start()
+        Dim client As New ModbusTCP("127.0.0.1", CType(listener.LocalEndpoint, IPEndPoint).Port)
+        client.Connect()
+        Using peer = listener.AcceptTcpClient(), s = peer.GetStream()
+            Assert.True(WaitFor(Function() client.Connected))
+            client.WriteAsyncData(&H102, 2, 3)
+            Dim req(11) As Byte
+            Assert.Equal(12, s.Read(req, 0, 12))
+            client.WriteAsyncData(&H200, 1, 3)
+            Try
+                Dim late() As Byte = {0, 3, 0, 0, 0, 7, 0, 3, 4, &H12, &H34, &H56, &H78}
+                s.Write(late, 0, late.Length)
+            Catch ex As IO.IOException
+            End Try
+            Thread.Sleep(300)
+            Assert.False(client.ReadSuccess)
+        End Using
+        Using peer = listener.AcceptTcpClient(), s = peer.GetStream()
+            Assert.True(WaitFor(Function() client.Connected))
+            client.WriteAsyncData(&H200, 1, 3)
+            Dim req(11) As Byte
+            Assert.Equal(12, s.Read(req, 0, 12))
+            Dim reply() As Byte = {0, 3, 0, 0, 0, 5, 0, 3, 2, &HAB, &HCD}
+            s.Write(reply, 0, reply.Length)
+            Assert.True(WaitFor(Function() client.ReadSuccess))
+            Assert.Equal(New Byte() {&HAB, &HCD}, client.ReadData)
+        End Using
+        client.DisConnect()
+        listener.Stop()
+    End Sub
+
+    ''' <summary>
     ''' A live register list (015's monitoring list, refreshed every second) refreshes in place: the
     ''' row scrolled to stays the first shown, the selected row stays, and shows the new value.
     ''' </summary>
