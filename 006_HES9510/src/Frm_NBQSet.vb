@@ -48,14 +48,11 @@ Public Class Frm_NBQSet
         ' One Try covers every field, so the first assignment that throws leaves all later
         ' controls unchanged.
         Try
-            ComboBox4.SelectedIndex = Define_HES9510.BigConfig_Energy.ConfigList(18).IndataValue
-            ComboBox5.SelectedIndex = Define_HES9510.BigConfig_Energy.ConfigList(20).IndataValue
             EditConfig_2.CValue = Define_HES9510.BigConfig_Energy.ConfigList(19).IndataValue
 
             ' The stored value is 1-based. A stored 3 selects index 2 (item "3"). A stored 0 gives
             ' -1, which clears the selection. Anything above 4 throws.
             ComboBox2.SelectedIndex = (Define_HES9510.BigConfig_Energy.ConfigList(21).IndataValue - 1)
-            ComboBox1.SelectedIndex = Define_HES9510.BigConfig_Energy.ConfigList(22).IndataValue
             EditConfig_1.CValue = Define_HES9510.BigConfig_Energy.ConfigList(23).IndataValue
             ComboBox3.SelectedIndex = (Define_HES9510.BigConfig_Energy.ConfigList(24).IndataValue - 1)
             EditConfig_3.CValue = Define_HES9510.BigConfig_Energy.ConfigList(25).IndataValue
@@ -65,6 +62,11 @@ Public Class Frm_NBQSet
             ComboBox7.SelectedIndex = (Define_HES9510.BigConfig_Energy.ConfigList(28).IndataValue - 1)
             EditConfig_5.CValue = Define_HES9510.BigConfig_Energy.ConfigList(29).IndataValue
             ComboBox8.SelectedIndex = (Define_HES9510.BigConfig_Energy.ConfigList(30).IndataValue - 1)
+            ' Read last: a stored value out of range leaves these without a selection, and
+            ' WriteValue then keeps their old values.
+            ComboBox4.SelectedIndex = Define_HES9510.BigConfig_Energy.ConfigList(18).IndataValue
+            ComboBox5.SelectedIndex = Define_HES9510.BigConfig_Energy.ConfigList(20).IndataValue
+            ComboBox1.SelectedIndex = Define_HES9510.BigConfig_Energy.ConfigList(22).IndataValue
 
         Catch EX As Exception
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
@@ -77,15 +79,21 @@ Public Class Frm_NBQSet
     ''' </summary>
     Private Sub WriteValue()
         Try
-            ' With no selection, SelectedIndex is -1 and CUShort raises. This slot and every later
-            ' one then keep their old values.
-            Define_HES9510.BigConfig_Energy.ConfigList(18).IndataValue = CUShort(ComboBox4.SelectedIndex)
-            Define_HES9510.BigConfig_Energy.ConfigList(20).IndataValue = CUShort(ComboBox5.SelectedIndex)
+            ' With no selection (SelectedIndex -1) slots 18, 20 and 22 keep their old values; the
+            ' others are still stored.
+            If ComboBox4.SelectedIndex >= 0 Then
+                Define_HES9510.BigConfig_Energy.ConfigList(18).IndataValue = CUShort(ComboBox4.SelectedIndex)
+            End If
+            If ComboBox5.SelectedIndex >= 0 Then
+                Define_HES9510.BigConfig_Energy.ConfigList(20).IndataValue = CUShort(ComboBox5.SelectedIndex)
+            End If
             Define_HES9510.BigConfig_Energy.ConfigList(19).IndataValue = CUShort(EditConfig_2.CValue)
 
             ' This adds back the 1 removed in ReadValue: index 0 is stored as 1.
             Define_HES9510.BigConfig_Energy.ConfigList(21).IndataValue = CUShort(ComboBox2.SelectedIndex + 1)
-            Define_HES9510.BigConfig_Energy.ConfigList(22).IndataValue = CUShort(ComboBox1.SelectedIndex)
+            If ComboBox1.SelectedIndex >= 0 Then
+                Define_HES9510.BigConfig_Energy.ConfigList(22).IndataValue = CUShort(ComboBox1.SelectedIndex)
+            End If
             Define_HES9510.BigConfig_Energy.ConfigList(23).IndataValue = CUShort(EditConfig_1.CValue)
             Define_HES9510.BigConfig_Energy.ConfigList(24).IndataValue = CUShort(ComboBox3.SelectedIndex + 1)
             Define_HES9510.BigConfig_Energy.ConfigList(25).IndataValue = CUShort(EditConfig_3.CValue)
