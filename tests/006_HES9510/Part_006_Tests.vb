@@ -130,4 +130,43 @@ Public Class Part_006_Tests
             Common.Com_Err = False
         End Try
     End Sub
+
+    <Fact>
+    Public Sub MscScreenWithAnOutOfRangeActionStillStoresTheEditedFieldsAndKeepsTheOthers()
+        Dim contr = NewController()
+        BigConfig_Energy.ConfigList(242).IndataValue = 4
+        BigConfig_Energy.ConfigList(243).IndataValue = 9
+        BigConfig_Energy.ConfigList(244).IndataValue = 12
+        BigConfig_Energy.ConfigList(245).IndataValue = 3
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        Using mdi As New Form With {.IsMdiContainer = True}
+            Common.Frm_MDI = mdi
+            mdi.Show()
+            ' Action 9 is past the eight actions: the screen says so once on load. Under Mono closing
+            ' a box toggles the screen's Enabled, which stores the fields; a store that fails shows a
+            ' second box inside the first one's close. The stopper notes it, picks an action and
+            ' closes it, so that no box follows.
+            Dim boxes As New HashSet(Of Form)
+            Using stopper As New Timer With {.Interval = 20}
+                AddHandler stopper.Tick, Sub()
+                                             For Each f In Application.OpenForms.Cast(Of Form).Where(Function(b) b.GetType().Name = "MessageBoxForm").ToList()
+                                                 If boxes.Add(f) AndAlso boxes.Count > 1 Then
+                                                     DirectCast(Common.fr, Frm_DJTX).ComboBox5.SelectedIndex = 0
+                                                     f.Close()
+                                                 End If
+                                             Next
+                                         End Sub
+                stopper.Start()
+                Line.Closing(Sub() contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes("Config").Nodes("System").Nodes("DJTX"))))
+            End Using
+            Assert.Single(boxes)
+            Dim frm = Assert.IsType(Of Frm_DJTX)(Common.fr)
+            frm.EditConfig_1.CValue = 6
+            Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "p006msc.hgm")
+            Assert.Empty(Line.Closing(Sub() Assert.True(contr.SaveFile(file))))
+            Assert.Equal({6US, 9US, 12US, 3US}, BigConfig_Energy.ConfigList.Skip(242).Take(4).Select(Function(c) c.IndataValue))
+            Line.Closing(Sub() frm.Close())
+        End Using
+    End Sub
 End Class
