@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The model menus of the models that have their own controller class (every model outside the
-''' HGM9000 family, whose items FrmMain.10 handles). Each item holds its model name in Tag.
+''' HGM9000 family, whose items FrmMain.Menus handles). Each item holds its model name in Tag.
 ''' </summary>
 Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
@@ -53,7 +53,7 @@ Partial Public Class FrmMain
     End Sub
 
     ''' <summary>
-    ''' Picks a model by name, as a read from the controller does (FrmMain.8): the open screen and
+    ''' Picks a model by name, as a read from the controller does (FrmMain.ReadConfig): the open screen and
     ''' the file field are cleared, the ports are checked for the model, its controller class is
     ''' built (the same class FrmMain_Load, New and OpenFile give it) and fills TreeView1.
     ''' </summary>
