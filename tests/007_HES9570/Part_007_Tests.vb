@@ -204,7 +204,7 @@ Public Class Part_007_Tests
     Public Sub ReadWithModesPastTheirListsCompletesAndAFailedReloadShowsOnce()
         Line.UseStandIn()
         Dim contr = NewController()
-        ' The output modes of issue 41's register file, each past its list of four.
+        ' Output modes each past its list of four, as a controller may hold them.
         Poke(Addr_Config_Sync + 120, 20, 21)
         Poke(Addr_Config_Sync + 138, 38, 39)
         Poke(Addr_Config_Sync + 165, 505)
