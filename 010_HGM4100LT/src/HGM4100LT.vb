@@ -336,8 +336,7 @@ Public Class HGM4100LT
             Call LoadBigConfig(BigConfig_2060, XmlDoc)
 
             '用户页
-            tempNode = XmlDoc.SelectSingleNode("//PicData")
-            If Not (tempNode Is Nothing) Then
+            If picValues IsNot Nothing Then
                 Dim tempPic As Bitmap = New Bitmap(132, 64)       '创建一个图片
                 Dim tempData(,) As Boolean = New Boolean(131, 63) {}     '图标中每个点的值。只用于显示
                 For k1 As Integer = 0 To PicData.GetLength(0) - 1    '转换数组值
