@@ -213,8 +213,6 @@ Public Class ModbusTCP
     End Function
     '异步发送数据
     Public Sub WriteAsyncData(startAddress As UShort, length As UShort, FunNum As Byte, Optional WriteData As Byte() = Nothing)
-        ' Cleared first so a caller polling ReadSuccess does not take the previous reply's
-        ' ReadData for this one.
         If Interlocked.CompareExchange(_asyncBusy, 1, 0) <> 0 Then
             ' The previous reply has not come: the connection is made again, so that it cannot be
             ' taken for a later request's reply.
@@ -222,6 +220,8 @@ Public Class ModbusTCP
             CallReturnInfo(FunNum, FunNum, 4)
             Return
         End If
+        ' Cleared first so a caller polling ReadSuccess does not take the previous reply's
+        ' ReadData for this one.
         ReadSuccess = False
         If Not tcpAsyCl Is Nothing AndAlso tcpAsyCl.Connected Then
             write_data = CreateReadHeader(FunNum, startAddress, length, FunNum, WriteData)
@@ -251,7 +251,7 @@ Public Class ModbusTCP
                         DataByteLen = write_data(11) * 2
                 End Select
                 ' OnReceive copies out of this buffer using the StartByte and DataByteLen set
-                ' here. A new request is refused until that reply has arrived.
+                ' here. A new request made before that reply has arrived reconnects instead.
                 ReDim tcpSyncClBuffer(0 To ReadByteLen - 1)
                 _received = 0
                 tcpAsyCl.BeginReceive(tcpSyncClBuffer, 0, tcpSyncClBuffer.Length, SocketFlags.None, New AsyncCallback(AddressOf OnReceive), tcpAsyCl)
