@@ -371,7 +371,7 @@ Public Class Frm_UpDate
                 If cnt >= 10 Then Exit For
             Next
         End If
-        TreeView1.Nodes(0).ExpandAll()
+        If TreeView1.Nodes.Count > 0 Then TreeView1.Nodes(0).ExpandAll()
     End Sub
 
     Private Sub RecTreeNode(ByVal TNode As TreeNode, ByVal XN As XmlNode)

@@ -265,7 +265,8 @@ Public Class Part_024_Tests
 
     ''' <summary>
     ''' 在线更新 reads the version file at the address its settings name (a plain HTTP/1.0 server on
-    ''' 127.0.0.1 here): a higher VersionNumber offers the upgrade, an equal one is up to date, and
+    ''' 127.0.0.1 here): a higher VersionNumber offers the upgrade (also with no
+    ''' release notes in the screen's language), an equal one is up to date, and
     ''' with the server stopped the network check fails (not a timeout: each check gives its
     ''' connection back).
     ''' </summary>
@@ -278,12 +279,13 @@ Public Class Part_024_Tests
         Global.HGM9X00.My.MySettings.Default("UpDateURL_XML") = Url & "iGMP6.xml"
         Define.InitValue(1) = "0"
         Define.Click_OnLineUpdate = True
+        Dim Notes = "<Chinese><V1><Item>-</Item></V1></Chinese>"
         Dim Check = Function(Version As String) As String
                         If Version <> "" Then
                             Task.Run(Sub()
                                          Using c = Server.AcceptTcpClient()
                                              c.GetStream().Read(New Byte(4095) {}, 0, 4096)
-                                             Dim Xml = "<Controller><VersionNumber>" & Version & "</VersionNumber><Chinese><V1><Item>-</Item></V1></Chinese></Controller>"
+                                             Dim Xml = "<Controller><VersionNumber>" & Version & "</VersionNumber>" & Notes & "</Controller>"
                                              Dim b = Text.Encoding.UTF8.GetBytes("HTTP/1.0 200 OK" & vbCrLf & "Content-Length: " & Xml.Length & vbCrLf & vbCrLf & Xml)
                                              c.GetStream().Write(b, 0, b.Length)
                                          End Using
@@ -298,6 +300,9 @@ Public Class Part_024_Tests
         Try
             Assert.Equal("True 当前版本:V" & Ver & vbNewLine & "最新版本:9.9.9.9", Check("9.9.9.9"))
             Assert.Equal("False 当前版本:V" & Ver & vbNewLine & "您的测试软件已经是最新版本!", Check(" V" & Ver))
+            For Each Notes In {"<English><V1><Item>-</Item></V1></English>", "<Chinese/>"}
+                Assert.Equal("True 当前版本:V" & Ver & vbNewLine & "最新版本:9.9.9.9", Check("9.9.9.9"))
+            Next
         Finally
             Server.Stop()
         End Try
