@@ -397,7 +397,7 @@ Public Class Frm_UpDate
     '3: ver 2格式错误
     Public Function ChkVersionType(ByVal Ver1 As String, ByVal Ver2 As String) As Byte
         Dim v1() As String, v2() As String
-        Dim pat As String = "^(\d\.){3}\d$"
+        Dim pat As String = "^(\d+\.){3}\d+$"
         Dim r As New Regex(pat)
         Dim TV1 As Byte, TV2 As Byte
 

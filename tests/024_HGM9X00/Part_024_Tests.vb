@@ -265,8 +265,8 @@ Public Class Part_024_Tests
 
     ''' <summary>
     ''' 在线更新 reads the version file at the address its settings name (a plain HTTP/1.0 server on
-    ''' 127.0.0.1 here): a higher VersionNumber offers the upgrade (also with no
-    ''' release notes in the screen's language), an equal one is up to date, and
+    ''' 127.0.0.1 here): a higher VersionNumber offers the upgrade (also with parts of two digits, or
+    ''' no release notes in the screen's language), an equal one is up to date, and
     ''' with the server stopped the network check fails (not a timeout: each check gives its
     ''' connection back).
     ''' </summary>
@@ -300,6 +300,7 @@ Public Class Part_024_Tests
         Try
             Assert.Equal("True 当前版本:V" & Ver & vbNewLine & "最新版本:9.9.9.9", Check("9.9.9.9"))
             Assert.Equal("False 当前版本:V" & Ver & vbNewLine & "您的测试软件已经是最新版本!", Check(" V" & Ver))
+            Assert.Equal("True 当前版本:V" & Ver & vbNewLine & "最新版本:10.0.0.12", Check("10.0.0.12"))
             For Each Notes In {"<English><V1><Item>-</Item></V1></English>", "<Chinese/>"}
                 Assert.Equal("True 当前版本:V" & Ver & vbNewLine & "最新版本:9.9.9.9", Check("9.9.9.9"))
             Next
