@@ -843,7 +843,7 @@ labex2:         Next
                 ReDim Preserve GetMystring(507)
                 TempString = Nothing
                 If InitValue(1) = 0 Then
-                    GetMystring(500) = "网络使能=" & IIf(IndataConfig(GetIndex) = 0, "不使能", "使能")
+                    GetMystring(500) = "网络使能=" & IIf(IndataConfig(964) = 0, "不使能", "使能")
                     ' Each address is printed as four decimal numbers taken from four consecutive
                     ' config entries and joined with dots.
                     GetMystring(501) = "模块MAC地址 =" & IndataConfig(965) & "." & IndataConfig(966) & "." & _
@@ -857,9 +857,9 @@ labex2:         Next
 
                     GetMystring(505) = "DNS地址 =" & IndataConfig(983) & "." & IndataConfig(984) & "." & _
                         IndataConfig(985) & "." & IndataConfig(986)
-                    GetMystring(506) = "SD卡使能=" & IIf(IndataConfig(GetIndex) = 0, "不使能", "使能")
+                    GetMystring(506) = "SD卡使能=" & IIf(IndataConfig(987) = 0, "不使能", "使能")
                 ElseIf InitValue(1) = 2 Then
-                    GetMystring(500) = "網絡使能=" & IIf(IndataConfig(GetIndex) = 0, "不使能", "使能")
+                    GetMystring(500) = "網絡使能=" & IIf(IndataConfig(964) = 0, "不使能", "使能")
                     GetMystring(501) = "模塊MAC地址 =" & IndataConfig(965) & "." & IndataConfig(966) & "." & _
                         IndataConfig(967) & "." & IndataConfig(968)
                     GetMystring(502) = "模塊ip地址 =" & IndataConfig(971) & "." & IndataConfig(972) & "." & _
@@ -871,9 +871,9 @@ labex2:         Next
 
                     GetMystring(505) = "DNS地址 =" & IndataConfig(983) & "." & IndataConfig(984) & "." & _
                         IndataConfig(985) & "." & IndataConfig(986)
-                    GetMystring(506) = "SD卡使能=" & IIf(IndataConfig(GetIndex) = 0, "不使能", "使能")
+                    GetMystring(506) = "SD卡使能=" & IIf(IndataConfig(987) = 0, "不使能", "使能")
                 Else
-                    GetMystring(500) = "Network=" & IIf(IndataConfig(GetIndex) = 0, "Disable", "Enable")
+                    GetMystring(500) = "Network=" & IIf(IndataConfig(964) = 0, "Disable", "Enable")
                     GetMystring(501) = "MAC =" & IndataConfig(965) & "." & IndataConfig(966) & "." & _
                         IndataConfig(967) & "." & IndataConfig(968)
                     GetMystring(502) = "IP Address =" & IndataConfig(971) & "." & IndataConfig(972) & "." & _
@@ -885,7 +885,7 @@ labex2:         Next
 
                     GetMystring(505) = "DNS =" & IndataConfig(983) & "." & IndataConfig(984) & "." & _
                         IndataConfig(985) & "." & IndataConfig(986)
-                    GetMystring(506) = "SD card=" & IIf(IndataConfig(GetIndex) = 0, "Disable", "Enable")
+                    GetMystring(506) = "SD card=" & IIf(IndataConfig(987) = 0, "Disable", "Enable")
                 End If
             End If
 

@@ -113,10 +113,11 @@ Public Class Part_024_FamilyTests
 
     ''' <summary>
     ''' 文件 → 打印 for HGM9520 writes the file it prints with the synchroniser block's lines (slots 500
-    ''' to 646) to its last, 1092; the printing itself needs a printer, which CI has not.
+    ''' to 646) to its last, 1092, and for HGM9610 the network and SD card lines from their own
+    ''' words (964, 987); the printing itself needs a printer, which CI has not.
     ''' </summary>
     <Fact>
-    Public Sub PrintWritesTheHGM9520sWholeConfiguration()
+    Public Sub PrintWritesTheHGM9520AndHGM9610Configurations()
         Initial_Value.IndataConfig_Init()
         Array.Clear(Define.IndataConfig, 0, Define.IndataConfig.Length)
         Using f = NewMain()
@@ -124,6 +125,11 @@ Public Class Part_024_FamilyTests
             Line.Closing(Sub() f.打印PToolStripMenuItem.PerformClick())
             Dim Lines = IO.File.ReadAllLines(Application.StartupPath & "\PrintConfigHGM7XXXTemp.hgm")
             Assert.Equal(Define.GetName(1092) & "=0", Lines.Last())
+            f.HGM9610MenuItem.PerformClick()
+            Define.IndataConfig(964) = 1
+            Line.Closing(Sub() f.打印PToolStripMenuItem.PerformClick())
+            Lines = IO.File.ReadAllLines(Application.StartupPath & "\PrintConfigHGM7XXXTemp.hgm")
+            Assert.Equal({"网络使能=使能", "SD卡使能=不使能"}, {Lines(Lines.Length - 7), Lines.Last()})
             Define.fr.Close()
         End Using
     End Sub
