@@ -12,7 +12,7 @@ Partial Public Class Frm_实时1
     Friend WithEvents Label43 As System.Windows.Forms.Label
     Friend WithEvents Label44 As System.Windows.Forms.Label
 
-    Public ActionStr(,) As String
+    Public ActionStr(5, 50) As String
     Public Sub AlarmsDisplay()
 
         ' Row is the category (0 shutdown, 1 trip and stop, 2 trip, 3 warning, 4 indication) and

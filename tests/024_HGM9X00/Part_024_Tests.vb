@@ -511,6 +511,26 @@ Public Class Part_024_Tests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The monitor's alarm list shows the alarms of its category from the first good pass on.
+    ''' </summary>
+    <Fact>
+    Public Sub AlarmListFollowsEachAlarmOfItsCategory()
+        Define.InitValue(1) = "0"
+        Initial_Value.AlarmName(False)     ' every alarm a warning
+        ReDim Define.RealTimeData(265)
+        ReDim Define.BitData(50)
+        NorleNix.Common.ComData_Err = False
+        NorleNix.Common.Com_Err = False
+        Using Screen As New Frm_实时1
+            Define.BitData(1) = &HFFFF : Define.BitData(2) = &HF    ' warnings 0 to 19
+            Screen.AlarmsDisplay()
+            Assert.Equal(20, Screen.ListBox4.Items.Count)
+        End Using
+        NorleNix.Common.ComData_Err = True
+        NorleNix.Common.Com_Err = True
+    End Sub
+
     Private Shared Sub Pump(ByVal Seconds As Integer)
         Dim Until = Now.AddSeconds(Seconds)
         Do While Now < Until
