@@ -159,8 +159,8 @@ Partial Public Class Frm_实时1
             End If
 
             ' The list is cleared and refilled only when a slot differs from the previous pass, so
-            ' an unchanged list is not rebuilt on every call. Only slots 0 to 19 are compared.
-            For i = 0 To 19
+            ' an unchanged list is not rebuilt on every call. Every slot, 0 to 50, is compared.
+            For i = 0 To 50
                 If ActionStr(0, i) <> a(0, i) Then
                     ListBox1.Items.Clear()
                     ' When the count is 0 the loop does not run, so the list ends up empty.
@@ -171,7 +171,7 @@ Partial Public Class Frm_实时1
                 End If
             Next
 
-            For i = 0 To 19
+            For i = 0 To 50
                 If ActionStr(1, i) <> a(1, i) Then
                     ListBox2.Items.Clear()
                     For l As UInt16 = 1 To j(1)
@@ -181,7 +181,7 @@ Partial Public Class Frm_实时1
                 End If
             Next
 
-            For i = 0 To 19
+            For i = 0 To 50
                 If ActionStr(2, i) <> a(2, i) Then
                     ListBox3.Items.Clear()
                     For l As UInt16 = 1 To j(2)
@@ -191,7 +191,7 @@ Partial Public Class Frm_实时1
                 End If
             Next
 
-            For i = 0 To 19
+            For i = 0 To 50
                 If ActionStr(3, i) <> a(3, i) Then
                     ListBox4.Items.Clear()
                     For l As UInt16 = 1 To j(3)
@@ -201,7 +201,7 @@ Partial Public Class Frm_实时1
                 End If
             Next
 
-            For i = 0 To 19
+            For i = 0 To 50
                 If ActionStr(4, i) <> a(4, i) Then
                     ListBox5.Items.Clear()
                     For l As UInt16 = 1 To j(4)

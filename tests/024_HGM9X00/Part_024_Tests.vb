@@ -512,7 +512,8 @@ Public Class Part_024_Tests
     End Sub
 
     ''' <summary>
-    ''' The monitor's alarm list shows the alarms of its category from the first good pass on.
+    ''' The monitor's alarm list follows every alarm of its category: a 21st warning that comes or
+    ''' goes while the first 20 stay is listed or dropped, and the header counts it.
     ''' </summary>
     <Fact>
     Public Sub AlarmListFollowsEachAlarmOfItsCategory()
@@ -526,6 +527,12 @@ Public Class Part_024_Tests
             Define.BitData(1) = &HFFFF : Define.BitData(2) = &HF    ' warnings 0 to 19
             Screen.AlarmsDisplay()
             Assert.Equal(20, Screen.ListBox4.Items.Count)
+            For Each Bits In {&H1F, &HF}    ' warning 20 comes, then goes
+                Define.BitData(2) = Bits
+                Screen.AlarmsDisplay()
+                Assert.Equal("警告 (" & Screen.ListBox4.Items.Count & ")", Screen.Label46.Text)
+                Assert.Equal(If(Bits = &H1F, 21, 20), Screen.ListBox4.Items.Count)
+            Next
         End Using
         NorleNix.Common.ComData_Err = True
         NorleNix.Common.Com_Err = True
