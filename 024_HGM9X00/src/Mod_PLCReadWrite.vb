@@ -534,6 +534,9 @@ Module Mod_PLCReadWrite
                 Application.DoEvents()
             Loop
             Tmr_Rxd.Enabled = False
+            ' No reply leaves the buffer zero; that, and an exception reply (the function code Or
+            ' &H80), fails the write.
+            If dataSend(1) <> FunNum Then GoTo hErr
             ' The loop stops once the remaining length fits in the frame just sent.
             If DataLeng <= Send_Datas_Len Then  '判断是否继续写下N帧数据
                 Exit Do

@@ -538,6 +538,34 @@ Public Class Part_024_Tests
         NorleNix.Common.Com_Err = True
     End Sub
 
+    ''' <summary>
+    ''' The PLC program's write over USB reaches its end (100) when the controller answers each
+    ''' frame, and stops short when a frame goes unanswered.
+    ''' </summary>
+    <Fact>
+    Public Sub APlcProgramWriteEndsOnlyWhenEachFrameIsAnswered()
+        Dim Link = GetType(HidDevice).GetField("Link", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        Dim Bar = HGM9X00.My.MyProject.Forms.FrmMain.ToolStripProgressBar1
+        Dim Silent As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        Silent.Start()
+        Define.USB_Com = True
+        NorleNix.Common.USB_Com = True
+        NorleNix.Common.Com_Err = False
+        Mod_PLCReadWrite.PLC_Count = 0
+        Try
+            Mod_PLCReadWrite.WritePLCData()
+            Assert.Equal(100, Bar.Value)
+            Link.SetValue(Nothing, New Net.Sockets.TcpClient("127.0.0.1", CType(Silent.LocalEndpoint, Net.IPEndPoint).Port))
+            Mod_PLCReadWrite.WritePLCData()
+            Assert.NotEqual(100, Bar.Value)
+        Finally
+            Link.SetValue(Nothing, Nothing)     ' the next report reconnects to the stand-in
+            Silent.Stop()
+            Define.USB_Com = False
+            NorleNix.Common.USB_Com = False
+        End Try
+    End Sub
+
     Private Shared Sub Pump(ByVal Seconds As Integer)
         Dim Until = Now.AddSeconds(Seconds)
         Do While Now < Until
