@@ -1519,8 +1519,9 @@ CommErrorExit:
                             GoTo CommErrorExit
                         End If
                     Else
-                        ' 138 is &H8A, which is &H80 Or 10, the exception form of function 10.
-                        If RevBuff(1) = 138 Then
+                        ' No reply (the buffer stays zero) or an exception reply (&H80 Or the
+                        ' function code, &H8A for function 10) stops the transfer.
+                        If RevBuff(1) <> FunNum Then
                             GoTo CommErrorExit
                         End If
                     End If

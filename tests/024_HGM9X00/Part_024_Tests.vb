@@ -540,10 +540,10 @@ Public Class Part_024_Tests
 
     ''' <summary>
     ''' The PLC program's write over USB reaches its end (100) when the controller answers each
-    ''' frame, and stops short when a frame goes unanswered.
+    ''' frame, and stops short when a frame goes unanswered; so does a font table's write.
     ''' </summary>
     <Fact>
-    Public Sub APlcProgramWriteEndsOnlyWhenEachFrameIsAnswered()
+    Public Sub UsbWritesEndOnlyWhenEachFrameIsAnswered()
         Dim Link = GetType(HidDevice).GetField("Link", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
         Dim Bar = HGM9X00.My.MyProject.Forms.FrmMain.ToolStripProgressBar1
         Dim Silent As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
@@ -552,12 +552,15 @@ Public Class Part_024_Tests
         NorleNix.Common.USB_Com = True
         NorleNix.Common.Com_Err = False
         Mod_PLCReadWrite.PLC_Count = 0
+        ReDim Define.RealTimeData(265)
         Try
             Mod_PLCReadWrite.WritePLCData()
             Assert.Equal(100, Bar.Value)
+            Assert.True(HGM9X00.Common.ReadWriteZiKu(0, 10, &H4E20, 4, "0102"))
             Link.SetValue(Nothing, New Net.Sockets.TcpClient("127.0.0.1", CType(Silent.LocalEndpoint, Net.IPEndPoint).Port))
             Mod_PLCReadWrite.WritePLCData()
             Assert.NotEqual(100, Bar.Value)
+            Assert.False(HGM9X00.Common.ReadWriteZiKu(0, 10, &H4E20, 4, "0102"))
         Finally
             Link.SetValue(Nothing, Nothing)     ' the next report reconnects to the stand-in
             Silent.Stop()
