@@ -4,6 +4,8 @@ Imports NorleNix.Common
 #Region "信号量输出口"
 Partial Public Class Frm_Output
     Dim combs1() As ComboBox
+    ' True when the last ReadValue stopped partway, so the controls do not hold the stored values.
+    Private readFailed As Boolean
     Private Sub Frm_Output_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.EnabledChanged
         ' When the form is enabled again, ReadValueFlag decides the direction: reload the controls
         ' from BigConfig_Output or push them into it. Disabling the form does nothing.
@@ -16,7 +18,8 @@ Partial Public Class Frm_Output
         End If
     End Sub
     Private Sub Frm_Moudle_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        ' Closing always writes back, so edits are kept even if the form is never enabled again.
+        ' Closing writes back, so edits are kept even if the form is never enabled again; WriteValue
+        ' skips it when the last read stopped partway.
         WriteValue()
     End Sub
     Private Sub Frm_Moudle_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -78,9 +81,10 @@ Partial Public Class Frm_Output
 
     ''' <summary>
     ''' Fills every control from BigConfig_Output. Any error is reported once, with the form title,
-    ''' in a message box.
+    ''' in a message box, and sets readFailed.
     ''' </summary>
     Private Sub ReadValue()
+        readFailed = False
         Try
             ' Each output uses a pair of config entries. Entry 2(n-1) holds the type from the
             ' narrow left box of row n, and entry 2(n-1)+1 holds the function. For example, output
@@ -108,8 +112,8 @@ Partial Public Class Frm_Output
             ComboBox18.SelectedIndex = BigConfig_Output.ConfigList(38).IndataValue
 
             ' A stored value that is not a valid item index for its box makes the assignment
-            ' throw. The rest of the Try is then skipped, notes included, and only the message box
-            ' appears.
+            ' throw. The rest of the Try is then skipped, notes included, the message box appears
+            ' and WriteValue leaves the table untouched.
             ComboBox2.SelectedIndex = BigConfig_Output.ConfigList(1).IndataValue
             ComboBox4.SelectedIndex = BigConfig_Output.ConfigList(3).IndataValue
             ComboBox6.SelectedIndex = BigConfig_Output.ConfigList(5).IndataValue
@@ -167,15 +171,18 @@ Partial Public Class Frm_Output
                 End If
             Next
         Catch ex As Exception
+            readFailed = True
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
     End Sub
     ''' <summary>
     ''' Copies the controls back into BigConfig_Output, using the same layout as ReadValue. If an
     ''' exception occurs, the entries before it stay written and the later ones keep their old
-    ''' values.
+    ''' values. Nothing is written while the last ReadValue stopped partway, as the controls then
+    ''' do not hold the stored values.
     ''' </summary>
     Private Sub WriteValue()
+        If readFailed Then Exit Sub
         Try
             ' SelectedIndex is stored unchanged, so a box with nothing selected writes -1.
             BigConfig_Output.ConfigList(0).IndataValue = ComboBox1.SelectedIndex
