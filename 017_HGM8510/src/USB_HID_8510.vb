@@ -19,6 +19,12 @@ Module USB_HID_8510
     Private EventObject As Integer
     Private HIDHandle As Integer
     Private HIDOverlapped As USB_HID_API_8510.OVERLAPPED
+    ' ReadReport's buffer and overlapped structure. The driver writes into them until a read
+    ' completes or its cancel takes effect, which can be after ReadReport returns, so they are
+    ' pinned for good and never move while it may still write.
+    Private InputReportBuffer() As Byte
+    Private ReadOverlapped(0) As USB_HID_API_8510.OVERLAPPED
+    Private ReadOverlappedPin As GCHandle = GCHandle.Alloc(ReadOverlapped, GCHandleType.Pinned)
     Private LastDevice As Boolean
     Private MyDeviceDetected As Boolean
     Private MyDeviceInfoData As USB_HID_API_8510.SP_DEVINFO_DATA
@@ -353,7 +359,6 @@ Module USB_HID_8510
         ' Returns True only when a report arrives within 300 ms and its byte 1 equals
         ' Common.YzCode.
         Dim NumberOfBytesRead As Int64
-        Dim InputReportBuffer() As Byte
         ReadReport = False
         ' The message box and early exit happen only when both the detected flag and DriveContion
         ' are False. Otherwise the read goes ahead after another search.
@@ -368,9 +373,14 @@ Module USB_HID_8510
         ElseIf (MyDeviceDetected = False) And (DriveContion = True) Then 'USB已经被踩住
             MyDeviceDetected = FindTheHid()
         End If
-        ' Byte 0 of the report holds the report ID.
-        ReDim InputReportBuffer(Capabilities.InputReportByteLength - 1)
-        Result = USB_HID_API_8510.ReadFile(ReadHandle, InputReportBuffer(0), Capabilities.InputReportByteLength, NumberOfBytesRead, HIDOverlapped)
+        ' Byte 0 of the report holds the report ID. A buffer of another length is pinned anew; the
+        ' old one stays pinned, as a read into it may still be pending.
+        If InputReportBuffer Is Nothing OrElse InputReportBuffer.Length <> Capabilities.InputReportByteLength Then
+            ReDim InputReportBuffer(Capabilities.InputReportByteLength - 1)
+            GCHandle.Alloc(InputReportBuffer, GCHandleType.Pinned)
+        End If
+        ReadOverlapped(0) = HIDOverlapped
+        Result = USB_HID_API_8510.ReadFile(ReadHandle, InputReportBuffer(0), Capabilities.InputReportByteLength, NumberOfBytesRead, ReadOverlapped(0))
 
         bAlertable = True
         Result = USB_HID_API_8510.WaitForSingleObject(EventObject, 300)
@@ -393,8 +403,8 @@ Module USB_HID_8510
 
 
                 End If
-            ' CancelIo stops the pending read, so a late completion cannot fill the buffer after
-            ' this function returns False.
+            ' CancelIo asks the pending read to stop but does not wait for it; a read that still
+            ' completes afterwards writes into the pinned buffer and structure.
             Case USB_HID_API_8510.WAIT_TIMEOUT
                 'the function timed out before any objects were signaled.  The status of the event object is nonsignaled.
                 Result = USB_HID_API_8510.CancelIo(ReadHandle)
