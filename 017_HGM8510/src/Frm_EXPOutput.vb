@@ -2,6 +2,9 @@ Imports NorleNix.Common
 
 Public Class Frm_EXPOutput
 
+    ' True when the last ReadValue stopped partway, so the controls do not hold the stored values.
+    Private readFailed As Boolean
+
     ''' <summary>
     ''' Each time the form becomes enabled again, ReadValueFlag decides the direction. Either the
     ''' table is reloaded into the controls, or the current selections are pushed into the table.
@@ -17,7 +20,8 @@ Public Class Frm_EXPOutput
     End Sub
 
     Private Sub Frm_EXPOutput_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' Saves on close, so edits reach the table even if the form is never enabled again.
+        ' Saves on close, so edits reach the table even if the form is never enabled again; WriteValue
+        ' skips it when the last read stopped partway.
         WriteValue()
     End Sub
 
@@ -74,6 +78,7 @@ Public Class Frm_EXPOutput
     ''' least 34 entries.
     ''' </summary>
     Private Sub ReadValue()
+        readFailed = False
         Try
             ' Only a stored 1 counts as enabled; any other value unchecks the box. Checked
             ' defaults to True, so CheckedChanged fires, and Panel1 is disabled, only when the
@@ -116,7 +121,9 @@ Public Class Frm_EXPOutput
             Me.cboOutput_16.SelectedIndex = BigConfig_EXPOutput.ConfigList(33).IndataValue
         Catch ex As Exception
             ' An out-of-range stored value or a short table stops the loading at that line.
-            ' Controls after it keep their previous selection, and only this message reports it.
+            ' Controls after it keep their previous selection, this message reports it, and
+            ' WriteValue then leaves the table untouched.
+            readFailed = True
             MsgBox(Me.Text + " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
 
@@ -125,8 +132,10 @@ Public Class Frm_EXPOutput
     ''' <summary>
     ''' Copies the controls back into the table using the same index layout as ReadValue. An
     ''' exception stops the remaining writes, so earlier entries are updated and later ones are not.
+    ''' Nothing is written while the last ReadValue stopped partway.
     ''' </summary>
     Private Sub WriteValue()
+        If readFailed Then Exit Sub
         Try
             BigConfig_EXPOutput.ConfigList(0).IndataValue = IIf(Me.CheckBox1.Checked, 1, 0)
             ' A combo with no selection stores -1.

@@ -14,25 +14,35 @@ Public Class Part_017_Tests
         Return New HGM8510.HGM8510("HGM8510-M", True)
     End Function
 
-    ''' <summary>Runs the communication cycle as FrmMain's timer does until the request is served; closes
-    ''' the message box that ends it and returns that message's text.</summary>
-    Private Shared Function CycleUntil(ByVal contr As Common, ByVal served As Func(Of Boolean), Optional ByVal FromStep As Integer = 1) As String
+    ''' <summary>Runs the action and closes each modal box it shows (message boxes, or the forms whose type
+    ''' is named); returns the last message's text. The reload flag is cleared first, as the cycle clears
+    ''' it after a reload: Mono enables the screen again when the box closes.</summary>
+    Private Shared Function Answered(ByVal action As Action, Optional ByVal boxType As String = "MessageBox") As String
         Dim shown As String = Nothing
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
-                                   For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name.Contains("MessageBox")).ToList()
+                                   For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name.Contains(boxType)).ToList()
+                                       Define_8510.ReadValueFlag = False
                                        shown = CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f))
                                        f.Close()
                                    Next
                                End Sub
             t.Start()
-            WorkNum = FromStep
-            For i As Integer = 1 To 20
-                contr.Main_Cycle()
-                If served() Then Exit For
-            Next
+            action()
         End Using
         Return shown
+    End Function
+
+    ''' <summary>Runs the communication cycle as FrmMain's timer does until the request is served; closes
+    ''' the message box that ends it and returns that message's text.</summary>
+    Private Shared Function CycleUntil(ByVal contr As Common, ByVal served As Func(Of Boolean), Optional ByVal FromStep As Integer = 1) As String
+        Return Answered(Sub()
+                            WorkNum = FromStep
+                            For i As Integer = 1 To 20
+                                contr.Main_Cycle()
+                                If served() Then Exit For
+                            Next
+                        End Sub)
     End Function
 
     Private Shared Function AllNodes(ByVal nodes As TreeNodeCollection) As IEnumerable(Of TreeNode)
@@ -352,6 +362,34 @@ Public Class Part_017_Tests
         IO.File.WriteAllText(file, "<Controller><Config/></Controller>")
         Assert.False(contr.LoadFile(file))
         IO.File.Delete(file)
+    End Sub
+
+    ''' <summary>
+    ''' A screen writes back what it shows: the input names, and nothing when the reload after reading
+    ''' the controller stopped at a value past its list, as the boxes then hold the earlier values.
+    ''' </summary>
+    <Fact>
+    Public Sub ScreensWriteBackTheirNamesAndNothingAfterAReloadThatStopped()
+        NewController()
+        Dim inputs As New Frm_Input_21_26
+        inputs.Show()
+        inputs.cboStr_1.Text = "Pump"
+        inputs.Close()
+        Assert.Equal("Pump", stringFromConfig(BigConfig_Input, 305, 10, False))
+        For Each screen As Form In {New Frm_Output, New Frm_EXPOutput}
+            screen.Show()
+            Dim block = If(TypeOf screen Is Frm_Output, BigConfig_Output, BigConfig_EXPOutput)
+            ' As a read of the controller brings them: a function past its list, then one within it.
+            block.ConfigList(3).IndataValue = 999
+            block.ConfigList(33).IndataValue = 4
+            ' The reload as the cycle runs it.
+            Define_8510.ReadValueFlag = True
+            screen.Enabled = False
+            Assert.Equal(screen.Text & " - ReadValue() Error!", Answered(Sub() screen.Enabled = True))
+            Define_8510.ReadValueFlag = False
+            Assert.Null(Answered(AddressOf screen.Close))
+            Assert.Equal({999, 4}, {CInt(block.ConfigList(3).IndataValue), CInt(block.ConfigList(33).IndataValue)})
+        Next
     End Sub
 
     <Fact>
