@@ -232,6 +232,9 @@ Public Class Frm_SensorOption
         CurveDefine.Curve_Name = Me.Label5.Text
         CurveDefine.Curve_Pro_BaseX = 358
         CurveDefine.Curve_Pro_BaseY = 366
+        ' The fuel curve has no list of its own on this screen: the index is the heater sensor's,
+        ' so the line after the dialog gives the heater box its own choice back.
+        CurveDefine.Curve_Index = Me.ComboBox1.SelectedIndex
         Dim Frm As New Frm_curve
         Frm.ShowDialog()
         Me.ComboBox1.SelectedIndex = CurveDefine.Curve_Index

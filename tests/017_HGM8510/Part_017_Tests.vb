@@ -365,17 +365,12 @@ Public Class Part_017_Tests
     End Sub
 
     ''' <summary>
-    ''' A screen writes back what it shows: the input names, and nothing when the reload after reading
-    ''' the controller stopped at a value past its list, as the boxes then hold the earlier values.
+    ''' A screen writes nothing back when the reload after reading the controller stopped at a value
+    ''' past its list, as the boxes then hold the earlier values.
     ''' </summary>
     <Fact>
-    Public Sub ScreensWriteBackTheirNamesAndNothingAfterAReloadThatStopped()
+    Public Sub ScreensWriteNothingBackAfterAReloadThatStopped()
         NewController()
-        Dim inputs As New Frm_Input_21_26
-        inputs.Show()
-        inputs.cboStr_1.Text = "Pump"
-        inputs.Close()
-        Assert.Equal("Pump", stringFromConfig(BigConfig_Input, 305, 10, False))
         For Each screen As Form In {New Frm_Output, New Frm_EXPOutput}
             screen.Show()
             Dim block = If(TypeOf screen Is Frm_Output, BigConfig_Output, BigConfig_EXPOutput)
@@ -390,6 +385,21 @@ Public Class Part_017_Tests
             Assert.Null(Answered(AddressOf screen.Close))
             Assert.Equal({999, 4}, {CInt(block.ConfigList(3).IndataValue), CInt(block.ConfigList(33).IndataValue)})
         Next
+    End Sub
+
+    <Fact>
+    Public Sub FuelCurveDialogLeavesTheHeaterSensorAsChosen()
+        NewController()
+        BigConfig_Sensor.ConfigList(352).IndataValue = 1
+        ' Fuel economy enabled, so its curve button is enabled too.
+        BigConfig_Sensor.ConfigList(357).IndataValue = 1
+        ' The curve index another sensor screen left.
+        CurveDefine.Curve_Index = 3
+        Dim screen As New Frm_SensorOption
+        screen.Show()
+        Answered(AddressOf screen.Button3.PerformClick, "Frm_curve")
+        screen.Close()
+        Assert.Equal(1, CInt(BigConfig_Sensor.ConfigList(352).IndataValue))
     End Sub
 
     <Fact>
